@@ -1,0 +1,2 @@
+Partial Class DataSetDokumentyEdycja
+End Class

@@ -1,0 +1,6 @@
+Partial Class DataSetKontaObroty
+    Partial Class fk_sumy_kontDataTable
+
+    End Class
+
+End Class

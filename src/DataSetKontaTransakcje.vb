@@ -1,0 +1,2 @@
+Partial Class DataSetKontaTransakcje
+End Class

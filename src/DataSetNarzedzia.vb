@@ -1,0 +1,7 @@
+Partial Public Class DataSetNarzedzia
+
+    Partial Class konfiguracjaDataTable
+
+    End Class
+
+End Class

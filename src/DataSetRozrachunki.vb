@@ -1,0 +1,2 @@
+Partial Class DataSetRozrachunki
+End Class

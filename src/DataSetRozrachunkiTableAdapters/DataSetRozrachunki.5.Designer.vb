@@ -1,0 +1,425 @@
+Option Strict Off
+Option Explicit On
+
+Namespace DataSetRozrachunkiTableAdapters
+    
+    '''<summary>
+    '''Represents the connection and commands used to retrieve and save data.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true),  _
+     Global.System.ComponentModel.DataObjectAttribute(true),  _
+     Global.System.ComponentModel.DesignerAttribute("Microsoft.VSDesigner.DataSource.Design.TableAdapterDesigner, Microsoft.VSDesigner"& _ 
+        ", Version=10.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a"),  _
+     Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+    Partial Public Class fk_rozrachunki_wykaz_transakcji_do_zaplatyTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private WithEvents _adapter As Global.System.Data.SqlClient.SqlDataAdapter
+        
+        Private _connection As Global.System.Data.SqlClient.SqlConnection
+        
+        Private _commandCollection() As Global.System.Data.SqlClient.SqlCommand
+        
+        Private _clearBeforeFill As Boolean
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.ClearBeforeFill = true
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Private ReadOnly Property Adapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    Me.InitAdapter
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Property Connection() As Global.System.Data.SqlClient.SqlConnection
+            Get
+                If (Me._connection Is Nothing) Then
+                    Me.InitConnection
+                End If
+                Return Me._connection
+            End Get
+            Set
+                Me._connection = value
+                If (Not (Me.Adapter.InsertCommand) Is Nothing) Then
+                    Me.Adapter.InsertCommand.Connection = value
+                End If
+                If (Not (Me.Adapter.DeleteCommand) Is Nothing) Then
+                    Me.Adapter.DeleteCommand.Connection = value
+                End If
+                If (Not (Me.Adapter.UpdateCommand) Is Nothing) Then
+                    Me.Adapter.UpdateCommand.Connection = value
+                End If
+                Dim i As Integer = 0
+                Do While (i < Me.CommandCollection.Length)
+                    If (Not (Me.CommandCollection(i)) Is Nothing) Then
+                        CType(Me.CommandCollection(i),Global.System.Data.SqlClient.SqlCommand).Connection = value
+                    End If
+                    i = (i + 1)
+                Loop
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected ReadOnly Property CommandCollection() As Global.System.Data.SqlClient.SqlCommand()
+            Get
+                If (Me._commandCollection Is Nothing) Then
+                    Me.InitCommandCollection
+                End If
+                Return Me._commandCollection
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ClearBeforeFill() As Boolean
+            Get
+                Return Me._clearBeforeFill
+            End Get
+            Set
+                Me._clearBeforeFill = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Private Sub InitAdapter()
+            Me._adapter = New Global.System.Data.SqlClient.SqlDataAdapter()
+            Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
+            tableMapping.SourceTable = "Table"
+            tableMapping.DataSetTable = "fk_rozrachunki_wykaz_transakcji_do_zaplaty"
+            tableMapping.ColumnMappings.Add("id_okres_bilansowy", "id_okres_bilansowy")
+            tableMapping.ColumnMappings.Add("id_konto", "id_konto")
+            tableMapping.ColumnMappings.Add("konto", "konto")
+            tableMapping.ColumnMappings.Add("nazwa_konta", "nazwa_konta")
+            tableMapping.ColumnMappings.Add("id_dziennik", "id_dziennik")
+            tableMapping.ColumnMappings.Add("id_dokument", "id_dokument")
+            tableMapping.ColumnMappings.Add("id_dekret", "id_dekret")
+            tableMapping.ColumnMappings.Add("dziennik", "dziennik")
+            tableMapping.ColumnMappings.Add("numer_dokumentu", "numer_dokumentu")
+            tableMapping.ColumnMappings.Add("numer_pozycji", "numer_pozycji")
+            tableMapping.ColumnMappings.Add("data_dokumentu", "data_dokumentu")
+            tableMapping.ColumnMappings.Add("termin_platnosci", "termin_platnosci")
+            tableMapping.ColumnMappings.Add("kierunek", "kierunek")
+            tableMapping.ColumnMappings.Add("tresc", "tresc")
+            tableMapping.ColumnMappings.Add("uwagi", "uwagi")
+            tableMapping.ColumnMappings.Add("kwota_faktury", "kwota_faktury")
+            tableMapping.ColumnMappings.Add("kwota_do_zaplaty", "kwota_do_zaplaty")
+            tableMapping.ColumnMappings.Add("kwota_przelewow", "kwota_przelewow")
+            tableMapping.ColumnMappings.Add("sposob_zaplaty", "sposob_zaplaty")
+            tableMapping.ColumnMappings.Add("odsetki", "odsetki")
+            tableMapping.ColumnMappings.Add("oprocentowanie", "oprocentowanie")
+            tableMapping.ColumnMappings.Add("dni", "dni")
+            Me._adapter.TableMappings.Add(tableMapping)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Private Sub InitConnection()
+            Me._connection = New Global.System.Data.SqlClient.SqlConnection()
+            Me._connection.ConnectionString = My.MySettings.Default.brivefen_fkd_firmaConnectionString
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Private Sub InitCommandCollection()
+            Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(0) {}
+            Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
+            Me._commandCollection(0).Connection = Me.Connection
+            Me._commandCollection(0).CommandText = "SELECT id_okres_bilansowy, id_konto, konto, nazwa_konta, id_dziennik, id_dokumen"& _ 
+                "t, id_dekret, dziennik, numer_dokumentu, numer_pozycji, data_dokumentu, termin_"& _ 
+                "platnosci, kierunek, tresc, uwagi, kwota_faktury, kwota_do_zaplaty, kwota_przel"& _ 
+                "ewow,sposob_zaplaty,odsetki,oprocentowanie,dni FROM dbo.fk_rozrachunki_wykaz_tr"& _ 
+                "ansakcji_do_zaplaty(@id_okres_bilansowy, @strona, @id_konto, @dekrety_do_ukryci"& _ 
+                "a) ORDER BY termin_platnosci"
+            Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@id_okres_bilansowy", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@strona", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@id_konto", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@dekrety_do_ukrycia", Global.System.Data.SqlDbType.VarChar, 1024, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, true)>  _
+        Public Overloads Overridable Function Fill(ByVal dataTable As DataSetRozrachunki.fk_rozrachunki_wykaz_transakcji_do_zaplatyDataTable, ByVal id_okres_bilansowy As Integer, ByVal strona As Integer, ByVal id_konto As Integer, ByVal dekrety_do_ukrycia As String) As Integer
+            Me.Adapter.SelectCommand = Me.CommandCollection(0)
+            Me.Adapter.SelectCommand.Parameters(0).Value = CType(id_okres_bilansowy,Integer)
+            Me.Adapter.SelectCommand.Parameters(1).Value = CType(strona,Integer)
+            Me.Adapter.SelectCommand.Parameters(2).Value = CType(id_konto,Integer)
+            If (dekrety_do_ukrycia Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("dekrety_do_ukrycia")
+            Else
+                Me.Adapter.SelectCommand.Parameters(3).Value = CType(dekrety_do_ukrycia,String)
+            End If
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+            Return returnValue
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], true)>  _
+        Public Overloads Overridable Function GetData(ByVal id_okres_bilansowy As Integer, ByVal strona As Integer, ByVal id_konto As Integer, ByVal dekrety_do_ukrycia As String) As DataSetRozrachunki.fk_rozrachunki_wykaz_transakcji_do_zaplatyDataTable
+            Me.Adapter.SelectCommand = Me.CommandCollection(0)
+            Me.Adapter.SelectCommand.Parameters(0).Value = CType(id_okres_bilansowy,Integer)
+            Me.Adapter.SelectCommand.Parameters(1).Value = CType(strona,Integer)
+            Me.Adapter.SelectCommand.Parameters(2).Value = CType(id_konto,Integer)
+            If (dekrety_do_ukrycia Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("dekrety_do_ukrycia")
+            Else
+                Me.Adapter.SelectCommand.Parameters(3).Value = CType(dekrety_do_ukrycia,String)
+            End If
+            Dim dataTable As DataSetRozrachunki.fk_rozrachunki_wykaz_transakcji_do_zaplatyDataTable = New DataSetRozrachunki.fk_rozrachunki_wykaz_transakcji_do_zaplatyDataTable()
+            Me.Adapter.Fill(dataTable)
+            Return dataTable
+        End Function
+        
+        '''<summary>
+        '''Permite ustawić timeout do polecen w Connection
+        '''</summary>
+        Public Sub mySetCommandTimeout(ByVal par_Connectiontimeout As Integer)
+            Dim i As Integer
+            For i = 0 To Me.CommandCollection.Length - 1
+                Me.CommandCollection(i).CommandTimeout = par_Connectiontimeout
+            Next
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Represents the connection and commands used to retrieve and save data.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true),  _
+     Global.System.ComponentModel.DataObjectAttribute(true),  _
+     Global.System.ComponentModel.DesignerAttribute("Microsoft.VSDesigner.DataSource.Design.TableAdapterDesigner, Microsoft.VSDesigner"& _ 
+        ", Version=10.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a"),  _
+     Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+    Partial Public Class fk_wydruk_struktury_naleznosci_i_zobowiazanTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private WithEvents _adapter As Global.System.Data.SqlClient.SqlDataAdapter
+        
+        Private _connection As Global.System.Data.SqlClient.SqlConnection
+        
+        Private _commandCollection() As Global.System.Data.SqlClient.SqlCommand
+        
+        Private _clearBeforeFill As Boolean
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.ClearBeforeFill = true
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Private ReadOnly Property Adapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    Me.InitAdapter
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Property Connection() As Global.System.Data.SqlClient.SqlConnection
+            Get
+                If (Me._connection Is Nothing) Then
+                    Me.InitConnection
+                End If
+                Return Me._connection
+            End Get
+            Set
+                Me._connection = value
+                If (Not (Me.Adapter.InsertCommand) Is Nothing) Then
+                    Me.Adapter.InsertCommand.Connection = value
+                End If
+                If (Not (Me.Adapter.DeleteCommand) Is Nothing) Then
+                    Me.Adapter.DeleteCommand.Connection = value
+                End If
+                If (Not (Me.Adapter.UpdateCommand) Is Nothing) Then
+                    Me.Adapter.UpdateCommand.Connection = value
+                End If
+                Dim i As Integer = 0
+                Do While (i < Me.CommandCollection.Length)
+                    If (Not (Me.CommandCollection(i)) Is Nothing) Then
+                        CType(Me.CommandCollection(i),Global.System.Data.SqlClient.SqlCommand).Connection = value
+                    End If
+                    i = (i + 1)
+                Loop
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected ReadOnly Property CommandCollection() As Global.System.Data.SqlClient.SqlCommand()
+            Get
+                If (Me._commandCollection Is Nothing) Then
+                    Me.InitCommandCollection
+                End If
+                Return Me._commandCollection
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ClearBeforeFill() As Boolean
+            Get
+                Return Me._clearBeforeFill
+            End Get
+            Set
+                Me._clearBeforeFill = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Private Sub InitAdapter()
+            Me._adapter = New Global.System.Data.SqlClient.SqlDataAdapter()
+            Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
+            tableMapping.SourceTable = "Table"
+            tableMapping.DataSetTable = "fk_wydruk_struktury_naleznosci_i_zobowiazan"
+            tableMapping.ColumnMappings.Add("id_okres_bilansowy", "id_okres_bilansowy")
+            tableMapping.ColumnMappings.Add("konto", "konto")
+            tableMapping.ColumnMappings.Add("nazwa", "nazwa")
+            tableMapping.ColumnMappings.Add("kierunek", "kierunek")
+            tableMapping.ColumnMappings.Add("saldo1", "saldo1")
+            tableMapping.ColumnMappings.Add("saldo2", "saldo2")
+            tableMapping.ColumnMappings.Add("saldo3", "saldo3")
+            tableMapping.ColumnMappings.Add("saldo4", "saldo4")
+            tableMapping.ColumnMappings.Add("saldo5", "saldo5")
+            tableMapping.ColumnMappings.Add("saldo6", "saldo6")
+            tableMapping.ColumnMappings.Add("saldo7", "saldo7")
+            tableMapping.ColumnMappings.Add("saldo8", "saldo8")
+            tableMapping.ColumnMappings.Add("typ_transakcji", "typ_transakcji")
+            tableMapping.ColumnMappings.Add("nazwa_typu_transakcji", "nazwa_typu_transakcji")
+            Me._adapter.TableMappings.Add(tableMapping)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Private Sub InitConnection()
+            Me._connection = New Global.System.Data.SqlClient.SqlConnection()
+            Me._connection.ConnectionString = My.MySettings.Default.brivefen_fkd_firmaConnectionString
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Private Sub InitCommandCollection()
+            Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(0) {}
+            Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
+            Me._commandCollection(0).Connection = Me.Connection
+            Me._commandCollection(0).CommandText = "SELECT id_okres_bilansowy, konto, nazwa, kierunek, saldo1, saldo2, saldo3, saldo4"& _ 
+                ", saldo5, saldo6, saldo7, saldo8, typ_transakcji, nazwa_typu_transakcji FROM dbo"& _ 
+                ".fk_wydruk_struktury_naleznosci_i_zobowiazan(@id_okres_bilansowy, @id_okres, @id"& _ 
+                "_konto_syntetyczne, @konto_od, @konto_do, @id_waluta, @na_dzien, @typ_transakcj"& _ 
+                "i, @dni_przeterminowania1, @dni_przeterminowania2, @dni_przeterminowania3)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"ORDER BY konto"& _ 
+                ", typ_transakcji"
+            Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@id_okres_bilansowy", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@id_okres", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@id_konto_syntetyczne", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@konto_od", Global.System.Data.SqlDbType.VarChar, 1024, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@konto_do", Global.System.Data.SqlDbType.VarChar, 1024, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@id_waluta", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@na_dzien", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@typ_transakcji", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@dni_przeterminowania1", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@dni_przeterminowania2", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@dni_przeterminowania3", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, true)>  _
+        Public Overloads Overridable Function Fill(ByVal dataTable As DataSetRozrachunki.fk_wydruk_struktury_naleznosci_i_zobowiazanDataTable, ByVal id_okres_bilansowy As Integer, ByVal id_okres As Integer, ByVal id_konto_syntetyczne As Integer, ByVal konto_od As String, ByVal konto_do As String, ByVal id_waluta As Integer, ByVal na_dzien As Date, ByVal typ_transakcji As Integer, ByVal dni_przeterminowania1 As Integer, ByVal dni_przeterminowania2 As Integer, ByVal dni_przeterminowania3 As Integer) As Integer
+            Me.Adapter.SelectCommand = Me.CommandCollection(0)
+            Me.Adapter.SelectCommand.Parameters(0).Value = CType(id_okres_bilansowy,Integer)
+            Me.Adapter.SelectCommand.Parameters(1).Value = CType(id_okres,Integer)
+            Me.Adapter.SelectCommand.Parameters(2).Value = CType(id_konto_syntetyczne,Integer)
+            If (konto_od Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("konto_od")
+            Else
+                Me.Adapter.SelectCommand.Parameters(3).Value = CType(konto_od,String)
+            End If
+            If (konto_do Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("konto_do")
+            Else
+                Me.Adapter.SelectCommand.Parameters(4).Value = CType(konto_do,String)
+            End If
+            Me.Adapter.SelectCommand.Parameters(5).Value = CType(id_waluta,Integer)
+            Me.Adapter.SelectCommand.Parameters(6).Value = CType(na_dzien,Date)
+            Me.Adapter.SelectCommand.Parameters(7).Value = CType(typ_transakcji,Integer)
+            Me.Adapter.SelectCommand.Parameters(8).Value = CType(dni_przeterminowania1,Integer)
+            Me.Adapter.SelectCommand.Parameters(9).Value = CType(dni_przeterminowania2,Integer)
+            Me.Adapter.SelectCommand.Parameters(10).Value = CType(dni_przeterminowania3,Integer)
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+            Return returnValue
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], true)>  _
+        Public Overloads Overridable Function GetData(ByVal id_okres_bilansowy As Integer, ByVal id_okres As Integer, ByVal id_konto_syntetyczne As Integer, ByVal konto_od As String, ByVal konto_do As String, ByVal id_waluta As Integer, ByVal na_dzien As Date, ByVal typ_transakcji As Integer, ByVal dni_przeterminowania1 As Integer, ByVal dni_przeterminowania2 As Integer, ByVal dni_przeterminowania3 As Integer) As DataSetRozrachunki.fk_wydruk_struktury_naleznosci_i_zobowiazanDataTable
+            Me.Adapter.SelectCommand = Me.CommandCollection(0)
+            Me.Adapter.SelectCommand.Parameters(0).Value = CType(id_okres_bilansowy,Integer)
+            Me.Adapter.SelectCommand.Parameters(1).Value = CType(id_okres,Integer)
+            Me.Adapter.SelectCommand.Parameters(2).Value = CType(id_konto_syntetyczne,Integer)
+            If (konto_od Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("konto_od")
+            Else
+                Me.Adapter.SelectCommand.Parameters(3).Value = CType(konto_od,String)
+            End If
+            If (konto_do Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("konto_do")
+            Else
+                Me.Adapter.SelectCommand.Parameters(4).Value = CType(konto_do,String)
+            End If
+            Me.Adapter.SelectCommand.Parameters(5).Value = CType(id_waluta,Integer)
+            Me.Adapter.SelectCommand.Parameters(6).Value = CType(na_dzien,Date)
+            Me.Adapter.SelectCommand.Parameters(7).Value = CType(typ_transakcji,Integer)
+            Me.Adapter.SelectCommand.Parameters(8).Value = CType(dni_przeterminowania1,Integer)
+            Me.Adapter.SelectCommand.Parameters(9).Value = CType(dni_przeterminowania2,Integer)
+            Me.Adapter.SelectCommand.Parameters(10).Value = CType(dni_przeterminowania3,Integer)
+            Dim dataTable As DataSetRozrachunki.fk_wydruk_struktury_naleznosci_i_zobowiazanDataTable = New DataSetRozrachunki.fk_wydruk_struktury_naleznosci_i_zobowiazanDataTable()
+            Me.Adapter.Fill(dataTable)
+            Return dataTable
+        End Function
+        
+        '''<summary>
+        '''Permite ustawić timeout do polecen w Connection
+        '''</summary>
+        Public Sub mySetCommandTimeout(ByVal par_Connectiontimeout As Integer)
+            Dim i As Integer
+            For i = 0 To Me.CommandCollection.Length - 1
+                Me.CommandCollection(i).CommandTimeout = par_Connectiontimeout
+            Next
+        End Sub
+    End Class
+    
+End Namespace

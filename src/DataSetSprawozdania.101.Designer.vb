@@ -1,0 +1,573 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class DataSetSprawozdania
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class fk_sprawozdania_funkcja_vat7_2011Row
+        Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub Setp65Null()
+            Me(Me.tablefk_sprawozdania_funkcja_vat7_2011.p65Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function Isdata_wypełnieniaNull() As Boolean
+            Return Me.IsNull(Me.tablefk_sprawozdania_funkcja_vat7_2011.data_wypełnieniaColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub Setdata_wypełnieniaNull()
+            Me(Me.tablefk_sprawozdania_funkcja_vat7_2011.data_wypełnieniaColumn) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class fk_sprawozdania_funkcja_vat7_2013Row
+        Inherits Global.System.Data.DataRow
+        
+        Private tablefk_sprawozdania_funkcja_vat7_2013 As fk_sprawozdania_funkcja_vat7_2013DataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tablefk_sprawozdania_funkcja_vat7_2013 = CType(Me.Table,fk_sprawozdania_funkcja_vat7_2013DataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property miesiac() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tablefk_sprawozdania_funkcja_vat7_2013.miesiacColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'miesiac' in table 'fk_sprawozdania_funkcja_vat7_2013' is DBNull.",e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablefk_sprawozdania_funkcja_vat7_2013.miesiacColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property rok() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tablefk_sprawozdania_funkcja_vat7_2013.rokColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'rok' in table 'fk_sprawozdania_funkcja_vat7_2013' is DBNul"& _ 
+                            "l.",e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablefk_sprawozdania_funkcja_vat7_2013.rokColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property p20() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablefk_sprawozdania_funkcja_vat7_2013.p20Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'p20' in table 'fk_sprawozdania_funkcja_vat7_2013' is DBNull"& _ 
+                            ".",e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablefk_sprawozdania_funkcja_vat7_2013.p20Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property p21() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablefk_sprawozdania_funkcja_vat7_2013.p21Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'p21' in table 'fk_sprawozdania_funkcja_vat7_2013' is DBNull"& _ 
+                            ".",e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablefk_sprawozdania_funkcja_vat7_2013.p21Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property p22() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablefk_sprawozdania_funkcja_vat7_2013.p22Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'p22' in table 'fk_sprawozdania_funkcja_vat7_2013' is DBNull"& _ 
+                            ".",e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablefk_sprawozdania_funkcja_vat7_2013.p22Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property p23() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablefk_sprawozdania_funkcja_vat7_2013.p23Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'p23' in table 'fk_sprawozdania_funkcja_vat7_2013' is DBNull"& _ 
+                            ".",e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablefk_sprawozdania_funkcja_vat7_2013.p23Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property p24() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablefk_sprawozdania_funkcja_vat7_2013.p24Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'p24' in table 'fk_sprawozdania_funkcja_vat7_2013' is DBNull"& _ 
+                            ".",e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablefk_sprawozdania_funkcja_vat7_2013.p24Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property p25() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablefk_sprawozdania_funkcja_vat7_2013.p25Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'p25' in table 'fk_sprawozdania_funkcja_vat7_2013' is DBNull"& _ 
+                            ".",e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablefk_sprawozdania_funkcja_vat7_2013.p25Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property p26() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablefk_sprawozdania_funkcja_vat7_2013.p26Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'p26' in table 'fk_sprawozdania_funkcja_vat7_2013' is DBNull"& _ 
+                            ".",e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablefk_sprawozdania_funkcja_vat7_2013.p26Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property p27() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablefk_sprawozdania_funkcja_vat7_2013.p27Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'p27' in table 'fk_sprawozdania_funkcja_vat7_2013' is DBNull"& _ 
+                            ".",e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablefk_sprawozdania_funkcja_vat7_2013.p27Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property p28() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablefk_sprawozdania_funkcja_vat7_2013.p28Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'p28' in table 'fk_sprawozdania_funkcja_vat7_2013' is DBNull"& _ 
+                            ".",e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablefk_sprawozdania_funkcja_vat7_2013.p28Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property p29() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablefk_sprawozdania_funkcja_vat7_2013.p29Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'p29' in table 'fk_sprawozdania_funkcja_vat7_2013' is DBNull"& _ 
+                            ".",e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablefk_sprawozdania_funkcja_vat7_2013.p29Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property p30() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablefk_sprawozdania_funkcja_vat7_2013.p30Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'p30' in table 'fk_sprawozdania_funkcja_vat7_2013' is DBNull"& _ 
+                            ".",e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablefk_sprawozdania_funkcja_vat7_2013.p30Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property p31() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablefk_sprawozdania_funkcja_vat7_2013.p31Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'p31' in table 'fk_sprawozdania_funkcja_vat7_2013' is DBNull"& _ 
+                            ".",e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablefk_sprawozdania_funkcja_vat7_2013.p31Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property p32() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablefk_sprawozdania_funkcja_vat7_2013.p32Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'p32' in table 'fk_sprawozdania_funkcja_vat7_2013' is DBNull"& _ 
+                            ".",e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablefk_sprawozdania_funkcja_vat7_2013.p32Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property p33() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablefk_sprawozdania_funkcja_vat7_2013.p33Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'p33' in table 'fk_sprawozdania_funkcja_vat7_2013' is DBNull"& _ 
+                            ".",e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablefk_sprawozdania_funkcja_vat7_2013.p33Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property p34() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablefk_sprawozdania_funkcja_vat7_2013.p34Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'p34' in table 'fk_sprawozdania_funkcja_vat7_2013' is DBNull"& _ 
+                            ".",e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablefk_sprawozdania_funkcja_vat7_2013.p34Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property p35() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablefk_sprawozdania_funkcja_vat7_2013.p35Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'p35' in table 'fk_sprawozdania_funkcja_vat7_2013' is DBNull"& _ 
+                            ".",e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablefk_sprawozdania_funkcja_vat7_2013.p35Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property p36() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablefk_sprawozdania_funkcja_vat7_2013.p36Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'p36' in table 'fk_sprawozdania_funkcja_vat7_2013' is DBNull"& _ 
+                            ".",e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablefk_sprawozdania_funkcja_vat7_2013.p36Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property p37() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablefk_sprawozdania_funkcja_vat7_2013.p37Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'p37' in table 'fk_sprawozdania_funkcja_vat7_2013' is DBNull"& _ 
+                            ".",e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablefk_sprawozdania_funkcja_vat7_2013.p37Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property p38() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablefk_sprawozdania_funkcja_vat7_2013.p38Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'p38' in table 'fk_sprawozdania_funkcja_vat7_2013' is DBNull"& _ 
+                            ".",e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablefk_sprawozdania_funkcja_vat7_2013.p38Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property p39() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablefk_sprawozdania_funkcja_vat7_2013.p39Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'p39' in table 'fk_sprawozdania_funkcja_vat7_2013' is DBNull"& _ 
+                            ".",e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablefk_sprawozdania_funkcja_vat7_2013.p39Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property p40() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablefk_sprawozdania_funkcja_vat7_2013.p40Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'p40' in table 'fk_sprawozdania_funkcja_vat7_2013' is DBNull"& _ 
+                            ".",e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablefk_sprawozdania_funkcja_vat7_2013.p40Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property p41() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablefk_sprawozdania_funkcja_vat7_2013.p41Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'p41' in table 'fk_sprawozdania_funkcja_vat7_2013' is DBNull"& _ 
+                            ".",e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablefk_sprawozdania_funkcja_vat7_2013.p41Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property p42() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablefk_sprawozdania_funkcja_vat7_2013.p42Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'p42' in table 'fk_sprawozdania_funkcja_vat7_2013' is DBNull"& _ 
+                            ".",e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablefk_sprawozdania_funkcja_vat7_2013.p42Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property p43() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablefk_sprawozdania_funkcja_vat7_2013.p43Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'p43' in table 'fk_sprawozdania_funkcja_vat7_2013' is DBNull"& _ 
+                            ".",e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablefk_sprawozdania_funkcja_vat7_2013.p43Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property p44() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablefk_sprawozdania_funkcja_vat7_2013.p44Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'p44' in table 'fk_sprawozdania_funkcja_vat7_2013' is DBNull"& _ 
+                            ".",e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablefk_sprawozdania_funkcja_vat7_2013.p44Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property p47() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablefk_sprawozdania_funkcja_vat7_2013.p47Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'p47' in table 'fk_sprawozdania_funkcja_vat7_2013' is DBNull"& _ 
+                            ".",e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablefk_sprawozdania_funkcja_vat7_2013.p47Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property p48() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablefk_sprawozdania_funkcja_vat7_2013.p48Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'p48' in table 'fk_sprawozdania_funkcja_vat7_2013' is DBNull"& _ 
+                            ".",e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablefk_sprawozdania_funkcja_vat7_2013.p48Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property p49() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablefk_sprawozdania_funkcja_vat7_2013.p49Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'p49' in table 'fk_sprawozdania_funkcja_vat7_2013' is DBNull"& _ 
+                            ".",e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablefk_sprawozdania_funkcja_vat7_2013.p49Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property p50() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablefk_sprawozdania_funkcja_vat7_2013.p50Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'p50' in table 'fk_sprawozdania_funkcja_vat7_2013' is DBNull"& _ 
+                            ".",e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablefk_sprawozdania_funkcja_vat7_2013.p50Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property p51() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablefk_sprawozdania_funkcja_vat7_2013.p51Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'p51' in table 'fk_sprawozdania_funkcja_vat7_2013' is DBNull"& _ 
+                            ".",e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablefk_sprawozdania_funkcja_vat7_2013.p51Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property p52() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablefk_sprawozdania_funkcja_vat7_2013.p52Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'p52' in table 'fk_sprawozdania_funkcja_vat7_2013' is DBNull"& _ 
+                            ".",e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablefk_sprawozdania_funkcja_vat7_2013.p52Column) = value
+            End Set
+        End Property
+        
+    End Class
+    
+End Class

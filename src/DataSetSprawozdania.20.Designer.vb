@@ -1,0 +1,903 @@
+Partial Public Class DataSetSprawozdania
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class fk_sprawozdania_funkcja_vat7_2009DataTable
+        Inherits Global.System.Data.TypedTableBase(Of fk_sprawozdania_funkcja_vat7_2009Row)
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As DataSetSprawozdania = New DataSetSprawozdania()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "fk_sprawozdania_funkcja_vat7_2009DataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class fk_sprawozdania_funkcja_pit5_2009DataTable
+        Inherits Global.System.Data.TypedTableBase(Of fk_sprawozdania_funkcja_pit5_2009Row)
+        
+        Private columnmiesiac As Global.System.Data.DataColumn
+        
+        Private columnrok As Global.System.Data.DataColumn
+        
+        Private columnnazwisko As Global.System.Data.DataColumn
+        
+        Private columnimie As Global.System.Data.DataColumn
+        
+        Private columndata_urodzenia As Global.System.Data.DataColumn
+        
+        Private columnp19 As Global.System.Data.DataColumn
+        
+        Private columnp20 As Global.System.Data.DataColumn
+        
+        Private columnp23 As Global.System.Data.DataColumn
+        
+        Private columnp24 As Global.System.Data.DataColumn
+        
+        Private columnp31 As Global.System.Data.DataColumn
+        
+        Private columnp32 As Global.System.Data.DataColumn
+        
+        Private columnp34 As Global.System.Data.DataColumn
+        
+        Private columnp35 As Global.System.Data.DataColumn
+        
+        Private columnp36 As Global.System.Data.DataColumn
+        
+        Private columnp37 As Global.System.Data.DataColumn
+        
+        Private columnp38 As Global.System.Data.DataColumn
+        
+        Private columnp39 As Global.System.Data.DataColumn
+        
+        Private columnp40 As Global.System.Data.DataColumn
+        
+        Private columnp41 As Global.System.Data.DataColumn
+        
+        Private columnp43 As Global.System.Data.DataColumn
+        
+        Private columnp46 As Global.System.Data.DataColumn
+        
+        Private columnp47 As Global.System.Data.DataColumn
+        
+        Private columnp48 As Global.System.Data.DataColumn
+        
+        Private columnp49 As Global.System.Data.DataColumn
+        
+        Private columnp50 As Global.System.Data.DataColumn
+        
+        Private columnp52 As Global.System.Data.DataColumn
+        
+        Private columnp55 As Global.System.Data.DataColumn
+        
+        Private columnp56 As Global.System.Data.DataColumn
+        
+        Private columnp57 As Global.System.Data.DataColumn
+        
+        Private columnp58 As Global.System.Data.DataColumn
+        
+        Private columnp59 As Global.System.Data.DataColumn
+        
+        Private columnp61 As Global.System.Data.DataColumn
+        
+        Private columnp63 As Global.System.Data.DataColumn
+        
+        Private columnk1_nip As Global.System.Data.DataColumn
+        
+        Private columnk1_regon As Global.System.Data.DataColumn
+        
+        Private columnk1_nazwa As Global.System.Data.DataColumn
+        
+        Private columnk1_miejsce As Global.System.Data.DataColumn
+        
+        Private columnk1_udzial As Global.System.Data.DataColumn
+        
+        Private columnk1_przychod As Global.System.Data.DataColumn
+        
+        Private columnk1_koszty As Global.System.Data.DataColumn
+        
+        Private columnk2_nip As Global.System.Data.DataColumn
+        
+        Private columnk2_regon As Global.System.Data.DataColumn
+        
+        Private columnk2_nazwa As Global.System.Data.DataColumn
+        
+        Private columnk2_miejsce As Global.System.Data.DataColumn
+        
+        Private columnk2_udzial As Global.System.Data.DataColumn
+        
+        Private columnk2_przychod As Global.System.Data.DataColumn
+        
+        Private columnk2_koszty As Global.System.Data.DataColumn
+        
+        Private columnk3_nip As Global.System.Data.DataColumn
+        
+        Private columnk3_regon As Global.System.Data.DataColumn
+        
+        Private columnk3_nazwa As Global.System.Data.DataColumn
+        
+        Private columnk3_miejsce As Global.System.Data.DataColumn
+        
+        Private columnk3_udzial As Global.System.Data.DataColumn
+        
+        Private columnk3_przychod As Global.System.Data.DataColumn
+        
+        Private columnk3_koszty As Global.System.Data.DataColumn
+        
+        Private columnk4_nip As Global.System.Data.DataColumn
+        
+        Private columnk4_regon As Global.System.Data.DataColumn
+        
+        Private columnk4_nazwa As Global.System.Data.DataColumn
+        
+        Private columnk4_miejsce As Global.System.Data.DataColumn
+        
+        Private columnk4_udzial As Global.System.Data.DataColumn
+        
+        Private columnk4_przychod As Global.System.Data.DataColumn
+        
+        Private columnk4_koszty As Global.System.Data.DataColumn
+        
+        Private columnl1_rodzaj As Global.System.Data.DataColumn
+        
+        Private columnl1_nip As Global.System.Data.DataColumn
+        
+        Private columnl1_regon As Global.System.Data.DataColumn
+        
+        Private columnl1_nazwa As Global.System.Data.DataColumn
+        
+        Private columnl1_miejsce As Global.System.Data.DataColumn
+        
+        Private columnl1_zezwolenie As Global.System.Data.DataColumn
+        
+        Private columnl1_data1 As Global.System.Data.DataColumn
+        
+        Private columnl1_data2 As Global.System.Data.DataColumn
+        
+        Private columnl1_udzial As Global.System.Data.DataColumn
+        
+        Private columnl1_przychod As Global.System.Data.DataColumn
+        
+        Private columnl1_koszty As Global.System.Data.DataColumn
+        
+        Private columnl1_zwolniony As Global.System.Data.DataColumn
+        
+        Private columnl1_zwiekszenie As Global.System.Data.DataColumn
+        
+        Private columnl2_rodzaj As Global.System.Data.DataColumn
+        
+        Private columnl2_nip As Global.System.Data.DataColumn
+        
+        Private columnl2_regon As Global.System.Data.DataColumn
+        
+        Private columnl2_nazwa As Global.System.Data.DataColumn
+        
+        Private columnl2_miejsce As Global.System.Data.DataColumn
+        
+        Private columnl2_zezwolenie As Global.System.Data.DataColumn
+        
+        Private columnl2_data1 As Global.System.Data.DataColumn
+        
+        Private columnl2_data2 As Global.System.Data.DataColumn
+        
+        Private columnl2_udzial As Global.System.Data.DataColumn
+        
+        Private columnl2_przychod As Global.System.Data.DataColumn
+        
+        Private columnl2_koszty As Global.System.Data.DataColumn
+        
+        Private columnl2_zwolniony As Global.System.Data.DataColumn
+        
+        Private columnl2_zwiekszenie As Global.System.Data.DataColumn
+        
+        Private columnm1_zrodlo As Global.System.Data.DataColumn
+        
+        Private columnm1_miejsce As Global.System.Data.DataColumn
+        
+        Private columnm1_udzial As Global.System.Data.DataColumn
+        
+        Private columnm1_przychod As Global.System.Data.DataColumn
+        
+        Private columnm1_koszty As Global.System.Data.DataColumn
+        
+        Private columnm2_zrodlo As Global.System.Data.DataColumn
+        
+        Private columnm2_miejsce As Global.System.Data.DataColumn
+        
+        Private columnm2_udzial As Global.System.Data.DataColumn
+        
+        Private columnm2_przychod As Global.System.Data.DataColumn
+        
+        Private columnm2_koszty As Global.System.Data.DataColumn
+        
+        Private columnpit_5a As Global.System.Data.DataColumn
+        
+        Private columnpit_5x As Global.System.Data.DataColumn
+        
+        Private columnsse_m As Global.System.Data.DataColumn
+        
+        Private columnremanent As Global.System.Data.DataColumn
+        
+        Private columnp21 As Global.System.Data.DataColumn
+        
+        Private columnp22 As Global.System.Data.DataColumn
+        
+        Private columnp25 As Global.System.Data.DataColumn
+        
+        Private columnp26 As Global.System.Data.DataColumn
+        
+        Private columnp27 As Global.System.Data.DataColumn
+        
+        Private columnp28 As Global.System.Data.DataColumn
+        
+        Private columnp29 As Global.System.Data.DataColumn
+        
+        Private columnp30 As Global.System.Data.DataColumn
+        
+        Private columnp33 As Global.System.Data.DataColumn
+        
+        Private columnp42 As Global.System.Data.DataColumn
+        
+        Private columnp44 As Global.System.Data.DataColumn
+        
+        Private columnp45 As Global.System.Data.DataColumn
+        
+        Private columnp51 As Global.System.Data.DataColumn
+        
+        Private columnp53 As Global.System.Data.DataColumn
+        
+        Private columnp54 As Global.System.Data.DataColumn
+        
+        Private columnp60 As Global.System.Data.DataColumn
+        
+        Private columnp62 As Global.System.Data.DataColumn
+        
+        Private columnk1_dochod As Global.System.Data.DataColumn
+        
+        Private columnk2_dochod As Global.System.Data.DataColumn
+        
+        Private columnk3_dochod As Global.System.Data.DataColumn
+        
+        Private columnk4_dochod As Global.System.Data.DataColumn
+        
+        Private columnk1_strata As Global.System.Data.DataColumn
+        
+        Private columnk2_strata As Global.System.Data.DataColumn
+        
+        Private columnk3_strata As Global.System.Data.DataColumn
+        
+        Private columnk4_strata As Global.System.Data.DataColumn
+        
+        Private columnl1_dochod As Global.System.Data.DataColumn
+        
+        Private columnl2_dochod As Global.System.Data.DataColumn
+        
+        Private columnl1_strata As Global.System.Data.DataColumn
+        
+        Private columnl2_strata As Global.System.Data.DataColumn
+        
+        Private columnm1_dochod As Global.System.Data.DataColumn
+        
+        Private columnm2_dochod As Global.System.Data.DataColumn
+        
+        Private columnm1_strata As Global.System.Data.DataColumn
+        
+        Private columnm2_strata As Global.System.Data.DataColumn
+        
+        Private columnstawka1 As Global.System.Data.DataColumn
+        
+        Private columnstawka2 As Global.System.Data.DataColumn
+        
+        Private columnulga As Global.System.Data.DataColumn
+        
+        Private columnprog As Global.System.Data.DataColumn
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event fk_sprawozdania_funkcja_pit5_2009RowChanging As fk_sprawozdania_funkcja_pit5_2009RowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event fk_sprawozdania_funkcja_pit5_2009RowChanged As fk_sprawozdania_funkcja_pit5_2009RowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event fk_sprawozdania_funkcja_pit5_2009RowDeleting As fk_sprawozdania_funkcja_pit5_2009RowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event fk_sprawozdania_funkcja_pit5_2009RowDeleted As fk_sprawozdania_funkcja_pit5_2009RowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "fk_sprawozdania_funkcja_pit5_2009"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property miesiacColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnmiesiac
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property rokColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnrok
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property nazwiskoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnnazwisko
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property imieColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnimie
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property data_urodzeniaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columndata_urodzenia
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property p19Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnp19
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property p20Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnp20
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property p23Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnp23
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property p24Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnp24
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property p31Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnp31
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property p32Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnp32
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property p34Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnp34
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property p35Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnp35
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property p36Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnp36
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property p37Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnp37
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property p38Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnp38
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property p39Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnp39
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property p40Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnp40
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property p41Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnp41
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property p43Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnp43
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property p46Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnp46
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property p47Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnp47
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property p48Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnp48
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property p49Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnp49
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property p50Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnp50
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property p52Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnp52
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property p55Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnp55
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property p56Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnp56
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property p57Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnp57
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property p58Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnp58
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property p59Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnp59
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property p61Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnp61
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property p63Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnp63
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property k1_nipColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnk1_nip
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property k1_regonColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnk1_regon
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property k1_nazwaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnk1_nazwa
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property k1_miejsceColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnk1_miejsce
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property k1_udzialColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnk1_udzial
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property k1_przychodColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnk1_przychod
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property k1_kosztyColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnk1_koszty
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property k2_nipColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnk2_nip
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property k2_regonColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnk2_regon
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property k2_nazwaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnk2_nazwa
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property k2_miejsceColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnk2_miejsce
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property k2_udzialColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnk2_udzial
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property k2_przychodColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnk2_przychod
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property k2_kosztyColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnk2_koszty
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property k3_nipColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnk3_nip
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property k3_regonColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnk3_regon
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property k3_nazwaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnk3_nazwa
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property k3_miejsceColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnk3_miejsce
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property k3_udzialColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnk3_udzial
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property k3_przychodColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnk3_przychod
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property k3_kosztyColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnk3_koszty
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property k4_nipColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnk4_nip
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property k4_regonColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnk4_regon
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property k4_nazwaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnk4_nazwa
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property k4_miejsceColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnk4_miejsce
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property k4_udzialColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnk4_udzial
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property k4_przychodColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnk4_przychod
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property k4_kosztyColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnk4_koszty
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property l1_rodzajColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnl1_rodzaj
+            End Get
+        End Property
+        
+    End Class
+    
+End Class

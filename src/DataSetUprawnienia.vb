@@ -1,0 +1,2 @@
+Partial Class DataSetUprawnienia
+End Class

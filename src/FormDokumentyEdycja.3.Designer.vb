@@ -1,0 +1,4 @@
+Partial Class FormDokumentyEdycja
+    Inherits System.Windows.Forms.Form
+
+End Class

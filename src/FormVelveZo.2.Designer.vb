@@ -1,0 +1,50 @@
+Partial Class FormVelveZo
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ContentsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents IndexToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CloseAllToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WindowsMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolTip As System.Windows.Forms.ToolTip
+    Friend WithEvents ToolStrip As System.Windows.Forms.ToolStrip
+    Friend WithEvents MenuStrip As System.Windows.Forms.MenuStrip
+    Friend WithEvents UndoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RedoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CopyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PasteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents SelectAllToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Info As StatusStripInfo
+    Friend WithEvents DziennikiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DokumentyKsiegoweToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DokumentyKorektBOToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Naglowek As StatusStripNaglowek
+    Friend WithEvents KsiegaGlownaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KontaKsiegoweToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OkresyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WykazDziennikowToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DziennikiDokumentowToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AutomatyczneDekretowanieToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DziennikiKorektBOToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WyjścieToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MiesiaceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OtworzNowyMiesiacToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ZamknijMiesiacToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CofnijZamkniecieMiesiacaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UsunMiesiacToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OkresyBilansoweToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NowyRokBilansowyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UsunRokBilansowyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton2 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents RozrachunkiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TransakcjeNierozliczoneToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ZestawienieTransakcjiNierozliczonychToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+End Class

@@ -1,0 +1,387 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class FormWydrukZestawienieDekretowZDziennikow
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim ReportDataSource1 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Dim ReportDataSource2 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Dim ReportDataSource3 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Dim ReportDataSource4 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Dim ReportDataSource5 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Me.FkwydrukdekretowzdziennikaBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.DataSetDzienniki = New VelveZo.DataSetDzienniki()
+        Me.FkwspolneokresybilansoweBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.DataSetWspolne = New VelveZo.DataSetWspolne()
+        Me.FkwspolneokresyBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.FkwspolnenaglowekwydrukowBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.FkwspolnedziennikiBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.TableLayoutPanel1 = New System.Windows.Forms.TableLayoutPanel()
+        Me.Panel1 = New System.Windows.Forms.Panel()
+        Me.GroupBox1 = New System.Windows.Forms.GroupBox()
+        Me.myButtonPrzygotuj = New VelveZo.myButton(Me.components)
+        Me.myComboBoxMiesiac = New VelveZo.myComboBox(Me.components)
+        Me.Label4 = New System.Windows.Forms.Label()
+        Me.GroupBox2 = New System.Windows.Forms.GroupBox()
+        Me.myComboBoxDziennik = New VelveZo.myComboBox(Me.components)
+        Me.Label6 = New System.Windows.Forms.Label()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.MyIntegerBoxNumer_dokumentu_do = New VelveZo.myIntegerBox(Me.components)
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.MyIntegerBoxNumer_dokumentu_od = New VelveZo.myIntegerBox(Me.components)
+        Me.ReportViewer1 = New Microsoft.Reporting.WinForms.ReportViewer()
+        Me.StatusStripNaglowek1 = New VelveZo.StatusStripNaglowek()
+        Me.Fk_wspolne_okresyTableAdapter = New VelveZo.DataSetWspolneTableAdapters.fk_wspolne_okresyTableAdapter()
+        Me.Fk_wspolne_okresy_bilansoweTableAdapter = New VelveZo.DataSetWspolneTableAdapters.fk_wspolne_okresy_bilansoweTableAdapter()
+        Me.Fk_wspolne_naglowek_wydrukowTableAdapter = New VelveZo.DataSetWspolneTableAdapters.fk_wspolne_naglowek_wydrukowTableAdapter()
+        Me.Fk_wspolne_dziennikiTableAdapter = New VelveZo.DataSetWspolneTableAdapters.fk_wspolne_dziennikiTableAdapter()
+        Me.Fk_wydruk_dekretow_z_dziennikaTableAdapter = New VelveZo.DataSetDziennikiTableAdapters.fk_wydruk_dekretow_z_dziennikaTableAdapter()
+        CType(Me.FkwydrukdekretowzdziennikaBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DataSetDzienniki, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.FkwspolneokresybilansoweBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DataSetWspolne, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.FkwspolneokresyBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.FkwspolnenaglowekwydrukowBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.FkwspolnedziennikiBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.TableLayoutPanel1.SuspendLayout()
+        Me.Panel1.SuspendLayout()
+        Me.GroupBox1.SuspendLayout()
+        Me.GroupBox2.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'FkwydrukdekretowzdziennikaBindingSource
+        '
+        Me.FkwydrukdekretowzdziennikaBindingSource.DataMember = "fk_wydruk_dekretow_z_dziennika"
+        Me.FkwydrukdekretowzdziennikaBindingSource.DataSource = Me.DataSetDzienniki
+        '
+        'DataSetDzienniki
+        '
+        Me.DataSetDzienniki.DataSetName = "DataSetDzienniki"
+        Me.DataSetDzienniki.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'FkwspolneokresybilansoweBindingSource
+        '
+        Me.FkwspolneokresybilansoweBindingSource.DataMember = "fk_wspolne_okresy_bilansowe"
+        Me.FkwspolneokresybilansoweBindingSource.DataSource = Me.DataSetWspolne
+        '
+        'DataSetWspolne
+        '
+        Me.DataSetWspolne.DataSetName = "DataSetWspolne"
+        Me.DataSetWspolne.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'FkwspolneokresyBindingSource
+        '
+        Me.FkwspolneokresyBindingSource.DataMember = "fk_wspolne_okresy"
+        Me.FkwspolneokresyBindingSource.DataSource = Me.DataSetWspolne
+        '
+        'FkwspolnenaglowekwydrukowBindingSource
+        '
+        Me.FkwspolnenaglowekwydrukowBindingSource.DataMember = "fk_wspolne_naglowek_wydrukow"
+        Me.FkwspolnenaglowekwydrukowBindingSource.DataSource = Me.DataSetWspolne
+        '
+        'FkwspolnedziennikiBindingSource
+        '
+        Me.FkwspolnedziennikiBindingSource.DataMember = "fk_wspolne_dzienniki"
+        Me.FkwspolnedziennikiBindingSource.DataSource = Me.DataSetWspolne
+        '
+        'TableLayoutPanel1
+        '
+        Me.TableLayoutPanel1.ColumnCount = 1
+        Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
+        Me.TableLayoutPanel1.Controls.Add(Me.Panel1, 0, 0)
+        Me.TableLayoutPanel1.Controls.Add(Me.ReportViewer1, 0, 1)
+        Me.TableLayoutPanel1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.TableLayoutPanel1.Location = New System.Drawing.Point(0, 25)
+        Me.TableLayoutPanel1.Name = "TableLayoutPanel1"
+        Me.TableLayoutPanel1.RowCount = 2
+        Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle())
+        Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
+        Me.TableLayoutPanel1.Size = New System.Drawing.Size(892, 441)
+        Me.TableLayoutPanel1.TabIndex = 1
+        '
+        'Panel1
+        '
+        Me.Panel1.Controls.Add(Me.GroupBox1)
+        Me.Panel1.Controls.Add(Me.GroupBox2)
+        Me.Panel1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.Panel1.Location = New System.Drawing.Point(3, 3)
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Size = New System.Drawing.Size(886, 105)
+        Me.Panel1.TabIndex = 1
+        '
+        'GroupBox1
+        '
+        Me.GroupBox1.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.GroupBox1.Controls.Add(Me.myButtonPrzygotuj)
+        Me.GroupBox1.Controls.Add(Me.myComboBoxMiesiac)
+        Me.GroupBox1.Controls.Add(Me.Label4)
+        Me.GroupBox1.Location = New System.Drawing.Point(648, 0)
+        Me.GroupBox1.Name = "GroupBox1"
+        Me.GroupBox1.Size = New System.Drawing.Size(229, 102)
+        Me.GroupBox1.TabIndex = 1
+        Me.GroupBox1.TabStop = False
+        '
+        'myButtonPrzygotuj
+        '
+        Me.myButtonPrzygotuj.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.myButtonPrzygotuj.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.myButtonPrzygotuj.Location = New System.Drawing.Point(72, 73)
+        Me.myButtonPrzygotuj.Name = "myButtonPrzygotuj"
+        Me.myButtonPrzygotuj.Size = New System.Drawing.Size(150, 23)
+        Me.myButtonPrzygotuj.TabIndex = 1
+        Me.myButtonPrzygotuj.Text = "Przygotuj raport"
+        Me.myButtonPrzygotuj.UseVisualStyleBackColor = True
+        '
+        'myComboBoxMiesiac
+        '
+        Me.myComboBoxMiesiac.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.myComboBoxMiesiac.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.Append
+        Me.myComboBoxMiesiac.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.ListItems
+        Me.myComboBoxMiesiac.DataSource = Me.FkwspolneokresyBindingSource
+        Me.myComboBoxMiesiac.DisplayMember = "v_nazwa_okresu"
+        Me.myComboBoxMiesiac.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.myComboBoxMiesiac.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.myComboBoxMiesiac.FormattingEnabled = True
+        Me.myComboBoxMiesiac.Location = New System.Drawing.Point(72, 16)
+        Me.myComboBoxMiesiac.myColorEnter = System.Drawing.Color.LemonChiffon
+        Me.myComboBoxMiesiac.myColorLeave = System.Drawing.SystemColors.Window
+        Me.myComboBoxMiesiac.Name = "myComboBoxMiesiac"
+        Me.myComboBoxMiesiac.Size = New System.Drawing.Size(150, 23)
+        Me.myComboBoxMiesiac.TabIndex = 0
+        Me.myComboBoxMiesiac.ValueMember = "id_okres"
+        '
+        'Label4
+        '
+        Me.Label4.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Label4.AutoSize = True
+        Me.Label4.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label4.Location = New System.Drawing.Point(6, 19)
+        Me.Label4.Name = "Label4"
+        Me.Label4.Size = New System.Drawing.Size(54, 15)
+        Me.Label4.TabIndex = 10
+        Me.Label4.Text = "Miesiąc:"
+        '
+        'GroupBox2
+        '
+        Me.GroupBox2.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.GroupBox2.Controls.Add(Me.myComboBoxDziennik)
+        Me.GroupBox2.Controls.Add(Me.Label6)
+        Me.GroupBox2.Controls.Add(Me.Label1)
+        Me.GroupBox2.Controls.Add(Me.MyIntegerBoxNumer_dokumentu_do)
+        Me.GroupBox2.Controls.Add(Me.Label2)
+        Me.GroupBox2.Controls.Add(Me.MyIntegerBoxNumer_dokumentu_od)
+        Me.GroupBox2.Location = New System.Drawing.Point(9, 0)
+        Me.GroupBox2.Name = "GroupBox2"
+        Me.GroupBox2.Size = New System.Drawing.Size(622, 102)
+        Me.GroupBox2.TabIndex = 0
+        Me.GroupBox2.TabStop = False
+        '
+        'myComboBoxDziennik
+        '
+        Me.myComboBoxDziennik.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.Append
+        Me.myComboBoxDziennik.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.ListItems
+        Me.myComboBoxDziennik.DataSource = Me.FkwspolnedziennikiBindingSource
+        Me.myComboBoxDziennik.DisplayMember = "v_nazwa_dziennika"
+        Me.myComboBoxDziennik.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.myComboBoxDziennik.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.myComboBoxDziennik.FormattingEnabled = True
+        Me.myComboBoxDziennik.Location = New System.Drawing.Point(127, 16)
+        Me.myComboBoxDziennik.myColorEnter = System.Drawing.Color.LemonChiffon
+        Me.myComboBoxDziennik.myColorLeave = System.Drawing.SystemColors.Window
+        Me.myComboBoxDziennik.Name = "myComboBoxDziennik"
+        Me.myComboBoxDziennik.Size = New System.Drawing.Size(299, 23)
+        Me.myComboBoxDziennik.TabIndex = 0
+        Me.myComboBoxDziennik.ValueMember = "id_dziennik"
+        '
+        'Label6
+        '
+        Me.Label6.AutoSize = True
+        Me.Label6.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label6.Location = New System.Drawing.Point(63, 19)
+        Me.Label6.Name = "Label6"
+        Me.Label6.Size = New System.Drawing.Size(58, 15)
+        Me.Label6.TabIndex = 22
+        Me.Label6.Text = "Dziennik:"
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label1.Location = New System.Drawing.Point(211, 48)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(11, 15)
+        Me.Label1.TabIndex = 25
+        Me.Label1.Text = "-"
+        '
+        'MyIntegerBoxNumer_dokumentu_do
+        '
+        Me.MyIntegerBoxNumer_dokumentu_do.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.MyIntegerBoxNumer_dokumentu_do.Location = New System.Drawing.Point(228, 45)
+        Me.MyIntegerBoxNumer_dokumentu_do.myAutoSelect = True
+        Me.MyIntegerBoxNumer_dokumentu_do.myColorEnter = System.Drawing.Color.LemonChiffon
+        Me.MyIntegerBoxNumer_dokumentu_do.myColorLeave = System.Drawing.SystemColors.Window
+        Me.MyIntegerBoxNumer_dokumentu_do.myMaxLength = 9
+        Me.MyIntegerBoxNumer_dokumentu_do.myValue = 999999999
+        Me.MyIntegerBoxNumer_dokumentu_do.Name = "MyIntegerBoxNumer_dokumentu_do"
+        Me.MyIntegerBoxNumer_dokumentu_do.PromptChar = Global.Microsoft.VisualBasic.ChrW(32)
+        Me.MyIntegerBoxNumer_dokumentu_do.Size = New System.Drawing.Size(78, 21)
+        Me.MyIntegerBoxNumer_dokumentu_do.TabIndex = 2
+        Me.MyIntegerBoxNumer_dokumentu_do.Text = "999999999"
+        Me.MyIntegerBoxNumer_dokumentu_do.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.MyIntegerBoxNumer_dokumentu_do.ValidatingType = GetType(Integer)
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label2.Location = New System.Drawing.Point(6, 48)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(115, 15)
+        Me.Label2.TabIndex = 26
+        Me.Label2.Text = "Numer dokumentu:"
+        '
+        'MyIntegerBoxNumer_dokumentu_od
+        '
+        Me.MyIntegerBoxNumer_dokumentu_od.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.MyIntegerBoxNumer_dokumentu_od.Location = New System.Drawing.Point(127, 45)
+        Me.MyIntegerBoxNumer_dokumentu_od.myAutoSelect = True
+        Me.MyIntegerBoxNumer_dokumentu_od.myColorEnter = System.Drawing.Color.LemonChiffon
+        Me.MyIntegerBoxNumer_dokumentu_od.myColorLeave = System.Drawing.SystemColors.Window
+        Me.MyIntegerBoxNumer_dokumentu_od.myMaxLength = 9
+        Me.MyIntegerBoxNumer_dokumentu_od.myValue = 0
+        Me.MyIntegerBoxNumer_dokumentu_od.Name = "MyIntegerBoxNumer_dokumentu_od"
+        Me.MyIntegerBoxNumer_dokumentu_od.PromptChar = Global.Microsoft.VisualBasic.ChrW(32)
+        Me.MyIntegerBoxNumer_dokumentu_od.Size = New System.Drawing.Size(78, 21)
+        Me.MyIntegerBoxNumer_dokumentu_od.TabIndex = 1
+        Me.MyIntegerBoxNumer_dokumentu_od.Text = "0"
+        Me.MyIntegerBoxNumer_dokumentu_od.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.MyIntegerBoxNumer_dokumentu_od.ValidatingType = GetType(Integer)
+        '
+        'ReportViewer1
+        '
+        Me.ReportViewer1.Dock = System.Windows.Forms.DockStyle.Fill
+        ReportDataSource1.Name = "brivefen_fkd_raport"
+        ReportDataSource1.Value = Me.FkwydrukdekretowzdziennikaBindingSource
+        ReportDataSource2.Name = "brivefen_fkd_okresy_bilansowe"
+        ReportDataSource2.Value = Me.FkwspolneokresybilansoweBindingSource
+        ReportDataSource3.Name = "brivefen_fkd_okresy"
+        ReportDataSource3.Value = Me.FkwspolneokresyBindingSource
+        ReportDataSource4.Name = "brivefen_fkd_naglowek"
+        ReportDataSource4.Value = Me.FkwspolnenaglowekwydrukowBindingSource
+        ReportDataSource5.Name = "brivefen_fkd_dzienniki"
+        ReportDataSource5.Value = Me.FkwspolnedziennikiBindingSource
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource1)
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource2)
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource3)
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource4)
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource5)
+        Me.ReportViewer1.LocalReport.ReportEmbeddedResource = "VelveZo.Zestawienie dekretow z dziennikow.rdlc"
+        Me.ReportViewer1.Location = New System.Drawing.Point(3, 114)
+        Me.ReportViewer1.Name = "ReportViewer1"
+        Me.ReportViewer1.Size = New System.Drawing.Size(886, 324)
+        Me.ReportViewer1.TabIndex = 0
+        Me.ReportViewer1.TabStop = False
+        '
+        'StatusStripNaglowek1
+        '
+        Me.StatusStripNaglowek1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.StatusStripNaglowek1.Location = New System.Drawing.Point(0, 0)
+        Me.StatusStripNaglowek1.Margin = New System.Windows.Forms.Padding(0)
+        Me.StatusStripNaglowek1.Name = "StatusStripNaglowek1"
+        Me.StatusStripNaglowek1.Size = New System.Drawing.Size(892, 25)
+        Me.StatusStripNaglowek1.TabIndex = 2
+        '
+        'Fk_wspolne_okresyTableAdapter
+        '
+        Me.Fk_wspolne_okresyTableAdapter.ClearBeforeFill = True
+        '
+        'Fk_wspolne_okresy_bilansoweTableAdapter
+        '
+        Me.Fk_wspolne_okresy_bilansoweTableAdapter.ClearBeforeFill = True
+        '
+        'Fk_wspolne_naglowek_wydrukowTableAdapter
+        '
+        Me.Fk_wspolne_naglowek_wydrukowTableAdapter.ClearBeforeFill = True
+        '
+        'Fk_wspolne_dziennikiTableAdapter
+        '
+        Me.Fk_wspolne_dziennikiTableAdapter.ClearBeforeFill = True
+        '
+        'Fk_wydruk_dekretow_z_dziennikaTableAdapter
+        '
+        Me.Fk_wydruk_dekretow_z_dziennikaTableAdapter.ClearBeforeFill = True
+        '
+        'FormWydrukZestawienieDekretowZDziennikow
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(892, 466)
+        Me.Controls.Add(Me.TableLayoutPanel1)
+        Me.Controls.Add(Me.StatusStripNaglowek1)
+        Me.Name = "FormWydrukZestawienieDekretowZDziennikow"
+        Me.ShowInTaskbar = False
+        Me.Text = "Zestawienie dekretów z dziennika"
+        CType(Me.FkwydrukdekretowzdziennikaBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DataSetDzienniki, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.FkwspolneokresybilansoweBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DataSetWspolne, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.FkwspolneokresyBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.FkwspolnenaglowekwydrukowBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.FkwspolnedziennikiBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.TableLayoutPanel1.ResumeLayout(False)
+        Me.Panel1.ResumeLayout(False)
+        Me.GroupBox1.ResumeLayout(False)
+        Me.GroupBox1.PerformLayout()
+        Me.GroupBox2.ResumeLayout(False)
+        Me.GroupBox2.PerformLayout()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents myComboBoxMiesiac As VelveZo.myComboBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents myButtonPrzygotuj As VelveZo.myButton
+    Friend WithEvents ReportViewer1 As Microsoft.Reporting.WinForms.ReportViewer
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents myComboBoxDziennik As VelveZo.myComboBox
+    Friend WithEvents StatusStripNaglowek1 As VelveZo.StatusStripNaglowek
+    Friend WithEvents FkwspolneokresyBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents DataSetWspolne As VelveZo.DataSetWspolne
+    Friend WithEvents Fk_wspolne_okresyTableAdapter As VelveZo.DataSetWspolneTableAdapters.fk_wspolne_okresyTableAdapter
+    Friend WithEvents FkwspolneokresybilansoweBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Fk_wspolne_okresy_bilansoweTableAdapter As VelveZo.DataSetWspolneTableAdapters.fk_wspolne_okresy_bilansoweTableAdapter
+    Friend WithEvents FkwspolnenaglowekwydrukowBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Fk_wspolne_naglowek_wydrukowTableAdapter As VelveZo.DataSetWspolneTableAdapters.fk_wspolne_naglowek_wydrukowTableAdapter
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents FkwspolnedziennikiBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Fk_wspolne_dziennikiTableAdapter As VelveZo.DataSetWspolneTableAdapters.fk_wspolne_dziennikiTableAdapter
+    Friend WithEvents FkwydrukdekretowzdziennikaBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents DataSetDzienniki As VelveZo.DataSetDzienniki
+    Friend WithEvents Fk_wydruk_dekretow_z_dziennikaTableAdapter As VelveZo.DataSetDziennikiTableAdapters.fk_wydruk_dekretow_z_dziennikaTableAdapter
+    Friend WithEvents MyIntegerBoxNumer_dokumentu_od As VelveZo.myIntegerBox
+    Friend WithEvents MyIntegerBoxNumer_dokumentu_do As VelveZo.myIntegerBox
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+End Class

@@ -1,0 +1,464 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class FormWydrukZestawienieFakturWgDziennikow
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container
+        Dim ReportDataSource1 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource
+        Dim ReportDataSource2 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource
+        Dim ReportDataSource3 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource
+        Dim ReportDataSource4 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource
+        Dim ReportDataSource5 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource
+        Me.FkwydrukfakturwgdziennikowBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.DataSetRejestryVAT = New VelveZo.DataSetRejestryVAT
+        Me.FkwspolneokresybilansoweBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.DataSetWspolne = New VelveZo.DataSetWspolne
+        Me.FkwspolneokresyBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.FkwspolnenaglowekwydrukowBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.FkwspolnetypyrejestrowBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.TableLayoutPanel1 = New System.Windows.Forms.TableLayoutPanel
+        Me.Panel1 = New System.Windows.Forms.Panel
+        Me.GroupBox1 = New System.Windows.Forms.GroupBox
+        Me.myButtonPrzygotuj = New VelveZo.myButton(Me.components)
+        Me.myComboBoxMiesiac = New VelveZo.myComboBox(Me.components)
+        Me.Label4 = New System.Windows.Forms.Label
+        Me.GroupBox2 = New System.Windows.Forms.GroupBox
+        Me.Label7 = New System.Windows.Forms.Label
+        Me.Label5 = New System.Windows.Forms.Label
+        Me.MyIntegerBoxPozycja_do = New VelveZo.myIntegerBox(Me.components)
+        Me.MyIntegerBoxPozycja_od = New VelveZo.myIntegerBox(Me.components)
+        Me.Label3 = New System.Windows.Forms.Label
+        Me.MyStringBoxDziennik_do = New VelveZo.myStringBox(Me.components)
+        Me.MyStringBoxDziennik_od = New VelveZo.myStringBox(Me.components)
+        Me.Label2 = New System.Windows.Forms.Label
+        Me.MyStringBoxRejestr_do = New VelveZo.myStringBox(Me.components)
+        Me.Label6 = New System.Windows.Forms.Label
+        Me.Label1 = New System.Windows.Forms.Label
+        Me.MyStringBoxRejestr_od = New VelveZo.myStringBox(Me.components)
+        Me.ReportViewer1 = New Microsoft.Reporting.WinForms.ReportViewer
+        Me.StatusStripNaglowek1 = New VelveZo.StatusStripNaglowek
+        Me.Fk_wspolne_okresy_bilansoweTableAdapter = New VelveZo.DataSetWspolneTableAdapters.fk_wspolne_okresy_bilansoweTableAdapter
+        Me.Fk_wspolne_okresyTableAdapter = New VelveZo.DataSetWspolneTableAdapters.fk_wspolne_okresyTableAdapter
+        Me.Fk_wspolne_naglowek_wydrukowTableAdapter = New VelveZo.DataSetWspolneTableAdapters.fk_wspolne_naglowek_wydrukowTableAdapter
+        Me.Fk_wspolne_typy_rejestrowTableAdapter = New VelveZo.DataSetWspolneTableAdapters.fk_wspolne_typy_rejestrowTableAdapter
+        Me.Fk_wydruk_faktur_wg_dziennikowTableAdapter = New VelveZo.DataSetRejestryVATTableAdapters.fk_wydruk_faktur_wg_dziennikowTableAdapter
+        CType(Me.FkwydrukfakturwgdziennikowBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DataSetRejestryVAT, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.FkwspolneokresybilansoweBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DataSetWspolne, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.FkwspolneokresyBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.FkwspolnenaglowekwydrukowBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.FkwspolnetypyrejestrowBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.TableLayoutPanel1.SuspendLayout()
+        Me.Panel1.SuspendLayout()
+        Me.GroupBox1.SuspendLayout()
+        Me.GroupBox2.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'FkwydrukfakturwgdziennikowBindingSource
+        '
+        Me.FkwydrukfakturwgdziennikowBindingSource.DataMember = "fk_wydruk_faktur_wg_dziennikow"
+        Me.FkwydrukfakturwgdziennikowBindingSource.DataSource = Me.DataSetRejestryVAT
+        '
+        'DataSetRejestryVAT
+        '
+        Me.DataSetRejestryVAT.DataSetName = "DataSetRejestryVAT"
+        Me.DataSetRejestryVAT.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'FkwspolneokresybilansoweBindingSource
+        '
+        Me.FkwspolneokresybilansoweBindingSource.DataMember = "fk_wspolne_okresy_bilansowe"
+        Me.FkwspolneokresybilansoweBindingSource.DataSource = Me.DataSetWspolne
+        '
+        'DataSetWspolne
+        '
+        Me.DataSetWspolne.DataSetName = "DataSetWspolne"
+        Me.DataSetWspolne.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'FkwspolneokresyBindingSource
+        '
+        Me.FkwspolneokresyBindingSource.DataMember = "fk_wspolne_okresy"
+        Me.FkwspolneokresyBindingSource.DataSource = Me.DataSetWspolne
+        '
+        'FkwspolnenaglowekwydrukowBindingSource
+        '
+        Me.FkwspolnenaglowekwydrukowBindingSource.DataMember = "fk_wspolne_naglowek_wydrukow"
+        Me.FkwspolnenaglowekwydrukowBindingSource.DataSource = Me.DataSetWspolne
+        '
+        'FkwspolnetypyrejestrowBindingSource
+        '
+        Me.FkwspolnetypyrejestrowBindingSource.DataMember = "fk_wspolne_typy_rejestrow"
+        Me.FkwspolnetypyrejestrowBindingSource.DataSource = Me.DataSetWspolne
+        '
+        'TableLayoutPanel1
+        '
+        Me.TableLayoutPanel1.ColumnCount = 1
+        Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
+        Me.TableLayoutPanel1.Controls.Add(Me.Panel1, 0, 0)
+        Me.TableLayoutPanel1.Controls.Add(Me.ReportViewer1, 0, 1)
+        Me.TableLayoutPanel1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.TableLayoutPanel1.Location = New System.Drawing.Point(0, 25)
+        Me.TableLayoutPanel1.Name = "TableLayoutPanel1"
+        Me.TableLayoutPanel1.RowCount = 2
+        Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle)
+        Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
+        Me.TableLayoutPanel1.Size = New System.Drawing.Size(892, 441)
+        Me.TableLayoutPanel1.TabIndex = 1
+        '
+        'Panel1
+        '
+        Me.Panel1.Controls.Add(Me.GroupBox1)
+        Me.Panel1.Controls.Add(Me.GroupBox2)
+        Me.Panel1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.Panel1.Location = New System.Drawing.Point(3, 3)
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Size = New System.Drawing.Size(886, 105)
+        Me.Panel1.TabIndex = 1
+        '
+        'GroupBox1
+        '
+        Me.GroupBox1.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.GroupBox1.Controls.Add(Me.myButtonPrzygotuj)
+        Me.GroupBox1.Controls.Add(Me.myComboBoxMiesiac)
+        Me.GroupBox1.Controls.Add(Me.Label4)
+        Me.GroupBox1.Location = New System.Drawing.Point(648, 0)
+        Me.GroupBox1.Name = "GroupBox1"
+        Me.GroupBox1.Size = New System.Drawing.Size(229, 102)
+        Me.GroupBox1.TabIndex = 24
+        Me.GroupBox1.TabStop = False
+        '
+        'myButtonPrzygotuj
+        '
+        Me.myButtonPrzygotuj.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.myButtonPrzygotuj.Location = New System.Drawing.Point(73, 73)
+        Me.myButtonPrzygotuj.Name = "myButtonPrzygotuj"
+        Me.myButtonPrzygotuj.Size = New System.Drawing.Size(150, 23)
+        Me.myButtonPrzygotuj.TabIndex = 1
+        Me.myButtonPrzygotuj.Text = "Przygotuj raport"
+        Me.myButtonPrzygotuj.UseVisualStyleBackColor = True
+        '
+        'myComboBoxMiesiac
+        '
+        Me.myComboBoxMiesiac.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.Append
+        Me.myComboBoxMiesiac.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.ListItems
+        Me.myComboBoxMiesiac.DataSource = Me.FkwspolneokresyBindingSource
+        Me.myComboBoxMiesiac.DisplayMember = "v_nazwa_okresu"
+        Me.myComboBoxMiesiac.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.myComboBoxMiesiac.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.myComboBoxMiesiac.FormattingEnabled = True
+        Me.myComboBoxMiesiac.Location = New System.Drawing.Point(73, 17)
+        Me.myComboBoxMiesiac.myColorEnter = System.Drawing.Color.LemonChiffon
+        Me.myComboBoxMiesiac.myColorLeave = System.Drawing.SystemColors.Window
+        Me.myComboBoxMiesiac.Name = "myComboBoxMiesiac"
+        Me.myComboBoxMiesiac.Size = New System.Drawing.Size(150, 23)
+        Me.myComboBoxMiesiac.TabIndex = 0
+        Me.myComboBoxMiesiac.ValueMember = "id_okres"
+        '
+        'Label4
+        '
+        Me.Label4.AutoSize = True
+        Me.Label4.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label4.Location = New System.Drawing.Point(6, 20)
+        Me.Label4.Name = "Label4"
+        Me.Label4.Size = New System.Drawing.Size(54, 15)
+        Me.Label4.TabIndex = 10
+        Me.Label4.Text = "Miesiąc:"
+        '
+        'GroupBox2
+        '
+        Me.GroupBox2.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.GroupBox2.Controls.Add(Me.Label7)
+        Me.GroupBox2.Controls.Add(Me.Label5)
+        Me.GroupBox2.Controls.Add(Me.MyIntegerBoxPozycja_do)
+        Me.GroupBox2.Controls.Add(Me.MyIntegerBoxPozycja_od)
+        Me.GroupBox2.Controls.Add(Me.Label3)
+        Me.GroupBox2.Controls.Add(Me.MyStringBoxDziennik_do)
+        Me.GroupBox2.Controls.Add(Me.MyStringBoxDziennik_od)
+        Me.GroupBox2.Controls.Add(Me.Label2)
+        Me.GroupBox2.Controls.Add(Me.MyStringBoxRejestr_do)
+        Me.GroupBox2.Controls.Add(Me.Label6)
+        Me.GroupBox2.Controls.Add(Me.Label1)
+        Me.GroupBox2.Controls.Add(Me.MyStringBoxRejestr_od)
+        Me.GroupBox2.Location = New System.Drawing.Point(9, 0)
+        Me.GroupBox2.Name = "GroupBox2"
+        Me.GroupBox2.Size = New System.Drawing.Size(622, 102)
+        Me.GroupBox2.TabIndex = 25
+        Me.GroupBox2.TabStop = False
+        '
+        'Label7
+        '
+        Me.Label7.AutoSize = True
+        Me.Label7.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label7.Location = New System.Drawing.Point(23, 45)
+        Me.Label7.Name = "Label7"
+        Me.Label7.Size = New System.Drawing.Size(54, 15)
+        Me.Label7.TabIndex = 31
+        Me.Label7.Text = "Pozycja:"
+        '
+        'Label5
+        '
+        Me.Label5.AutoSize = True
+        Me.Label5.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label5.Location = New System.Drawing.Point(189, 45)
+        Me.Label5.Name = "Label5"
+        Me.Label5.Size = New System.Drawing.Size(11, 15)
+        Me.Label5.TabIndex = 30
+        Me.Label5.Text = "-"
+        '
+        'MyIntegerBoxPozycja_do
+        '
+        Me.MyIntegerBoxPozycja_do.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.MyIntegerBoxPozycja_do.Location = New System.Drawing.Point(206, 42)
+        Me.MyIntegerBoxPozycja_do.myAutoSelect = False
+        Me.MyIntegerBoxPozycja_do.myColorEnter = System.Drawing.Color.LemonChiffon
+        Me.MyIntegerBoxPozycja_do.myColorLeave = System.Drawing.SystemColors.Window
+        Me.MyIntegerBoxPozycja_do.myMaxLength = 9
+        Me.MyIntegerBoxPozycja_do.myValue = 0
+        Me.MyIntegerBoxPozycja_do.Name = "MyIntegerBoxPozycja_do"
+        Me.MyIntegerBoxPozycja_do.PromptChar = Global.Microsoft.VisualBasic.ChrW(32)
+        Me.MyIntegerBoxPozycja_do.Size = New System.Drawing.Size(100, 21)
+        Me.MyIntegerBoxPozycja_do.TabIndex = 3
+        Me.MyIntegerBoxPozycja_do.Text = "0"
+        Me.MyIntegerBoxPozycja_do.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.MyIntegerBoxPozycja_do.ValidatingType = GetType(Integer)
+        '
+        'MyIntegerBoxPozycja_od
+        '
+        Me.MyIntegerBoxPozycja_od.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.MyIntegerBoxPozycja_od.Location = New System.Drawing.Point(83, 43)
+        Me.MyIntegerBoxPozycja_od.myAutoSelect = False
+        Me.MyIntegerBoxPozycja_od.myColorEnter = System.Drawing.Color.LemonChiffon
+        Me.MyIntegerBoxPozycja_od.myColorLeave = System.Drawing.SystemColors.Window
+        Me.MyIntegerBoxPozycja_od.myMaxLength = 9
+        Me.MyIntegerBoxPozycja_od.myValue = 0
+        Me.MyIntegerBoxPozycja_od.Name = "MyIntegerBoxPozycja_od"
+        Me.MyIntegerBoxPozycja_od.PromptChar = Global.Microsoft.VisualBasic.ChrW(32)
+        Me.MyIntegerBoxPozycja_od.Size = New System.Drawing.Size(100, 21)
+        Me.MyIntegerBoxPozycja_od.TabIndex = 2
+        Me.MyIntegerBoxPozycja_od.Text = "0"
+        Me.MyIntegerBoxPozycja_od.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.MyIntegerBoxPozycja_od.ValidatingType = GetType(Integer)
+        '
+        'Label3
+        '
+        Me.Label3.AutoSize = True
+        Me.Label3.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label3.Location = New System.Drawing.Point(189, 72)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(11, 15)
+        Me.Label3.TabIndex = 27
+        Me.Label3.Text = "-"
+        '
+        'MyStringBoxDziennik_do
+        '
+        Me.MyStringBoxDziennik_do.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.MyStringBoxDziennik_do.Location = New System.Drawing.Point(206, 69)
+        Me.MyStringBoxDziennik_do.MaxLength = 5
+        Me.MyStringBoxDziennik_do.myAutoSelect = False
+        Me.MyStringBoxDziennik_do.myColorEnter = System.Drawing.Color.LemonChiffon
+        Me.MyStringBoxDziennik_do.myColorLeave = System.Drawing.SystemColors.Window
+        Me.MyStringBoxDziennik_do.Name = "MyStringBoxDziennik_do"
+        Me.MyStringBoxDziennik_do.Size = New System.Drawing.Size(100, 21)
+        Me.MyStringBoxDziennik_do.TabIndex = 5
+        '
+        'MyStringBoxDziennik_od
+        '
+        Me.MyStringBoxDziennik_od.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.MyStringBoxDziennik_od.Location = New System.Drawing.Point(83, 69)
+        Me.MyStringBoxDziennik_od.MaxLength = 5
+        Me.MyStringBoxDziennik_od.myAutoSelect = False
+        Me.MyStringBoxDziennik_od.myColorEnter = System.Drawing.Color.LemonChiffon
+        Me.MyStringBoxDziennik_od.myColorLeave = System.Drawing.SystemColors.Window
+        Me.MyStringBoxDziennik_od.Name = "MyStringBoxDziennik_od"
+        Me.MyStringBoxDziennik_od.Size = New System.Drawing.Size(100, 21)
+        Me.MyStringBoxDziennik_od.TabIndex = 4
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label2.Location = New System.Drawing.Point(19, 72)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(58, 15)
+        Me.Label2.TabIndex = 24
+        Me.Label2.Text = "Dziennik:"
+        '
+        'MyStringBoxRejestr_do
+        '
+        Me.MyStringBoxRejestr_do.AcceptsTab = True
+        Me.MyStringBoxRejestr_do.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.MyStringBoxRejestr_do.Location = New System.Drawing.Point(206, 16)
+        Me.MyStringBoxRejestr_do.MaxLength = 5
+        Me.MyStringBoxRejestr_do.myAutoSelect = False
+        Me.MyStringBoxRejestr_do.myColorEnter = System.Drawing.Color.LemonChiffon
+        Me.MyStringBoxRejestr_do.myColorLeave = System.Drawing.SystemColors.Window
+        Me.MyStringBoxRejestr_do.Name = "MyStringBoxRejestr_do"
+        Me.MyStringBoxRejestr_do.Size = New System.Drawing.Size(100, 21)
+        Me.MyStringBoxRejestr_do.TabIndex = 1
+        '
+        'Label6
+        '
+        Me.Label6.AutoSize = True
+        Me.Label6.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label6.Location = New System.Drawing.Point(26, 19)
+        Me.Label6.Name = "Label6"
+        Me.Label6.Size = New System.Drawing.Size(51, 15)
+        Me.Label6.TabIndex = 22
+        Me.Label6.Text = "Rejestr:"
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label1.Location = New System.Drawing.Point(189, 19)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(11, 15)
+        Me.Label1.TabIndex = 23
+        Me.Label1.Text = "-"
+        '
+        'MyStringBoxRejestr_od
+        '
+        Me.MyStringBoxRejestr_od.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.MyStringBoxRejestr_od.Location = New System.Drawing.Point(83, 16)
+        Me.MyStringBoxRejestr_od.MaxLength = 5
+        Me.MyStringBoxRejestr_od.myAutoSelect = False
+        Me.MyStringBoxRejestr_od.myColorEnter = System.Drawing.Color.LemonChiffon
+        Me.MyStringBoxRejestr_od.myColorLeave = System.Drawing.SystemColors.Window
+        Me.MyStringBoxRejestr_od.Name = "MyStringBoxRejestr_od"
+        Me.MyStringBoxRejestr_od.Size = New System.Drawing.Size(100, 21)
+        Me.MyStringBoxRejestr_od.TabIndex = 0
+        '
+        'ReportViewer1
+        '
+        Me.ReportViewer1.Dock = System.Windows.Forms.DockStyle.Fill
+        ReportDataSource1.Name = "brivefen_fkd_raport"
+        ReportDataSource1.Value = Me.FkwydrukfakturwgdziennikowBindingSource
+        ReportDataSource2.Name = "brivefen_fkd_okresy_bilansowe"
+        ReportDataSource2.Value = Me.FkwspolneokresybilansoweBindingSource
+        ReportDataSource3.Name = "brivefen_fkd_okresy"
+        ReportDataSource3.Value = Me.FkwspolneokresyBindingSource
+        ReportDataSource4.Name = "brivefen_fkd_naglowek"
+        ReportDataSource4.Value = Me.FkwspolnenaglowekwydrukowBindingSource
+        ReportDataSource5.Name = "brivefen_fkd_typy_rejestrow"
+        ReportDataSource5.Value = Me.FkwspolnetypyrejestrowBindingSource
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource1)
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource2)
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource3)
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource4)
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource5)
+        Me.ReportViewer1.LocalReport.ReportEmbeddedResource = "VelveZo.Zestawienie faktur wg dziennikow.rdlc"
+        Me.ReportViewer1.Location = New System.Drawing.Point(3, 114)
+        Me.ReportViewer1.Name = "ReportViewer1"
+        Me.ReportViewer1.Size = New System.Drawing.Size(886, 324)
+        Me.ReportViewer1.TabIndex = 0
+        Me.ReportViewer1.TabStop = False
+        '
+        'StatusStripNaglowek1
+        '
+        Me.StatusStripNaglowek1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.StatusStripNaglowek1.Location = New System.Drawing.Point(0, 0)
+        Me.StatusStripNaglowek1.Margin = New System.Windows.Forms.Padding(0)
+        Me.StatusStripNaglowek1.Name = "StatusStripNaglowek1"
+        Me.StatusStripNaglowek1.Size = New System.Drawing.Size(892, 25)
+        Me.StatusStripNaglowek1.TabIndex = 2
+        '
+        'Fk_wspolne_okresy_bilansoweTableAdapter
+        '
+        Me.Fk_wspolne_okresy_bilansoweTableAdapter.ClearBeforeFill = True
+        '
+        'Fk_wspolne_okresyTableAdapter
+        '
+        Me.Fk_wspolne_okresyTableAdapter.ClearBeforeFill = True
+        '
+        'Fk_wspolne_naglowek_wydrukowTableAdapter
+        '
+        Me.Fk_wspolne_naglowek_wydrukowTableAdapter.ClearBeforeFill = True
+        '
+        'Fk_wspolne_typy_rejestrowTableAdapter
+        '
+        Me.Fk_wspolne_typy_rejestrowTableAdapter.ClearBeforeFill = True
+        '
+        'Fk_wydruk_faktur_wg_dziennikowTableAdapter
+        '
+        Me.Fk_wydruk_faktur_wg_dziennikowTableAdapter.ClearBeforeFill = True
+        '
+        'FormWydrukZestawienieFakturWgDziennikow
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(892, 466)
+        Me.Controls.Add(Me.TableLayoutPanel1)
+        Me.Controls.Add(Me.StatusStripNaglowek1)
+        Me.Name = "FromWydrukZestawienieFakturWgDziennikow"
+        Me.ShowInTaskbar = False
+        Me.Text = "Zestawienie faktur wg dzienników"
+        CType(Me.FkwydrukfakturwgdziennikowBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DataSetRejestryVAT, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.FkwspolneokresybilansoweBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DataSetWspolne, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.FkwspolneokresyBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.FkwspolnenaglowekwydrukowBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.FkwspolnetypyrejestrowBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.TableLayoutPanel1.ResumeLayout(False)
+        Me.Panel1.ResumeLayout(False)
+        Me.GroupBox1.ResumeLayout(False)
+        Me.GroupBox1.PerformLayout()
+        Me.GroupBox2.ResumeLayout(False)
+        Me.GroupBox2.PerformLayout()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents myComboBoxMiesiac As VelveZo.myComboBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents myButtonPrzygotuj As VelveZo.myButton
+    Friend WithEvents ReportViewer1 As Microsoft.Reporting.WinForms.ReportViewer
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents StatusStripNaglowek1 As VelveZo.StatusStripNaglowek
+    Friend WithEvents DataSetRejestryVAT As VelveZo.DataSetRejestryVAT
+    Friend WithEvents DataSetWspolne As VelveZo.DataSetWspolne
+    Friend WithEvents FkwspolneokresybilansoweBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Fk_wspolne_okresy_bilansoweTableAdapter As VelveZo.DataSetWspolneTableAdapters.fk_wspolne_okresy_bilansoweTableAdapter
+    Friend WithEvents FkwspolneokresyBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Fk_wspolne_okresyTableAdapter As VelveZo.DataSetWspolneTableAdapters.fk_wspolne_okresyTableAdapter
+    Friend WithEvents FkwspolnenaglowekwydrukowBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Fk_wspolne_naglowek_wydrukowTableAdapter As VelveZo.DataSetWspolneTableAdapters.fk_wspolne_naglowek_wydrukowTableAdapter
+    Friend WithEvents FkwspolnetypyrejestrowBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Fk_wspolne_typy_rejestrowTableAdapter As VelveZo.DataSetWspolneTableAdapters.fk_wspolne_typy_rejestrowTableAdapter
+    Friend WithEvents MyStringBoxRejestr_do As VelveZo.myStringBox
+    Friend WithEvents MyStringBoxRejestr_od As VelveZo.myStringBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents MyStringBoxDziennik_do As VelveZo.myStringBox
+    Friend WithEvents MyStringBoxDziennik_od As VelveZo.myStringBox
+    Friend WithEvents FkwydrukfakturwgdziennikowBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Fk_wydruk_faktur_wg_dziennikowTableAdapter As VelveZo.DataSetRejestryVATTableAdapters.fk_wydruk_faktur_wg_dziennikowTableAdapter
+    Friend WithEvents MyIntegerBoxPozycja_do As VelveZo.myIntegerBox
+    Friend WithEvents MyIntegerBoxPozycja_od As VelveZo.myIntegerBox
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+End Class

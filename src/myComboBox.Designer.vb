@@ -1,0 +1,24 @@
+Imports System.ComponentModel
+
+Partial Class myComboBox
+    Inherits ComboBox
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso (components IsNot Nothing) Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    Private components As IContainer
+
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        components = New Container()
+    End Sub
+
+End Class
