@@ -37,7 +37,7 @@ Public Class FormRozrachunkiOprocentowanie
     Private Sub Laduj_dane()
         Try
             Funkcje.Message_Connecting()
-            Me.uprawnienia = Funkcje.DekodujUprawnienia(Funkcje.SQL.fk_uprawnienia_do_formularza(Stan.oBazaDanych.UserID(), sygnatura))
+            Me.uprawnienia = Funkcje.DekodujUprawnienia(Funkcje.SQL.fk_uprawnienia_do_formularza(Stan.oBazaDanych.UserID, sygnatura))
             If uprawnienia.przegladanie = True Then
                 ' Rows come sorted by date; the adapter clears the table before filling, so a
                 ' reload replaces rather than appends.

@@ -29,6 +29,10 @@ Partial Public Class FormVelveZo
     Public Sub WyswietlKomunikat(tekst, czas)
         Info.Komunikat(tekst, czas)
     End Sub
+
+    Public Sub WyswietlKomunikat()
+        Info.Komunikat("", 0)
+    End Sub
 #End Region
 
 #Region "Procedura - WyswietlOstrzezenie"

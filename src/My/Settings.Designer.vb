@@ -49,6 +49,17 @@ Namespace My
                 Return CType(Me("sigmapiw_fkd_firmaConnectionString"),String)
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=dbserver.example;Initial Catalog=brivefen_fkd_firma1;Integrated Security=True;Tru"& _ 
+            "stServerCertificate=True;Connect Timeout=15")>  _
+        Public ReadOnly Property brivefen_fkd_firmaConnectionString() As String
+            Get
+                Return CType(Me("brivefen_fkd_firmaConnectionString"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 

@@ -1,0 +1,1 @@
+SELECT konto, nazwa_konta, miejscowosc, adres, nip FROM dbo.konta ORDER BY konto
