@@ -95,6 +95,8 @@ SELECT (SELECT coalesce(max(f.id_funkcja), 0) FROM dbo.funkcje f) + row_number()
     ('KONFIGURACJA', 'Konfiguracja programu'),
     ('ARYBUTY_KONT', 'Atrybuty kont'),
     ('KONTA_ANALITYCZNE_OBROTY', 'Obroty i transakcje kont analitycznych'),
+    ('KONTA_ANALITYCZNE', 'Plan kont analitycznych'),
+    ('KONTA_SYNTETYCZNE', 'Plan kont syntetycznych'),
     ('RODZAJE_ATRYBUTOW', 'Rodzaje atrybutów kont'),
     ('NOWY_ROK', 'Nowy rok bilansowy'),
     ('WCZYTAJ_BILANS_OTWARCIA', 'Wczytanie bilansu otwarcia'),

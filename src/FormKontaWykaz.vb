@@ -266,9 +266,8 @@ Public Class FormKontaWykaz
     End Sub
 
     ''' <summary>
-    ''' Okno edycji pracuje na bieżącym wierszu KontaBindingSource. Na czas edycji filtr jest
-    ''' zdejmowany (z zachowaniem bieżącego konta), aby zapisany wiersz nie znikał z widoku; po
-    ''' dodaniu konta filtr pokazuje nowe konto.
+    ''' Okno edycji dostaje własne źródło danych na tabeli kont (bez filtra i bez tabeli na
+    ''' ekranie), ustawione na bieżącym koncie; po dodaniu konta filtr pokazuje nowe konto.
     ''' </summary>
     Private Sub Edytuj(ByVal par_tryb As FormKontaEdycja.Tryb)
         Dim row As DataRow = BiezacyWiersz()
@@ -280,26 +279,36 @@ Public Class FormKontaWykaz
             End If
         Next
 
-        KontaBindingSource.RemoveFilter()
-        If row IsNot Nothing Then
-            KontaBindingSource.Position = KontaBindingSource.Find("id_konto", row("id_konto"))
+        Dim oBindingSourceEdycji As New BindingSource(DataSetKontaWykaz, "konta")
+        ' Wiersz dodany przez okno edycji (AddNew) staje się bieżący także tam, gdzie samo AddNew
+        ' nie przesuwa pozycji (Mono).
+        AddHandler oBindingSourceEdycji.ListChanged, Sub(sender As Object, e As System.ComponentModel.ListChangedEventArgs)
+                                                         If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then
+                                                             oBindingSourceEdycji.Position = e.NewIndex
+                                                         End If
+                                                     End Sub
+        If par_tryb = FormKontaEdycja.Tryb.Modyfikacja Then
+            oBindingSourceEdycji.Position = oBindingSourceEdycji.Find("id_konto", row("id_konto"))
         End If
-
-        Dim oFormKontaEdycja As New FormKontaEdycja(id_okres_bilansowy, KontaBindingSource, DataSetKontaWykaz, KontaTableAdapter, par_tryb)
+        Dim oFormKontaEdycja As New FormKontaEdycja(id_okres_bilansowy, oBindingSourceEdycji, DataSetKontaWykaz, KontaTableAdapter, par_tryb)
         oFormKontaEdycja.ShowDialog(Me)
         oFormKontaEdycja.Dispose()
+        oBindingSourceEdycji.Dispose()
 
-        Dim id_wybrane As Object = If(row IsNot Nothing AndAlso row.RowState <> DataRowState.Detached AndAlso row.RowState <> DataRowState.Deleted, row("id_konto"), Nothing)
+        Dim id_wybrane As Object = Nothing
+        If par_tryb = FormKontaEdycja.Tryb.Modyfikacja AndAlso row.RowState <> DataRowState.Detached AndAlso row.RowState <> DataRowState.Deleted Then
+            id_wybrane = row("id_konto")
+        End If
         If par_tryb = FormKontaEdycja.Tryb.Wprowadzanie Then
             For Each r As DataRow In DataSetKontaWykaz.konta.Rows
                 If r.RowState = DataRowState.Unchanged AndAlso CInt(r("id_konto")) > nMaxId Then
                     id_wybrane = r("id_konto")
                     filtr = CStr(r("konto"))
                     MyMaskedTextBoxFiltr.Text = filtr
+                    Ustaw_Filtr()
                 End If
             Next
         End If
-        Ustaw_Filtr()
         If id_wybrane IsNot Nothing Then
             Dim nPozycja As Integer = KontaBindingSource.Find("id_konto", id_wybrane)
             If nPozycja >= 0 Then KontaBindingSource.Position = nPozycja

@@ -148,6 +148,7 @@ Public Class Session
     Private Sub Work()
         For Each item In queue.GetConsumingEnumerable()
             Dim w As New TdsWriter
+            Dim closeAfter = False
             Try
                 If (item.Item2 And &H18) <> 0 Then ResetConnection(w)
                 Select Case item.Item1
@@ -167,12 +168,14 @@ Public Class Session
                 Dim broken = pg Is Nothing OrElse pg.FullState.HasFlag(Data.ConnectionState.Broken) OrElse pg.State <> Data.ConnectionState.Open
                 w.Message(&HAA, 50000, 1, If(broken, 20, 16), ex.Message)
                 w.Done(&HFD, 2, 0, 0)
+                closeAfter = broken
             End Try
             SyncLock lk
                 If attention Then w.Done(&HFD, &H20, 0, 0)
                 running = False : attention = False : current = Nothing
                 Try
                     Send(4, w.Ms.ToArray())
+                    If closeAfter Then client.Close()
                 Catch
                 End Try
             End SyncLock
@@ -194,7 +197,6 @@ Public Class Session
     End Function
 
     Private Function Login(m As Byte()) As Boolean
-        Dim r As New TdsReader(m)
         Dim field = Function(at As Integer) As String
                         Dim off = BitConverter.ToUInt16(m, at), n = BitConverter.ToUInt16(m, at + 2)
                         Return Encoding.Unicode.GetString(m, off, n * 2)
@@ -210,18 +212,25 @@ Public Class Session
         Dim password = Encoding.Unicode.GetString(pw)
         database = field(68)
         Dim w As New TdsWriter
+        Dim openAs = Sub(role As String)
+                         Dim cs As New NpgsqlConnectionStringBuilder With {
+                             .Host = PgHost, .Port = PgPort, .Username = role, .Password = password,
+                             .Database = If(database = "", role, database), .Pooling = False, .Enlist = False,
+                             .SearchPath = "dbo, public", .CommandTimeout = 0, .Timeout = 15,
+                             .ApplicationName = "SqlServerStandIn"}
+                         pg = New NpgsqlConnection(cs.ConnectionString)
+                         AddHandler pg.Notice, Sub(s, e)
+                                                   SyncLock notices : notices.Add(e.Notice) : End SyncLock
+                                               End Sub
+                         pg.Open()
+                     End Sub
         Try
             If user = "" Then Throw New TdsError(18456, 14, 1, "Login failed for user ''.")
-            Dim cs As New NpgsqlConnectionStringBuilder With {
-                .Host = PgHost, .Port = PgPort, .Username = user, .Password = password,
-                .Database = If(database = "", user, database), .Pooling = False, .Enlist = False,
-                .SearchPath = "dbo, public", .CommandTimeout = 0, .Timeout = 15,
-                .ApplicationName = "SqlServerStandIn"}
-            pg = New NpgsqlConnection(cs.ConnectionString)
-            AddHandler pg.Notice, Sub(s, e)
-                                      SyncLock notices : notices.Add(e.Notice) : End SyncLock
-                                  End Sub
-            pg.Open()
+            Try
+                openAs(user)
+            Catch ex As PostgresException When (ex.SqlState = "28P01" OrElse ex.SqlState = "28000") AndAlso user <> user.ToLowerInvariant()
+                openAs(user.ToLowerInvariant())              ' SQL Server sign-in names ignore case
+            End Try
             Using c As New NpgsqlCommand("SET search_path TO dbo, public", pg) : c.ExecuteNonQuery() : End Using
         Catch ex As PostgresException When ex.SqlState = "28P01" OrElse ex.SqlState = "28000"
             Return LoginFailed(w, 18456, 14, "Login failed for user '" & user & "'.")
@@ -230,8 +239,7 @@ Public Class Session
         Catch ex As TdsError
             Return LoginFailed(w, ex.Number, ex.Cls, ex.Message)
         Catch ex As Exception
-            Log("login to PostgreSQL failed: " & ex.Message)
-            Return LoginFailed(w, 18456, 14, "Login failed for user '" & user & "'. " & ex.Message)
+            Return LoginFailed(w, 53, 20, "The SQL Server stand-in could not reach PostgreSQL: " & ex.Message)
         End Try
         If database = "" Then database = user
         packetSize = Math.Max(512, Math.Min(32767, If(reqSize = 0, 4096, reqSize)))
@@ -293,7 +301,7 @@ Public Class Session
                 st = Translate(stmts(n), Me)
             Catch ex As TdsError
                 w.Message(&HAA, ex.Number, ex.State, ex.Cls, ex.Message)
-                w.Done(doneTok, 2, 0, 0)
+                w.Done(doneTok, If(doneTok = &HFF, 3, 2), 0, 0)
                 Return False
             End Try
             If Not RunStatement(st, w, doneTok, Not isLast OrElse n < stmts.Count - 1) Then Return False
@@ -387,7 +395,7 @@ Public Class Session
         Dim identCol As String = Nothing
         If st.InsertTable IsNot Nothing Then
             identCol = IdentityColumn(st.InsertTable)
-            If identCol IsNot Nothing Then st.Sql = st.Sql.TrimEnd(";"c, " "c, ControlChars.Cr, ControlChars.Lf, ControlChars.Tab) & " RETURNING """ & identCol.Replace("""", """""") & """"
+            If identCol IsNot Nothing Then st.Sql = st.Sql.TrimEnd(";"c, " "c, ControlChars.Cr, ControlChars.Lf, ControlChars.Tab) & vbLf & "RETURNING """ & identCol.Replace("""", """""") & """"
         End If
         If inTran Then Simple("SAVEPOINT tds_statement")
         Dim cols As New List(Of Col)
@@ -426,10 +434,18 @@ Public Class Session
             FlushNotices(w)
             If attention Then Return False
             WriteError(w, ex)
-            w.Done(doneTok, 2, 0, 0)
+            w.Done(doneTok, If(doneTok = &HFF, 3, 2), 0, 0)
             Return False
-        Catch ex As Exception When attention
-            Return False
+        Catch ex As Exception
+            SyncLock lk : current = Nothing : End SyncLock
+            If inTran Then
+                Try
+                    Simple("ROLLBACK TO SAVEPOINT tds_statement") : Simple("RELEASE SAVEPOINT tds_statement")
+                Catch
+                End Try
+            End If
+            If attention Then Return False
+            Throw
         End Try
         FlushNotices(w)
         If attention Then Return False
@@ -465,7 +481,7 @@ Public Class Session
             Catch ex As Exception
                 Log("result not sent: " & ex.ToString())
                 w.Message(&HAA, 50000, 1, 16, "The result could not be sent: " & ex.Message)
-                w.Done(doneTok, 2, 0, 0)
+                w.Done(doneTok, If(doneTok = &HFF, 3, 2), 0, 0)
                 Return False
             End Try
             w.Raw(tw.Ms.ToArray())
@@ -521,7 +537,7 @@ Public Class Session
     Private Sub FlushNotices(w As TdsWriter)
         SyncLock notices
             For Each n In notices
-                w.Message(&HAB, 0, 1, 0, n.MessageText, If(n.Routine, ""))
+                w.Message(&HAB, 0, 1, 0, n.MessageText)
             Next
             notices.Clear()
         End SyncLock
@@ -546,7 +562,7 @@ Public Class Session
             End Select
         End If
         Log("error " & s & ": " & ex.MessageText)
-        w.Message(&HAA, number, state, cls, ex.MessageText, If(ex.Routine, ""))
+        w.Message(&HAA, number, state, cls, ex.MessageText)
     End Sub
 
     Private Sub Simple(sql As String)

@@ -254,7 +254,7 @@ Public Module SqlText
                     Dim k = NextSig(toks, j + 1, b)
                     If IsP(toks, k, b, ")") Then sb.Append(ctx.IdentitySql()) : i = k + 1 : Continue While
                 End If
-                sb.Append(t.Text)
+                sb.Append(Ident(t.Text))
             ElseIf t.Kind = TokKind.Var Then
                 If t.Text.StartsWith("@@") Then
                     If t.Text.ToUpperInvariant() = "@@IDENTITY" Then sb.Append(ctx.IdentitySql()) Else sb.Append(t.Text)
@@ -267,6 +267,12 @@ Public Module SqlText
             i += 1
         End While
         Return sb.ToString()
+    End Function
+
+    ''' <summary>PostgreSQL keeps 63 bytes of a name: cut longer ones here (it would add a notice).</summary>
+    Private Function Ident(name As String) As String
+        While Encoding.UTF8.GetByteCount(name) > 63 : name = name.Substring(0, name.Length - 1) : End While
+        Return name
     End Function
 
     Private Function VarRef(name As String, ctx As ISqlContext, st As Stmt) As String
@@ -311,7 +317,7 @@ Public Module SqlText
     Public Function BuildCall(procName As String, args As List(Of CallArg), ctx As ISqlContext, st As Stmt) As Stmt
         Dim parts = procName.Replace("[", "").Replace("]", "").Replace("""", "").ToLowerInvariant().Split("."c)
         Dim schema = If(parts.Length > 1, parts(parts.Length - 2), "dbo")
-        Dim name = parts(parts.Length - 1)
+        Dim name = Ident(parts(parts.Length - 1))
         Dim sig = ctx.ProcArgs(schema, name)
         Dim list As New List(Of String)
         Dim pos = 0

@@ -1,0 +1,86 @@
+''' <summary>
+''' Sign-in and start-up through the main window, against the stand-in and the test database.
+''' </summary>
+Public Class LogowanieTests
+
+    Public Sub New()
+        Srodowisko.Uruchom()
+    End Sub
+
+    Private Function Zaloguj(ByVal uzytkownik As String, ByVal haslo As String) As DialogResult
+        Dim wynik As DialogResult
+        NaFormularzu(New FormLogin(),
+            Sub(f)
+                f.MyMaskedTextBoxUzytkownik.Text = uzytkownik
+                f.MyMaskedTextBoxHaslo.Text = haslo
+                f.ButtonOK.PerformClick()
+                wynik = f.DialogResult
+            End Sub)
+        Return wynik
+    End Function
+
+    <Fact>
+    Public Sub LogowanieOdrzucaZleHasloIPrzyjmujeDobre()
+        Try
+            Assert.NotEqual(DialogResult.OK, Zaloguj("admin", "zle"))
+            Assert.Equal("Nieprawidłowa nazwa użytkownika lub hasło !", TekstInfo())
+            Stan.oMdiForm.WyswietlKomunikat()
+            Assert.NotEqual(DialogResult.OK, Zaloguj("", ""))
+            Assert.Equal("Nieprawidłowa nazwa użytkownika lub hasło !", TekstInfo())
+
+            Assert.Equal(DialogResult.OK, Zaloguj("admin", "admin"))
+        Finally
+            Stan.oBazaDanych.UserID = "admin"
+            Stan.oBazaDanych.Password = "admin"
+            Stan.oBazaDanych.ConnectionReset()
+            Funkcje.SQL.Connection = Stan.oBazaDanych.ConnectionObject()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The whole start: profile file, header, sign-in, version check, choice of year and month;
+    ''' and without the profile file the program's message.
+    ''' </summary>
+    <Fact>
+    Public Sub StartProgramuDochodziDoWyboruOkresu()
+        Dim id = RokBilansowy(2036)
+        Dim plik = System.IO.Path.Combine(My.Application.Info.DirectoryPath, "Konfiguracja.xml")
+        Dim oryginal = System.IO.File.ReadAllText(plik)
+        Dim glowne = Stan.oMdiForm
+        Dim okno As New FormVelveZo
+        Try
+            System.IO.File.WriteAllText(plik, oryginal.Replace("InitialCatalog=""velvezo""", "InitialCatalog=""" & BazaTestowa & """"))
+            Dim komunikaty = Obsluz(Sub() okno.Show(), okno:=
+                Sub(f)
+                    If TypeOf f Is FormLogin Then
+                        Dim l = CType(f, FormLogin)
+                        l.MyMaskedTextBoxUzytkownik.Text = "admin"
+                        l.MyMaskedTextBoxHaslo.Text = "admin"
+                        l.ButtonOK.PerformClick()
+                    ElseIf TypeOf f Is FormOkresWybor Then
+                        Dim w = CType(f, FormOkresWybor)
+                        w.MyComboBoxWyborOkresuBilansowego.SelectedValue = id
+                        w.ButtonOK.PerformClick()
+                    End If
+                End Sub)
+            Assert.Empty(komunikaty)
+            Assert.Equal("Serwer: 127.0.0.1,14330", okno.Naglowek.Napis1.Text)
+            Assert.Equal("Baza: " & BazaTestowa.ToUpper(), okno.Naglowek.Napis2.Text)
+            Assert.Equal(id, Stan.id_okres_bilansowy)
+            Assert.Equal("Rok bilansowy: 2036", okno.Naglowek.Napis3.Text)
+            Assert.True(okno.MenuStrip.Enabled)
+
+            System.IO.File.Delete(plik)
+            Dim bez As New FormVelveZo
+            komunikaty = Obsluz(Sub() bez.Show())
+            Assert.Equal("Wystapił problem z odczytem pliku konfiguracyjnego !", komunikaty.First())
+            Assert.False(bez.Visible)
+        Finally
+            System.IO.File.WriteAllText(plik, oryginal)
+            Obsluz(Sub() okno.Dispose())
+            Stan.oMdiForm = glowne
+            Stan.id_okres_bilansowy = 0
+            Stan.id_okres = 0
+        End Try
+    End Sub
+End Class
