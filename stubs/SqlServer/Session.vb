@@ -1,5 +1,6 @@
 ' Stand-in for SQL Server (TDS) handing statements on to PostgreSQL: one client connection, with
-' its PostgreSQL session (sign-in, SQL batches, RPC, transactions, ATTENTION, errors and notices).
+' its PostgreSQL session (sign-in, SQL batches, RPC, transactions, ATTENTION, errors and notices), and
+' MARS: the sessions that the client multiplexes with SMP all share that one PostgreSQL session.
 Imports System.Collections.Concurrent
 Imports System.IO
 Imports System.Net.Sockets
@@ -18,9 +19,19 @@ Public Class Session
 
     ' request handling: the socket thread reads, the worker runs; ATTENTION cancels the running one
     Private ReadOnly lk As New Object
-    Private ReadOnly queue As New BlockingCollection(Of Tuple(Of Byte, Byte, Byte()))
+    Private ReadOnly queue As New BlockingCollection(Of Tuple(Of Byte, Byte, Byte(), Integer))
     Private running As Boolean, attention As Boolean
     Private current As NpgsqlBatch
+    Private runSid As Integer                                        ' SMP session of the running request
+    Private ReadOnly waiting As New HashSet(Of Integer)               ' sessions with a request queued or running
+    Private ReadOnly cancelled As New HashSet(Of Integer)             ' ... of which ATTENTION cancelled
+
+    ' MARS: granted in PRELOGIN, then (Mono: after LOGIN7) every TDS packet travels in SMP; per session
+    ' {last SEQNUM received, last sent}
+    Private marsGranted As Boolean, mars As Boolean
+    Private ReadOnly sendLock As New Object
+    Private ReadOnly smp As New Dictionary(Of Integer, UInteger())
+    Private ReadOnly parts As New Dictionary(Of Integer, Tuple(Of MemoryStream, Byte))
 
     ' session state
     Private inTran As Boolean
@@ -50,27 +61,73 @@ Public Class Session
         Return b
     End Function
 
-    ''' <summary>One message (all its packets); Nothing when the client has gone.</summary>
-    Private Function ReadMessage(ByRef type As Byte, ByRef status As Byte) As Byte()
-        Dim ms As New MemoryStream
-        status = 0
+    ''' <summary>One TDS packet (header and body) and its SMP session; Nothing when the client has gone.</summary>
+    Private Function ReadPacket(ByRef sid As Integer) As Byte()
         Do
-            Dim h = ReadExact(8)
+            Dim h = ReadExact(If(mars, 16, 8))
             If h Is Nothing Then Return Nothing
-            type = h(0)
-            status = status Or h(1)
-            Dim len = (CInt(h(2)) << 8) Or h(3)
-            If len > 8 Then
-                Dim body = ReadExact(len - 8)
-                If body Is Nothing Then Return Nothing
-                ms.Write(body)
+            If Not mars AndAlso marsGranted AndAlso h(0) = &H53 Then
+                mars = True                                          ' SMID: the client has switched to SMP
+                Dim rest = ReadExact(8)
+                If rest Is Nothing Then Return Nothing
+                h = h.Concat(rest).ToArray()
             End If
-            If (h(1) And 1) <> 0 Then Exit Do
+            If Not mars Then
+                Dim len = (CInt(h(2)) << 8) Or h(3)
+                Dim body = If(len > 8, ReadExact(len - 8), New Byte() {})
+                If body Is Nothing Then Return Nothing
+                sid = 0
+                Return h.Concat(body).ToArray()
+            End If
+            sid = BitConverter.ToUInt16(h, 2)                        ' SMID, FLAGS, SID, LENGTH, SEQNUM, WNDW
+            Dim smpLen = CInt(BitConverter.ToUInt32(h, 4)), seq = BitConverter.ToUInt32(h, 8)
+            Dim payload = If(smpLen > 16, ReadExact(smpLen - 16), New Byte() {})
+            If payload Is Nothing Then Return Nothing
+            SyncLock sendLock
+                Select Case h(1)
+                    Case 1 : smp(sid) = New UInteger() {seq, 0}      ' SYN
+                    Case 4 : smp.Remove(sid)                          ' FIN
+                    Case 8                                            ' DATA; ACKs (2) change nothing here
+                        If Not smp.ContainsKey(sid) Then smp(sid) = New UInteger() {seq, 0}
+                        smp(sid)(0) = seq
+                        ' inside a message the window is opened by an ACK, after it by the reply
+                        If payload.Length < 8 OrElse (payload(1) And 1) = 0 Then SendSmp(2, sid, Nothing)
+                        Return payload
+                End Select
+            End SyncLock
         Loop
-        Return ms.ToArray()
     End Function
 
-    Private Sub Send(type As Byte, data As Byte())
+    ''' <summary>Writes an SMP packet (DATA with a TDS packet, or ACK); the caller holds sendLock.</summary>
+    Private Sub SendSmp(flags As Byte, sid As Integer, payload As Byte())
+        Dim st As UInteger() = Nothing
+        If Not smp.TryGetValue(sid, st) Then Return                  ' session closed by the client
+        If flags = 8 Then st(1) += 1UI
+        Dim w As New TdsWriter
+        w.U8(&H53) : w.U8(flags) : w.U16(sid) : w.U32(16 + If(payload Is Nothing, 0, payload.Length))
+        w.U32(st(1)) : w.U32(st(0) + 4UI)
+        If payload IsNot Nothing Then w.Raw(payload)
+        net.Write(w.Ms.ToArray(), 0, CInt(w.Ms.Length))
+    End Sub
+
+    ''' <summary>One message (all its packets) and its SMP session; Nothing when the client has gone.</summary>
+    Private Function ReadMessage(ByRef type As Byte, ByRef status As Byte, ByRef sid As Integer) As Byte()
+        Do
+            Dim p = ReadPacket(sid)
+            If p Is Nothing Then Return Nothing
+            Dim part As Tuple(Of MemoryStream, Byte) = Nothing
+            If Not parts.TryGetValue(sid, part) Then part = Tuple.Create(New MemoryStream, p(1)) : parts(sid) = part
+            Dim len = Math.Min(p.Length, (CInt(p(2)) << 8) Or p(3))
+            If len > 8 Then part.Item1.Write(p, 8, len - 8)
+            If (p(1) And 1) <> 0 Then
+                parts.Remove(sid)
+                type = p(0) : status = part.Item2 Or p(1)
+                Return part.Item1.ToArray()
+            End If
+        Loop
+    End Function
+
+    Private Sub Send(type As Byte, data As Byte(), sid As Integer)
         Dim max = packetSize - 8
         Dim off = 0
         Do
@@ -81,7 +138,9 @@ Public Class Session
             p(2) = CByte((n + 8) >> 8) : p(3) = CByte((n + 8) And &HFF)
             p(6) = packetId : packetId = CByte((packetId + 1) Mod 256)
             Array.Copy(data, off, p, 8, n)
-            net.Write(p, 0, p.Length)
+            SyncLock sendLock
+                If mars Then SendSmp(8, sid, p) Else net.Write(p, 0, p.Length)
+            End SyncLock
             off += n
         Loop Until off >= data.Length
     End Sub
@@ -91,37 +150,41 @@ Public Class Session
     Public Sub Run()
         Dim worker As Threading.Thread = Nothing
         Try
-            Dim type As Byte, status As Byte
-            Dim msg = ReadMessage(type, status)
+            Dim type As Byte, status As Byte, sid As Integer
+            Dim msg = ReadMessage(type, status, sid)
             If msg IsNot Nothing AndAlso type = 18 Then
-                Send(4, PreloginReply())
-                msg = ReadMessage(type, status)
+                marsGranted = MarsAsked(msg)
+                Send(4, PreloginReply(marsGranted), sid)
+                msg = ReadMessage(type, status, sid)
             End If
-            If msg Is Nothing OrElse type <> 16 OrElse Not Login(msg) Then Return
+            If msg Is Nothing OrElse type <> 16 OrElse Not Login(msg, sid) Then Return
             worker = New Threading.Thread(AddressOf Work) With {.IsBackground = True}
             worker.Start()
             Do
-                msg = ReadMessage(type, status)
+                msg = ReadMessage(type, status, sid)
                 If msg Is Nothing Then Exit Do
                 If type = 6 Then
-                    Log("attention from " & user & If(running, " (cancelling)", ""))
                     SyncLock lk
-                        If running Then
-                            attention = True
-                            Try
-                                If current IsNot Nothing Then current.Cancel()
-                            Catch
-                            End Try
+                        Log("attention from " & user & If(waiting.Contains(sid), " (cancelling)", ""))
+                        If waiting.Contains(sid) Then
+                            cancelled.Add(sid)
+                            If running AndAlso runSid = sid Then
+                                attention = True
+                                Try
+                                    If current IsNot Nothing Then current.Cancel()
+                                Catch
+                                End Try
+                            End If
                         Else
                             Dim w As New TdsWriter : w.Done(&HFD, &H20, 0, 0)
-                            Send(4, w.Ms.ToArray())
+                            Send(4, w.Ms.ToArray(), sid)
                         End If
                     End SyncLock
                 Else
                     SyncLock lk
-                        running = True : attention = False
+                        waiting.Add(sid) : cancelled.Remove(sid)
                     End SyncLock
-                    queue.Add(Tuple.Create(type, status, msg))
+                    queue.Add(Tuple.Create(type, status, msg, sid))
                 End If
             Loop
         Catch ex As Exception When TypeOf ex Is IOException OrElse TypeOf ex Is SocketException OrElse TypeOf ex Is ObjectDisposedException
@@ -147,6 +210,9 @@ Public Class Session
 
     Private Sub Work()
         For Each item In queue.GetConsumingEnumerable()
+            SyncLock lk
+                runSid = item.Item4 : running = True : attention = cancelled.Contains(runSid)
+            End SyncLock
             Dim w As New TdsWriter
             Dim closeAfter = False
             Try
@@ -173,8 +239,9 @@ Public Class Session
             SyncLock lk
                 If attention Then w.Done(&HFD, &H20, 0, 0)
                 running = False : attention = False : current = Nothing
+                waiting.Remove(item.Item4) : cancelled.Remove(item.Item4)
                 Try
-                    Send(4, w.Ms.ToArray())
+                    Send(4, w.Ms.ToArray(), item.Item4)
                     If closeAfter Then client.Close()
                 Catch
                 End Try
@@ -182,9 +249,20 @@ Public Class Session
         Next
     End Sub
 
-    Private Function PreloginReply() As Byte()
+    ''' <summary>Whether the client's PRELOGIN asks for MARS (option 4 = 1).</summary>
+    Private Shared Function MarsAsked(m As Byte()) As Boolean
+        Dim i = 0
+        While i + 4 < m.Length AndAlso m(i) <> &HFF
+            Dim off = (CInt(m(i + 1)) << 8) Or m(i + 2)
+            If m(i) = 4 AndAlso m(i + 4) > 0 AndAlso off < m.Length Then Return m(off) = 1
+            i += 5
+        End While
+        Return False
+    End Function
+
+    Private Function PreloginReply(withMars As Boolean) As Byte()
         ' VERSION, ENCRYPTION (not supported), INSTOPT, MARS, terminator
-        Dim opts As (Integer, Byte())() = {(0, New Byte() {12, 0, 7, &HD0, 0, 0}), (1, New Byte() {2}), (2, New Byte() {0}), (4, New Byte() {0})}
+        Dim opts As (Integer, Byte())() = {(0, New Byte() {12, 0, 7, &HD0, 0, 0}), (1, New Byte() {2}), (2, New Byte() {0}), (4, New Byte() {If(withMars, 1, 0)})}
         Dim w As New TdsWriter
         Dim off = opts.Length * 5 + 1
         For Each o In opts
@@ -196,7 +274,7 @@ Public Class Session
         Return w.Ms.ToArray()
     End Function
 
-    Private Function Login(m As Byte()) As Boolean
+    Private Function Login(m As Byte(), sid As Integer) As Boolean
         Dim field = Function(at As Integer) As String
                         Dim off = BitConverter.ToUInt16(m, at), n = BitConverter.ToUInt16(m, at + 2)
                         Return Encoding.Unicode.GetString(m, off, n * 2)
@@ -233,13 +311,13 @@ Public Class Session
             End Try
             Using c As New NpgsqlCommand("SET search_path TO dbo, public", pg) : c.ExecuteNonQuery() : End Using
         Catch ex As PostgresException When ex.SqlState = "28P01" OrElse ex.SqlState = "28000"
-            Return LoginFailed(w, 18456, 14, "Login failed for user '" & user & "'.")
+            Return LoginFailed(w, sid, 18456, 14, "Login failed for user '" & user & "'.")
         Catch ex As PostgresException When ex.SqlState = "3D000"
-            Return LoginFailed(w, 4060, 11, "Cannot open database """ & database & """ requested by the login. The login failed.")
+            Return LoginFailed(w, sid, 4060, 11, "Cannot open database """ & database & """ requested by the login. The login failed.")
         Catch ex As TdsError
-            Return LoginFailed(w, ex.Number, ex.Cls, ex.Message)
+            Return LoginFailed(w, sid, ex.Number, ex.Cls, ex.Message)
         Catch ex As Exception
-            Return LoginFailed(w, 53, 20, "The SQL Server stand-in could not reach PostgreSQL: " & ex.Message)
+            Return LoginFailed(w, sid, 53, 20, "The SQL Server stand-in could not reach PostgreSQL: " & ex.Message)
         End Try
         If database = "" Then database = user
         packetSize = Math.Max(512, Math.Min(32767, If(reqSize = 0, 4096, reqSize)))
@@ -252,16 +330,16 @@ Public Class Session
                       End Sub)
         w.EnvString(4, packetSize.ToString(), "4096")
         w.Done(&HFD, 0, 0, 0)
-        Send(4, w.Ms.ToArray())
-        Log("login " & user & " / " & database)
+        Send(4, w.Ms.ToArray(), sid)
+        Log("login " & user & " / " & database & If(marsGranted, " (MARS)", ""))
         Return True
     End Function
 
-    Private Function LoginFailed(w As TdsWriter, number As Integer, cls As Integer, text As String) As Boolean
+    Private Function LoginFailed(w As TdsWriter, sid As Integer, number As Integer, cls As Integer, text As String) As Boolean
         Log("login refused: " & user & " / " & database & ": " & text)
         w.Message(&HAA, number, 1, cls, text)
         w.Done(&HFD, 2, 0, 0)
-        Send(4, w.Ms.ToArray())
+        Send(4, w.Ms.ToArray(), sid)
         Return False
     End Function
 

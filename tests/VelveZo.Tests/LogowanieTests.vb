@@ -48,6 +48,9 @@ Public Class LogowanieTests
         Dim oryginal = System.IO.File.ReadAllText(plik)
         Dim glowne = Stan.oMdiForm
         Dim okno As New FormVelveZo
+        ' As at the program's start: no year or month chosen yet.
+        Stan.id_okres_bilansowy = 0
+        Stan.id_okres = 0
         Try
             System.IO.File.WriteAllText(plik, oryginal.Replace("InitialCatalog=""velvezo""", "InitialCatalog=""" & BazaTestowa & """"))
             Dim komunikaty = Obsluz(Sub() okno.Show(), okno:=
@@ -72,7 +75,13 @@ Public Class LogowanieTests
 
             System.IO.File.Delete(plik)
             Dim bez As New FormVelveZo
-            komunikaty = Obsluz(Sub() bez.Show())
+            ' The window closes itself in its Load; under Mono Show then meets the disposed window.
+            komunikaty = Obsluz(Sub()
+                                    Try
+                                        bez.Show()
+                                    Catch ex As ObjectDisposedException
+                                    End Try
+                                End Sub)
             Assert.Equal("Wystapił problem z odczytem pliku konfiguracyjnego !", komunikaty.First())
             Assert.False(bez.Visible)
         Finally

@@ -14,7 +14,7 @@ Public Class StartTests
         baza.UserID = "admin"
         baza.LadujKonfiguracje(kolekcja(1))
 
-        Assert.Equal("Data Source=127.0.0.1,14330; Initial Catalog=velvezo; Integrated Security=NO; User ID=admin; Connect Timeout=15",
+        Assert.Equal("Data Source=127.0.0.1,14330; Initial Catalog=velvezo; Integrated Security=NO; Packet Size=8000; MultipleActiveResultSets=True; User ID=admin; Connect Timeout=15",
                      baza.ConnectionString())
     End Sub
 
