@@ -20,16 +20,6 @@ Public Class MenuTests
         Next
     End Function
 
-    ''' <summary>
-    ''' Closes a window without its closing checks (unsaved rows), which are other tests' matter.
-    ''' </summary>
-    Private Sub Zamknij(ByVal okno As Form)
-        Dim zdarzenia = CType(GetType(System.ComponentModel.Component).GetProperty("Events", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(okno), System.ComponentModel.EventHandlerList)
-        zdarzenia(GetType(Form).GetField("FormClosingEvent", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing)) = Nothing
-        okno.Close()
-        okno.Dispose()
-    End Sub
-
     <Fact>
     Public Sub KazdaPozycjaMenuOtwieraSwojeOkno()
         Dim glowne = Stan.oMdiForm
@@ -43,16 +33,21 @@ Public Class MenuTests
             If pominiete.Contains(pozycja.Name) Then Continue For
             Dim przed = Application.OpenForms.Cast(Of Form)().Concat(glowne.MdiChildren).ToList()
             Dim otwarte As New List(Of String)
+            ' Each window is painted before it closes, as a user sees it first.
             Dim komunikaty = Obsluz(Sub() pozycja.PerformClick(), okno:=
                 Sub(f)
                     otwarte.Add(f.GetType().Name)
-                    Zamknij(f)
+                    f.Refresh()
+                    f.Close()
                 End Sub)
             Dim nowe = Application.OpenForms.Cast(Of Form)().Concat(glowne.MdiChildren).Distinct().Except(przed).ToList()
             If otwarte.Count = 0 AndAlso nowe.Count = 0 AndAlso komunikaty.Count = 0 Then bezOkna.Add(pozycja.Name)
             bledy.AddRange(komunikaty.Where(Function(k) k.StartsWith("Wyst")).Select(Function(k) pozycja.Name & ": " & k))
             For Each f In nowe
-                Obsluz(Sub() Zamknij(f))
+                Obsluz(Sub()
+                           f.Refresh()
+                           f.Close()
+                       End Sub)
             Next
         Next
         Assert.Empty(bezOkna)
