@@ -18,7 +18,8 @@
 --   POLE_DODATNIE the same sum, or 0 when it is negative
 --   STALA         a fixed amount (parametr)
 --   TEKST         a text (parametr), for the text fields of a form and the list of units
--- Account masks: comma separated prefixes, '*' = any characters, '?' = one character, '!' before a
+-- Lists (masks, fields, rates) are separated by ',' or ';' or '.' (the definition forms store a typed
+-- comma as a dot). Account masks: comma separated prefixes, '*' = any characters, '?' = one character, '!' before a
 -- prefix excludes it, 'xx' stands for the unit symbol (infix) of a unit report. Example: 70,!709
 -- The period of a value is a range of month numbers (okresy.numer_okresu) of one fiscal year:
 -- turnovers and VAT registers count the months numer_od..numer_do, balances the opening balance
@@ -37,7 +38,7 @@ CREATE FUNCTION dbo.fk_sprawozdania_konto_pasuje(konto text, maska text) RETURNS
        AND NOT coalesce(bool_or(m.wyklucz AND konto LIKE m.wzor), false)
       FROM (SELECT left(x, 1) = '!' AS wyklucz,
                    replace(replace(ltrim(x, '!'), '*', '%'), '?', '_') || '%' AS wzor
-              FROM unnest(string_to_array(replace(replace(maska, ' ', ''), ';', ','), ',')) AS x
+              FROM unnest(string_to_array(translate(replace(maska, ' ', ''), ';.', ',,'), ',')) AS x
              WHERE ltrim(x, '!') <> '') m
     $$;
 
@@ -81,8 +82,8 @@ BEGIN
                                    ELSE k.ob_ma END), 0)
           INTO wynik FROM k;
     ELSIF f IN ('VAT_SPRZ_NETTO', 'VAT_SPRZ_VAT', 'VAT_ZAK_NETTO', 'VAT_ZAK_VAT') THEN
-        stawki := upper(replace(replace(split_part(p, '|', 1), ' ', ''), '%', ''));
-        rejestry := upper(replace(split_part(p, '|', 2), ' ', ''));
+        stawki := upper(translate(replace(replace(split_part(p, '|', 1), ' ', ''), '%', ''), ';.', ',,'));
+        rejestry := upper(translate(replace(split_part(p, '|', 2), ' ', ''), ';.', ',,'));
         SELECT coalesce(sum(CASE WHEN f LIKE '%NETTO' THEN v.netto ELSE coalesce(v.vat, 0) END), 0)
           INTO wynik
           FROM dbo.vat v
@@ -135,7 +136,7 @@ BEGIN
                   CROSS JOIN LATERAL (
                         SELECT coalesce(sum(CASE WHEN left(trim(r), 1) = '-' THEN -1 ELSE 1 END
                                             * coalesce((w ->> dbo.fk_sprawozdania_pole(ltrim(trim(r), '+-')))::numeric, 0)), 0) AS suma
-                          FROM unnest(string_to_array(replace(s.parametr, ';', ','), ',')) AS r
+                          FROM unnest(string_to_array(translate(s.parametr, ';.', ',,'), ',')) AS r
                          WHERE trim(r) <> '') z
                  WHERE s.symbol = fk_sprawozdania_wartosci.symbol
                    AND upper(trim(s.funkcja)) IN ('POLE', 'POLE_DODATNIE')
@@ -855,6 +856,15 @@ DECLARE
     o2 record;
 BEGIN
     SELECT * INTO o1 FROM dbo.fk_sprawozdania_okres(id_okres1);
+    -- the forms pass -1 for the second period: the same months of the fiscal year before
+    IF id_okres2 = -1 THEN
+        SELECT o.id_okres_bilansowy, o.id_okres INTO id_okres_bilansowy2, id_okres2
+          FROM dbo.okresy o JOIN dbo.okresy_bilansowe b ON b.id_okres_bilansowy = o.id_okres_bilansowy
+         WHERE o.numer_okresu = o1.numer_okresu
+           AND b.rok_od * 100 + b.miesiac_od < (SELECT c.rok_od * 100 + c.miesiac_od FROM dbo.okresy_bilansowe c
+                                                 WHERE c.id_okres_bilansowy = id_okres_bilansowy1)
+         ORDER BY b.rok_od DESC, b.miesiac_od DESC LIMIT 1;
+    END IF;
     SELECT * INTO o2 FROM dbo.fk_sprawozdania_okres(id_okres2);
     w_p1 := dbo.fk_sprawozdania_wartosci('RZSK', id_okres_bilansowy1, 1, o1.numer_okresu);
     w_p2 := dbo.fk_sprawozdania_wartosci('RZSK', id_okres_bilansowy2, 1, o2.numer_okresu);
@@ -1063,6 +1073,15 @@ DECLARE
     o2 record;
 BEGIN
     SELECT * INTO o1 FROM dbo.fk_sprawozdania_okres(id_okres1);
+    -- the forms pass -1 for the second period: the same months of the fiscal year before
+    IF id_okres2 = -1 THEN
+        SELECT o.id_okres_bilansowy, o.id_okres INTO id_okres_bilansowy2, id_okres2
+          FROM dbo.okresy o JOIN dbo.okresy_bilansowe b ON b.id_okres_bilansowy = o.id_okres_bilansowy
+         WHERE o.numer_okresu = o1.numer_okresu
+           AND b.rok_od * 100 + b.miesiac_od < (SELECT c.rok_od * 100 + c.miesiac_od FROM dbo.okresy_bilansowe c
+                                                 WHERE c.id_okres_bilansowy = id_okres_bilansowy1)
+         ORDER BY b.rok_od DESC, b.miesiac_od DESC LIMIT 1;
+    END IF;
     SELECT * INTO o2 FROM dbo.fk_sprawozdania_okres(id_okres2);
     w_p1 := dbo.fk_sprawozdania_wartosci('RZSP', id_okres_bilansowy1, 1, o1.numer_okresu);
     w_p2 := dbo.fk_sprawozdania_wartosci('RZSP', id_okres_bilansowy2, 1, o2.numer_okresu);

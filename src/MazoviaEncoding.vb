@@ -37,7 +37,7 @@ Namespace CSV
         Public Overrides Function GetChars(ByVal bytes() As Byte, ByVal byteIndex As Integer, ByVal byteCount As Integer, ByVal chars() As Char, ByVal charIndex As Integer) As Integer
             For i As Integer = 0 To byteCount - 1
                 Dim b As Byte = bytes(byteIndex + i)
-                chars(charIndex + i) = IIf(b < 128, ChrW(b), Znaki(b - 128))
+                chars(charIndex + i) = If(b < 128, ChrW(b), Znaki(b - 128))
             Next
             Return byteCount
         End Function

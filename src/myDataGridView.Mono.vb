@@ -5,7 +5,11 @@ Partial Class myDataGridView
     Private bPrzedPierwszymRysowaniem As Boolean = True
     Private bWierszDodanyPrzedRysowaniem As Boolean
 
+    ' Mono also adds a row each time the current cell steps onto the new-row line again; a row it
+    ' added and that is not yet committed stays the one being entered.
     Protected Overrides Sub OnUserAddedRow(ByVal e As DataGridViewRowEventArgs)
+        Dim zrodlo = TryCast(DataSource, BindingSource)
+        If zrodlo IsNot Nothing AndAlso TypeOf zrodlo.Current Is DataRowView AndAlso CType(zrodlo.Current, DataRowView).IsNew Then Return
         If bPrzedPierwszymRysowaniem Then bWierszDodanyPrzedRysowaniem = True
         MyBase.OnUserAddedRow(e)
     End Sub

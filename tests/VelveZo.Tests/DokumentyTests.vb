@@ -1,0 +1,443 @@
+Imports System.IO
+Imports System.Reflection
+
+''' <summary>
+''' Menu Dzienniki: journals, accounting documents and their prints, and the opening balance
+''' carried into a new year (menu Okresy), through their forms.
+''' </summary>
+Public Class DokumentyTests
+
+    Public Sub New()
+        Srodowisko.UruchomZRokiem()
+    End Sub
+
+    Private Shared Sub Klawisz(ByVal kontrolka As Control, ByVal klawisz As Keys)
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(kontrolka, {New KeyEventArgs(klawisz)})
+    End Sub
+
+    ''' <summary>
+    ''' Setup: a synthetic account (if missing) and an account of the year.
+    ''' </summary>
+    Private Shared Sub Konto(ByVal ob As Integer, ByVal konto As String, ByVal bilansowe As Boolean, ByVal rozrachunkowe As Boolean, Optional ByVal nip As String = "")
+        Dim polaczenie = Stan.oBazaDanych.ConnectionObject()
+        If Wartosc("SELECT 1 FROM konta_syntetyczne WHERE id_okres_bilansowy = @p0 AND konto_syntetyczne = @p1", ob, konto.Substring(0, 3)) Is Nothing Then
+            Dim s As New DataSetKontaTableAdapters.konta_syntetyczneTableAdapter With {.Connection = polaczenie}
+            s.Insert(ob, konto.Substring(0, 3), "Konto " & konto.Substring(0, 3), bilansowe, Not bilansowe, False, rozrachunkowe)
+        End If
+        If Wartosc("SELECT 1 FROM konta WHERE id_okres_bilansowy = @p0 AND konto = @p1", ob, konto) IsNot Nothing Then Return
+        Dim t As New DataSetKontaWykaz.kontaDataTable
+        t.AddkontaRow(ob, konto, "", "Konto " & konto, "00-001", "Warszawa", "Testowa 1", nip, "", Nothing, Nothing, Nothing, "")
+        Dim a As New DataSetKontaWykazTableAdapters.kontaTableAdapter With {.Connection = polaczenie}
+        a.Update(t)
+    End Sub
+
+    ''' <summary>
+    ''' Setup: a journal of documents of the year; returns its id.
+    ''' </summary>
+    Private Shared Function Dziennik(ByVal ob As Integer, ByVal symbol As String) As Integer
+        Dim a As New DataSetDziennikiTableAdapters.dziennikiTableAdapter With {.Connection = Stan.oBazaDanych.ConnectionObject()}
+        If Wartosc("SELECT 1 FROM dzienniki WHERE id_okres_bilansowy = @p0 AND dziennik = @p1", ob, symbol) Is Nothing Then a.Insert(ob, symbol, 1, "Dziennik " & symbol)
+        Return CInt(Wartosc("SELECT id_dziennik FROM dzienniki WHERE id_okres_bilansowy = @p0 AND dziennik = @p1", ob, symbol))
+    End Function
+
+    ''' <summary>
+    ''' A posting line typed into the document's grid (a row of its binding source; the grid's own
+    ''' placeholder row fails under Mono) and left, so the grid's save pass writes it.
+    ''' </summary>
+    Private Shared Sub Linia(ByVal f As FormDokumentyEdycja, ByVal konto_wn As String, ByVal konto_ma As String, ByVal kwota As Decimal, ByVal tresc As String)
+        f.DekretyMyDataGridView.AllowUserToAddRows = False
+        f.DekretyBindingSource.CancelEdit()
+        Dim t = f.DataSetDokumentyEdycja.dekrety
+        Dim w = t.NewdekretyRow()
+        w("numer_pozycji") = t.Rows.Count + 1
+        w("konto_wn") = konto_wn
+        w("konto_ma") = konto_ma
+        w("kwota") = kwota
+        w("kierunek") = ""
+        w("tresc") = tresc
+        w("uwagi") = ""
+        w("kwota_waluty") = 0D
+        w("kurs") = 0D
+        t.Rows.Add(w)
+        f.DekretyBindingSource.ResetBindings(False)
+    End Sub
+
+    ''' <summary>
+    ''' The header of a new document in FormDokumentyEdycja: the number the form proposes, the
+    ''' text, the value, then the grid is entered, which saves the header.
+    ''' </summary>
+    Private Shared Sub Naglowek(ByVal f As FormDokumentyEdycja, ByVal dokument As String, ByVal data As Date)
+        f.Numer_dokumentuMaskedTextBox.Select()
+        f.Data_dokumentuDateTimePicker.Value = data
+        f.DokumentMyStringBox.Text = dokument
+        f.WartoscDokumentuTb.Text = "0"
+        f.DekretyMyDataGridView.Select()
+    End Sub
+
+    ''' <summary>
+    ''' Puts the journals grid on the journal (without the new-row placeholder, which Mono keeps as a
+    ''' half-added row).
+    ''' </summary>
+    Private Shared Sub WybierzDziennik(ByVal f As FormDziennikiWykaz, ByVal symbol As String)
+        f.GridMyDataGridView.AllowUserToAddRows = False
+        f.DziennikiBindingSource.CancelEdit()
+        f.DziennikiBindingSource.Position = Enumerable.Range(0, f.DziennikiBindingSource.Count).First(Function(i) CStr(CType(f.DziennikiBindingSource(i), DataRowView)("dziennik")).Trim() = symbol)
+    End Sub
+
+    Private Shared Function Edycja() As FormDokumentyEdycja
+        Return Application.OpenForms.OfType(Of FormDokumentyEdycja)().Last()
+    End Function
+
+    ''' <summary>
+    ''' Setup through the program: accounts 100-sfx (cash), 201-sfx (settlements, NIP), 401-sfx and
+    ''' journal "D"+sfx of the year, and a document entered in FormDokumentyEdycja with the lines
+    ''' (konto Wn, konto Ma, kwota; "x" stands for sfx). Returns the document's id.
+    ''' </summary>
+    Private Shared Function NowyDokument(ByVal ob As Integer, ByVal id_okres As Integer, ByVal sfx As String, ByVal tekst As String,
+                                         ByVal data As Date, ParamArray linie()() As Object) As Integer
+        Konto(ob, "100-" & sfx, True, False)
+        Konto(ob, "201-" & sfx, True, True, "52500000" & sfx)
+        Konto(ob, "401-" & sfx, False, False)
+        Dim id_dziennik = Dziennik(ob, "D" & sfx)
+        NaFormularzu(NowaEdycja(ob, id_okres, id_dziennik),
+            Sub(d)
+                Naglowek(d, tekst, data)
+                For Each l In linie
+                    Linia(d, CStr(l(0)).Replace("x", sfx), CStr(l(1)).Replace("x", sfx), CDec(l(2)), tekst)
+                Next
+                d.Close()
+            End Sub)
+        Return CInt(Wartosc("SELECT max(id_dokument) FROM dokumenty WHERE id_dziennik = @p0", id_dziennik))
+    End Function
+
+    Private Shared Function NowaEdycja(ByVal ob As Integer, ByVal id_okres As Integer, ByVal id_dziennik As Integer) As FormDokumentyEdycja
+        Return New FormDokumentyEdycja(ob, id_okres, id_dziennik, 1, 0, FormDokumentyEdycja.Tryb.Wprowadzanie, New FormKontaWykaz(ob, FormKontaWykaz.LadowanieDanych.Nie))
+    End Function
+
+    Private Shared Function IdOkresu(ByVal ob As Integer, ByVal miesiac As Integer) As Integer
+        Return CInt(Wartosc("SELECT id_okres FROM okresy WHERE id_okres_bilansowy = @p0 AND miesiac = @p1", ob, miesiac))
+    End Function
+
+    <Fact>
+    Public Sub DokumentZDwiemaLiniamiWDziennikuKP()
+        ' A year of its own, so the journals grid holds few rows (Mono's grid loses step with many).
+        Dim ob = RokBilansowy(1990)
+        Dim styczen = IdOkresu(ob, 1)
+        Konto(ob, "100-71", True, False)
+        Konto(ob, "201-71", True, True, "5250000071")
+        Konto(ob, "401-71", False, False)
+
+        ' Dzienniki › Dzienniki dokumentów: journal "KP" typed into the grid and saved (F5).
+        Dim komunikaty = NaFormularzu(New FormDziennikiWykaz(ob, 1),
+            Sub(f)
+                f.GridMyDataGridView.AllowUserToAddRows = False
+                f.DziennikiBindingSource.CancelEdit()
+                Dim w = CType(f.DziennikiBindingSource.AddNew(), DataRowView)
+                w("dziennik") = "KP71"
+                w("nazwa_dziennika") = "Kasa przyjmie"
+                f.DziennikiBindingSource.EndEdit()
+                f.MyComboBoxOkres.SelectedValue = styczen
+                WybierzDziennik(f, "KP71")
+                Klawisz(f.GridMyDataGridView, Keys.F5)
+            End Sub)
+        Assert.Contains("Przenumerowano 0 dokumentów.", komunikaty)
+        Dim id_dziennik = CInt(Wartosc("SELECT id_dziennik FROM dzienniki WHERE id_okres_bilansowy = @p0 AND dziennik = 'KP71' AND typ_dziennika = 1", ob))
+
+        ' Dokumenty księgowe: Ins opens a new document; header, two lines, close.
+        Dim wykaz As New FormDokumentyWykaz(ob, styczen, 1)
+        komunikaty = NaFormularzu(wykaz,
+            Sub(f)
+                f.MyComboBoxDziennik.SelectedValue = id_dziennik
+                Klawisz(f.DokumentyMyDataGridView, Keys.Insert)
+                Dim d = Edycja()
+                Naglowek(d, "FV 71/1990", New Date(1990, 1, 15))
+                Assert.Equal("1", d.Numer_dokumentuMaskedTextBox.Text)
+                Linia(d, "100-71", "201-71", 150D, "Wplata FV 71")
+                Linia(d, "201-71", "401-71", 150D, "Sprzedaz FV 71")
+                Assert.Equal("300", d.ObrotyWnTextBox.Text.Replace(".00", ""))
+                Assert.Equal("", d.SaldoTextBox.Text)
+                d.Close()
+                Assert.Equal(1, f.DokumentyBindingSource.Count)
+                Assert.Equal("FV 71/1990", CStr(CType(f.DokumentyBindingSource.Current, DataRowView)("dokument")))
+            End Sub)
+        Assert.Empty(komunikaty)
+        Dim id_dokument = CInt(Wartosc("SELECT id_dokument FROM dokumenty WHERE id_dziennik = @p0", id_dziennik))
+        Assert.Equal(4L, CLng(Wartosc("SELECT count(*) FROM dekrety WHERE id_dokument = @p0", id_dokument)))
+        Assert.Equal(150D, CDec(Wartosc("SELECT sum(kwota) FROM dekrety d JOIN konta k USING (id_konto) WHERE d.id_dokument = @p0 AND k.konto = '201-71' AND d.strona = 1", id_dokument)))
+
+        ' Zestawienie dzienników of journal KP71: Wn = Ma = 300.
+        NaFormularzu(New FormWydrukZestawienieDziennikow(ob, styczen),
+            Sub(f)
+                f.myMaskedTextBoxDziennik.Text = "KP71"
+                f.myButtonPrzygotuj.PerformClick()
+                Dim t = f.DataSetDzienniki.fk_wydruk_dziennikow
+                Assert.Equal(4, t.Rows.Count)
+                Assert.Equal(300D, t.AsEnumerable().Sum(Function(r) CDec(r("wn"))))
+                Assert.Equal(300D, t.AsEnumerable().Sum(Function(r) CDec(r("ma"))))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub LiniaPoprawionaIUsunietaWDokumencie()
+        Dim ob = Stan.id_okres_bilansowy
+        Dim id = NowyDokument(ob, Stan.id_okres, "72", "FV 72", New Date(2026, 1, 10), {"100-x", "201-x", 100D}, {"201-x", "401-x", 100D})
+        Dim id_dziennik = CInt(Wartosc("SELECT id_dziennik FROM dokumenty WHERE id_dokument = @p0", id))
+        Dim komunikaty = NaFormularzu(New FormDokumentyWykaz(ob, Stan.id_okres, 1),
+            Sub(f)
+                f.MyComboBoxDziennik.SelectedValue = id_dziennik
+                Klawisz(f.DokumentyMyDataGridView, Keys.Enter Or Keys.Control)
+                Dim d = Edycja()
+                Dim w = CType(d.DekretyBindingSource(0), DataRowView)
+                w("kwota") = 120D
+                w.EndEdit()
+                d.DekretyBindingSource.ResetBindings(False)
+                d.DekretyBindingSource.Position = 1
+                Klawisz(d.DekretyMyDataGridView, Keys.Delete)
+                Assert.Equal("120", d.ObrotyWnTextBox.Text.Replace(".00", ""))
+                d.Close()
+            End Sub)
+        Assert.Contains("Skasować bieżącą pozycje?", komunikaty)
+        Assert.Equal(2L, CLng(Wartosc("SELECT count(*) FROM dekrety WHERE id_dokument = @p0", id)))
+        Assert.Equal(240D, CDec(Wartosc("SELECT sum(kwota) FROM dekrety WHERE id_dokument = @p0 AND numer_pozycji = 1", id)))
+    End Sub
+
+    <Fact>
+    Public Sub RenumeracjaDziennikaNumerujeDokumentyPoKolei()
+        Dim ob = RokBilansowy(1991)
+        Dim styczen = IdOkresu(ob, 1)
+        Dim id1 = NowyDokument(ob, styczen, "74", "A", New Date(1991, 1, 20), {"100-x", "401-x", 10D})
+        Dim id2 = NowyDokument(ob, styczen, "74", "B", New Date(1991, 1, 5), {"100-x", "401-x", 20D})
+        Dim komunikaty = NaFormularzu(New FormDziennikiWykaz(ob, 1),
+            Sub(f)
+                f.MyComboBoxOkres.SelectedValue = styczen
+                WybierzDziennik(f, "D74")
+                Klawisz(f.GridMyDataGridView, Keys.F5)
+            End Sub)
+        Assert.Contains("Przenumerowano 2 dokumentów.", komunikaty)
+        Assert.Equal(2, CInt(Wartosc("SELECT numer_dokumentu FROM dokumenty WHERE id_dokument = @p0", id1)))
+        Assert.Equal(1, CInt(Wartosc("SELECT numer_dokumentu FROM dokumenty WHERE id_dokument = @p0", id2)))
+    End Sub
+
+    <Fact>
+    Public Sub WydrukPkIKpKwDokumentu()
+        Dim ob = Stan.id_okres_bilansowy
+        Dim id = NowyDokument(ob, Stan.id_okres, "76", "KP 76", New Date(2026, 1, 12), {"100-x", "201-x", 123.45D}, {"201-x", "401-x", 123.45D})
+        Dim id_dziennik = CInt(Wartosc("SELECT id_dziennik FROM dokumenty WHERE id_dokument = @p0", id))
+        NaFormularzu(New FormDokumentyWykaz(ob, Stan.id_okres, 1),
+            Sub(f)
+                f.MyComboBoxDziennik.SelectedValue = id_dziennik
+                Klawisz(f.DokumentyMyDataGridView, Keys.F2)
+                Klawisz(f.DokumentyMyDataGridView, Keys.F3)
+            End Sub)
+        Dim pk = Application.OpenForms.OfType(Of FormWydrukPk)().Last()
+        Dim kpkw = Application.OpenForms.OfType(Of FormWydrukKpKw)().Last()
+        Try
+            Assert.Equal(2, pk.DataSetDzienniki.fk_wydruk_pk.Rows.Count)
+            Assert.Equal(246.9D, pk.DataSetDzienniki.fk_wydruk_pk.AsEnumerable().Sum(Function(r) CDec(r("wn"))))
+            Assert.Equal(1, kpkw.DataSetDzienniki.fk_wydruk_kpkw.Rows.Count)
+            Dim kp = kpkw.DataSetDzienniki.fk_wydruk_kpkw.Rows(0)
+            Assert.Equal("KP", CStr(kp("kod")))
+            Assert.Equal("201-76", CStr(kp("konto")))
+            Assert.Equal("sto dwadzieścia trzy złote 45/100", CStr(kp("slownie")))
+        Finally
+            pk.Dispose()
+            kpkw.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub WyszukiwaniePozycjiPoKwocie()
+        Dim ob = Stan.id_okres_bilansowy
+        NowyDokument(ob, Stan.id_okres, "77", "FV 77", New Date(2026, 1, 14), {"100-x", "201-x", 777.77D}, {"201-x", "401-x", 77D})
+        NaFormularzu(New FormWydrukWyszukiwaniePozycjiKsiegowych(ob, Stan.id_okres),
+            Sub(f)
+                f.MyDecimalBoxKwota_od.myValue = 777.77D
+                f.MyDecimalBoxKwota_do.myValue = 777.77D
+                f.myButtonPrzygotuj.PerformClick()
+                Dim t = f.DataSetDzienniki.fk_wydruk_wyszukiwanie_pozycji
+                Assert.Equal({"100-77", "201-77"}, t.AsEnumerable().Select(Function(r) CStr(r("konto"))).OrderBy(Function(k) k).ToArray())
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub WydrukiKontIDziennika()
+        Dim ob = Stan.id_okres_bilansowy
+        NowyDokument(ob, Stan.id_okres, "78", "KP 78", New Date(2026, 1, 8), {"100-x", "201-x", 50D}, {"401-x", "100-x", 20D})
+        Dim id_dziennik = CInt(Wartosc("SELECT id_dziennik FROM dzienniki WHERE id_okres_bilansowy = @p0 AND dziennik = 'D78'", ob))
+        Dim id_kasa = CInt(Wartosc("SELECT id_konto FROM konta WHERE id_okres_bilansowy = @p0 AND konto = '100-78'", ob))
+        NaFormularzu(New FormWydrukZestawienieDekretowZDziennikow(ob, Stan.id_okres),
+            Sub(f)
+                f.myComboBoxDziennik.SelectedValue = id_dziennik
+                f.myButtonPrzygotuj.PerformClick()
+                Dim kasa = f.DataSetDzienniki.fk_wydruk_dekretow_z_dziennika.AsEnumerable().Single(Function(r) CStr(r("konto")) = "100-78")
+                Assert.Equal(30D, CDec(kasa("saldo")))
+            End Sub)
+        NaFormularzu(New FormWydrukZestawienieAnalityczneTransakcji(ob, Stan.id_okres),
+            Sub(f)
+                f.myMaskedTextBoxKontoOd.Text = "100-78"
+                f.myMaskedTextBoxKontoDo.Text = "100-78"
+                f.MyComboBoxWaluta.SelectedValue = -1
+                f.myButtonPrzygotuj.PerformClick()
+                Dim t = f.DataSetDzienniki.fk_wydruk_transakcji_w_ukladzie_kont_analitycznych
+                Assert.Equal(3, t.Rows.Count)
+                Assert.Equal(20D, t.AsEnumerable().Where(Function(r) CInt(r("typ")) = 2).Sum(Function(r) CDec(r("obroty_ma_m"))))
+            End Sub)
+        NaFormularzu(New FormWydrukZestawienieHistoriiObrotow(ob, Stan.id_okres, 1),
+            Sub(f)
+                f.myMaskedTextBoxKontoOd.Text = "100-78"
+                f.myMaskedTextBoxKontoDo.Text = "100-78"
+                f.MyComboBoxWaluta.SelectedValue = -1
+                f.myButtonPrzygotuj.PerformClick()
+                Dim t = f.DataSetDzienniki.fk_wydruk_historia_obrotow
+                Assert.Equal(2, t.Rows.Count)
+                Assert.Equal(20D, CDec(t.Rows(t.Rows.Count - 1)("nma")))
+            End Sub)
+        NaFormularzu(New FormWydrukRaportKasowyZKonta(ob, Stan.id_okres),
+            Sub(f)
+                f.MyComboBoxKonto.SelectedValue = id_kasa
+                f.MyComboBoxWaluta.SelectedValue = -1
+                f.MyDataTimePickerDataOd.Value = New Date(2026, 1, 1)
+                f.MyDataTimePickerDataDo.Value = New Date(2026, 1, 31)
+                f.myButtonPrzygotuj.PerformClick()
+                Dim t = f.DataSetDzienniki.fk_wydruk_raportu_kasowego_z_konta
+                Assert.Equal(3, t.Rows.Count)
+                Assert.Equal(30D, CDec(t.Rows(t.Rows.Count - 1)("saldo")))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FakturaZKSeFWypelniaNaglowekDokumentu()
+        Dim ob = Stan.id_okres_bilansowy
+        Dim katalog = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "KSeF")
+        Directory.CreateDirectory(katalog)
+        Dim numer = "5250000079-20260118-0000AA-79"
+        File.WriteAllText(Path.Combine(katalog, numer & ".xml"),
+            "<?xml version=""1.0"" encoding=""UTF-8""?><Faktura xmlns=""http://crd.gov.pl/wzor/2023/06/29/12648/"">" &
+            "<Naglowek><DataWytworzeniaFa>2026-01-19T10:00:00Z</DataWytworzeniaFa></Naglowek>" &
+            "<Podmiot1><DaneIdentyfikacyjne><NIP>5250000079</NIP><Nazwa>Dostawca</Nazwa></DaneIdentyfikacyjne></Podmiot1>" &
+            "<Fa><P_1>2026-01-18</P_1><P_2>FZ 79/01/2026</P_2><P_6>2026-01-17</P_6><P_13_1>1000.00</P_13_1><P_14_1>230.00</P_14_1>" &
+            "<P_15>1230.00</P_15><FaWiersz><P_8B>1</P_8B><P_11>1000.00</P_11><P_12>23</P_12></FaWiersz>" &
+            "<Platnosc><TerminPlatnosci><Termin>2026-02-01</Termin></TerminPlatnosci><FormaPlatnosci>6</FormaPlatnosci></Platnosc></Fa></Faktura>")
+        Konto(ob, "201-79", True, True, "525-000-00-79")
+        Konto(ob, "401-79", False, False)
+        Dim id_dziennik = Dziennik(ob, "D79")
+        NaFormularzu(NowaEdycja(ob, Stan.id_okres, id_dziennik),
+            Sub(d)
+                Naglowek(d, "FZ 79", New Date(2026, 1, 20))
+                Linia(d, "401-79", "201-79", 1230D, "")
+                d.DekretyMyDataGridView.CurrentCell = d.DekretyMyDataGridView.Rows(0).Cells("DataGridViewTextBoxColumn_konto_ma")
+                Klawisz(d.DekretyMyDataGridView, Keys.F8)
+                Assert.Equal("FZ 79/01/2026", CStr(d.DekretyMyDataGridView.Rows(0).Cells("DataGridViewTextBoxColumn_tresc").Value))
+                d.Close()
+            End Sub)
+        Dim id = CInt(Wartosc("SELECT max(id_dokument) FROM dokumenty WHERE id_dziennik = @p0", id_dziennik))
+        Assert.Equal(numer, CStr(Wartosc("SELECT numer_ksef FROM dokumenty WHERE id_dokument = @p0", id)))
+        Assert.Equal(1230D, CDec(Wartosc("SELECT wartosc_dokumentu FROM dokumenty WHERE id_dokument = @p0", id)))
+        Assert.Equal(New Date(2026, 1, 18), CDate(Wartosc("SELECT data_dokumentu FROM dokumenty WHERE id_dokument = @p0", id)))
+        Assert.Equal(New Date(2026, 2, 1), CDate(Wartosc("SELECT termin_platnosci FROM dokumenty WHERE id_dokument = @p0", id)))
+        Assert.True(File.Exists(Path.Combine(katalog, "odebrane", numer & ".txt")))
+    End Sub
+
+    ''' <summary>
+    ''' Okresy › Wczytaj bilans otwarcia: 2025's balances of balance-sheet accounts reach 2026's
+    ''' opening-balance journal, the result account does not.
+    ''' </summary>
+    <Fact>
+    Public Sub BilansOtwarcia2025PrzechodziDo2026()
+        Dim id2025 = RokBilansowy(2025)
+        NowyDokument(id2025, IdOkresu(id2025, 3), "75", "FV 75", New Date(2025, 3, 3), {"100-x", "401-x", 500D}, {"201-x", "100-x", 200D})
+        Dim komunikaty = NaFormularzu(New FormOkresBilansowyPrzeniesienieBo(Stan.id_okres_bilansowy), Sub(f) f.OK_Button.PerformClick())
+        Assert.Equal({"Wczytać bilans otwarcia z ROKU POPRZEDNIEGO ?", "Bilans otwarcia został wczytany."}, komunikaty.ToArray())
+        Dim bo = Function(konto As String, strona As Integer) Wartosc(
+            "SELECT sum(x.kwota) FROM dekrety x JOIN konta k USING (id_konto) JOIN dokumenty d USING (id_dokument) JOIN dzienniki z USING (id_dziennik) " &
+            "WHERE k.id_okres_bilansowy = @p0 AND k.konto = @p1 AND x.strona = @p2 AND z.typ_dziennika = 2", Stan.id_okres_bilansowy, konto, strona)
+        Assert.Equal(300D, CDec(bo("100-75", 1)))
+        Assert.Equal(200D, CDec(bo("201-75", 1)))
+        Assert.True(IsDBNull(bo("401-75", 2)))
+    End Sub
+
+    ''' <summary>
+    ''' J11's error path: a year with no year before it gets the procedure's class-15 message.
+    ''' </summary>
+    <Fact>
+    Public Sub BilansOtwarciaBezPoprzedniegoRoku()
+        Dim id1900 = RokBilansowy(1900)
+        Dim komunikaty = NaFormularzu(New FormOkresBilansowyPrzeniesienieBo(id1900), Sub(f) f.OK_Button.PerformClick())
+        ' (Mono's SqlException.Message repeats the server message on a second line.)
+        Assert.StartsWith("Brak poprzedniego roku bilansowego!", komunikaty.Last())
+    End Sub
+
+    ''' <summary>
+    ''' A line without accounts is refused (the row keeps its error and closing asks); a one-sided
+    ''' line leaves the document unbalanced and closing asks.
+    ''' </summary>
+    <Fact>
+    Public Sub PustaLiniaOdrzuconaANiezbilansowanyDokumentPyta()
+        Dim ob = Stan.id_okres_bilansowy
+        Konto(ob, "100-80", True, False)
+        Dim id_dziennik = Dziennik(ob, "D80")
+        Dim komunikaty = NaFormularzu(NowaEdycja(ob, Stan.id_okres, id_dziennik),
+            Sub(f)
+                Naglowek(f, "PK 80", New Date(2026, 1, 21))
+                Linia(f, "", "", 10D, "pusta")
+                Assert.StartsWith("Nie określono konta Wn lub konta Ma !", TekstInfo())
+                f.Close()
+                Assert.True(f.Visible)
+            End Sub, DialogResult.No)
+        Assert.Equal("Dokument zawiera błędy !" & vbNewLine & "Zamknąc dokument bez zapisu błędnych pozycji?", komunikaty.Single())
+
+        komunikaty = NaFormularzu(NowaEdycja(ob, Stan.id_okres, id_dziennik),
+            Sub(f)
+                Naglowek(f, "PK 80b", New Date(2026, 1, 21))
+                Linia(f, "100-80", "", 10D, "jednostronna")
+                Assert.Equal("10", f.SaldoTextBox.Text.Replace(".00", ""))
+                f.Close()
+                Assert.True(f.Visible)
+            End Sub, DialogResult.No)
+        Assert.Equal("Dokument jest niezbilansowany !" & vbNewLine & "Zamknąc dokument ?", komunikaty.Single())
+        Assert.Equal(0L, CLng(Wartosc("SELECT count(*) FROM dekrety x JOIN dokumenty d USING (id_dokument) WHERE d.id_dziennik = @p0 AND x.tresc = 'pusta'", id_dziennik)))
+    End Sub
+
+    ''' <summary>
+    ''' In a closed month the document opens read-only (ARCHIWUM) and a posting is refused.
+    ''' </summary>
+    <Fact>
+    Public Sub ZamknietyMiesiacTylkoDoOdczytu()
+        Dim ob = RokBilansowy(2041)
+        Dim styczen = IdOkresu(ob, 1)
+        Dim id = NowyDokument(ob, styczen, "81", "PK 81", New Date(2041, 1, 9), {"100-x", "401-x", 81D})
+        Dim okresy As New DataSetOkresyTableAdapters.okresyTableAdapter With {.Connection = Stan.oBazaDanych.ConnectionObject()}
+        okresy.fk_zamknij_okres(ob, styczen)
+        Dim id_dziennik = CInt(Wartosc("SELECT id_dziennik FROM dokumenty WHERE id_dokument = @p0", id))
+        NaFormularzu(New FormDokumentyEdycja(ob, styczen, id_dziennik, 1, id, FormDokumentyEdycja.Tryb.Modyfikacja, New FormKontaWykaz(ob, FormKontaWykaz.LadowanieDanych.Nie)),
+            Sub(f)
+                Assert.Equal("ARCHIWUM", f.Naglowek.Napis3.Text)
+                Assert.True(f.DekretyMyDataGridView.ReadOnly)
+                Assert.False(f.DokumentMyStringBox.Enabled)
+                Linia(f, "100-81", "401-81", 5D, "po zamknieciu")
+                Assert.StartsWith("Miesiąc jest zamknięty, nie można zmieniać jego dekretów!", TekstInfo())
+                f.DataSetDokumentyEdycja.dekrety.RejectChanges()
+                f.Close()
+            End Sub)
+        Assert.Equal(2L, CLng(Wartosc("SELECT count(*) FROM dekrety WHERE id_dokument = @p0", id)))
+    End Sub
+
+    ''' <summary>
+    ''' The next document of a journal gets the next number; closing a document that posts the same
+    ''' invoice on a settlement account again warns about the duplicate.
+    ''' </summary>
+    <Fact>
+    Public Sub KolejnyNumerIOstrzezenieODuplikacie()
+        Dim ob = Stan.id_okres_bilansowy
+        NowyDokument(ob, Stan.id_okres, "82", "FV 82/2026", New Date(2026, 1, 11), {"201-x", "401-x", 82D})
+        Dim id_dziennik = Dziennik(ob, "D82")
+        Dim komunikaty = NaFormularzu(NowaEdycja(ob, Stan.id_okres, id_dziennik),
+            Sub(d)
+                Naglowek(d, "FV 82/2026", New Date(2026, 1, 12))
+                Assert.Equal("2", d.Numer_dokumentuMaskedTextBox.Text)
+                Linia(d, "201-82", "401-82", 82D, "FV 82/2026")
+                d.Close()
+            End Sub)
+        Assert.StartsWith("W dziennikach są już zaksięgowane podobne faktury o numerach:" & vbNewLine & "dla 201-82 dokument D82/1 FV 82/2026", komunikaty.Single())
+    End Sub
+End Class
