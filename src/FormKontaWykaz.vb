@@ -92,6 +92,9 @@ Public Class FormKontaWykaz
     Private Sub FormKontaWykaz_VisibleChanged(sender As Object, e As EventArgs) Handles Me.VisibleChanged
         If Me.Visible Then
             sWynik = ""
+            ' Mono keeps the last DialogResult over the next ShowDialog, so a later Esc would
+            ' return the earlier OK.
+            Me.DialogResult = DialogResult.None
             If Not bZaladowane Then
                 Laduj_dane()
             End If

@@ -304,6 +304,8 @@ Public Class Session
                      End Sub
         Try
             If user = "" Then Throw New TdsError(18456, 14, 1, "Login failed for user ''.")
+            ' Every sign-in here is a password one: an empty password is refused as a wrong one.
+            If password = "" Then Throw New TdsError(18456, 14, 1, "Login failed for user '" & user & "'.")
             Try
                 openAs(user)
             Catch ex As PostgresException When (ex.SqlState = "28P01" OrElse ex.SqlState = "28000") AndAlso user <> user.ToLowerInvariant()

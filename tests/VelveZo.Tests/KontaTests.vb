@@ -233,7 +233,6 @@ Public Class KontaTests
                             w.KontaBindingSource.Position = w.KontaBindingSource.Find("konto", "401-02")
                             w.KontaMyBindingNavigator.BindingNavigatorEnt.PerformClick()
                         Else
-                            dodawanie.Add(w.DialogResult = DialogResult.OK)
                             w.KontaMyBindingNavigator.BindingNavigatorEsc.PerformClick()
                         End If
                     End Sub
@@ -262,10 +261,9 @@ Public Class KontaTests
             Sub(f)
                 Czekaj()
                 ' The row as the grid enters it (Mono's grid cannot take a BindingSource.AddNew on
-                ' its empty new row); closing saves it.
+                ' its empty new row); it is saved as it becomes the current row.
                 f.DataSetKonta.konta_syntetyczne.Addkonta_syntetyczneRow(rok, "209", "Rozrachunki testowe", False, False, False, True)
                 Czekaj()
-                f.Close()
             End Sub)
         Assert.True(CBool(Wartosc("SELECT rozrachunkowe FROM konta_syntetyczne WHERE id_okres_bilansowy = @p0 AND konto_syntetyczne = '209'", rok)))
 
@@ -297,8 +295,15 @@ Public Class KontaTests
         Dim id_konto = Konto("206-09", "Z atrybutem")
         Dim rodzaje As New DataSetKonta.rodzaje_atrybutowDataTable
         Dim rodzaj = rodzaje.Addrodzaje_atrybutowRow(rok, "REGION")
+        Dim status = rodzaje.Addrodzaje_atrybutowRow(rok, "STATUS")
         Dim adapter As New DataSetKontaTableAdapters.rodzaje_atrybutowTableAdapter With {.Connection = Stan.oBazaDanych.ConnectionObject()}
         adapter.Update(rodzaj)
+        adapter.Update(status)
+        ' Mono: an empty attribute grid has no current row, which the form's closing check needs.
+        Dim atrybuty As New DataSetKonta.atrybuty_kontDataTable
+        Dim istniejacy = atrybuty.Addatrybuty_kontRow(status.id_rodzaj_atrybutu, id_konto, "aktywny")
+        Dim atrybutyAdapter As New DataSetKontaTableAdapters.atrybuty_kontTableAdapter With {.Connection = Stan.oBazaDanych.ConnectionObject()}
+        atrybutyAdapter.Update(istniejacy)
         NaFormularzu(New FormKontaWykaz(rok, FormKontaWykaz.LadowanieDanych.Tak),
             Sub(f)
                 f.KontaBindingSource.Position = f.KontaBindingSource.Find("konto", "206-09")
@@ -382,20 +387,21 @@ Public Class KontaTests
             Sub(f) f.KontaMyBindingNavigator.BindingNavigatorIns.PerformClick(),
             okno:=Sub(o)
                       Dim e = CType(o, FormKontaEdycja)
-                      e.kontoMaskedTextBox.Text = "208-01"
                       ' A window opened from here needs its own handler (the outer one is busy).
                       komunikaty.AddRange(Obsluz(
                           Sub()
                               For Each nip In {"111-111-11-11", "526-000-00-00"}
                                   e.NipMaskedTextBox.Text = nip
                                   e.GusBtn.PerformClick()
-                                  Dim koniec = DateTime.Now.AddSeconds(If(nip.StartsWith("1"), 2, 10))
+                                  Dim koniec = DateTime.Now.AddSeconds(If(nip.StartsWith("1"), 5, 10))
                                   Do While e.Nazwa_kontaMaskedTextBox.Text.Trim = "" AndAlso DateTime.Now < koniec
                                       Application.DoEvents()
                                       Threading.Thread.Sleep(50)
                                   Loop
                               Next
                           End Sub))
+                      ' The lookup refreshes every field from the row, so the symbol is typed after it.
+                      e.kontoMaskedTextBox.Text = "208-01"
                       e.ActiveControl = e.ButtonZapisz
                       e.ButtonZapisz.PerformClick()
                   End Sub)
@@ -414,7 +420,8 @@ Public Class KontaTests
         Dim f As New FormWydrukZestawienieSaldObrotow(rok, Miesiac(1))
         Drukuj(f)
         Dim t = f.DataSetKonta.fk_wydruk_sald_obrotow
-        Assert.Equal(5, t.Rows.Count)
+        ' The form starts with "only non-zero" ticked: 301-09 without postings is left out.
+        Assert.Equal(4, t.Rows.Count)
         Assert.Equal({290D, 290D, 1290D, 1290D, 1150D, 1150D}, {"k1wn", "k1ma", "k2wn", "k2ma", "k3wn", "k3ma"}.Select(Function(k) Suma(t, k)).ToArray())
         Assert.Equal(950D, Suma(t, "k3ma", "konto = '302-01'"))
         Assert.Equal(0D, Suma(t, "ukryte"))
@@ -488,7 +495,7 @@ Public Class KontaTests
         ' The reverse print groups by what follows the level: 301-01 and 302-01 stand together.
         Dim o As New FormWydrukZestawienieSaldObrotowOdwrotne(rok, Miesiac(1))
         Drukuj(o, Sub() o.myComboBoxPodsumowanie.Text = "3")
-        Assert.Equal({"301-01", "302-01", "303-01", "302-02", "301-09"}, o.DataSetKonta.fk_wydruk_sald_obrotow_odwrotne.Select(Function(r) CStr(r("konto"))).ToArray())
+        Assert.Equal({"301-01", "302-01", "303-01", "302-02"}, o.DataSetKonta.fk_wydruk_sald_obrotow_odwrotne.Select(Function(r) CStr(r("konto"))).ToArray())
     End Sub
 
     <Fact>

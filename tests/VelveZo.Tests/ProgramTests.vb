@@ -38,5 +38,7 @@ Public Class ProgramTests
                 Assert.Contains("Kontrahent wydruku", teksty)
                 Assert.Throws(Of ArgumentException)(Sub() f.ReportViewer1.LocalReport.SetParameters(New ReportParameter("nieznany", "1")))
             End Sub)
+        ' The ledger prints start in PLN (-1), which their Load sets.
+        NaFormularzu(New FormWydrukZestawienieSald(Stan.id_okres_bilansowy, Stan.id_okres), Sub(f) Assert.Equal(-1, CInt(f.MyComboBoxWaluta.SelectedValue)))
     End Sub
 End Class
