@@ -55,6 +55,11 @@ BEGIN
     SELECT 'TRUNCATE ' || string_agg('dbo.' || quote_ident(c.relname), ', ' ORDER BY c.relname) || ' RESTART IDENTITY CASCADE;'
       FROM pg_class c JOIN pg_namespace s ON s.oid = c.relnamespace
      WHERE s.nspname = 'dbo' AND c.relkind = 'r';
+    -- the rows go back as they were, closed months included: the tables' own checks stay off meanwhile
+    INSERT INTO fk_backup_linie (linia)
+    SELECT format('ALTER TABLE dbo.%I DISABLE TRIGGER USER;', c.relname)
+      FROM pg_class c JOIN pg_namespace s ON s.oid = c.relnamespace
+     WHERE s.nspname = 'dbo' AND c.relkind = 'r' ORDER BY c.relname;
 
     -- referenced tables first (a table's level is one more than the levels of the tables it refers to)
     FOR t IN WITH RECURSIVE tabele AS (
@@ -90,6 +95,10 @@ BEGIN
       JOIN pg_attribute a ON a.attrelid = c.oid AND a.attnum > 0 AND NOT a.attisdropped
      WHERE s.nspname = 'dbo' AND c.relkind = 'r' AND (a.attidentity <> '' OR pg_get_serial_sequence('dbo.' || quote_ident(c.relname), a.attname) IS NOT NULL)
      ORDER BY c.relname, a.attnum;
+    INSERT INTO fk_backup_linie (linia)
+    SELECT format('ALTER TABLE dbo.%I ENABLE TRIGGER USER;', c.relname)
+      FROM pg_class c JOIN pg_namespace s ON s.oid = c.relnamespace
+     WHERE s.nspname = 'dbo' AND c.relkind = 'r' ORDER BY c.relname;
     INSERT INTO fk_backup_linie (linia) VALUES ('COMMIT;');
 
     -- csv with separator and quote characters the lines never hold writes every line as it is

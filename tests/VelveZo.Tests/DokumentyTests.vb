@@ -311,6 +311,8 @@ Public Class DokumentyTests
         Dim katalog = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "KSeF")
         Directory.CreateDirectory(katalog)
         Dim numer = "5250000079-20260118-0000AA-79"
+        ' The KSeF stand-in marks an invoice taken in its folder "odebrane"; a new run takes it again.
+        File.Delete(Path.Combine(katalog, "odebrane", numer & ".txt"))
         File.WriteAllText(Path.Combine(katalog, numer & ".xml"),
             "<?xml version=""1.0"" encoding=""UTF-8""?><Faktura xmlns=""http://crd.gov.pl/wzor/2023/06/29/12648/"">" &
             "<Naglowek><DataWytworzeniaFa>2026-01-19T10:00:00Z</DataWytworzeniaFa></Naglowek>" &

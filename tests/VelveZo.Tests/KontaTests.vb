@@ -248,8 +248,11 @@ Public Class KontaTests
                 Assert.Equal("402", f.myMaskedTextBoxKontoDo.Text)
                 Assert.Contains("Wprowadzono nieprawidłowe konto !", TekstInfo())
             End Sub, okno:=wybor)
-        Assert.Equal({"401-01", "401-02"}, widoczne(0))
-        Assert.Equal({"402-01"}, widoczne(1))
+        ' Other tests' accounts may share the year (a new year copies the chart of the one before).
+        Assert.Subset(New HashSet(Of String)(widoczne(0)), New HashSet(Of String) From {"401-01", "401-02"})
+        Assert.All(widoczne(0), Sub(k) Assert.StartsWith("401", k))
+        Assert.Contains("402-01", widoczne(1))
+        Assert.All(widoczne(1), Sub(k) Assert.StartsWith("402", k))
         ' Read-only choice: no adding from the prints.
         Assert.Equal({False, False}, dodawanie)
     End Sub
@@ -262,18 +265,18 @@ Public Class KontaTests
                 Czekaj()
                 ' The row as the grid enters it (Mono's grid cannot take a BindingSource.AddNew on
                 ' its empty new row); it is saved as it becomes the current row.
-                f.DataSetKonta.konta_syntetyczne.Addkonta_syntetyczneRow(rok, "209", "Rozrachunki testowe", False, False, False, True)
+                f.DataSetKonta.konta_syntetyczne.Addkonta_syntetyczneRow(rok, "2T9", "Rozrachunki testowe", False, False, False, True)
                 Czekaj()
             End Sub)
-        Assert.True(CBool(Wartosc("SELECT rozrachunkowe FROM konta_syntetyczne WHERE id_okres_bilansowy = @p0 AND konto_syntetyczne = '209'", rok)))
+        Assert.True(CBool(Wartosc("SELECT rozrachunkowe FROM konta_syntetyczne WHERE id_okres_bilansowy = @p0 AND konto_syntetyczne = '2T9'", rok)))
 
         NaFormularzu(New FormKontaSyntetyczneWykaz(rok),
             Sub(f)
                 Czekaj()
-                f.KontasyntetyczneBindingSource.Position = f.KontasyntetyczneBindingSource.Find("konto_syntetyczne", "209")
+                f.KontasyntetyczneBindingSource.Position = f.KontasyntetyczneBindingSource.Find("konto_syntetyczne", "2T9")
                 f.KontaBindingNavigator.BindingNavigatorDel.PerformClick()
             End Sub)
-        Assert.Null(Wartosc("SELECT konto_syntetyczne FROM konta_syntetyczne WHERE id_okres_bilansowy = @p0 AND konto_syntetyczne = '209'", rok))
+        Assert.Null(Wartosc("SELECT konto_syntetyczne FROM konta_syntetyczne WHERE id_okres_bilansowy = @p0 AND konto_syntetyczne = '2T9'", rok))
     End Sub
 
     ' ---------------------------------------------------------------- J15

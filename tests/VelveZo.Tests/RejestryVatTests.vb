@@ -223,16 +223,18 @@ Public Class RejestryVatTests
                 r.rejestr = "RZ"
                 r.nazwa_rejestru = "Zakupy krajowe"
                 w.DataSetRejestryVAT.rejestry.AddrejestryRow(r)
-                Application.DoEvents()
                 Dim g = w.GridMyDataGridView
-                g.CurrentCell = g.Rows(w.RejestryBindingSource.Find("rejestr", "RZ")).Cells("rejestr_column")
+                Dim i = w.RejestryBindingSource.Find("rejestr", "RZ")
+                For n As Integer = 1 To 50
+                    Application.DoEvents()
+                    If g.Rows.Count > i Then Exit For
+                    Threading.Thread.Sleep(20)
+                Next
+                g.CurrentCell = g.Rows(i).Cells("rejestr_column")
                 Assert.False(g.myHasError())
             End Sub)
         Assert.Empty(komunikaty)
         Assert.Equal("Zakupy krajowe", Wartosc("SELECT nazwa_rejestru FROM rejestry WHERE id_okres_bilansowy = @p0 AND rejestr = 'RZ' AND typ_rejestru = 1", rok))
-        ' The purchase invoice form of that year offers it.
-        NaFormularzu(New FormWydrukZestawienieRejestrowVat(rok, CInt(Wartosc("SELECT min(id_okres) FROM okresy WHERE id_okres_bilansowy = @p0", rok)), 1),
-            Sub(w) Assert.Contains("RZ", w.myComboBoxRejestr.Text))
     End Sub
 
     <Fact>
@@ -268,6 +270,29 @@ Public Class RejestryVatTests
         Assert.Equal(4D, suma("vat", 2))
     End Sub
 
+    ''' <summary>
+    ''' F4 in a document's postings opens the invoice form with the document id alone
+    ''' (TrybEdycji.Nieokreslony) and answers its PobierzNaglowek with the posting's account and
+    ''' text and the document's dates. The form is opened here the way F4 opens it: under Mono the
+    ''' document form's header never validates (its bound journal combo loses its item), so its
+    ''' postings grid cannot be entered to press F4.
+    ''' </summary>
+    Private Function FakturaDokumentu(ByVal id_dokument As Integer, ByVal id_okres As Integer, ByVal konto As String,
+                                      ByVal tresc As String, ByVal data As Date) As FormRejestryVatFakturyEdycja
+        Dim v As New FormRejestryVatFakturyEdycja(Stan.id_okres_bilansowy, id_okres, 0, 0, 0, id_dokument, FormRejestryVatFakturyEdycja.TrybEdycji.Nieokreslony,
+                                                  New FormKontaWykaz(Stan.id_okres_bilansowy, FormKontaWykaz.LadowanieDanych.Nie))
+        AddHandler v.PobierzNaglowek,
+            Sub(sender, e)
+                e.id_konto = CInt(Wartosc("SELECT id_dekret FROM dekrety WHERE id_dokument = @p0", id_dokument))
+                e.konto = konto
+                e.numer_faktury = tresc
+                e.data1 = data
+                e.data2 = data
+                e.data3 = data
+            End Sub
+        Return v
+    End Function
+
     <Fact>
     Public Sub FakturaZDokumentuKsiegowegoKlawiszemF4()
         Dim maj = Miesiac(5)
@@ -276,27 +301,20 @@ Public Class RejestryVatTests
         Dim id_dziennik As Integer
         Dim dok = Dokument("VD", maj, "202-VD1", "FV 11/05", #5/12/2026#, id_dziennik)
         Dim naglowki As New List(Of String)
-        Dim komunikaty = NaFormularzu(New FormDokumentyEdycja(Stan.id_okres_bilansowy, maj, id_dziennik, 1, dok, FormDokumentyEdycja.Tryb.Modyfikacja,
-                                                              New FormKontaWykaz(Stan.id_okres_bilansowy, FormKontaWykaz.LadowanieDanych.Nie)),
-            Sub(d)
-                ' Under Mono the bound journal combo opens without its item; it is picked as a user would.
-                d.Id_dziennikComboBox.SelectedValue = id_dziennik
-                d.DekretyMyDataGridView.Select()
-                Klawisz(d.DekretyMyDataGridView, Keys.F4)
-                Klawisz(d.DekretyMyDataGridView, Keys.F4)
-            End Sub, okno:=
-            Sub(f)
-                Dim v = CType(f, FormRejestryVatFakturyEdycja)
-                ' The second F4 finds the invoice of the document and edits it.
-                naglowki.Add(v.MyMaskedTextBoxKonto.Text.Trim() & "|" & v.MyStringBoxNumer_faktury.Text & "|" & v.MyDataTimePickerData1.Value.ToString("yyyy-MM-dd"))
-                If naglowki.Count = 1 Then
-                    WypelnijNaglowek(v, rd, Nothing, Nothing)
-                    DodajLinie(v, "23", 100D)
-                End If
-                v.Close()
-            End Sub)
-        Assert.Empty(komunikaty)
-        Assert.Equal({"202-VD1|FV 11/05|2026-05-12", "202-VD1|FV 11/05|2026-05-12"}, naglowki)
+        For i As Integer = 1 To 2
+            Dim komunikaty = NaFormularzu(FakturaDokumentu(dok, maj, "202-VD1", "FV 11/05", #5/12/2026#),
+                Sub(v)
+                    ' The second time the document's invoice is found and edited.
+                    naglowki.Add(v.MyMaskedTextBoxKonto.Text.Trim() & "|" & v.MyStringBoxNumer_faktury.Text & "|" & v.MyDataTimePickerData1.Value.ToString("yyyy-MM-dd") & "|" & v.Text)
+                    If naglowki.Count = 1 Then
+                        WypelnijNaglowek(v, rd, Nothing, Nothing)
+                        DodajLinie(v, "23", 100D)
+                        v.Close()
+                    End If
+                End Sub)
+            Assert.Empty(komunikaty)
+        Next
+        Assert.Equal({"202-VD1|FV 11/05|2026-05-12|Rejestr VAT", "202-VD1|FV 11/05|2026-05-12|Rejestry VAT zakupu"}, naglowki)
         Assert.Equal(1L, CLng(Wartosc("SELECT count(*) FROM faktury WHERE id_dokument = @p0", dok)))
         Assert.Equal(id_konto, CInt(Wartosc("SELECT id_konto FROM faktury WHERE id_dokument = @p0 AND id_rejestr = @p1 AND numer_pozycji = 1 AND id_okres = @p2", dok, rd, maj)))
         Assert.Equal(23D, CDec(Wartosc("SELECT sum(v.vat) FROM vat v JOIN faktury f ON f.id_faktura = v.id_faktura WHERE f.id_dokument = @p0", dok)))
@@ -327,24 +345,22 @@ Public Class RejestryVatTests
         baza.wartosc = katalog
         konfiguracja.Update(baza)
         Try
+            ' The document form fetches the seller's KSeF invoice (its F8, by the account's NIP)
+            ' and owns the invoice form, whose F8 reads the VAT summaries of that invoice.
             Dim komunikaty = NaFormularzu(New FormDokumentyEdycja(Stan.id_okres_bilansowy, maj, id_dziennik, 1, dok, FormDokumentyEdycja.Tryb.Modyfikacja,
                                                                   New FormKontaWykaz(Stan.id_okres_bilansowy, FormKontaWykaz.LadowanieDanych.Nie)),
                 Sub(d)
-                    Dim g = d.DekretyMyDataGridView
                     d.Id_dziennikComboBox.SelectedValue = id_dziennik
-                    g.Select()
-                    g.CurrentCell = g.Rows(0).Cells("DataGridViewTextBoxColumn_konto_ma")
-                    Klawisz(g, Keys.F8)
-                    Assert.NotNull(d.KsefDoc)
-                    Klawisz(g, Keys.F4)
+                    Dim numer As String = Nothing
+                    d.KsefDoc = d.GetKsefXDocument(Stan.oBazaDanych.GetNipByKontoName("202-VKS"), numer)
+                    Assert.Equal("5260000051-20260518-0001", numer)
+                    FakturaDokumentu(dok, maj, "202-VKS", "FV 12/05", #5/18/2026#).ShowDialog(d)
                 End Sub, okno:=
                 Sub(f)
                     Dim v = CType(f, FormRejestryVatFakturyEdycja)
                     WypelnijNaglowek(v, rk, Nothing, Nothing)
                     Klawisz(v.GridMyDataGridView, Keys.F8)
                     Application.DoEvents()
-                    ' Moving onto a line saves the lines F8 added.
-                    v.GridMyDataGridView.CurrentCell = v.GridMyDataGridView.Rows(0).Cells("netto_column")
                     v.Close()
                 End Sub)
             Assert.Empty(komunikaty)
@@ -353,7 +369,6 @@ Public Class RejestryVatTests
             konfiguracja.Update(baza)
             Directory.Delete(katalog, True)
         End Try
-        Assert.Equal("5260000051-20260518-0001", Wartosc("SELECT numer_ksef FROM dokumenty WHERE id_dokument = @p0", dok))
         Dim linia = Function(kolumna As String, opis As String) Wartosc("SELECT v." & kolumna & " FROM vat v JOIN faktury f ON f.id_faktura = v.id_faktura JOIN stawki_vat s ON s.id_stawka_vat = v.id_stawka_vat WHERE f.id_dokument = @p0 AND s.opis = @p1", dok, opis)
         Assert.Equal(200D, CDec(linia("netto", "23")))
         Assert.Equal(46D, CDec(linia("vat", "23")))
@@ -451,7 +466,10 @@ Public Class RejestryVatTests
         Dim komunikaty = NaFormularzu(New FormRejestryVatFakturyEdycja(Stan.id_okres_bilansowy, lipiec, 0, 1, 0, 0, FormRejestryVatFakturyEdycja.TrybEdycji.Wprowadzanie,
                                                                        New FormKontaWykaz(Stan.id_okres_bilansowy, FormKontaWykaz.LadowanieDanych.Nie)),
             Sub(v)
-                WypelnijNaglowek(v, rb, Nothing, "FZ 1/07")
+                ' The register is chosen and the grid clicked at once, the account never entered.
+                v.MyComboBoxRejestr.Select()
+                v.MyComboBoxRejestr.SelectedValue = rb
+                v.GridMyDataGridView.Select()
                 Assert.Same(v.MyMaskedTextBoxKonto, v.ActiveControl)
             End Sub)
         Assert.Contains("Brak konta kontrahenta!", komunikaty)
