@@ -405,9 +405,9 @@ Public Class DokumentyTests
     ''' </summary>
     <Fact>
     Public Sub ZamknietyMiesiacTylkoDoOdczytu()
-        Dim ob = RokBilansowy(2041)
+        Dim ob = RokBilansowy(2042)
         Dim styczen = IdOkresu(ob, 1)
-        Dim id = NowyDokument(ob, styczen, "81", "PK 81", New Date(2041, 1, 9), {"100-x", "401-x", 81D})
+        Dim id = NowyDokument(ob, styczen, "81", "PK 81", New Date(2042, 1, 9), {"100-x", "401-x", 81D})
         Dim okresy As New DataSetOkresyTableAdapters.okresyTableAdapter With {.Connection = Stan.oBazaDanych.ConnectionObject()}
         okresy.fk_zamknij_okres(ob, styczen)
         Dim id_dziennik = CInt(Wartosc("SELECT id_dziennik FROM dokumenty WHERE id_dokument = @p0", id))
