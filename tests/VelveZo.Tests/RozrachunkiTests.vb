@@ -14,13 +14,16 @@ Public Class RozrachunkiTests
         Srodowisko.UruchomZRokiem()
         If ob <> 0 Then Return
         ob = RokBilansowy(Rok)
-        If Wartosc("SELECT id_dziennik FROM dzienniki WHERE id_okres_bilansowy = @p0", ob) IsNot Nothing Then Return
+        ' A new year copies the chart and journals of the one before it (another test's year).
+        If Wartosc("SELECT id_dziennik FROM dzienniki WHERE id_okres_bilansowy = @p0 AND dziennik = 'RZ'", ob) IsNot Nothing Then Return
         Dim polaczenie = Stan.oBazaDanych.ConnectionObject()
         Dim syntetyczne As New DataSetKontaTableAdapters.konta_syntetyczneTableAdapter With {.Connection = polaczenie}
-        syntetyczne.Insert(ob, "201", "Rozrachunki z odbiorcami", True, False, False, True)
-        syntetyczne.Insert(ob, "202", "Rozrachunki z dostawcami", True, False, False, True)
-        syntetyczne.Insert(ob, "130", "Rachunek bankowy", True, False, False, False)
-        Konto("130", "Bank", "")
+        For Each s In {({"201", "Rozrachunki z odbiorcami", True}), ({"202", "Rozrachunki z dostawcami", True}), ({"130", "Rachunek bankowy", False})}
+            If Wartosc("SELECT id_konto_syntetyczne FROM konta_syntetyczne WHERE id_okres_bilansowy = @p0 AND konto_syntetyczne = @p1", ob, s(0)) Is Nothing Then
+                syntetyczne.Insert(ob, s(0), s(1), True, False, False, s(2))
+            End If
+        Next
+        If Wartosc("SELECT id_konto FROM konta WHERE id_okres_bilansowy = @p0 AND konto = '130'", ob) Is Nothing Then Konto("130", "Bank", "")
         Dim dzienniki As New DataSetDziennikiTableAdapters.dziennikiTableAdapter With {.Connection = polaczenie}
         dzienniki.Insert(ob, "RZ", 1, "Rozrachunki")
     End Sub
