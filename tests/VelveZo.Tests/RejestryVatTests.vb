@@ -259,7 +259,8 @@ Public Class RejestryVatTests
                 n += 1
                 oferowane.Add(WypelnijNaglowek(v, rk, "202-VK1", dane.Item1))
                 DodajLinie(v, dane.Item2, dane.Item3)
-                v.Close()
+                ' Inside this handler the outer handling waits: a question on closing needs its own.
+                Obsluz(Sub() v.Close())
             End Sub)
         Assert.Empty(komunikaty)
         Assert.Equal({"1", "2"}, oferowane)
@@ -361,7 +362,8 @@ Public Class RejestryVatTests
                     WypelnijNaglowek(v, rk, Nothing, Nothing)
                     Klawisz(v.GridMyDataGridView, Keys.F8)
                     Application.DoEvents()
-                    v.Close()
+                    ' Inside this handler the outer handling waits: a question on closing needs its own.
+                    Obsluz(Sub() v.Close())
                 End Sub)
             Assert.Empty(komunikaty)
         Finally
