@@ -11,6 +11,15 @@ Public Module Srodowisko
     Public ReadOnly BazaTestowa As String = If(Environment.GetEnvironmentVariable("VELVEZO_TEST_DB"), "velvezo_test")
     Public Const RokPracy As Integer = 2026
     Private bUruchomiony As Boolean
+    ' A control of the test thread's window loop, through which another thread posts to it.
+    Private ReadOnly poczta As Control = UtworzPoczte()
+
+    Private Function UtworzPoczte() As Control
+        Dim c As New Control
+        c.CreateControl()
+        Dim uchwyt = c.Handle
+        Return c
+    End Function
 
     Public Sub Uruchom()
         If bUruchomiony Then Return
@@ -92,10 +101,29 @@ Public Module Srodowisko
                     okno(f)
                 End If
             End Sub
+        ' A window opened while a handler above runs waits for no timer tick: after half a minute a
+        ' thread asks the window loop to close the top one, so the test fails instead of hanging.
+        Dim gorne As Form = Nothing
+        Dim straz As New Threading.Timer(
+            Sub()
+                Try
+                poczta.BeginInvoke(CType(
+                    Sub()
+                        Dim f As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.Modal AndAlso x.Visible)
+                        If f IsNot Nothing AndAlso f Is gorne Then
+                            teksty.Add("Zawieszone okno: " & f.GetType().Name)
+                            f.DialogResult = IIf(f.GetType().Name = "MessageBoxForm", DialogResult.OK, DialogResult.Cancel)
+                        End If
+                        gorne = f
+                    End Sub, MethodInvoker))
+                Catch ex As Exception
+                End Try
+            End Sub, Nothing, 30000, 30000)
         zegar.Start()
         Try
             akcja()
         Finally
+            straz.Dispose()
             zegar.Stop()
             zegar.Dispose()
         End Try
