@@ -68,24 +68,16 @@ Public Module Srodowisko
     Public Function Obsluz(ByVal akcja As Action, Optional ByVal odpowiedz As DialogResult = DialogResult.Yes,
                            Optional ByVal okno As Action(Of Form) = Nothing) As List(Of String)
         Dim teksty As New List(Of String)
-        Dim obsluzone As New Dictionary(Of Form, Date)
+        Dim obsluzone As New HashSet(Of Form)
         Dim zegar As New Timer With {.Interval = 100}
         AddHandler zegar.Tick,
             Sub()
-                ' A window still open a while after it was handled would hang the run: it is closed
-                ' and named among the texts, so the test fails instead.
-                For Each zawieszone In obsluzone.Where(Function(p) Not p.Key.IsDisposed AndAlso p.Key.Visible AndAlso Date.Now - p.Value > TimeSpan.FromSeconds(20)).ToList()
-                    teksty.Add("Zawieszone okno: " & zawieszone.Key.GetType().Name)
-                    obsluzone(zawieszone.Key) = Date.MaxValue
-                    zawieszone.Key.DialogResult = DialogResult.Cancel
-                    zawieszone.Key.Dispose()
-                Next
                 ' Only the top modal window is handled, one a tick: the ones beneath it wait for it.
                 Dim f As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.Modal AndAlso x.Visible)
-                If f Is Nothing OrElse obsluzone.ContainsKey(f) Then Return
+                If f Is Nothing OrElse obsluzone.Contains(f) Then Return
                 Dim typ As Type = f.GetType()
                 If typ.Name = "MessageBoxForm" Then
-                    obsluzone(f) = Date.Now
+                    obsluzone.Add(f)
                     Dim wartosc = Function(nazwa As String) typ.GetField(nazwa, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
                     teksty.Add(CStr(wartosc("msgbox_text")))
                     Dim przyciski As MessageBoxButtons = wartosc("msgbox_buttons")
@@ -97,12 +89,13 @@ Public Module Srodowisko
                         f.DialogResult = IIf(odpowiedz = DialogResult.No, DialogResult.Cancel, DialogResult.OK)
                     End If
                 ElseIf okno IsNot Nothing Then
-                    obsluzone(f) = Date.Now
+                    obsluzone.Add(f)
                     okno(f)
                 End If
             End Sub
-        ' A window opened while a handler above runs waits for no timer tick: after half a minute a
-        ' thread asks the window loop to close the top one, so the test fails instead of hanging.
+        ' A window left open (its handling did not close it, or it opened while a handler above runs
+        ' and no tick comes): after half a minute a thread asks the window loop to close the top
+        ' one, so the test fails instead of hanging.
         Dim gorne As Form = Nothing
         Dim straz As New Threading.Timer(
             Sub()
