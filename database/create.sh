@@ -34,6 +34,41 @@ load() {
         -c "SET ROLE \"$LOGIN\"" -c "SET search_path = dbo, public" -f "$1"
 }
 load "$DIR/tables.sql"
+
+# Posting schemes 03 and 06 (dekretowanie.sql) read the database of another program (register
+# bazy) on this same server. A login without superuser can not open dblink without a password, so
+# postgres itself (no SET ROLE) makes dblink and one reader per program: SECURITY DEFINER, owned
+# by postgres, connecting by dbname over the local socket (peer authentication as postgres) and
+# running one fixed query on that program's table. Only the login may call them. The registered
+# databases are read as postgres: register only the other programs' databases.
+psql_admin -d "$DB" -v login="$LOGIN" <<'SQL'
+CREATE EXTENSION IF NOT EXISTS dblink SCHEMA public;
+-- payroll (Płace): the amounts of the payroll lists (stubs/ProgramyZewnetrzne/place.sql)
+CREATE FUNCTION dbo.fk_dekretowanie_czytaj_place(baza text)
+    RETURNS TABLE (numer_karty integer, numer_listy varchar(20), data_wyplaty timestamp, operacja varchar(20),
+                   zaklad varchar(5), wydzial varchar(5), dzial varchar(5), skladnik varchar(50), kwota numeric(15,2))
+    LANGUAGE sql STABLE SECURITY DEFINER SET search_path = pg_catalog, public
+    AS $$
+    SELECT * FROM public.dblink(
+        'dbname=''' || replace(replace($1, '\', '\\'), '''', '\''') || ''' port=' || current_setting('port'),
+        'SELECT numer_karty, numer_listy, data_wyplaty, operacja, zaklad, wydzial, dzial, skladnik, kwota FROM dbo.wyplaty')
+        AS w (numer_karty integer, numer_listy varchar(20), data_wyplaty timestamp, operacja varchar(20),
+              zaklad varchar(5), wydzial varchar(5), dzial varchar(5), skladnik varchar(50), kwota numeric(15,2))
+$$;
+-- fixed-asset books (WinSrt): their documents (stubs/ProgramyZewnetrzne/srt.sql)
+CREATE FUNCTION dbo.fk_dekretowanie_czytaj_srt(baza text)
+    RETURNS TABLE (kod_dokumentu varchar(20), numer_dokumentu varchar(20), data_dokumentu timestamp, kwota numeric(15,2))
+    LANGUAGE sql STABLE SECURITY DEFINER SET search_path = pg_catalog, public
+    AS $$
+    SELECT * FROM public.dblink(
+        'dbname=''' || replace(replace($1, '\', '\\'), '''', '\''') || ''' port=' || current_setting('port'),
+        'SELECT kod_dokumentu, numer_dokumentu, data_dokumentu, kwota FROM dbo.dokumenty')
+        AS s (kod_dokumentu varchar(20), numer_dokumentu varchar(20), data_dokumentu timestamp, kwota numeric(15,2))
+$$;
+REVOKE ALL ON FUNCTION dbo.fk_dekretowanie_czytaj_place(text), dbo.fk_dekretowanie_czytaj_srt(text) FROM PUBLIC;
+GRANT EXECUTE ON FUNCTION dbo.fk_dekretowanie_czytaj_place(text), dbo.fk_dekretowanie_czytaj_srt(text) TO :"login";
+SQL
+
 load "$DIR/tsql_compat.sql"
 load "$DIR/core.sql"
 for f in $(ls "$DIR"/*.sql | sort); do

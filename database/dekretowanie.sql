@@ -1303,3 +1303,161 @@ BEGIN
     RETURN n_id_dokument;
 END
 $$;
+
+-- ---------------------------------------------------------------- schemes 03, 06: other programs' databases
+-- Places of type 2 (Płace: payroll lists; miejsca.numer_magazynu = card number, none = every card)
+-- and 6 (WinSrt: fixed-asset books) name in id_baza the database of that program (register bazy;
+-- places without one are left out). It is read on this same PostgreSQL server by the name in
+-- bazy.baza; bazy.serwer is not used to connect. The readers dbo.fk_dekretowanie_czytaj_place and
+-- dbo.fk_dekretowanie_czytaj_srt are made by database/create.sh as postgres (dblink, SECURITY
+-- DEFINER, one fixed query each); stand-ins of those databases: stubs/ProgramyZewnetrzne/.
+-- A source document (payroll list of a place, fixed-asset document) dated in the range is one
+-- buffer document; its operation symbol finds the posting order of the place and operation
+-- (pattern, journal, infiks_yy). Each pattern line gives one posting side, posted when its
+-- condition element holds and the amount is not zero:
+--   payroll: the sum of the list's amounts of the line's skladnik, zaklad, wydzial, dzial (an empty
+--            one matches all), text = the line's skladnik;
+--   WinSrt:  the document's amount, text = the document number.
+-- The sides are paired into buffer rows, Wn against Ma in line order (payroll lines ordered as the
+-- pattern form shows them), an amount split where the other side's differs. Documents already in
+-- the books (referencje 'PL:' / 'ST:' <id_miejsce>:<operation>:<number>) are left out.
+
+-- The rows read from the other program: one document = id_miejsce, operacja, numer.
+CREATE FUNCTION dbo.fk_dekretowanie_utworz_wiersze_obce() RETURNS void
+    LANGUAGE plpgsql
+    AS $$
+BEGIN
+    CREATE TEMP TABLE IF NOT EXISTS fk_dekretowanie_wiersze_obce (id_miejsce integer, operacja text, numer text,
+        data timestamp, zaklad text, wydzial text, dzial text, skladnik text, kwota numeric(15,2)) ON COMMIT DROP;
+    TRUNCATE fk_dekretowanie_wiersze_obce;
+END
+$$;
+
+-- Posts the rows of fk_dekretowanie_wiersze_obce into the buffer (see above).
+CREATE FUNCTION dbo.fk_dekretowanie_dekret_obcy(data_wykonania_dekretu timestamp, nazwa_dekretu text,
+        data_od timestamp, data_do timestamp, typ_miejsca integer, prefiks text) RETURNS integer
+    LANGUAGE plpgsql
+    AS $$
+DECLARE
+    s_brak text;
+    n integer;
+BEGIN
+    CREATE TEMP TABLE IF NOT EXISTS fk_dekretowanie_dokumenty_obce (pozycja integer, id_miejsce integer, id_operacja integer,
+        operacja text, numer text, data timestamp, referencje text) ON COMMIT DROP;
+    TRUNCATE fk_dekretowanie_dokumenty_obce;
+    INSERT INTO fk_dekretowanie_dokumenty_obce
+    SELECT row_number() OVER (ORDER BY max(w.data), w.id_miejsce, w.numer, w.operacja)::integer, w.id_miejsce, o.id_operacja,
+           w.operacja, w.numer, max(w.data), prefiks || ':' || w.id_miejsce || ':' || w.operacja || ':' || w.numer
+    FROM fk_dekretowanie_wiersze_obce w
+    LEFT JOIN dbo.operacje o ON o.typ_miejsca = fk_dekretowanie_dekret_obcy.typ_miejsca AND o.symbol_operacji = w.operacja
+    GROUP BY w.id_miejsce, w.operacja, w.numer, o.id_operacja;
+    DELETE FROM fk_dekretowanie_dokumenty_obce d WHERE EXISTS (SELECT 1 FROM dbo.dokumenty x WHERE x.referencje = d.referencje);
+
+    SELECT string_agg(DISTINCT trim(m.symbol_miejsca) || ' / ' || d.operacja, ', ') INTO s_brak
+    FROM fk_dekretowanie_dokumenty_obce d
+    JOIN dbo.miejsca m ON m.id_miejsce = d.id_miejsce
+    WHERE NOT EXISTS (SELECT 1 FROM dbo.polecenia_ksiegowania pk WHERE pk.id_miejsce = d.id_miejsce AND pk.id_operacja = d.id_operacja);
+    IF s_brak IS NOT NULL THEN
+        RAISE EXCEPTION '%', 'Brak polecenia księgowania dla miejsca / operacji: ' || s_brak || ' !' USING ERRCODE = 'VZ151';
+    END IF;
+
+    -- the posting sides; a negative amount goes to the other side
+    CREATE TEMP TABLE IF NOT EXISTS fk_dekretowanie_strony_obce (pozycja integer, lp integer, strona integer, konto text,
+        kwota numeric(15,2), podstawa text) ON COMMIT DROP;
+    TRUNCATE fk_dekretowanie_strony_obce;
+    INSERT INTO fk_dekretowanie_strony_obce
+    SELECT d.pozycja,
+           row_number() OVER (PARTITION BY d.pozycja ORDER BY p.zaklad, p.wydzial, p.dzial, p.skladnik, p.id_wzorzec_ksiegowania_pozycja)::integer,
+           CASE WHEN a.kwota < 0 THEN 3 - p.strona ELSE p.strona END,
+           dbo.fk_dekretowanie_konto_wzorca(p.konto, m.infiks_xx, pk.infiks_yy, NULL, NULL, NULL),
+           abs(a.kwota), left(coalesce(nullif(trim(p.skladnik), ''), d.numer), 20)
+    FROM fk_dekretowanie_dokumenty_obce d
+    JOIN dbo.miejsca m ON m.id_miejsce = d.id_miejsce
+    JOIN dbo.polecenia_ksiegowania pk ON pk.id_miejsce = d.id_miejsce AND pk.id_operacja = d.id_operacja
+    JOIN dbo.wzorce_ksiegowan_pozycje p ON p.id_wzorzec_ksiegowania = pk.id_wzorzec_ksiegowania
+    LEFT JOIN dbo.elementy ew ON ew.id_element = p.id_element_warunek
+    CROSS JOIN LATERAL (SELECT coalesce(sum(w.kwota), 0) AS kwota FROM fk_dekretowanie_wiersze_obce w
+                        WHERE w.id_miejsce = d.id_miejsce AND w.operacja = d.operacja AND w.numer = d.numer
+                          AND (trim(p.skladnik) = '' OR trim(w.skladnik) = trim(p.skladnik))
+                          AND (trim(p.zaklad) = '' OR trim(w.zaklad) = trim(p.zaklad))
+                          AND (trim(p.wydzial) = '' OR trim(w.wydzial) = trim(p.wydzial))
+                          AND (trim(p.dzial) = '' OR trim(w.dzial) = trim(p.dzial))) a
+    WHERE dbo.fk_dekretowanie_warunek(ew.symbol_elementu, a.kwota) AND a.kwota <> 0;
+
+    SELECT string_agg(d.numer || ' (Wn ' || s.wn || ', Ma ' || s.ma || ')', ', ' ORDER BY d.pozycja) INTO s_brak
+    FROM fk_dekretowanie_dokumenty_obce d
+    JOIN (SELECT x.pozycja, coalesce(sum(x.kwota) FILTER (WHERE x.strona = 1), 0) AS wn,
+                 coalesce(sum(x.kwota) FILTER (WHERE x.strona = 2), 0) AS ma
+          FROM fk_dekretowanie_strony_obce x GROUP BY x.pozycja) s ON s.pozycja = d.pozycja
+    WHERE s.wn <> s.ma;
+    IF s_brak IS NOT NULL THEN
+        RAISE EXCEPTION '%', 'Dekret nie bilansuje się: ' || s_brak || ' !' USING ERRCODE = 'VZ151';
+    END IF;
+
+    INSERT INTO dbo.fk_dekretowanie_bufor (data_wykonania_dekretu, nazwa_dekretu, data_od, data_do,
+        dziennik, slownik, info, pozycja, konto_wn, konto_ma, kwota, data, termin, podstawa, uwagi,
+        nazwa_kontrahenta, kod_pocztowy, miejscowosc, adres, nip, konto_bankowe, kwota_waluty,
+        operacja, referencje, komentarz, nazwa_operacji, waluta, kurs)
+    WITH s AS (
+        SELECT x.*, sum(x.kwota) OVER (PARTITION BY x.pozycja, x.strona ORDER BY x.lp) AS do_kwoty
+        FROM fk_dekretowanie_strony_obce x
+    )
+    SELECT fk_dekretowanie_dekret_obcy.data_wykonania_dekretu, fk_dekretowanie_dekret_obcy.nazwa_dekretu,
+           fk_dekretowanie_dekret_obcy.data_od, fk_dekretowanie_dekret_obcy.data_do,
+           pk.dziennik, pk.dziennik, left(d.numer, 50), d.pozycja, wn.konto, ma.konto,
+           least(wn.do_kwoty, ma.do_kwoty) - greatest(wn.do_kwoty - wn.kwota, ma.do_kwoty - ma.kwota),
+           d.data, d.data, wn.podstawa, left(trim(m.nazwa_miejsca) || ' ' || d.numer, 60),
+           '', '', '', '', '', '', 0, left(d.operacja, 20), d.referencje, '', o.nazwa_operacji, '', 0
+    FROM s wn
+    JOIN s ma ON ma.pozycja = wn.pozycja AND ma.strona = 2
+             AND ma.do_kwoty - ma.kwota < wn.do_kwoty AND wn.do_kwoty - wn.kwota < ma.do_kwoty
+    JOIN fk_dekretowanie_dokumenty_obce d ON d.pozycja = wn.pozycja
+    JOIN dbo.miejsca m ON m.id_miejsce = d.id_miejsce
+    JOIN dbo.operacje o ON o.id_operacja = d.id_operacja
+    JOIN dbo.polecenia_ksiegowania pk ON pk.id_miejsce = d.id_miejsce AND pk.id_operacja = d.id_operacja
+    WHERE wn.strona = 1
+    ORDER BY wn.pozycja, wn.lp, ma.lp;
+    GET DIAGNOSTICS n = ROW_COUNT;
+    RETURN n;
+END
+$$;
+
+CREATE FUNCTION dbo.fk_dekretowanie_wykonaj_dekret_03(data_wykonania_dekretu timestamp,
+        data_od timestamp, data_do timestamp) RETURNS integer
+    LANGUAGE plpgsql
+    AS $$
+BEGIN
+    PERFORM dbo.fk_dekretowanie_utworz_wiersze_obce();
+    INSERT INTO fk_dekretowanie_wiersze_obce
+    SELECT m.id_miejsce, trim(w.operacja), trim(w.numer_listy), w.data_wyplaty, w.zaklad, w.wydzial, w.dzial, w.skladnik, w.kwota
+    FROM dbo.miejsca m
+    JOIN dbo.bazy b ON b.id_baza = m.id_baza
+    CROSS JOIN LATERAL dbo.fk_dekretowanie_czytaj_place(trim(b.baza)) w
+    WHERE m.typ_miejsca = 2 AND (m.numer_magazynu IS NULL OR w.numer_karty = m.numer_magazynu)
+      AND w.data_wyplaty >= fk_dekretowanie_wykonaj_dekret_03.data_od
+      AND w.data_wyplaty < fk_dekretowanie_wykonaj_dekret_03.data_do + interval '1 day';
+    RETURN dbo.fk_dekretowanie_dekret_obcy(data_wykonania_dekretu, 'fk_dekretowanie_wykonaj_dekret_03', data_od, data_do, 2, 'PL');
+END
+$$;
+COMMENT ON FUNCTION dbo.fk_dekretowanie_wykonaj_dekret_03(timestamp, timestamp, timestamp)
+    IS 'Listy płac z programu Płace';
+
+CREATE FUNCTION dbo.fk_dekretowanie_wykonaj_dekret_06(data_wykonania_dekretu timestamp,
+        data_od timestamp, data_do timestamp) RETURNS integer
+    LANGUAGE plpgsql
+    AS $$
+BEGIN
+    PERFORM dbo.fk_dekretowanie_utworz_wiersze_obce();
+    INSERT INTO fk_dekretowanie_wiersze_obce
+    SELECT m.id_miejsce, trim(s.kod_dokumentu), trim(s.numer_dokumentu), s.data_dokumentu, '', '', '', '', s.kwota
+    FROM dbo.miejsca m
+    JOIN dbo.bazy b ON b.id_baza = m.id_baza
+    CROSS JOIN LATERAL dbo.fk_dekretowanie_czytaj_srt(trim(b.baza)) s
+    WHERE m.typ_miejsca = 6
+      AND s.data_dokumentu >= fk_dekretowanie_wykonaj_dekret_06.data_od
+      AND s.data_dokumentu < fk_dekretowanie_wykonaj_dekret_06.data_do + interval '1 day';
+    RETURN dbo.fk_dekretowanie_dekret_obcy(data_wykonania_dekretu, 'fk_dekretowanie_wykonaj_dekret_06', data_od, data_do, 6, 'ST');
+END
+$$;
+COMMENT ON FUNCTION dbo.fk_dekretowanie_wykonaj_dekret_06(timestamp, timestamp, timestamp)
+    IS 'Dokumenty ksiąg inwentarzowych z programu WinSrt';

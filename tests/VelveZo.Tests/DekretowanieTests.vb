@@ -1,10 +1,11 @@
 Imports System.IO
 Imports System.Reflection
+Imports System.Runtime.CompilerServices
 
 ''' <summary>
 ''' Automatic posting (Dzienniki › Automatyczne dekretowanie…) and the posting templates
 ''' (Szablony księgowań), through their forms. Each test keeps to its own symbols in the year 2045
-''' (the attribute import: 2046 and 2047).
+''' (the attribute import: 2046 and 2047; the schemes that read another program's database: 2048).
 ''' </summary>
 Public Class DekretowanieTests
     Private Const Rok As Integer = 2045
@@ -86,7 +87,8 @@ Public Class DekretowanieTests
 
     ''' <summary>
     ''' A place, an operation and a pattern of the place type with its lines (strona, konto, kwota,
-    ''' warunek), joined by a posting order into the journal and register; returns id_miejsce, id_operacja.
+    ''' warunek, then name/value pairs of other columns), joined by a posting order into the journal
+    ''' and register; returns id_miejsce, id_operacja.
     ''' </summary>
     Private Function Wzorzec(ByVal typ As Integer, ByVal symbol As String, ByVal dziennik As String, ByVal rejestr As String,
                              ByVal ParamArray linie()() As Object) As Integer()
@@ -103,9 +105,9 @@ Public Class DekretowanieTests
         Dim ap As New DataSetDekretowanieTableAdapters.wzorce_ksiegowan_pozycjeTableAdapter With {.Connection = polaczenie}
         For Each l In linie
             Dim tp As New DataSetDekretowanie.wzorce_ksiegowan_pozycjeDataTable
-            Wiersz(tp, "id_wzorzec_ksiegowania", id_wzorzec, "strona", l(0), "konto", l(1),
-                   "id_element_kwota", Element(typ, 1, CStr(l(2))), "id_element_tresc", Element(typ, 2, If(typ = 1, "Numer faktury", "Treść")),
-                   "id_element_uwagi", Element(typ, 3, "Uwagi"), "id_element_warunek", Element(typ, 4, CStr(l(3))))
+            Wiersz(tp, New Object() {"id_wzorzec_ksiegowania", id_wzorzec, "strona", l(0), "konto", l(1),
+                   "id_element_kwota", Element(typ, 1, CStr(l(2))), "id_element_tresc", Element(typ, 2, If(typ = 1, "Numer faktury", If(typ = 2, "Składnik", "Treść"))),
+                   "id_element_uwagi", Element(typ, 3, "Uwagi"), "id_element_warunek", Element(typ, 4, CStr(l(3)))}.Concat(l.Skip(4)).ToArray())
             ap.Update(tp)
         Next
         Dim tk As New DataSetDekretowanie.polecenia_ksiegowaniaDataTable
@@ -168,6 +170,61 @@ Public Class DekretowanieTests
 
     Private Function Dokumentow(ByVal id_dziennik As Integer) As Integer
         Return CInt(Wartosc("SELECT count(*) FROM dokumenty WHERE id_dziennik = @p0", id_dziennik))
+    End Function
+
+    ''' <summary>
+    ''' The other programs' database (stubs/ProgramyZewnetrzne) made fresh by its create.sh and filled
+    ''' with the rows (wstaw: an INSERT with @p0...), registered in "Bazy" and given to the place with
+    ''' the card number (numer_magazynu) and infix.
+    ''' </summary>
+    Private Sub BazaObca(ByVal id_miejsce As Integer, ByVal numer_karty As Object, ByVal infiks As String, ByVal nazwa As String,
+                         ByVal wstaw As String, ByVal ParamArray wiersze()() As Object)
+        Dim baza = BazaTestowa & "_" & nazwa
+        Dim skrypt = Path.GetFullPath(Path.Combine(Path.GetDirectoryName(Plik()), "..", "..", "stubs", "ProgramyZewnetrzne", "create.sh"))
+        Dim p = Process.Start(New ProcessStartInfo("bash", skrypt & " " & baza) With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
+        Dim wyjscie = p.StandardOutput.ReadToEnd() & p.StandardError.ReadToEnd()
+        p.WaitForExit()
+        Assert.True(p.ExitCode = 0, wyjscie)
+        Using polaczenie As New SqlClient.SqlConnection(New SqlClient.SqlConnectionStringBuilder(Stan.oBazaDanych.ConnectionString()) With {.InitialCatalog = baza}.ConnectionString)
+            polaczenie.Open()
+            For Each w In wiersze
+                Using polecenie As New SqlClient.SqlCommand(wstaw, polaczenie)
+                    For i As Integer = 0 To w.Length - 1
+                        polecenie.Parameters.AddWithValue("@p" & i, w(i))
+                    Next
+                    polecenie.ExecuteNonQuery()
+                End Using
+            Next
+        End Using
+        Dim ab As New DataSetDekretowanieTableAdapters.bazyTableAdapter With {.Connection = Stan.oBazaDanych.ConnectionObject()}
+        ab.Insert("127.0.0.1", baza)
+        Dim t As New DataSetDekretowanie.miejscaDataTable
+        Dim am As New DataSetDekretowanieTableAdapters.miejscaTableAdapter With {.Connection = Stan.oBazaDanych.ConnectionObject()}
+        am.Fill(t, -1)
+        Dim r = t.First(Function(x) x.id_miejsce = id_miejsce)
+        r.id_baza = CInt(Wartosc("SELECT max(id_baza) FROM bazy WHERE baza = @p0", baza))
+        r("numer_magazynu") = If(numer_karty, DBNull.Value)
+        r.infiks_xx = infiks
+        am.Update(r)
+    End Sub
+
+    Private Shared Function Plik(<CallerFilePath> Optional ByVal sciezka As String = "") As String
+        Return sciezka
+    End Function
+
+    Private Const WstawWyplate As String = "INSERT INTO dbo.wyplaty (numer_karty, numer_listy, data_wyplaty, operacja, zaklad, wydzial, dzial, skladnik, kwota) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8)"
+
+    ''' <summary>Runs a scheme over the range in the posting window and saves it; returns the message texts.</summary>
+    Private Function Dekretuj(ByVal dekret As String, ByVal od As Date, ByVal do_ As Date, ByVal sprawdz As Action(Of FormDekretowanie)) As List(Of String)
+        Return NaFormularzu(New FormDekretowanie(id_ob, Okres(id_ob, od.Month)),
+            Sub(f)
+                f.ComboBoxDekret.SelectedValue = dekret
+                f.DateTimePickerData_od.Value = od
+                f.DateTimePickerData_do.Value = do_
+                f.ButtonPrzygotuj_dekret.PerformClick()
+                sprawdz(f)
+                f.ButtonZapisz_dekret.PerformClick()
+            End Sub)
     End Function
 
     ' ------------------------------------------------------------------ J33
@@ -582,5 +639,86 @@ Public Class DekretowanieTests
             zw, -80D, 0D, 0D, 0, 0D, 0D, 0D, 0, 0D, 0D, 0D, 0, 0D, 0D, 0D, 0, 0D, 0D, 0D, 0, 0D, 0D, 0D))
         Assert.Contains("nie bilansuje", blad.Message)
         Assert.Equal(1, Dokumentow(id_dziennik))
+    End Sub
+
+    ' ------------------------------------------------------------------ J33: schemes reading another program's database
+    <Fact>
+    Public Sub DekretListPlacCzytaBazeProgramuPlaceIZapisujeSieDoDziennika()
+        id_ob = RokBilansowy(2048)
+        Dim id_dziennik = Dziennik("PL48")
+        ' Lines of the pattern in the form's order (zaklad, skladnik): 231/225 tax, then the gross pay
+        ' of plant 1 and 2 on 404-XX / 405-XX against one Ma 231 line for both.
+        Dim ids = Wzorzec(2, "P48", "PL48", "", {1, "404-XX", "Kwota", "Zawsze", "skladnik", "Wynagrodzenie", "zaklad", "1"},
+                          {1, "405-XX", "Kwota", "Zawsze", "skladnik", "Wynagrodzenie", "zaklad", "2"},
+                          {2, "231", "Kwota", "Zawsze", "skladnik", "Wynagrodzenie"},
+                          {1, "231", "Kwota", "Zawsze", "skladnik", "Podatek"}, {2, "225", "Kwota", "Zawsze", "skladnik", "Podatek"})
+        ' Card 7: one list in March; another card's list and a list of April stay out.
+        BazaObca(ids(0), 7, "01", "place48", WstawWyplate,
+                 {7, "LP 3/48", New Date(2048, 3, 31), "OP48", "1", "", "", "Wynagrodzenie", 3000D},
+                 {7, "LP 3/48", New Date(2048, 3, 31), "OP48", "1", "", "", "Wynagrodzenie", 1000D},
+                 {7, "LP 3/48", New Date(2048, 3, 31), "OP48", "2", "", "", "Wynagrodzenie", 2000D},
+                 {7, "LP 3/48", New Date(2048, 3, 31), "OP48", "1", "", "", "Podatek", 600D},
+                 {8, "LP 3/48", New Date(2048, 3, 31), "OP48", "1", "", "", "Wynagrodzenie", 999D},
+                 {7, "LP 4/48", New Date(2048, 4, 30), "OP48", "1", "", "", "Wynagrodzenie", 500D})
+
+        Dim komunikaty = Dekretuj("fk_dekretowanie_wykonaj_dekret_03", New Date(2048, 3, 1), New Date(2048, 3, 31),
+            Sub(f)
+                Assert.Equal({"231/225/600.00", "404-01/231/4000.00", "405-01/231/2000.00"},
+                             f.DataSetDekretowanie.fk_dekretowanie_bufor.Select(Function(r) Trim(r.konto_wn) & "/" & Trim(r.konto_ma) & "/" & r.kwota.ToString("0.00", Globalization.CultureInfo.InvariantCulture)).ToArray())
+                Assert.Equal("Brakujące konta", f.TabPageBrakujaceKonta.Text)
+                Assert.Equal(id_dziennik, CInt(f.ComboBoxDziennik.SelectedValue))
+            End Sub)
+
+        Assert.Contains("Dekret został zapisany.", komunikaty)
+        Assert.Equal(1, Dokumentow(id_dziennik))
+        Assert.Equal(6600D, Suma(id_dziennik))
+        Assert.Equal("LP 3/48", Wartosc("SELECT dokument FROM dokumenty WHERE id_dziennik = @p0", id_dziennik))
+    End Sub
+
+    <Fact>
+    Public Sub DekretKsiagInwentarzowychCzytaBazeProgramuWinSrt()
+        id_ob = RokBilansowy(2048)
+        Dim id_dziennik = Dziennik("ST48")
+        Dim ids = Wzorzec(6, "T48", "ST48", "", {1, "010-XX", "Kwota", "Zawsze"}, {2, "080", "Kwota", "Zawsze"})
+        BazaObca(ids(0), Nothing, "48", "srt48", "INSERT INTO dbo.dokumenty (kod_dokumentu, numer_dokumentu, data_dokumentu, kwota) VALUES (@p0, @p1, @p2, @p3)",
+                 {"OT48", "OT 1/06/48", New Date(2048, 6, 10), 12000D})
+
+        Dim komunikaty = Dekretuj("fk_dekretowanie_wykonaj_dekret_06", New Date(2048, 6, 1), New Date(2048, 6, 30),
+            Sub(f) Assert.Equal("010-48", Trim(f.DataSetDekretowanie.fk_dekretowanie_bufor.Single().konto_wn)))
+
+        Assert.Contains("Dekret został zapisany.", komunikaty)
+        Assert.Equal(12000D, Suma(id_dziennik))
+        Assert.Equal("OT 1/06/48", Wartosc("SELECT x.tresc FROM dekrety x JOIN dokumenty d ON d.id_dokument = x.id_dokument WHERE d.id_dziennik = @p0 AND x.strona = 1", id_dziennik))
+    End Sub
+
+    <Fact>
+    Public Sub DekretZInnejBazyPomijaZaksiegowaneListyIZatrzymujeSieBezPoleceniaKsiegowania()
+        id_ob = RokBilansowy(2048)
+        Dim id_dziennik = Dziennik("PR48")
+        Dim ids = Wzorzec(2, "R48", "PR48", "", {1, "404", "Kwota", "Zawsze"}, {2, "231", "Kwota", "Zawsze"})
+        BazaObca(ids(0), Nothing, "", "reguly48", WstawWyplate,
+                 {1, "LP 5/48", New Date(2048, 5, 31), "OR48", "", "", "", "Wynagrodzenie", 100D},
+                 {2, "LN 5/48", New Date(2048, 5, 31), "NAGRODY48", "", "", "", "Nagroda", 50D})
+        Dim ab As New DataSetDekretowanieTableAdapters.fk_dekretowanie_buforTableAdapter With {.Connection = Stan.oBazaDanych.ConnectionObject()}
+        Dim dekret = Function() ab.GetDataBy_nazwa__data_od__data_do("fk_dekretowanie_wykonaj_dekret_03", New Date(2048, 5, 1), New Date(2048, 5, 31))
+
+        ' An operation the place has no posting order for stops the run.
+        Dim blad = Assert.Throws(Of SqlClient.SqlException)(Sub() dekret())
+        Assert.Contains("MR48 / NAGRODY48", blad.Message)
+
+        ' With its order (the same pattern) both lists post; once booked, a list is not offered again.
+        Dim ao As New DataSetDekretowanieTableAdapters.operacjeTableAdapter With {.Connection = Stan.oBazaDanych.ConnectionObject()}
+        ao.Insert(2, "NAGRODY48", "Nagrody")
+        Dim tk As New DataSetDekretowanie.polecenia_ksiegowaniaDataTable
+        Wiersz(tk, "id_miejsce", ids(0), "id_operacja", CInt(Wartosc("SELECT id_operacja FROM operacje WHERE symbol_operacji = 'NAGRODY48'")),
+               "id_wzorzec_ksiegowania", CInt(Wartosc("SELECT id_wzorzec_ksiegowania FROM wzorce_ksiegowan WHERE symbol_wzorca_ksiegowania = 'WR48'")),
+               "dziennik", "PR48", "typ_miejsca", 2)
+        Dim ak As New DataSetDekretowanieTableAdapters.polecenia_ksiegowaniaTableAdapter With {.Connection = Stan.oBazaDanych.ConnectionObject()}
+        ak.Update(tk)
+        Dim bufor = dekret()
+        Assert.Equal(2, bufor.Select(Function(r) r.pozycja).Distinct().Count())
+        ab.fk_dekretowanie_zapisz_dekret(bufor(0).data_wykonania_dekretu, Okres(id_ob, 5), id_dziennik)
+        Assert.Equal(150D, Suma(id_dziennik))
+        Assert.Equal(0, dekret().Rows.Count)
     End Sub
 End Class
