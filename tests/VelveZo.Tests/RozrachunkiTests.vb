@@ -209,19 +209,10 @@ Public Class RozrachunkiTests
             End Sub)
     End Sub
 
-    ''' <summary>
-    ''' Ticks the row's box as a click does on .NET: the cell turns dirty and the grid tells the
-    ''' form (Mono's grid never reports a dirty cell, so its flag is set here as .NET sets it);
-    ''' then the row edit ends as when the click on the button takes the focus from the grid.
-    ''' </summary>
+    ''' <summary>A click on the row's check box: the grid toggles it and reports the cell dirty.</summary>
     Private Sub Zaznacz(ByVal siatka As DataGridView, ByVal wiersz As DataGridViewRow)
         siatka.CurrentCell = wiersz.Cells("checkbox_column")
-        wiersz.Cells("checkbox_column").Value = 1
-        Dim brudna = GetType(DataGridView).GetField("isCurrentCellDirty", BindingFlags.NonPublic Or BindingFlags.Instance)
-        If brudna IsNot Nothing Then brudna.SetValue(siatka, True)
-        GetType(DataGridView).GetMethod("OnCurrentCellDirtyStateChanged", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(siatka, {EventArgs.Empty})
-        If brudna IsNot Nothing Then brudna.SetValue(siatka, False)
-        CType(siatka.DataSource, BindingSource).EndEdit()
+        GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(siatka, {New DataGridViewCellEventArgs(siatka.CurrentCell.ColumnIndex, wiersz.Index)})
     End Sub
 
     Private Function Eksport(ByVal id_faktura As Integer, ByVal id_rachunek As Integer, ByVal plik As String) As List(Of String)
@@ -238,7 +229,10 @@ Public Class RozrachunkiTests
         Return NaFormularzu(New FormRozrachunkiTransakcjeDoPrzelewow(ob),
             Sub(f)
                 Zaznacz(f.RozliczeniaMyDataGridView, Wiersze(f).Single(Function(r) CInt(r.Cells("id_dekret_column").Value) = id_faktura))
+                Assert.True(f.MyButtonRozlicz.Enabled)
                 f.MyComboBoxRachunkiBankowe.SelectedValue = id_rachunek
+                ' The click takes the focus from the grid first.
+                f.MyButtonRozlicz.Select()
                 f.MyButtonRozlicz.PerformClick()
             End Sub, If(plik Is Nothing, DialogResult.No, DialogResult.Yes), okno)
     End Function
@@ -366,7 +360,7 @@ Public Class RozrachunkiTests
         Assert.Equal("500.00/0.00", Otwarte(id_konto))
     End Sub
 
-    <Fact(Skip:="Mono: Rows.Remove on a data-bound grid takes another row off the screen and keeps the data row, so the form's second pass sends an item already settled.")>
+    <Fact>
     Public Sub JednaFakturaRozliczaSieZDwiemaWplatamiCzesciowo()
         Dim id_konto = Konto("201-07", "Odbiorca raty", "")
         Dokument(New Date(Rok, 1, 3), New Date(Rok, 1, 17), "201-07", "130", 100D, "FV/71/41")
