@@ -274,7 +274,8 @@ END $$;
 --   Platnosc (payment form as named in sposoby_zaplaty), DoZaplaty (P_15),
 --   PodsumowaniaPDTO per VAT rate (StawkaVat = stawki_vat.opis, Wartosc = net, Vat),
 --   TransakcjePDTO per invoice line (StawkaVat, Ilosc, WartoscTransakcyjna = net value).
--- Amounts are written with a decimal point, dates as YYYY-MM-DD.
+-- Amounts are written with a decimal comma, as the readers parse them in the Polish culture;
+-- dates as YYYY-MM-DD.
 -- Called as "exec KSeF_konwertuj_fakture @faktura_ksef, @nrKsef, @dp output": the result
 -- column dp answers the output parameter @dp.
 -- =====================================================================================
@@ -327,11 +328,11 @@ BEGIN
                   THEN xmlelement(name "TerminPlatnosci",
                                   left(dbo.fk_ksef_wartosc(v_fa, '/*/*[local-name()="Platnosc"]/*[local-name()="TerminPlatnosci"]/*[local-name()="Termin"]'), 10)) END,
              CASE WHEN v_platnosc IS NOT NULL THEN xmlelement(name "Platnosc", v_platnosc) END,
-             xmlelement(name "DoZaplaty", dbo.fk_ksef_kwota(dbo.fk_ksef_wartosc(v_fa, '/*/*[local-name()="P_15"]'))::numeric(15,2)::text),
+             xmlelement(name "DoZaplaty", replace(dbo.fk_ksef_kwota(dbo.fk_ksef_wartosc(v_fa, '/*/*[local-name()="P_15"]'))::numeric(15,2)::text, '.', ',')),
              (SELECT xmlagg(xmlelement(name "PodsumowaniaPDTO",
                                        xmlelement(name "StawkaVat", s.stawka),
-                                       xmlelement(name "Wartosc", s.netto::numeric(15,2)::text),
-                                       xmlelement(name "Vat", s.vat::numeric(15,2)::text)) ORDER BY s.kolejnosc)
+                                       xmlelement(name "Wartosc", replace(s.netto::numeric(15,2)::text, '.', ',')),
+                                       xmlelement(name "Vat", replace(s.vat::numeric(15,2)::text, '.', ','))) ORDER BY s.kolejnosc)
                 FROM (SELECT r.kolejnosc, r.stawka,
                              sum(dbo.fk_ksef_kwota(dbo.fk_ksef_wartosc(v_fa, '/*/*[local-name()="P_13_' || r.pole || '"]'))) AS netto,
                              sum(dbo.fk_ksef_kwota(dbo.fk_ksef_wartosc(v_fa, '/*/*[local-name()="P_14_' || r.pole || '"]'))) AS vat,
@@ -343,10 +344,10 @@ BEGIN
                WHERE s.jest),
              (SELECT xmlagg(xmlelement(name "TransakcjePDTO",
                                        xmlelement(name "StawkaVat", coalesce(dbo.fk_ksef_wartosc(w.wiersz, '/*/*[local-name()="P_12"]'), '')),
-                                       xmlelement(name "Ilosc", dbo.fk_ksef_kwota(coalesce(dbo.fk_ksef_wartosc(w.wiersz, '/*/*[local-name()="P_8B"]'), '1'))::text),
+                                       xmlelement(name "Ilosc", replace(dbo.fk_ksef_kwota(coalesce(dbo.fk_ksef_wartosc(w.wiersz, '/*/*[local-name()="P_8B"]'), '1'))::text, '.', ',')),
                                        xmlelement(name "WartoscTransakcyjna",
-                                                  dbo.fk_ksef_kwota(coalesce(dbo.fk_ksef_wartosc(w.wiersz, '/*/*[local-name()="P_11"]'),
-                                                                             dbo.fk_ksef_wartosc(w.wiersz, '/*/*[local-name()="P_11A"]')))::numeric(15,2)::text))
+                                                  replace(dbo.fk_ksef_kwota(coalesce(dbo.fk_ksef_wartosc(w.wiersz, '/*/*[local-name()="P_11"]'),
+                                                                             dbo.fk_ksef_wartosc(w.wiersz, '/*/*[local-name()="P_11A"]')))::numeric(15,2)::text, '.', ',')))
                              ORDER BY w.nr)
                 FROM unnest(xpath('/*/*[local-name()="FaWiersz"]', v_fa)) WITH ORDINALITY AS w (wiersz, nr))
            )::text

@@ -209,6 +209,9 @@ Public Class FormDokumentyWykaz
         AddHandler frm.ZmienionoNaglowek, AddressOf ZmienionoNaglowekHandler
         AddHandler frm.FormClosed, AddressOf DokumentZamknietyHandler
         nOtwarteDokumenty += 1
+        ' Mono: a window taking the main window's binding context never tells the controls beside
+        ' its postings grid (its currency column asks first), so its header stays unbound.
+        frm.BindingContext = New BindingContext()
         frm.MdiParent = Me.MdiParent
         frm.Show()
         Return frm

@@ -305,6 +305,34 @@ Public Class DokumentyTests
             End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Bank report of a bank account (13x): dates outside the chosen month are refused; within it
+    ''' the account's postings come with the running balance.
+    ''' </summary>
+    <Fact>
+    Public Sub RaportBankowyZKonta()
+        Dim ob = Stan.id_okres_bilansowy
+        Konto(ob, "130-83", True, False)
+        NowyDokument(ob, Stan.id_okres, "83", "WB 83", New Date(2026, 1, 16), {"130-83", "201-x", 400D}, {"401-x", "130-83", 150D})
+        Dim id_bank = CInt(Wartosc("SELECT id_konto FROM konta WHERE id_okres_bilansowy = @p0 AND konto = '130-83'", ob))
+        Dim komunikaty = NaFormularzu(New FormWydrukRaportBankowyZKonta(ob, Stan.id_okres),
+            Sub(f)
+                f.MyComboBoxKonto.SelectedValue = id_bank
+                f.MyComboBoxWaluta.SelectedValue = -1
+                f.myComboBoxMiesiac.SelectedValue = Stan.id_okres
+                f.MyDataTimePickerDataOd.Value = New Date(2026, 2, 1)
+                f.MyDataTimePickerDataDo.Value = New Date(2026, 2, 28)
+                f.myButtonPrzygotuj.PerformClick()
+                f.MyDataTimePickerDataOd.Value = New Date(2026, 1, 1)
+                f.MyDataTimePickerDataDo.Value = New Date(2026, 1, 31)
+                f.myButtonPrzygotuj.PerformClick()
+                Dim t = f.DataSetDzienniki.fk_wydruk_raportu_bankowego_z_konta
+                Assert.Equal(3, t.Rows.Count)
+                Assert.Equal(250D, CDec(t.Rows(t.Rows.Count - 1)("saldo")))
+            End Sub)
+        Assert.Equal({"Wprowadzono nieprawidłowe daty !"}, komunikaty.ToArray())
+    End Sub
+
     <Fact>
     Public Sub FakturaZKSeFWypelniaNaglowekDokumentu()
         Dim ob = Stan.id_okres_bilansowy
@@ -323,15 +351,22 @@ Public Class DokumentyTests
         Konto(ob, "201-79", True, True, "525-000-00-79")
         Konto(ob, "401-79", False, False)
         Dim id_dziennik = Dziennik(ob, "D79")
-        NaFormularzu(NowaEdycja(ob, Stan.id_okres, id_dziennik),
-            Sub(d)
-                Naglowek(d, "FZ 79", New Date(2026, 1, 20))
-                Linia(d, "401-79", "201-79", 1230D, "")
-                d.DekretyMyDataGridView.CurrentCell = d.DekretyMyDataGridView.Rows(0).Cells("DataGridViewTextBoxColumn_konto_ma")
-                Klawisz(d.DekretyMyDataGridView, Keys.F8)
-                Assert.Equal("FZ 79/01/2026", CStr(d.DekretyMyDataGridView.Rows(0).Cells("DataGridViewTextBoxColumn_tresc").Value))
-                d.Close()
-            End Sub)
+        ' The invoice's amounts are read in the Polish culture of the program's users.
+        Dim kultura = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pl-PL")
+        Try
+            NaFormularzu(NowaEdycja(ob, Stan.id_okres, id_dziennik),
+                Sub(d)
+                    Naglowek(d, "FZ 79", New Date(2026, 1, 20))
+                    Linia(d, "401-79", "201-79", 1230D, "")
+                    d.DekretyMyDataGridView.CurrentCell = d.DekretyMyDataGridView.Rows(0).Cells("DataGridViewTextBoxColumn_konto_ma")
+                    Klawisz(d.DekretyMyDataGridView, Keys.F8)
+                    Assert.Equal("FZ 79/01/2026", CStr(d.DekretyMyDataGridView.Rows(0).Cells("DataGridViewTextBoxColumn_tresc").Value))
+                    d.Close()
+                End Sub)
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = kultura
+        End Try
         Dim id = CInt(Wartosc("SELECT max(id_dokument) FROM dokumenty WHERE id_dziennik = @p0", id_dziennik))
         Assert.Equal(numer, CStr(Wartosc("SELECT numer_ksef FROM dokumenty WHERE id_dokument = @p0", id)))
         Assert.Equal(1230D, CDec(Wartosc("SELECT wartosc_dokumentu FROM dokumenty WHERE id_dokument = @p0", id)))
