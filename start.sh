@@ -5,4 +5,5 @@ cd "$(dirname "$0")"
 bash tools/start-standins.sh
 dotnet build src/VelveZo.vbproj -c Release -o out -v q -nologo
 export MONO_IOMAP=all
-if [ -n "${DISPLAY:-}" ]; then mono out/VelveZo.exe; else xvfb-run -a mono out/VelveZo.exe; fi
+# in the Polish culture of its users (Mono takes it from LANG)
+if [ -n "${DISPLAY:-}" ]; then LANG=pl_PL.UTF-8 mono out/VelveZo.exe; else LANG=pl_PL.UTF-8 xvfb-run -a mono out/VelveZo.exe; fi

@@ -5,4 +5,6 @@ set -euo pipefail
 cd "$(dirname "$0")"
 export MONO_IOMAP=all
 bash tools/start-standins.sh velvezo_test
-xvfb-run -a dotnet test tests/VelveZo.Tests/VelveZo.Tests.vbproj --logger "console;verbosity=normal"
+# The program runs in the Polish culture of its users (Mono takes it from LANG); the test
+# runner's own messages stay in English.
+LANG=pl_PL.UTF-8 DOTNET_CLI_UI_LANGUAGE=en xvfb-run -a dotnet test tests/VelveZo.Tests/VelveZo.Tests.vbproj --logger "console;verbosity=normal"

@@ -251,7 +251,7 @@ Public Class FormRozrachunkiTransakcjeDoPrzelewow
                     , MyStringBoxKontoKsiegowe.Text.Trim.Replace("'", "''") _
                     , MyComboBoxSposobZaplaty.Text.Replace("'", "''") _
                     , MyDataTimePickerDataFaktury.Checked _
-                    , MyDataTimePickerDataFaktury.Value.ToShortDateString _
+                    , MyDataTimePickerDataFaktury.Value.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) _
                 )
             End If
 

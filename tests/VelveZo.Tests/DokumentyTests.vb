@@ -351,22 +351,15 @@ Public Class DokumentyTests
         Konto(ob, "201-79", True, True, "525-000-00-79")
         Konto(ob, "401-79", False, False)
         Dim id_dziennik = Dziennik(ob, "D79")
-        ' The invoice's amounts are read in the Polish culture of the program's users.
-        Dim kultura = Threading.Thread.CurrentThread.CurrentCulture
-        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pl-PL")
-        Try
-            NaFormularzu(NowaEdycja(ob, Stan.id_okres, id_dziennik),
-                Sub(d)
-                    Naglowek(d, "FZ 79", New Date(2026, 1, 20))
-                    Linia(d, "401-79", "201-79", 1230D, "")
-                    d.DekretyMyDataGridView.CurrentCell = d.DekretyMyDataGridView.Rows(0).Cells("DataGridViewTextBoxColumn_konto_ma")
-                    Klawisz(d.DekretyMyDataGridView, Keys.F8)
-                    Assert.Equal("FZ 79/01/2026", CStr(d.DekretyMyDataGridView.Rows(0).Cells("DataGridViewTextBoxColumn_tresc").Value))
-                    d.Close()
-                End Sub)
-        Finally
-            Threading.Thread.CurrentThread.CurrentCulture = kultura
-        End Try
+        NaFormularzu(NowaEdycja(ob, Stan.id_okres, id_dziennik),
+            Sub(d)
+                Naglowek(d, "FZ 79", New Date(2026, 1, 20))
+                Linia(d, "401-79", "201-79", 1230D, "")
+                d.DekretyMyDataGridView.CurrentCell = d.DekretyMyDataGridView.Rows(0).Cells("DataGridViewTextBoxColumn_konto_ma")
+                Klawisz(d.DekretyMyDataGridView, Keys.F8)
+                Assert.Equal("FZ 79/01/2026", CStr(d.DekretyMyDataGridView.Rows(0).Cells("DataGridViewTextBoxColumn_tresc").Value))
+                d.Close()
+            End Sub)
         Dim id = CInt(Wartosc("SELECT max(id_dokument) FROM dokumenty WHERE id_dziennik = @p0", id_dziennik))
         Assert.Equal(numer, CStr(Wartosc("SELECT numer_ksef FROM dokumenty WHERE id_dokument = @p0", id)))
         Assert.Equal(1230D, CDec(Wartosc("SELECT wartosc_dokumentu FROM dokumenty WHERE id_dokument = @p0", id)))
