@@ -345,12 +345,9 @@ Public Class RejestryVatTests
         Dim poprzednia = baza.wartosc
         baza.wartosc = katalog
         konfiguracja.Update(baza)
-        Dim kultura = Threading.Thread.CurrentThread.CurrentCulture
         Try
             ' The document form fetches the seller's KSeF invoice (its F8, by the account's NIP)
-            ' and owns the invoice form, whose F8 reads the VAT summaries of that invoice; their
-            ' amounts are read in the Polish culture of the program's users.
-            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pl-PL")
+            ' and owns the invoice form, whose F8 reads the VAT summaries of that invoice.
             Dim komunikaty = NaFormularzu(New FormDokumentyEdycja(Stan.id_okres_bilansowy, maj, id_dziennik, 1, dok, FormDokumentyEdycja.Tryb.Modyfikacja,
                                                                   New FormKontaWykaz(Stan.id_okres_bilansowy, FormKontaWykaz.LadowanieDanych.Nie)),
                 Sub(d)
@@ -370,7 +367,6 @@ Public Class RejestryVatTests
                 End Sub)
             Assert.Empty(komunikaty)
         Finally
-            Threading.Thread.CurrentThread.CurrentCulture = kultura
             baza.wartosc = poprzednia
             konfiguracja.Update(baza)
             Directory.Delete(katalog, True)
