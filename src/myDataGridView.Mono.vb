@@ -10,8 +10,17 @@ Partial Class myDataGridView
     Protected Overrides Sub OnUserAddedRow(ByVal e As DataGridViewRowEventArgs)
         Dim zrodlo = TryCast(DataSource, BindingSource)
         If zrodlo IsNot Nothing AndAlso TypeOf zrodlo.Current Is DataRowView AndAlso CType(zrodlo.Current, DataRowView).IsNew Then Return
+        ' Cancelling an untouched new row while the current cell moves to another row, Mono puts
+        ' the cell on its new-row line for a moment; no row is added for that.
+        If nPoziom > 1 Then Return
         If bPrzedPierwszymRysowaniem Then bWierszDodanyPrzedRysowaniem = True
+        Dim nKolumna As Integer = If(CurrentCell Is Nothing, -1, CurrentCell.ColumnIndex)
         MyBase.OnUserAddedRow(e)
+        ' Taking its new-row line away for the added row, Mono loses the current cell and then puts
+        ' it in the first column, so what the user types lands there; .NET keeps the cell chosen.
+        If nKolumna >= 0 AndAlso CurrentCell IsNot Nothing AndAlso CurrentCell.ColumnIndex <> nKolumna Then
+            CurrentCell = Rows(CurrentCell.RowIndex).Cells(nKolumna)
+        End If
     End Sub
 
     Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
@@ -37,6 +46,7 @@ Partial Class myDataGridView
         MyBase.NotifyCurrentCellDirty(dirty)
         If poleKomorkaZmieniona Is Nothing OrElse IsCurrentCellDirty = dirty Then Return
         poleKomorkaZmieniona.SetValue(Me, dirty)
+        If dirty Then bWierszZmieniony = True
         OnCurrentCellDirtyStateChanged(EventArgs.Empty)
     End Sub
 
@@ -69,12 +79,13 @@ Partial Class myDataGridView
 
     Protected Overrides Sub OnCellValueChanged(ByVal e As DataGridViewCellEventArgs)
         MyBase.OnCellValueChanged(e)
-        If IsCurrentCellDirty AndAlso CzyBiezacaKomorka(e.ColumnIndex, e.RowIndex) Then NotifyCurrentCellDirty(False)
+        If IsCurrentCellDirty AndAlso Not bWalidacjaWiersza AndAlso CzyBiezacaKomorka(e.ColumnIndex, e.RowIndex) Then NotifyCurrentCellDirty(False)
     End Sub
 
     Protected Overrides Sub OnCellEndEdit(ByVal e As DataGridViewCellEventArgs)
         If IsCurrentCellDirty Then NotifyCurrentCellDirty(False)
         MyBase.OnCellEndEdit(e)
+        bSkokPoEdycji = DataSource IsNot Nothing AndAlso e.RowIndex = NewRowIndex
     End Sub
 
     Protected Overrides Sub OnCurrentCellChanged(ByVal e As EventArgs)
@@ -82,24 +93,162 @@ Partial Class myDataGridView
         MyBase.OnCurrentCellChanged(e)
     End Sub
 
-    ' Mono's grid also keeps the current row's edit in its data source open when the focus leaves
-    ' the grid, e.g. for a button of the form; .NET's grid ends it then, so the button reads what
-    ' was ticked or typed from the table. A failure is reported as .NET reports it, by DataError.
-    Protected Overrides Sub OnValidating(ByVal e As System.ComponentModel.CancelEventArgs)
-        MyBase.OnValidating(e)
-        If e.Cancel OrElse DataSource Is Nothing OrElse CurrentRow Is Nothing OrElse CurrentRow.IsNewRow Then Return
-        If Not EndEdit() Then
-            e.Cancel = True
-            Return
+    ' Mono's grid never raises RowValidating and RowValidated, and leaves the edit of the row the
+    ' current cell leaves open in its data source, so a row typed into the new-row line stays a
+    ' pending new item: no row reaches the table, and BindingSource.CurrentChanged, on which
+    ' myDataGridView saves, comes only when another existing row is chosen (never in an empty
+    ' table). As on .NET, when the current cell moves to another row, the cell's edit is committed,
+    ' RowValidating is raised for the row left (a cancel keeps the current cell there), the row's
+    ' edit in the data source is ended (a failure is reported by DataError) and RowValidated is
+    ' raised. IsCurrentRowDirty, on Mono only the cell's flag, tells RowValidating's handlers as on
+    ' .NET whether the row was edited since it became current.
+    Private nPoziom As Integer
+    Private bWierszZmieniony As Boolean
+    Private bWalidacjaWiersza As Boolean
+    ' Mono's EndEdit of a cell of the row being added moves the current cell on to a fresh new-row
+    ' line; .NET's keeps it in place. That move is left out.
+    Private bSkokPoEdycji As Boolean
+
+    Protected Overrides Function SetCurrentCellAddressCore(ByVal columnIndex As Integer, ByVal rowIndex As Integer, ByVal setAnchorCellAddress As Boolean, ByVal validateCurrentCell As Boolean, ByVal throughMouseClick As Boolean) As Boolean
+        If bSkokPoEdycji Then
+            bSkokPoEdycji = False
+            If rowIndex = NewRowIndex AndAlso CurrentCell IsNot Nothing AndAlso CurrentCell.RowIndex = rowIndex - 1 Then Return True
         End If
+        nPoziom += 1
+        Try
+            Dim bInnyWiersz As Boolean = nPoziom = 1 AndAlso (CurrentCell Is Nothing OrElse CurrentCell.RowIndex <> rowIndex)
+            If bInnyWiersz AndAlso rowIndex >= 0 AndAlso CurrentCell IsNot Nothing AndAlso CurrentCell.RowIndex >= 0 _
+                AndAlso DataSource IsNot Nothing AndAlso Not myDeleteRowsFlag Then
+                If Not OpuscWiersz() Then Return False
+            End If
+            Dim bWynik As Boolean = MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
+            If bInnyWiersz AndAlso bWynik Then bWierszZmieniony = False
+            Return bWynik
+        Finally
+            nPoziom -= 1
+            bSkokPoEdycji = False
+        End Try
+    End Function
+
+    Private Function OpuscWiersz() As Boolean
+        Dim nWiersz As Integer = CurrentCell.RowIndex
+        If IsCurrentCellInEditMode AndAlso Not EndEdit() Then Return False
+        bSkokPoEdycji = False
+        If CurrentCell Is Nothing OrElse CurrentCell.RowIndex <> nWiersz Then Return True
+        ' An untouched row of the new-row line: its item is dropped, as on .NET (Mono may else
+        ' commit it empty when the position moves).
+        If nWiersz = NewRowIndex AndAlso Not bWierszZmieniony Then
+            Dim nowa = TryCast(Rows(nWiersz).DataBoundItem, DataRowView)
+            If nowa IsNot Nothing AndAlso nowa.IsNew Then CancelEdit()
+            Return True
+        End If
+        Dim e As New DataGridViewCellCancelEventArgs(CurrentCell.ColumnIndex, nWiersz)
+        Dim bBrudny As Boolean = bWierszZmieniony AndAlso Not IsCurrentCellDirty AndAlso poleKomorkaZmieniona IsNot Nothing
+        If bBrudny Then poleKomorkaZmieniona.SetValue(Me, True)
+        bWalidacjaWiersza = True
+        Try
+            OnRowValidating(e)
+        Finally
+            bWalidacjaWiersza = False
+            If bBrudny Then poleKomorkaZmieniona.SetValue(Me, False)
+        End Try
+        If e.Cancel Then Return False
+        Dim pozycja = TryCast(Rows(nWiersz).DataBoundItem, DataRowView)
+        If Not (pozycja IsNot Nothing AndAlso pozycja.IsNew AndAlso Not bWierszZmieniony) Then
+            ' Mono's currency manager raises CurrentChanged already while the table adds the row;
+            ' myDataGridView's save pass then changes the row inside that and breaks the table's
+            ' index. As on .NET, the save comes with the next current item (the move itself).
+            Dim bZapis As Boolean = mySaveRowsFlag
+            mySaveRowsFlag = True
+            Try
+                If Not ZakonczEdycjeWiersza() Then Return False
+            Finally
+                mySaveRowsFlag = bZapis
+            End Try
+        End If
+        bWierszZmieniony = False
+        OnRowValidated(New DataGridViewCellEventArgs(CurrentCell.ColumnIndex, nWiersz))
+        Return True
+    End Function
+
+    Private Function ZakonczEdycjeWiersza() As Boolean
         Try
             BindingContext(DataSource, DataMember).EndCurrentEdit()
         Catch ex As Exception
             Dim blad As New DataGridViewDataErrorEventArgs(ex, CurrentCell.ColumnIndex, CurrentCell.RowIndex, DataGridViewDataErrorContexts.Commit)
             OnDataError(True, blad)
             If blad.ThrowException Then Throw blad.Exception
-            e.Cancel = blad.Cancel
+            Return Not blad.Cancel
         End Try
+        Return True
+    End Function
+
+    ' Mono's Tab from a row's last visible column goes on to a hidden column after it (e.g. the id)
+    ' and then clears the current cell; .NET's goes to the next row's first visible cell. Enter
+    ' does the same, as myDataGridView sends it as Tab.
+    Protected Overrides Function ProcessDataGridViewKey(ByVal e As KeyEventArgs) As Boolean
+        If e.KeyData = Keys.Tab AndAlso Not StandardTab AndAlso CurrentCell IsNot Nothing Then
+            Dim widoczne = Columns.Cast(Of DataGridViewColumn).Where(Function(k) k.Visible).OrderBy(Function(k) k.DisplayIndex).ToList()
+            If widoczne.Count > 0 AndAlso CurrentCell.ColumnIndex = widoczne.Last().Index Then
+                ' (the row being added gets its new-row line below when its cell's edit ends)
+                If IsCurrentCellInEditMode AndAlso CurrentCell.RowIndex = NewRowIndex AndAlso Not EndEdit() Then Return True
+                If CurrentCell.RowIndex < Rows.Count - 1 Then
+                    CurrentCell = Rows(CurrentCell.RowIndex + 1).Cells(widoczne(0).Index)
+                    Return True
+                End If
+            End If
+        End If
+        Return MyBase.ProcessDataGridViewKey(e)
+    End Function
+
+    ' Ending the edit of a new item, the data view reports it added once more, and Mono's grid then
+    ' shows one more (empty) row; .NET's grid knows the item. Such a report is not passed on.
+    Private oListaSiatki As CurrencyManager
+    Private oZmianaListyMono As System.ComponentModel.ListChangedEventHandler
+
+    Protected Overrides Sub OnDataBindingComplete(ByVal e As DataGridViewBindingCompleteEventArgs)
+        If oListaSiatki IsNot Nothing Then RemoveHandler oListaSiatki.ListChanged, AddressOf ZmianaListy
+        oListaSiatki = Nothing
+        If DataSource IsNot Nothing AndAlso BindingContext IsNot Nothing Then
+            If oZmianaListyMono Is Nothing Then
+                Dim metoda = GetType(DataGridView).GetMethod("OnListChanged", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                If metoda IsNot Nothing Then oZmianaListyMono = CType([Delegate].CreateDelegate(GetType(System.ComponentModel.ListChangedEventHandler), Me, metoda), System.ComponentModel.ListChangedEventHandler)
+            End If
+            oListaSiatki = TryCast(BindingContext(DataSource, If(DataMember, "")), CurrencyManager)
+            If oListaSiatki IsNot Nothing AndAlso oZmianaListyMono IsNot Nothing AndAlso poleWierszEdycji IsNot Nothing Then
+                RemoveHandler oListaSiatki.ListChanged, oZmianaListyMono
+                AddHandler oListaSiatki.ListChanged, AddressOf ZmianaListy
+            Else
+                oListaSiatki = Nothing
+            End If
+        End If
+        MyBase.OnDataBindingComplete(e)
+    End Sub
+
+    Private Sub ZmianaListy(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
+        If DataSource Is Nothing OrElse BindingContext Is Nothing OrElse oListaSiatki IsNot BindingContext(DataSource, If(DataMember, "")) Then Return
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded _
+            AndAlso Rows.Count - If(poleWierszEdycji.GetValue(Me) Is Nothing, 0, 1) >= oListaSiatki.Count Then Return
+        oZmianaListyMono(sender, e)
+    End Sub
+
+    Private Shared ReadOnly poleWierszEdycji As Reflection.FieldInfo =
+        GetType(DataGridView).GetField("editing_row", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+
+    ' Mono's grid also keeps the current row's edit in its data source open when the focus leaves
+    ' the grid, e.g. for a button of the form; .NET's grid ends it then, so the button reads what
+    ' was ticked or typed from the table. A failure is reported as .NET reports it, by DataError.
+    Protected Overrides Sub OnValidating(ByVal e As System.ComponentModel.CancelEventArgs)
+        MyBase.OnValidating(e)
+        If e.Cancel OrElse DataSource Is Nothing OrElse CurrentRow Is Nothing OrElse CurrentRow.IsNewRow Then Return
+        ' An untouched item Mono added for the new-row line is not committed empty.
+        Dim pozycja = TryCast(CurrentRow.DataBoundItem, DataRowView)
+        If pozycja IsNot Nothing AndAlso pozycja.IsNew AndAlso Not bWierszZmieniony AndAlso Not IsCurrentCellDirty Then Return
+        If Not EndEdit() Then
+            e.Cancel = True
+            Return
+        End If
+        e.Cancel = Not ZakonczEdycjeWiersza()
     End Sub
 
     ' Mono's Rows.Remove takes a row off the grid only, also on a bound grid, where .NET removes

@@ -258,17 +258,28 @@ Public Class KontaTests
     End Sub
 
     ' ---------------------------------------------------------------- J14
-    <Fact(Skip:="Mono: on a year with no synthetic accounts the grid holds only its new-row line and no current row, so the form's save pass (myHasError) cannot run from code.")>
+    <Fact>
     Public Sub KontoSyntetyczneZapisujeSieIKasuje()
+        Dim rozrachunkowe As Object = Nothing
         NaFormularzu(New FormKontaSyntetyczneWykaz(rok),
             Sub(f)
                 Czekaj()
-                ' The row as the grid enters it (Mono's grid cannot take a BindingSource.AddNew on
-                ' its empty new row); it is saved as it becomes the current row.
-                f.DataSetKonta.konta_syntetyczne.Addkonta_syntetyczneRow(rok, "2T9", "Rozrachunki testowe", False, False, False, True)
-                Czekaj()
+                ' Typed into the new-row line as a user does (Enter moves on like Tab); Enter in the
+                ' last column leaves the row, which saves it.
+                Dim g = f.GridMyDataGridView
+                Dim enter = Sub() GetType(myDataGridView).GetMethod("ProcessDialogKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, New Object() {Keys.Enter})
+                g.CurrentCell = g.Rows(g.NewRowIndex).Cells(f.KontoSyntetyczneDataGridViewTextBoxColumn.Index)
+                For Each tekst In {"2T9", "Rozrachunki testowe"}
+                    g.BeginEdit(True)
+                    g.EditingControl.Text = tekst
+                    enter()
+                Next
+                g.CurrentCell = g.CurrentRow.Cells(f.RozrachunkoweDataGridViewCheckBoxColumn.Index)
+                g.CurrentCell.Value = True
+                enter()
+                rozrachunkowe = Wartosc("SELECT rozrachunkowe FROM konta_syntetyczne WHERE id_okres_bilansowy = @p0 AND konto_syntetyczne = '2T9'", rok)
             End Sub)
-        Assert.True(CBool(Wartosc("SELECT rozrachunkowe FROM konta_syntetyczne WHERE id_okres_bilansowy = @p0 AND konto_syntetyczne = '2T9'", rok)))
+        Assert.True(CBool(rozrachunkowe))
 
         NaFormularzu(New FormKontaSyntetyczneWykaz(rok),
             Sub(f)
