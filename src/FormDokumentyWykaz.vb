@@ -212,6 +212,14 @@ Public Class FormDokumentyWykaz
         ' Mono: a window taking the main window's binding context never tells the controls beside
         ' its postings grid (its currency column asks first), so its header stays unbound.
         frm.BindingContext = New BindingContext()
+        ' Mono: Binding drops the formattingEnabled its constructor is given, so an empty payment
+        ' date in the header threw out of the push of the row and left the controls after it (the
+        ' document number) empty. The header's bindings get it back.
+        For Each c As Control In frm.Panel1.Controls
+            For Each b As Binding In c.DataBindings
+                b.FormattingEnabled = True
+            Next
+        Next
         frm.MdiParent = Me.MdiParent
         frm.Show()
         Return frm
