@@ -208,6 +208,19 @@ CREATE FUNCTION dbo.fk_sprawozdania_okres(id_okres integer)
       FROM dbo.okresy o WHERE o.id_okres = fk_sprawozdania_okres.id_okres
     $$;
 
+-- the month of the same number in the fiscal year before the given one (none: no row)
+CREATE FUNCTION dbo.fk_sprawozdania_okres_roku_poprzedniego(id_okres_bilansowy integer, numer_okresu integer)
+    RETURNS TABLE (id_okres_bilansowy integer, id_okres integer)
+    LANGUAGE sql STABLE
+    AS $$
+    SELECT o.id_okres_bilansowy, o.id_okres
+      FROM dbo.okresy o JOIN dbo.okresy_bilansowe b ON b.id_okres_bilansowy = o.id_okres_bilansowy
+     WHERE o.numer_okresu = $2
+       AND b.rok_od * 100 + b.miesiac_od < (SELECT c.rok_od * 100 + c.miesiac_od FROM dbo.okresy_bilansowe c
+                                             WHERE c.id_okres_bilansowy = $1)
+     ORDER BY b.rok_od DESC, b.miesiac_od DESC LIMIT 1
+    $$;
+
 -- "dd.mm.yyyy" of the last day of a month
 CREATE FUNCTION dbo.fk_sprawozdania_koniec_miesiaca(rok integer, miesiac integer) RETURNS text
     LANGUAGE sql IMMUTABLE
@@ -858,12 +871,8 @@ BEGIN
     SELECT * INTO o1 FROM dbo.fk_sprawozdania_okres(id_okres1);
     -- the forms pass -1 for the second period: the same months of the fiscal year before
     IF id_okres2 = -1 THEN
-        SELECT o.id_okres_bilansowy, o.id_okres INTO id_okres_bilansowy2, id_okres2
-          FROM dbo.okresy o JOIN dbo.okresy_bilansowe b ON b.id_okres_bilansowy = o.id_okres_bilansowy
-         WHERE o.numer_okresu = o1.numer_okresu
-           AND b.rok_od * 100 + b.miesiac_od < (SELECT c.rok_od * 100 + c.miesiac_od FROM dbo.okresy_bilansowe c
-                                                 WHERE c.id_okres_bilansowy = id_okres_bilansowy1)
-         ORDER BY b.rok_od DESC, b.miesiac_od DESC LIMIT 1;
+        SELECT p.id_okres_bilansowy, p.id_okres INTO id_okres_bilansowy2, id_okres2
+          FROM dbo.fk_sprawozdania_okres_roku_poprzedniego(id_okres_bilansowy1, o1.numer_okresu) p;
     END IF;
     SELECT * INTO o2 FROM dbo.fk_sprawozdania_okres(id_okres2);
     w_p1 := dbo.fk_sprawozdania_wartosci('RZSK', id_okres_bilansowy1, 1, o1.numer_okresu);
@@ -1075,12 +1084,8 @@ BEGIN
     SELECT * INTO o1 FROM dbo.fk_sprawozdania_okres(id_okres1);
     -- the forms pass -1 for the second period: the same months of the fiscal year before
     IF id_okres2 = -1 THEN
-        SELECT o.id_okres_bilansowy, o.id_okres INTO id_okres_bilansowy2, id_okres2
-          FROM dbo.okresy o JOIN dbo.okresy_bilansowe b ON b.id_okres_bilansowy = o.id_okres_bilansowy
-         WHERE o.numer_okresu = o1.numer_okresu
-           AND b.rok_od * 100 + b.miesiac_od < (SELECT c.rok_od * 100 + c.miesiac_od FROM dbo.okresy_bilansowe c
-                                                 WHERE c.id_okres_bilansowy = id_okres_bilansowy1)
-         ORDER BY b.rok_od DESC, b.miesiac_od DESC LIMIT 1;
+        SELECT p.id_okres_bilansowy, p.id_okres INTO id_okres_bilansowy2, id_okres2
+          FROM dbo.fk_sprawozdania_okres_roku_poprzedniego(id_okres_bilansowy1, o1.numer_okresu) p;
     END IF;
     SELECT * INTO o2 FROM dbo.fk_sprawozdania_okres(id_okres2);
     w_p1 := dbo.fk_sprawozdania_wartosci('RZSP', id_okres_bilansowy1, 1, o1.numer_okresu);
