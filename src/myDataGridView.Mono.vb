@@ -34,6 +34,14 @@ Partial Class myDataGridView
         MyBase.OnPaint(e)
     End Sub
 
+    ' Mono raises CellEnter for the new-row line before it gives the line an item of the data
+    ' source (.NET adds the item first), so a handler setting a cell's value there fails. Such a
+    ' line is still empty; its entry is not passed on.
+    Protected Overrides Sub OnCellEnter(ByVal e As DataGridViewCellEventArgs)
+        If DataSource IsNot Nothing AndAlso e.RowIndex >= 0 AndAlso Rows(e.RowIndex).DataBoundItem Is Nothing Then Return
+        MyBase.OnCellEnter(e)
+    End Sub
+
     ' Mono never marks the current cell dirty: IsCurrentCellDirty stays False and
     ' CurrentCellDirtyStateChanged is never raised, so a form that commits a ticked check box from
     ' that event never hears of the tick. As on .NET, the cell turns dirty when its check box is
@@ -181,6 +189,22 @@ Partial Class myDataGridView
             Return Not blad.Cancel
         End Try
         Return True
+    End Function
+
+    ' Mono does not hand on the key that ProcessCmdKey puts into the message (Enter as Tab in an
+    ' editable grid, as Ctrl+Enter in a read-only one): the grid gets the Enter pressed and moves
+    ' down. Here the editable grid's Enter goes to ProcessDialogKey, which moves on as Tab (a Tab
+    ' message would also reach the editing control, whose combo box moves once more), and the
+    ' read-only grid's message gets Ctrl+Enter.
+    Protected Overrides Function ProcessKeyEventArgs(ByRef m As Message) As Boolean
+        If m.Msg = &H100 AndAlso m.WParam.ToInt32() = Keys.Enter AndAlso ModifierKeys = Keys.None Then
+            If Not [ReadOnly] Then
+                If HorizontalEnter Then Return ProcessDialogKey(Keys.Enter)
+            Else
+                m.WParam = New IntPtr(Keys.Enter Or Keys.Control)
+            End If
+        End If
+        Return MyBase.ProcessKeyEventArgs(m)
     End Function
 
     ' Mono's Tab from a row's last visible column goes on to a hidden column after it (e.g. the id)

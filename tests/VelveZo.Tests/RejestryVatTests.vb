@@ -156,29 +156,33 @@ Public Class RejestryVatTests
         v.MyStringBoxNumer_faktury.Select()
         If numer_faktury IsNot Nothing Then v.MyStringBoxNumer_faktury.Text = numer_faktury
         v.MyStringBoxDotyczy_faktury.Select()
-        ' .NET's EndCurrentEdit pulls every bound control into the row; Mono's does not, so the
-        ' hidden account id box (never focused) is pushed here as .NET would.
-        For Each b As Binding In v.MyMaskedTextBoxId_konto.DataBindings
-            b.WriteValue()
-        Next
         v.GridMyDataGridView.Select()
         Return oferowany
     End Function
 
     ''' <summary>
-    ''' A VAT line with its rate and net amount, added to the grid's table as F8 does (Mono's grid
-    ''' cannot start a bound new row from code); entering its VAT and gross cells computes them.
+    ''' A VAT line typed into the grid's new-row line as a user does: the rate chosen, the net
+    ''' amount typed, Enter (which moves right) through the VAT and gross cells (entering them
+    ''' computes them) and on out of the row, which saves it.
     ''' </summary>
     Private Sub DodajLinie(ByVal v As FormRejestryVatFakturyEdycja, ByVal stawka_opis As String, ByVal netto As Decimal)
         Dim g = v.GridMyDataGridView
-        Dim r = v.DataSetRejestryVAT.vat.NewvatRow()
-        r.id_stawka_vat = Stawka(stawka_opis)
-        r.netto = netto
-        v.DataSetRejestryVAT.vat.AddvatRow(r)
-        Application.DoEvents()
-        Dim i = v.VatBindingSource.Find("id_vat", r.id_vat)
-        g.CurrentCell = g.Rows(i).Cells("vat_column")
-        g.CurrentCell = g.Rows(i).Cells("brutto_column")
+        ' The key's message as Mono's message loop hands it on: pre-processed as a copy, then
+        ' the message itself to the grid.
+        Dim enter = Sub()
+                        Dim m = Message.Create(g.Handle, &H100, New IntPtr(Keys.Enter), IntPtr.Zero)
+                        Dim kopia = m
+                        If Not g.PreProcessMessage(kopia) Then GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, New Object() {m})
+                    End Sub
+        g.CurrentCell = g.Rows(g.NewRowIndex).Cells("id_stawka_vat_column")
+        g.BeginEdit(True)
+        CType(g.EditingControl, ComboBox).SelectedValue = Stawka(stawka_opis)
+        enter()
+        g.BeginEdit(True)
+        g.EditingControl.Text = netto.ToString()
+        enter()
+        enter()
+        enter()
     End Sub
 
     ''' <summary>
@@ -237,7 +241,7 @@ Public Class RejestryVatTests
         Assert.Equal("Zakupy krajowe", Wartosc("SELECT nazwa_rejestru FROM rejestry WHERE id_okres_bilansowy = @p0 AND rejestr = 'RZ' AND typ_rejestru = 1", rok))
     End Sub
 
-    <Fact(Skip:="Mono: run after other classes' tests, the invoice grid's pending new-row item takes the line added from code and is committed empty (id_stawka_vat NULL); alone the test passes. Cause not found.")>
+    <Fact>
     Public Sub DwieFakturyZakupuWchodzaDoRejestruZKolejnymiNumeramiPozycji()
         Dim kwiecien = Miesiac(4)
         Dim rk = Rejestr("RK", 1)
