@@ -278,9 +278,7 @@ Public Class RejestryVatTests
     ''' <summary>
     ''' F4 in a document's postings opens the invoice form with the document id alone
     ''' (TrybEdycji.Nieokreslony) and answers its PobierzNaglowek with the posting's account and
-    ''' text and the document's dates. The form is opened here the way F4 opens it: under Mono the
-    ''' document form's header never validates (its bound journal combo loses its item), so its
-    ''' postings grid cannot be entered to press F4.
+    ''' text and the document's dates; here (for F8) it is opened the way F4 opens it.
     ''' </summary>
     Private Function FakturaDokumentu(ByVal id_dokument As Integer, ByVal id_okres As Integer, ByVal konto As String,
                                       ByVal tresc As String, ByVal data As Date) As FormRejestryVatFakturyEdycja
@@ -307,17 +305,41 @@ Public Class RejestryVatTests
         Dim dok = Dokument("VD", maj, "202-VD1", "FV 11/05", #5/12/2026#, id_dziennik)
         Dim naglowki As New List(Of String)
         For i As Integer = 1 To 2
-            Dim komunikaty = NaFormularzu(FakturaDokumentu(dok, maj, "202-VD1", "FV 11/05", #5/12/2026#),
-                Sub(v)
+            ' The document opened from the month's list; F4 on its postings opens the invoice.
+            Dim komunikaty = NaFormularzu(New FormDokumentyWykaz(Stan.id_okres_bilansowy, maj, 1),
+                Sub(f)
+                    f.MyComboBoxDziennik.SelectedValue = id_dziennik
+                    Dim otwarte = Application.OpenForms.OfType(Of FormDokumentyEdycja)().ToList()
+                    Klawisz(f.DokumentyMyDataGridView, Keys.Enter Or Keys.Control)
+                    Dim d = Application.OpenForms.OfType(Of FormDokumentyEdycja)().Except(otwarte).Single()
+                    ' Entering the postings saves the header and unlocks the grid's keys.
+                    For n As Integer = 1 To 50
+                        d.DekretyMyDataGridView.Select()
+                        Application.DoEvents()
+                        If d.DekretyMyBindingNavigator.OdblokowaneF4 Then Exit For
+                        Threading.Thread.Sleep(20)
+                    Next
+                    Klawisz(d.DekretyMyDataGridView, Keys.F4)
+                    d.Close()
+                End Sub, okno:=
+                Sub(o)
                     ' The second time the document's invoice is found and edited.
+                    Dim v = CType(o, FormRejestryVatFakturyEdycja)
+                    ' As a user sees it: shown, its VAT grid on a line (closing reads the current line).
+                    For n As Integer = 1 To 50
+                        Application.DoEvents()
+                        If v.GridMyDataGridView.CurrentRow IsNot Nothing Then Exit For
+                        Threading.Thread.Sleep(20)
+                    Next
                     naglowki.Add(v.MyMaskedTextBoxKonto.Text.Trim() & "|" & v.MyStringBoxNumer_faktury.Text & "|" & v.MyDataTimePickerData1.Value.ToString("yyyy-MM-dd") & "|" & v.Text)
                     If naglowki.Count = 1 Then
                         WypelnijNaglowek(v, rd, Nothing, Nothing)
                         DodajLinie(v, "23", 100D)
-                        v.Close()
                     End If
+                    Obsluz(Sub() v.Close())
                 End Sub)
-            Assert.Empty(komunikaty)
+            ' The document holds only the invoice's Ma side.
+            Assert.Equal({"Dokument jest niezbilansowany !"}, komunikaty.Select(Function(k) k.Split(ChrW(13))(0)))
         Next
         Assert.Equal({"202-VD1|FV 11/05|2026-05-12|Rejestr VAT", "202-VD1|FV 11/05|2026-05-12|Rejestry VAT zakupu"}, naglowki)
         Assert.Equal(1L, CLng(Wartosc("SELECT count(*) FROM faktury WHERE id_dokument = @p0", dok)))
