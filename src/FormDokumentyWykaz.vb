@@ -215,15 +215,31 @@ Public Class FormDokumentyWykaz
         ' Mono: Binding drops the formattingEnabled its constructor is given, so an empty payment
         ' date in the header threw out of the push of the row and left the controls after it (the
         ' document number) empty. The header's bindings get it back.
+        ' A header combo box can also show an item it has not selected (Mono's box drops its
+        ' selection on any key pressed in its text, also the Enter that leaves it): its value is
+        ' then taken from the item it shows, and that Enter gives the selection back.
+        Dim pole = GetType(ComboBox).GetField("textbox_ctrl", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         For Each c As Control In frm.Panel1.Controls
             For Each b As Binding In c.DataBindings
                 b.FormattingEnabled = True
+                If TypeOf c Is ComboBox Then AddHandler b.Parse, AddressOf WartoscPokazanejPozycji
             Next
+            If TypeOf c Is ComboBox AndAlso pole IsNot Nothing AndAlso pole.GetValue(c) IsNot Nothing Then
+                Dim lista = CType(c, ComboBox)
+                AddHandler CType(pole.GetValue(c), Control).KeyPress, Sub(o, e) If e.KeyChar = ChrW(13) AndAlso lista.SelectedIndex < 0 Then lista.SelectedIndex = lista.FindStringExact(lista.Text)
+            End If
         Next
         frm.MdiParent = Me.MdiParent
         frm.Show()
         Return frm
     End Function
+
+    Private Sub WartoscPokazanejPozycji(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        Dim lista = CType(CType(sender, Binding).Control, ComboBox)
+        If lista.SelectedIndex >= 0 OrElse Not (e.Value Is Nothing OrElse IsDBNull(e.Value)) Then Return
+        Dim i As Integer = lista.FindStringExact(lista.Text)
+        If i >= 0 Then e.Value = System.ComponentModel.TypeDescriptor.GetProperties(lista.Items(i)).Find(lista.ValueMember, True).GetValue(lista.Items(i))
+    End Sub
 
     Private nOstatniDokument As Integer = 0
     ''' <summary>
