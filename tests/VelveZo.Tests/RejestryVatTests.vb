@@ -136,6 +136,18 @@ Public Class RejestryVatTests
 
 #Region "Obsługa formularzy"
 
+    ''' <summary>
+    ''' The window loop runs (after krok, each time) until warunek holds, for a second at most.
+    ''' </summary>
+    Private Sub CzekajAz(ByVal warunek As Func(Of Boolean), Optional ByVal krok As Action = Nothing)
+        For n As Integer = 1 To 50
+            If krok IsNot Nothing Then krok()
+            Application.DoEvents()
+            If warunek() Then Return
+            Threading.Thread.Sleep(20)
+        Next
+    End Sub
+
     Private Sub Klawisz(ByVal kontrolka As Control, ByVal klawisz As Keys)
         GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(kontrolka, {New KeyEventArgs(klawisz)})
     End Sub
@@ -229,11 +241,7 @@ Public Class RejestryVatTests
                 w.DataSetRejestryVAT.rejestry.AddrejestryRow(r)
                 Dim g = w.GridMyDataGridView
                 Dim i = w.RejestryBindingSource.Find("rejestr", "RZ")
-                For n As Integer = 1 To 50
-                    Application.DoEvents()
-                    If g.Rows.Count > i Then Exit For
-                    Threading.Thread.Sleep(20)
-                Next
+                CzekajAz(Function() g.Rows.Count > i)
                 g.CurrentCell = g.Rows(i).Cells("rejestr_column")
                 Assert.False(g.myHasError())
             End Sub)
@@ -313,12 +321,7 @@ Public Class RejestryVatTests
                     Klawisz(f.DokumentyMyDataGridView, Keys.Enter Or Keys.Control)
                     Dim d = Application.OpenForms.OfType(Of FormDokumentyEdycja)().Except(otwarte).Single()
                     ' Entering the postings saves the header and unlocks the grid's keys.
-                    For n As Integer = 1 To 50
-                        d.DekretyMyDataGridView.Select()
-                        Application.DoEvents()
-                        If d.DekretyMyBindingNavigator.OdblokowaneF4 Then Exit For
-                        Threading.Thread.Sleep(20)
-                    Next
+                    CzekajAz(Function() d.DekretyMyBindingNavigator.OdblokowaneF4, Sub() d.DekretyMyDataGridView.Select())
                     Klawisz(d.DekretyMyDataGridView, Keys.F4)
                     d.Close()
                 End Sub, okno:=
@@ -326,11 +329,7 @@ Public Class RejestryVatTests
                     ' The second time the document's invoice is found and edited.
                     Dim v = CType(o, FormRejestryVatFakturyEdycja)
                     ' As a user sees it: shown, its VAT grid on a line (closing reads the current line).
-                    For n As Integer = 1 To 50
-                        Application.DoEvents()
-                        If v.GridMyDataGridView.CurrentRow IsNot Nothing Then Exit For
-                        Threading.Thread.Sleep(20)
-                    Next
+                    CzekajAz(Function() v.GridMyDataGridView.CurrentRow IsNot Nothing)
                     naglowki.Add(v.MyMaskedTextBoxKonto.Text.Trim() & "|" & v.MyStringBoxNumer_faktury.Text & "|" & v.MyDataTimePickerData1.Value.ToString("yyyy-MM-dd") & "|" & v.Text)
                     If naglowki.Count = 1 Then
                         WypelnijNaglowek(v, rd, Nothing, Nothing)
