@@ -999,6 +999,19 @@ BEGIN
     RETURN v_nowa;
 END $$;
 
+-- sp_password as SQL Server has it (F3 in Narzędzia › Uprawnienia › Użytkownicy): sets the
+-- password <new> of login <loginame>. The caller needs the edit right of UPRAWNIENIA; <old> goes
+-- unchecked, as when a security administrator passes NULL. The role is altered by
+-- fk_uprawnienia_zmien_haslo (create.sh).
+CREATE FUNCTION dbo.sp_password(old text, new text, loginame text) RETURNS void
+    LANGUAGE plpgsql AS $$
+BEGIN
+    IF substr(dbo.fk_uprawnienia_do_formularza(session_user, 'UPRAWNIENIA'), 2, 1) IS DISTINCT FROM '1' THEN
+        RAISE EXCEPTION '%', 'Brak uprawnień do zmiany hasła!' USING ERRCODE = 'VZ151';
+    END IF;
+    PERFORM dbo.fk_uprawnienia_zmien_haslo(loginame, new);
+END $$;
+
 -- Gives a group a rights row for every function it has none for yet (all five rights granted,
 -- as rows added in the form start); returns the number of rows added.
 CREATE FUNCTION dbo.fk_uprawnienia_utworz_domyslne_uprawnienia(id_grupa_uprawnien integer) RETURNS integer

@@ -67,6 +67,27 @@ CREATE FUNCTION dbo.fk_dekretowanie_czytaj_srt(baza text)
 $$;
 REVOKE ALL ON FUNCTION dbo.fk_dekretowanie_czytaj_place(text), dbo.fk_dekretowanie_czytaj_srt(text) FROM PUBLIC;
 GRANT EXECUTE ON FUNCTION dbo.fk_dekretowanie_czytaj_place(text), dbo.fk_dekretowanie_czytaj_srt(text) TO :"login";
+-- sp_password (core.sql) sets a login's password through this one: only a superuser may alter
+-- another role, so postgres owns it. It reads only the catalogs and sets the password of a login
+-- of this database (the owner or a member of its role, as add-login.sh makes them), never of a
+-- superuser; the name is taken as it is or in lower case, as the SQL Server stand-in signs in.
+CREATE FUNCTION dbo.fk_uprawnienia_zmien_haslo(login text, haslo text) RETURNS void
+    LANGUAGE plpgsql SECURITY DEFINER SET search_path = pg_catalog, pg_temp
+    AS $$
+DECLARE
+    v_rola name;
+BEGIN
+    SELECT r.rolname INTO v_rola FROM pg_roles r, pg_database d
+     WHERE r.rolname IN (login, lower(login)) AND NOT r.rolsuper
+       AND d.datname = current_database() AND pg_has_role(r.oid, d.datdba, 'MEMBER')
+     ORDER BY r.rolname = login DESC LIMIT 1;
+    IF v_rola IS NULL OR coalesce(haslo, '') = '' THEN
+        RAISE EXCEPTION '%', 'Nie można zmienić hasła tego konta!' USING ERRCODE = 'VZ151';
+    END IF;
+    EXECUTE format('ALTER ROLE %I PASSWORD %L', v_rola, haslo);
+END $$;
+REVOKE ALL ON FUNCTION dbo.fk_uprawnienia_zmien_haslo(text, text) FROM PUBLIC;
+GRANT EXECUTE ON FUNCTION dbo.fk_uprawnienia_zmien_haslo(text, text) TO :"login";
 SQL
 
 load "$DIR/tsql_compat.sql"

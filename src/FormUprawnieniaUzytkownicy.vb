@@ -128,7 +128,26 @@ Public Class FormUprawnieniaUzytkownicy
                         If InStr(GridMyDataGridView.CurrentRow.Cells("uzytkownikColumn").Value, "\") <> 0 Then
                             Funkcje.MessageBox_Komunikat("Nie można zmienić hasła, ponieważ wybrane konto jest zintegrowane z systemem Windows." & Chr(13) & Chr(10) & "Hasło należy zmienić w systemie Windows.")
                         Else
-                            Funkcje.MessageBox_Error("Wystąpił problem ze zmianą hasła!")
+                            ' The new password is asked for with a masked box; sp_password sets it as
+                            ' the login's password on the server.
+                            Dim oHaslo As New myMaskedTextBox With {.PasswordChar = "*"c, .Bounds = New Rectangle(10, 10, 260, 20)}
+                            Dim oOK As New Button With {.Text = "&OK", .DialogResult = Windows.Forms.DialogResult.OK, .Bounds = New Rectangle(110, 40, 75, 23)}
+                            Dim oAnuluj As New Button With {.Text = "&Anuluj", .DialogResult = Windows.Forms.DialogResult.Cancel, .Bounds = New Rectangle(195, 40, 75, 23)}
+                            Dim oOkno As New Form With {.Text = "Nowe hasło: " & GridMyDataGridView.CurrentRow.Cells("uzytkownikColumn").Value, .ClientSize = New Size(280, 73), .FormBorderStyle = Windows.Forms.FormBorderStyle.FixedDialog, .StartPosition = FormStartPosition.CenterParent, .MaximizeBox = False, .MinimizeBox = False, .ShowInTaskbar = False, .AcceptButton = oOK, .CancelButton = oAnuluj}
+                            oOkno.Controls.AddRange(New Control() {oHaslo, oOK, oAnuluj})
+                            If oOkno.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+                                Dim sqlCmd As New SqlClient.SqlCommand("exec sp_password NULL, @par_haslo, @par_uzytkownik", Stan.oBazaDanych.ConnectionObject())
+                                sqlCmd.Parameters.Add("@par_haslo", SqlDbType.NVarChar, 128).Value = Trim(oHaslo.Text)
+                                sqlCmd.Parameters.Add("@par_uzytkownik", SqlDbType.NVarChar, 128).Value = GridMyDataGridView.CurrentRow.Cells("uzytkownikColumn").Value
+                                Try
+                                    sqlCmd.Connection.Open()
+                                    sqlCmd.ExecuteNonQuery()
+                                Catch ex As Exception
+                                    Funkcje.MessageBox_Error("Wystąpił problem ze zmianą hasła!")
+                                End Try
+                                sqlCmd.Connection.Close()
+                            End If
+                            oOkno.Dispose()
                         End If
 
                         Exit Sub
