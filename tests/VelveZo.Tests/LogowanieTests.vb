@@ -7,7 +7,7 @@ Public Class LogowanieTests
         Srodowisko.Uruchom()
     End Sub
 
-    Private Function Zaloguj(ByVal uzytkownik As String, ByVal haslo As String) As DialogResult
+    Friend Shared Function Zaloguj(ByVal uzytkownik As String, ByVal haslo As String) As DialogResult
         Dim wynik As DialogResult
         NaFormularzu(New FormLogin(),
             Sub(f)
@@ -30,10 +30,7 @@ Public Class LogowanieTests
 
             Assert.Equal(DialogResult.OK, Zaloguj("admin", "admin"))
         Finally
-            Stan.oBazaDanych.UserID = "admin"
-            Stan.oBazaDanych.Password = "admin"
-            Stan.oBazaDanych.ConnectionReset()
-            Funkcje.SQL.Connection = Stan.oBazaDanych.ConnectionObject()
+            ZalogujAdmina()
         End Try
     End Sub
 

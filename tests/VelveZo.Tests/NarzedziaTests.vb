@@ -203,24 +203,39 @@ Public Class NarzedziaTests
     End Sub
 
     ''' <summary>
-    ''' J58a: F3 changes no password; it only tells why (Windows account or not).
+    ''' J58a: F3 asks for a login's new password (database/add-login.sh) and sets it: the login then
+    ''' signs in with the new one, not with the old, and without the users' edit right may not
+    ''' change it itself. A user without a login gets the program's error, a Windows account its
+    ''' message.
     ''' </summary>
     <Fact>
-    Public Sub ZmianaHaslaF3KonczySieKomunikatem()
+    Public Sub ZmianaHaslaF3UstawiaHasloLoginu()
+        Uruchom("sh", Path.Combine(Repozytorium(), "database", "add-login.sh") & " " & BazaTestowa & " nz_haslo stare")
         Dim komunikaty = Menu(Stan.oMdiForm.UzytkownicyToolStripMenuItem,
             Sub(f)
-                Dim u = CType(f, FormUprawnieniaUzytkownicy)
-                Wpisz(u.GridMyDataGridView, "uzytkownik", "nz_haslo")
-                Idz(u.GridMyDataGridView, "uzytkownik", "nz_haslo")
-                Klawisz(u.GridMyDataGridView, Keys.F3)
-                Wpisz(u.GridMyDataGridView, "uzytkownik", "DOMENA\nz_okno")
-                Idz(u.GridMyDataGridView, "uzytkownik", "DOMENA\nz_okno")
-                Klawisz(u.GridMyDataGridView, Keys.F3)
-                Zamknij(u)
+                If TypeOf f Is FormUprawnieniaUzytkownicy Then
+                    Dim u = CType(f, FormUprawnieniaUzytkownicy)
+                    For Each login In {"nz_haslo", "nz_bez_loginu", "DOMENA\nz_okno"}
+                        Wpisz(u.GridMyDataGridView, "uzytkownik", login)
+                        Idz(u.GridMyDataGridView, "uzytkownik", login)
+                        Klawisz(u.GridMyDataGridView, Keys.F3)
+                    Next
+                    Zamknij(u)
+                Else
+                    f.Controls.OfType(Of myMaskedTextBox)().Single().Text = "nowe"
+                    CType(f.AcceptButton, Button).PerformClick()
+                End If
             End Sub)
         Assert.Equal({"Wystąpił problem ze zmianą hasła!",
                       "Nie można zmienić hasła, ponieważ wybrane konto jest zintegrowane z systemem Windows." & vbCrLf & "Hasło należy zmienić w systemie Windows."}, komunikaty)
-        Assert.Equal("", CStr(Wartosc("SELECT haslo FROM uzytkownicy WHERE uzytkownik = 'nz_haslo'")))
+
+        Try
+            Assert.Equal(DialogResult.OK, LogowanieTests.Zaloguj("nz_haslo", "nowe"))
+            Assert.Throws(Of SqlClient.SqlException)(Function() Wartosc("exec sp_password NULL, @p0, @p1", "inne", "nz_haslo"))
+            Assert.NotEqual(DialogResult.OK, LogowanieTests.Zaloguj("nz_haslo", "stare"))
+        Finally
+            ZalogujAdmina()
+        End Try
     End Sub
 
     ''' <summary>
@@ -332,10 +347,7 @@ Public Class NarzedziaTests
             Assert.Equal({"Brak uprawnień do edycji tabeli."}, komunikaty)
             Assert.True(pusta)
         Finally
-            Stan.oBazaDanych.UserID = "admin"
-            Stan.oBazaDanych.Password = "admin"
-            Stan.oBazaDanych.ConnectionReset()
-            Funkcje.SQL.Connection = Stan.oBazaDanych.ConnectionObject()
+            ZalogujAdmina()
         End Try
     End Sub
 

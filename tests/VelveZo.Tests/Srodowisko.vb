@@ -38,6 +38,16 @@ Public Module Srodowisko
     End Sub
 
     ''' <summary>
+    ''' Signed in again as the seeded administrator, after a test signed in as another login.
+    ''' </summary>
+    Public Sub ZalogujAdmina()
+        Stan.oBazaDanych.UserID = "admin"
+        Stan.oBazaDanych.Password = "admin"
+        Stan.oBazaDanych.ConnectionReset()
+        Funkcje.SQL.Connection = Stan.oBazaDanych.ConnectionObject()
+    End Sub
+
+    ''' <summary>
     ''' Signed in, with the fiscal year 2026 and its months, and January chosen.
     ''' </summary>
     Public Sub UruchomZRokiem()
