@@ -1,6 +1,7 @@
 -- VelveZo company database: seed data (loaded last by create.sh).
--- Start-up keys, visible configuration keys, dictionaries the lists show, the permission
--- symbols (funkcje), one administrator login with full rights and the letter texts.
+-- Start-up keys, visible configuration keys, dictionaries the lists show (with the posting
+-- templates no window makes), the permission symbols (funkcje), one administrator login with
+-- full rights and the letter texts.
 -- No bookkeeping data (no fiscal years, accounts or documents).
 
 SET search_path = dbo, public;
@@ -70,6 +71,39 @@ SELECT v.symbol, v.nazwa
                ('KW', 'Kasa wyda'), ('PK', 'Polecenie księgowania'), ('NK', 'Nota księgowa'),
                ('NO', 'Nota odsetkowa'), ('LP', 'Lista płac'), ('DW', 'Dowód wewnętrzny')) AS v (symbol, nazwa)
  WHERE NOT EXISTS (SELECT 1 FROM dbo.rodzaje_dokumentow r WHERE r.symbol = v.symbol);
+
+-- ---------------------------------------------------------------- posting templates
+-- Operations of the payroll (place type 2) and fixed-asset books (6) places, which the menu gives
+-- no Operacje window: the symbols the other programs' data carry (stubs/ProgramyZewnetrzne:
+-- wyplaty.operacja, dokumenty.kod_dokumentu).
+INSERT INTO dbo.operacje (typ_miejsca, symbol_operacji, nazwa_operacji)
+SELECT v.typ_miejsca, v.symbol_operacji, v.nazwa_operacji
+  FROM (VALUES (2, 'LP', 'Lista płac'), (6, 'OT', 'Przyjęcie środka trwałego'),
+               (6, 'LT', 'Likwidacja środka trwałego'), (6, 'AM', 'Amortyzacja')) AS v (typ_miejsca, symbol_operacji, nazwa_operacji)
+ WHERE NOT EXISTS (SELECT 1 FROM dbo.operacje o WHERE o.typ_miejsca = v.typ_miejsca AND o.symbol_operacji = v.symbol_operacji);
+
+-- The cash-document patterns (place type 5) of template 02, shown read-only (their first two lines
+-- stay as they are): KP the cash desk's account (XX = the cash desk's "Konto") Wn against the
+-- counterparty entered in the template (KONTRAHENT, whose line settles the invoice it pays) Ma, KW
+-- the other way round; the line's amount and text. W: an own transaction (receivable) is paid in,
+-- Z: an obligation is paid out.
+INSERT INTO dbo.wzorce_ksiegowan (typ_miejsca, symbol_wzorca_ksiegowania, nazwa_wzorca_ksiegowania, kierunek)
+SELECT 5, v.symbol, v.nazwa, v.kierunek
+  FROM (VALUES ('KP', 'Kasa przyjmie', 'W'), ('KW', 'Kasa wyda', 'Z')) AS v (symbol, nazwa, kierunek)
+ WHERE NOT EXISTS (SELECT 1 FROM dbo.wzorce_ksiegowan w WHERE w.typ_miejsca = 5 AND w.symbol_wzorca_ksiegowania = v.symbol);
+
+INSERT INTO dbo.wzorce_ksiegowan_pozycje (id_wzorzec_ksiegowania, strona, konto, id_element_kwota, id_element_tresc,
+                                          id_element_uwagi, id_element_warunek)
+SELECT w.id_wzorzec_ksiegowania, v.strona, v.konto,
+       (SELECT e.id_element FROM dbo.elementy e WHERE e.typ_miejsca = 5 AND e.typ_elementu = 1 AND e.symbol_elementu = 'Kwota'),
+       (SELECT e.id_element FROM dbo.elementy e WHERE e.typ_miejsca = 5 AND e.typ_elementu = 2 AND e.symbol_elementu = 'Treść'),
+       (SELECT e.id_element FROM dbo.elementy e WHERE e.typ_miejsca = 5 AND e.typ_elementu = 3 AND e.symbol_elementu = 'Uwagi'),
+       (SELECT e.id_element FROM dbo.elementy e WHERE e.typ_miejsca = 5 AND e.typ_elementu = 4 AND e.symbol_elementu = 'Zawsze')
+  FROM (VALUES ('KP', 1, 1, 'XX'), ('KP', 2, 2, 'KONTRAHENT'),
+               ('KW', 1, 1, 'KONTRAHENT'), ('KW', 2, 2, 'XX')) AS v (symbol, lp, strona, konto)
+  JOIN dbo.wzorce_ksiegowan w ON w.typ_miejsca = 5 AND w.symbol_wzorca_ksiegowania = v.symbol
+ WHERE NOT EXISTS (SELECT 1 FROM dbo.wzorce_ksiegowan_pozycje p WHERE p.id_wzorzec_ksiegowania = w.id_wzorzec_ksiegowania)
+ ORDER BY v.symbol, v.lp;
 
 -- ---------------------------------------------------------------- funkcje (permission symbols)
 -- Part files may add symbols of their own forms before this file runs:

@@ -8,7 +8,7 @@ CREATE TABLE dbo.wyplaty (
     numer_karty  integer       NOT NULL,
     numer_listy  varchar(20)   NOT NULL,
     data_wyplaty timestamp     NOT NULL,
-    operacja     varchar(20)   NOT NULL,   -- symbol of the operation (operacje, place type 2)
+    operacja     varchar(20)   NOT NULL,   -- symbol of the operation (operacje, place type 2; seed.sql: LP)
     zaklad       varchar(5)    NOT NULL DEFAULT '',
     wydzial      varchar(5)    NOT NULL DEFAULT '',
     dzial        varchar(5)    NOT NULL DEFAULT '',

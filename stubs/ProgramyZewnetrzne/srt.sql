@@ -4,7 +4,7 @@
 -- tries fill it). One row: one document of the books (its code is the operation symbol).
 CREATE SCHEMA IF NOT EXISTS dbo;
 CREATE TABLE dbo.dokumenty (
-    kod_dokumentu   varchar(20)   NOT NULL,   -- symbol of the operation (operacje, place type 6)
+    kod_dokumentu   varchar(20)   NOT NULL,   -- symbol of the operation (operacje, place type 6; seed.sql: OT, LT, AM)
     numer_dokumentu varchar(20)   NOT NULL,
     data_dokumentu  timestamp     NOT NULL,
     kwota           numeric(15,2) NOT NULL

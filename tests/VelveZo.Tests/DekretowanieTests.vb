@@ -546,12 +546,23 @@ Public Class DekretowanieTests
         Dim bufor = ab.GetDataBy_nazwa__data_od__data_do("fk_dekretowanie_wykonaj_dekret_01", New Date(Rok, 7, 1), New Date(Rok, 7, 31))
         ab.fk_dekretowanie_zapisz_dekret(bufor(0).data_wykonania_dekretu, lipiec, id_sprzedaz)
         Dim id_dekret_faktury = CInt(Wartosc("SELECT min(x.id_dekret) FROM dekrety x JOIN konta k ON k.id_konto = x.id_konto WHERE k.konto = '201-4520' AND k.id_okres_bilansowy = @p0", id_ob))
-        Dim ids = Wzorzec(5, "K45", "KS45", "", {1, "100-45", "Kwota", "Zawsze"}, {2, "KONTRAHENT", "Kwota", "Zawsze"})
+        ' The cash desk (its account in "Konto"), its operation and posting order made in their windows;
+        ' the pattern is the shipped KP, as no window makes one of type 5.
+        NaFormularzu(New FormDekretowanieMiejsca(5), Sub(f) Dodaj(f.GridMyDataGridView, f.MiejscaBindingSource, "symbol_miejsca", "K45", "nazwa_miejsca", "Kasa 45", "infiks_xx", "100-45"))
+        NaFormularzu(New FormDekretowanieOperacje(5), Sub(f) Dodaj(f.GridMyDataGridView, f.OperacjeBindingSource, "symbol_operacji", "KP45", "nazwa_operacji", "Wpłata"))
+        Dim ids = {CInt(Wartosc("SELECT id_miejsce FROM miejsca WHERE symbol_miejsca = 'K45'")), CInt(Wartosc("SELECT id_operacja FROM operacje WHERE symbol_operacji = 'KP45'"))}
+        Dim id_kp = Wartosc("SELECT id_wzorzec_ksiegowania FROM wzorce_ksiegowan WHERE typ_miejsca = 5 AND symbol_wzorca_ksiegowania = 'KP'")
+        Assert.NotNull(id_kp)
+        NaFormularzu(New FormDekretowaniePoleceniaKsiegowania(5),
+            Sub(f) Dodaj(f.GridMyDataGridView, f.PoleceniaksiegowaniaBindingSource, "id_miejsce", ids(0), "id_operacja", ids(1),
+                         "id_wzorzec_ksiegowania", id_kp, "dziennik", "KS45", "rejestr", "", "infiks_yy", ""))
 
         Dim komunikaty = NaFormularzu(New FormDekretowanieSzablon_02(id_ob, lipiec, Nothing),
             Sub(f)
                 f.MyComboBoxMiejsce.SelectedValue = ids(0)
                 f.MyComboBoxOperacja.SelectedValue = ids(1)
+                ' Wn the cash desk's account, Ma the counterparty's.
+                Assert.Equal({"100-45", "KONTRAHENT", "W"}, {f.DataGridViewDekret.Rows(0).Cells(0).Value, f.DataGridViewDekret.Rows(1).Cells(1).Value, f.DataGridViewDekret.Rows(0).Cells(2).Value})
                 f.MyButtonDalej.PerformClick()
                 Assert.Equal(id_kasa, CInt(f.MyComboBoxDziennik.SelectedValue))
                 f.MyComboBoxOkres.SelectedValue = lipiec
@@ -698,19 +709,18 @@ Public Class DekretowanieTests
         Dim ids = Wzorzec(2, "R48", "PR48", "", {1, "404", "Kwota", "Zawsze"}, {2, "231", "Kwota", "Zawsze"})
         BazaObca(ids(0), Nothing, "", "reguly48", WstawWyplate,
                  {1, "LP 5/48", New Date(2048, 5, 31), "OR48", "", "", "", "Wynagrodzenie", 100D},
-                 {2, "LN 5/48", New Date(2048, 5, 31), "NAGRODY48", "", "", "", "Nagroda", 50D})
+                 {2, "LN 5/48", New Date(2048, 5, 31), "LP", "", "", "", "Nagroda", 50D})
         Dim ab As New DataSetDekretowanieTableAdapters.fk_dekretowanie_buforTableAdapter With {.Connection = Stan.oBazaDanych.ConnectionObject()}
         Dim dekret = Function() ab.GetDataBy_nazwa__data_od__data_do("fk_dekretowanie_wykonaj_dekret_03", New Date(2048, 5, 1), New Date(2048, 5, 31))
 
         ' An operation the place has no posting order for stops the run.
         Dim blad = Assert.Throws(Of SqlClient.SqlException)(Sub() dekret())
-        Assert.Contains("MR48 / NAGRODY48", blad.Message)
+        Assert.Contains("MR48 / LP", blad.Message)
 
-        ' With its order (the same pattern) both lists post; once booked, a list is not offered again.
-        Dim ao As New DataSetDekretowanieTableAdapters.operacjeTableAdapter With {.Connection = Stan.oBazaDanych.ConnectionObject()}
-        ao.Insert(2, "NAGRODY48", "Nagrody")
+        ' With its order for the shipped operation LP (the same pattern) both lists post; once booked,
+        ' a list is not offered again.
         Dim tk As New DataSetDekretowanie.polecenia_ksiegowaniaDataTable
-        Wiersz(tk, "id_miejsce", ids(0), "id_operacja", CInt(Wartosc("SELECT id_operacja FROM operacje WHERE symbol_operacji = 'NAGRODY48'")),
+        Wiersz(tk, "id_miejsce", ids(0), "id_operacja", CInt(Wartosc("SELECT id_operacja FROM operacje WHERE typ_miejsca = 2 AND symbol_operacji = 'LP'")),
                "id_wzorzec_ksiegowania", CInt(Wartosc("SELECT id_wzorzec_ksiegowania FROM wzorce_ksiegowan WHERE symbol_wzorca_ksiegowania = 'WR48'")),
                "dziennik", "PR48", "typ_miejsca", 2)
         Dim ak As New DataSetDekretowanieTableAdapters.polecenia_ksiegowaniaTableAdapter With {.Connection = Stan.oBazaDanych.ConnectionObject()}
