@@ -209,9 +209,6 @@ Public Class FormDokumentyWykaz
         AddHandler frm.ZmienionoNaglowek, AddressOf ZmienionoNaglowekHandler
         AddHandler frm.FormClosed, AddressOf DokumentZamknietyHandler
         nOtwarteDokumenty += 1
-        ' Mono: a window taking the main window's binding context never tells the controls beside
-        ' its postings grid (its currency column asks first), so its header stays unbound.
-        frm.BindingContext = New BindingContext()
         ' Mono: Binding drops the formattingEnabled its constructor is given, so an empty payment
         ' date in the header threw out of the push of the row and left the controls after it (the
         ' document number) empty. The header's bindings get it back.

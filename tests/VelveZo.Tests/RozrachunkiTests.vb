@@ -80,6 +80,52 @@ Public Class RozrachunkiTests
         GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(kontrolka, {New KeyEventArgs(klawisz)})
     End Sub
 
+    ''' <summary>
+    ''' The program started as its user starts it (signed in, the year of these tests chosen) and
+    ''' the window its menu item opens inside the main window, handed to akcja. Under Mono such a
+    ''' window takes the main window's binding context, which a window made alone never does.
+    ''' </summary>
+    Private Function ZMenu(Of T As Form)(ByVal pozycja As Func(Of FormVelveZo, ToolStripItem), ByVal akcja As Action(Of T)) As List(Of String)
+        Dim plik = Path.Combine(My.Application.Info.DirectoryPath, "Konfiguracja.xml")
+        Dim profil = File.ReadAllText(plik)
+        Dim poprzednie = {Stan.id_okres_bilansowy, Stan.id_okres}
+        Dim testowe = Stan.oMdiForm
+        Dim program As New FormVelveZo
+        ' As at the program's start: no year or month chosen yet.
+        Stan.id_okres_bilansowy = 0
+        Stan.id_okres = 0
+        Try
+            File.WriteAllText(plik, profil.Replace("InitialCatalog=""velvezo""", "InitialCatalog=""" & BazaTestowa & """"))
+            Dim teksty = Obsluz(Sub() program.Show(), okno:=
+                Sub(f)
+                    Dim logowanie = TryCast(f, FormLogin)
+                    If logowanie Is Nothing Then
+                        CType(f, FormOkresWybor).MyComboBoxWyborOkresuBilansowego.SelectedValue = ob
+                        CType(f, FormOkresWybor).ButtonOK.PerformClick()
+                        Return
+                    End If
+                    logowanie.MyMaskedTextBoxUzytkownik.Text = "admin"
+                    logowanie.MyMaskedTextBoxHaslo.Text = "admin"
+                    logowanie.ButtonOK.PerformClick()
+                End Sub)
+            ' The chart of accounts looked at first: the first window of a session is told of the
+            ' main window's binding context as it is made, the later ones are not.
+            teksty.AddRange(Obsluz(Sub()
+                                       program.KontaKsiegoweToolStripMenuItem.PerformClick()
+                                       program.MdiChildren.Single().Close()
+                                   End Sub))
+            teksty.AddRange(Obsluz(Sub() pozycja(program).PerformClick()))
+            teksty.AddRange(Obsluz(Sub() akcja(program.MdiChildren.OfType(Of T)().Single())))
+            Return teksty
+        Finally
+            File.WriteAllText(plik, profil)
+            Obsluz(Sub() program.Dispose())
+            Stan.oMdiForm = testowe
+            Stan.id_okres_bilansowy = poprzednie(0)
+            Stan.id_okres = poprzednie(1)
+        End Try
+    End Function
+
     ''' <summary>Invoice Wn 1000 and a payment Ma 400 on a new counterparty of 201.</summary>
     Private Function FakturaIWplata(ByVal symbol As String, ByVal faktura As String) As Integer
         Dim id_konto = Konto(symbol, "Odbiorca " & symbol, "")
@@ -93,12 +139,16 @@ Public Class RozrachunkiTests
     <Fact>
     Public Sub KontoZNierozliczonymiPozycjamiJestNaLiscie()
         FakturaIWplata("201-01", "FV/1/41")
-        NaFormularzu(New FormRozrachunkiWykazNierozliczonych(ob, Miesiac(1)),
+        FakturaZakupu("202-01", "FV/ZAK/01", New Date(Rok, 2, 10))
+        ZMenu(Of FormRozrachunkiWykazNierozliczonych)(Function(p) p.TransakcjeNierozliczoneToolStripMenuItem,
             Sub(f)
                 Dim wiersz = f.DataSetRozrachunki.fk_rozrachunki_wykaz_kont_z_obrotami.Single(Function(r) r.konto = "201-01")
                 Assert.Equal(1000D, wiersz.wn)
                 Assert.Equal(400D, wiersz.ma)
                 Assert.Equal(600D, wiersz.saldo)
+                ' The suppliers' accounts are reached through the account symbol box.
+                f.MyComboBoxWyborKonta.SelectedValue = "202"
+                Assert.Equal(-1000D, f.DataSetRozrachunki.fk_rozrachunki_wykaz_kont_z_obrotami.Single(Function(r) r.konto = "202-01").saldo)
             End Sub)
     End Sub
 
@@ -139,8 +189,11 @@ Public Class RozrachunkiTests
         Dim wplata = CInt(Wartosc("SELECT max(id_dekret) FROM dekrety WHERE id_konto = @p0", id_konto))
         Assert.Equal(1, CInt(rozliczenia.fk_rozrachunki_rozlicz_dwie_transakcje(ob, -1, id_konto, faktura, 1000D, 0D, 0D, 0D, -1, wplata, 0D, 400D, 0D, 0D, -1)))
 
-        NaFormularzu(New FormRozrachunkiWykazRozliczonych(ob),
+        ZMenu(Of FormRozrachunkiWykazRozliczonych)(Function(p) p.TransakcjeRozliczoneToolStripMenuItem,
             Sub(f)
+                f.MyComboBoxWyborKonta.SelectedValue = "202"
+                Assert.DoesNotContain(f.DataSetRozrachunki.fk_rozrachunki_wykaz_kont_z_obrotami_rozliczonymi, Function(r) r.konto = "201-04")
+                f.MyComboBoxWyborKonta.SelectedValue = "201"
                 Dim wiersz = f.DataSetRozrachunki.fk_rozrachunki_wykaz_kont_z_obrotami_rozliczonymi.Single(Function(r) r.konto = "201-04")
                 Assert.Equal(400D, wiersz.wn)
                 Assert.Equal(400D, wiersz.ma)
@@ -268,7 +321,7 @@ Public Class RozrachunkiTests
         Dim id_rachunek = Rachunek("BANK-P", "fk_rozrachunki_eksport_przelewow_elixir")
         Dim przelewy As New DataSetRozrachunkiTableAdapters.przelewyTableAdapter With {.Connection = Stan.oBazaDanych.ConnectionObject()}
         przelewy.fk_rozrachunki_zapisz_przelew(ob, New Date(Rok, 2, 1, 10, 0, 0), id_rachunek, id_faktura, New Date(Rok, 2, 1), 1000D, Nothing, "FV/ZAK/5")
-        Dim komunikaty = NaFormularzu(New FormRozrachunkiPrzelewy(ob),
+        Dim komunikaty = ZMenu(Of FormRozrachunkiPrzelewy)(Function(p) p.WyeksportowanePrzelewyToolStripMenuItem,
             Sub(f)
                 f.MyComboBoxWyborRachunku.SelectedValue = id_rachunek
                 Dim wiersz = f.DataSetRozrachunki.fk_wykaz_przelewow.Single()
