@@ -19,4 +19,12 @@ Partial Class myComboBox
             MyBase.SelectedValue = value
         End Set
     End Property
+
+    ' Mono selects no item when the bound list is filled with more rows than one, where .NET
+    ' selects the item at the list's position: the "Odcinek" box of the balance confirmations
+    ' stayed empty and its print failed. The box selects it as .NET's does.
+    Protected Overrides Sub SetItemsCore(ByVal value As IList)
+        MyBase.SetItemsCore(value)
+        If DataManager IsNot Nothing AndAlso DataManager.Count > 0 AndAlso SelectedIndex < 0 Then SelectedIndex = DataManager.Position
+    End Sub
 End Class

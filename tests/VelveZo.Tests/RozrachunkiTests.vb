@@ -484,7 +484,6 @@ Public Class RozrachunkiTests
         NaFormularzu(New FormWydrukPotwierdzeniaSald(ob, Miesiac(2)),
             Sub(f)
                 Zakres(f.myMaskedTextBoxKontoOd, f.myMaskedTextBoxKontoDo, "201-11", f.MyComboBoxWaluta)
-                f.MyComboBoxOdcinek.SelectedValue = 1
                 f.myButtonPrzygotuj.PerformClick()
                 Dim t = f.DataSetRozrachunki.fk_wydruk_potwierdzenia_salda
                 Assert.Equal(600D, t.Sum(Function(r) r.wn - r.ma))
@@ -494,7 +493,6 @@ Public Class RozrachunkiTests
             Sub(f)
                 Zakres(f.myMaskedTextBoxKontoOd, f.myMaskedTextBoxKontoDo, "201-11", f.MyComboBoxWaluta)
                 f.myMaskedTextBoxKontoDo.Text = "201-12"
-                f.MyComboBoxOdcinek.SelectedValue = 1
                 f.myButtonPrzygotuj.PerformClick()
                 Assert.Equal({"201-12"}, f.DataSetRozrachunki.fk_wydruk_potwierdzenia_salda_zerowego.Select(Function(r) r.konto).ToArray())
             End Sub)
