@@ -697,6 +697,9 @@ Public Class FormRejestryVatFakturyEdycja
     End Sub
 
     Private Sub Form_Closing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+        ' Mono: closing validates every box and one that refuses (an empty account, register or
+        ' position) cancels it; on .NET a dialog closes without validation.
+        e.Cancel = False
         If problemy = False Then
             ' Rows whose save failed keep their error. Closing then asks for confirmation, unless
             ' problemy is set.

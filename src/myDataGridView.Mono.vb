@@ -42,6 +42,17 @@ Partial Class myDataGridView
         MyBase.OnCellEnter(e)
     End Sub
 
+    ' A press whose button was let go while the grid's Enter showed a window (the VAT invoice's
+    ' "Brak konta kontrahenta!"): Mono still takes the mouse for the grid after it, so every later
+    ' click lands in the grid again; .NET then neither takes the mouse nor passes the press on.
+    Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
+        If (Control.MouseButtons And e.Button) = 0 Then
+            Capture = False
+            Return
+        End If
+        MyBase.OnMouseDown(e)
+    End Sub
+
     ' Mono never marks the current cell dirty: IsCurrentCellDirty stays False and
     ' CurrentCellDirtyStateChanged is never raised, so a form that commits a ticked check box from
     ' that event never hears of the tick. As on .NET, the cell turns dirty when its check box is

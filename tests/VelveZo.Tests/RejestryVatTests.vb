@@ -496,8 +496,16 @@ Public Class RejestryVatTests
                 ' The register is chosen and the grid clicked at once, the account never entered.
                 v.MyComboBoxRejestr.Select()
                 v.MyComboBoxRejestr.SelectedValue = rb
-                v.GridMyDataGridView.Select()
+                Dim g = v.GridMyDataGridView
+                Dim r = g.GetCellDisplayRectangle(1, g.NewRowIndex, False)
+                Dim wcisniecie = Message.Create(g.Handle, &H201, New IntPtr(1), New IntPtr((r.Y + 5) * &H10000 + r.X + 5))
+                GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, New Object() {wcisniecie})
                 Assert.Same(v.MyMaskedTextBoxKonto, v.ActiveControl)
+                ' The button was let go on the message: the grid does not keep the mouse, and Esc in the
+                ' empty account box closes the window.
+                Assert.False(g.Capture)
+                Klawisz(v.MyMaskedTextBoxKonto, Keys.Escape)
+                Assert.True(v.IsDisposed)
             End Sub)
         Assert.Contains("Brak konta kontrahenta!", komunikaty)
         Assert.Equal(0L, CLng(Wartosc("SELECT count(*) FROM faktury WHERE id_rejestr = @p0", rb)))
