@@ -780,6 +780,13 @@ Public Class FormRejestryVatFakturyEdycja
 
     End Sub
 
+    ' Mono: the grid takes the lines loaded by Form_Load only when it is first painted
+    ' (myDataGridView.Mono.vb), after Form_Load showed their sums, and its CellEnter then comes
+    ' before the last line has its values; the sums are shown again once that binding is done.
+    Private Sub GridMyDataGridView_DataBindingComplete(ByVal sender As Object, ByVal e As DataGridViewBindingCompleteEventArgs) Handles GridMyDataGridView.DataBindingComplete
+        BeginInvoke(New MethodInvoker(AddressOf Wyswietl_sumy))
+    End Sub
+
     Private Sub Wyswietl_sumy()
         Dim aRow As DataGridViewRow
 

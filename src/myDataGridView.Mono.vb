@@ -53,6 +53,16 @@ Partial Class myDataGridView
         MyBase.OnMouseDown(e)
     End Sub
 
+    ' Showing a window inside the main window, Mono fires Leave for the grid its Load selected,
+    ' which stays its active control and gets no Enter after it; .NET fires no Leave there. The
+    ' document window's postings grid locked its keys on it (F4 greyed until the header and then the
+    ' grid were clicked).
+    Protected Overrides Sub OnLeave(ByVal e As EventArgs)
+        Dim okno = FindForm()
+        If okno IsNot Nothing AndAlso okno.IsMdiChild AndAlso okno.ActiveControl Is Me AndAlso okno.MdiParent.ActiveControl Is okno Then Return
+        MyBase.OnLeave(e)
+    End Sub
+
     ' Mono never marks the current cell dirty: IsCurrentCellDirty stays False and
     ' CurrentCellDirtyStateChanged is never raised, so a form that commits a ticked check box from
     ' that event never hears of the tick. As on .NET, the cell turns dirty when its check box is

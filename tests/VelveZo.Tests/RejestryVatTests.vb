@@ -312,16 +312,20 @@ Public Class RejestryVatTests
         Dim id_dziennik As Integer
         Dim dok = Dokument("VD", maj, "202-VD1", "FV 11/05", #5/12/2026#, id_dziennik)
         Dim naglowki As New List(Of String)
+        ' A main window for the windows to open in (the program's own signs in when shown).
+        Dim glowne As New Form With {.IsMdiContainer = True}
+        glowne.Show()
         For i As Integer = 1 To 2
-            ' The document opened from the month's list; F4 on its postings opens the invoice.
-            Dim komunikaty = NaFormularzu(New FormDokumentyWykaz(Stan.id_okres_bilansowy, maj, 1),
+            ' The document opened from the month's list in the main window; F4 on its postings
+            ' opens the invoice.
+            Dim komunikaty = NaFormularzu(New FormDokumentyWykaz(Stan.id_okres_bilansowy, maj, 1) With {.MdiParent = glowne},
                 Sub(f)
                     f.MyComboBoxDziennik.SelectedValue = id_dziennik
                     Dim otwarte = Application.OpenForms.OfType(Of FormDokumentyEdycja)().ToList()
                     Klawisz(f.DokumentyMyDataGridView, Keys.Enter Or Keys.Control)
                     Dim d = Application.OpenForms.OfType(Of FormDokumentyEdycja)().Except(otwarte).Single()
-                    ' Entering the postings saves the header and unlocks the grid's keys.
-                    CzekajAz(Function() d.DekretyMyBindingNavigator.OdblokowaneF4, Sub() d.DekretyMyDataGridView.Select())
+                    ' The window opens on its postings, which saves the header and unlocks the keys.
+                    Assert.True(d.DekretyMyBindingNavigator.OdblokowaneF4)
                     Klawisz(d.DekretyMyDataGridView, Keys.F4)
                     d.Close()
                 End Sub, okno:=
@@ -330,7 +334,8 @@ Public Class RejestryVatTests
                     Dim v = CType(o, FormRejestryVatFakturyEdycja)
                     ' As a user sees it: shown, its VAT grid on a line (closing reads the current line).
                     CzekajAz(Function() v.GridMyDataGridView.CurrentRow IsNot Nothing)
-                    naglowki.Add(v.MyMaskedTextBoxKonto.Text.Trim() & "|" & v.MyStringBoxNumer_faktury.Text & "|" & v.MyDataTimePickerData1.Value.ToString("yyyy-MM-dd") & "|" & v.Text)
+                    Application.DoEvents()
+                    naglowki.Add(v.MyMaskedTextBoxKonto.Text.Trim() & "|" & v.MyStringBoxNumer_faktury.Text & "|" & v.MyDataTimePickerData1.Value.ToString("yyyy-MM-dd") & "|" & v.Text & "|" & v.GridMyDataGridView.Columns("vat_column").HeaderText.Split(ChrW(10)).Last())
                     If naglowki.Count = 1 Then
                         WypelnijNaglowek(v, rd, Nothing, Nothing)
                         DodajLinie(v, "23", 100D)
@@ -340,7 +345,9 @@ Public Class RejestryVatTests
             ' The document holds only the invoice's Ma side.
             Assert.Equal({"Dokument jest niezbilansowany !"}, komunikaty.Select(Function(k) k.Split(ChrW(13))(0)))
         Next
-        Assert.Equal({"202-VD1|FV 11/05|2026-05-12|Rejestr VAT", "202-VD1|FV 11/05|2026-05-12|Rejestry VAT zakupu"}, naglowki)
+        glowne.Dispose()
+        ' The second time the VAT column's header sums the line (its caption's last line).
+        Assert.Equal({"202-VD1|FV 11/05|2026-05-12|Rejestr VAT|" & Kwota(0), "202-VD1|FV 11/05|2026-05-12|Rejestry VAT zakupu|" & Kwota(23)}, naglowki)
         Assert.Equal(1L, CLng(Wartosc("SELECT count(*) FROM faktury WHERE id_dokument = @p0", dok)))
         Assert.Equal(id_konto, CInt(Wartosc("SELECT id_konto FROM faktury WHERE id_dokument = @p0 AND id_rejestr = @p1 AND numer_pozycji = 1 AND id_okres = @p2", dok, rd, maj)))
         Assert.Equal(23D, CDec(Wartosc("SELECT sum(v.vat) FROM vat v JOIN faktury f ON f.id_faktura = v.id_faktura WHERE f.id_dokument = @p0", dok)))
