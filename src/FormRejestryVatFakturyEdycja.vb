@@ -697,6 +697,9 @@ Public Class FormRejestryVatFakturyEdycja
     End Sub
 
     Private Sub Form_Closing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+        ' Mono: closing validates every box and one that refuses (an empty account, register or
+        ' position) cancels it; on .NET a dialog closes without validation.
+        e.Cancel = False
         If problemy = False Then
             ' Rows whose save failed keep their error. Closing then asks for confirmation, unless
             ' problemy is set.
@@ -775,6 +778,13 @@ Public Class FormRejestryVatFakturyEdycja
         Wyswietl_sumy()
 
 
+    End Sub
+
+    ' Mono: the grid takes the lines loaded by Form_Load only when it is first painted
+    ' (myDataGridView.Mono.vb), after Form_Load showed their sums, and its CellEnter then comes
+    ' before the last line has its values; the sums are shown again once that binding is done.
+    Private Sub GridMyDataGridView_DataBindingComplete(ByVal sender As Object, ByVal e As DataGridViewBindingCompleteEventArgs) Handles GridMyDataGridView.DataBindingComplete
+        BeginInvoke(New MethodInvoker(AddressOf Wyswietl_sumy))
     End Sub
 
     Private Sub Wyswietl_sumy()

@@ -42,6 +42,27 @@ Partial Class myDataGridView
         MyBase.OnCellEnter(e)
     End Sub
 
+    ' A press whose button was let go while the grid's Enter showed a window (the VAT invoice's
+    ' "Brak konta kontrahenta!"): Mono still takes the mouse for the grid after it, so every later
+    ' click lands in the grid again; .NET then neither takes the mouse nor passes the press on.
+    Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
+        If (Control.MouseButtons And e.Button) = 0 Then
+            Capture = False
+            Return
+        End If
+        MyBase.OnMouseDown(e)
+    End Sub
+
+    ' Showing a window inside the main window, Mono fires Leave for the grid its Load selected,
+    ' which stays its active control and gets no Enter after it; .NET fires no Leave there. The
+    ' document window's postings grid locked its keys on it (F4 greyed until the header and then the
+    ' grid were clicked).
+    Protected Overrides Sub OnLeave(ByVal e As EventArgs)
+        Dim okno = FindForm()
+        If okno IsNot Nothing AndAlso okno.IsMdiChild AndAlso okno.ActiveControl Is Me AndAlso okno.MdiParent.ActiveControl Is okno Then Return
+        MyBase.OnLeave(e)
+    End Sub
+
     ' Mono never marks the current cell dirty: IsCurrentCellDirty stays False and
     ' CurrentCellDirtyStateChanged is never raised, so a form that commits a ticked check box from
     ' that event never hears of the tick. As on .NET, the cell turns dirty when its check box is
