@@ -308,6 +308,8 @@ Partial Public Class DataSetKonta
             MyBase.Columns.Add(Me.columnrozrachunkowe)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnid_konto_syntetyczne}, true))
             Me.columnid_konto_syntetyczne.AutoIncrement = true
+            Me.columnid_konto_syntetyczne.AutoIncrementSeed = -1
+            Me.columnid_konto_syntetyczne.AutoIncrementStep = -1
             Me.columnid_konto_syntetyczne.AllowDBNull = false
             Me.columnid_konto_syntetyczne.ReadOnly = true
             Me.columnid_konto_syntetyczne.Unique = true

@@ -319,6 +319,8 @@ Partial Public Class DataSetRozrachunki
             MyBase.Columns.Add(Me.columnoprocentowanie)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnid_oprocentowanie}, true))
             Me.columnid_oprocentowanie.AutoIncrement = true
+            Me.columnid_oprocentowanie.AutoIncrementSeed = -1
+            Me.columnid_oprocentowanie.AutoIncrementStep = -1
             Me.columnid_oprocentowanie.AllowDBNull = false
             Me.columnid_oprocentowanie.ReadOnly = true
             Me.columnid_oprocentowanie.Unique = true

@@ -261,25 +261,28 @@ Public Class KontaTests
     <Fact>
     Public Sub KontoSyntetyczneZapisujeSieIKasuje()
         Dim rozrachunkowe As Object = Nothing
-        NaFormularzu(New FormKontaSyntetyczneWykaz(rok),
+        Dim komunikaty = NaFormularzu(New FormKontaSyntetyczneWykaz(rok),
             Sub(f)
                 Czekaj()
-                ' Typed into the new-row line as a user does (Enter moves on like Tab); Enter in the
-                ' last column leaves the row, which saves it.
+                ' Typed into the new-row line as a user does (Enter moves on like Tab), three
+                ' accounts one after another; Enter in the last column leaves the row, which saves it.
                 Dim g = f.GridMyDataGridView
                 Dim enter = Sub() GetType(myDataGridView).GetMethod("ProcessDialogKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, New Object() {Keys.Enter})
-                g.CurrentCell = g.Rows(g.NewRowIndex).Cells(f.KontoSyntetyczneDataGridViewTextBoxColumn.Index)
-                For Each tekst In {"2T9", "Rozrachunki testowe"}
-                    g.BeginEdit(True)
-                    g.EditingControl.Text = tekst
+                For Each symbol In {"2T7", "2T8", "2T9"}
+                    g.CurrentCell = g.Rows(g.NewRowIndex).Cells(f.KontoSyntetyczneDataGridViewTextBoxColumn.Index)
+                    For Each tekst In {symbol, "Rozrachunki testowe"}
+                        g.BeginEdit(True)
+                        g.EditingControl.Text = tekst
+                        enter()
+                    Next
+                    g.CurrentCell = g.CurrentRow.Cells(f.RozrachunkoweDataGridViewCheckBoxColumn.Index)
+                    g.CurrentCell.Value = True
                     enter()
                 Next
-                g.CurrentCell = g.CurrentRow.Cells(f.RozrachunkoweDataGridViewCheckBoxColumn.Index)
-                g.CurrentCell.Value = True
-                enter()
-                rozrachunkowe = Wartosc("SELECT rozrachunkowe FROM konta_syntetyczne WHERE id_okres_bilansowy = @p0 AND konto_syntetyczne = '2T9'", rok)
+                rozrachunkowe = Wartosc("SELECT count(*) FROM konta_syntetyczne WHERE id_okres_bilansowy = @p0 AND konto_syntetyczne IN ('2T7', '2T8', '2T9') AND rozrachunkowe", rok)
             End Sub)
-        Assert.True(CBool(rozrachunkowe))
+        Assert.Empty(komunikaty)
+        Assert.Equal(3, CInt(rozrachunkowe))
 
         NaFormularzu(New FormKontaSyntetyczneWykaz(rok),
             Sub(f)
