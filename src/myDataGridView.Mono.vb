@@ -73,6 +73,12 @@ Partial Class myDataGridView
     Protected Overrides Sub OnEditingControlShowing(ByVal e As DataGridViewEditingControlShowingEventArgs)
         RemoveHandler e.Control.TextChanged, AddressOf EdycjaTekstZmieniony
         AddHandler e.Control.TextChanged, AddressOf EdycjaTekstZmieniony
+        ' Mono's combo box raises no TextChanged when an item is chosen.
+        Dim lista = TryCast(e.Control, ComboBox)
+        If lista IsNot Nothing Then
+            RemoveHandler lista.SelectedIndexChanged, AddressOf EdycjaTekstZmieniony
+            AddHandler lista.SelectedIndexChanged, AddressOf EdycjaTekstZmieniony
+        End If
         MyBase.OnEditingControlShowing(e)
     End Sub
 

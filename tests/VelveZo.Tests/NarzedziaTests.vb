@@ -145,9 +145,10 @@ Public Class NarzedziaTests
     End Function
 
     ''' <summary>
-    ''' Narzędzia › Użytkownicy: a new user (or an existing one), F5 and a row with the group.
+    ''' Narzędzia › Użytkownicy: a new user (or an existing one), F5 and the groups chosen one after
+    ''' another in the combo box of the grid's new row (Enter leaves the row, which saves it).
     ''' </summary>
-    Private Sub UzytkownikWGrupie(ByVal login As String, ByVal grupa As Integer)
+    Private Sub UzytkownikWGrupie(ByVal login As String, ParamArray grupy() As Integer)
         Menu(Stan.oMdiForm.UzytkownicyToolStripMenuItem,
             Sub(f)
                 If TypeOf f Is FormUprawnieniaUzytkownicy Then
@@ -160,22 +161,31 @@ Public Class NarzedziaTests
                     Zamknij(u)
                 ElseIf TypeOf f Is FormUprawnieniaUzytkownicyPozycje Then
                     Dim p = CType(f, FormUprawnieniaUzytkownicyPozycje)
-                    Wpisz(p.GridMyDataGridView, "id_grupa_uprawnien", grupa)
+                    Dim g = p.GridMyDataGridView
+                    Wewnatrz(
+                        Sub()
+                            For Each id In grupy
+                                g.CurrentCell = g.Rows(g.NewRowIndex).Cells(p.IdgrupauprawnienDataGridViewTextBoxColumn.Index)
+                                g.BeginEdit(True)
+                                CType(g.EditingControl, ComboBox).SelectedValue = id
+                                GetType(myDataGridView).GetMethod("ProcessDialogKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, New Object() {Keys.Enter})
+                            Next
+                        End Sub)
                     Zamknij(p)
                 End If
             End Sub)
     End Sub
 
     ''' <summary>
-    ''' J58/J58b: a user is saved as an ordinary account, gets a group through F5; the built-in
+    ''' J58/J58b: a user is saved as an ordinary account, gets two groups through F5; the built-in
     ''' administrator can be neither edited nor given groups.
     ''' </summary>
     <Fact>
     Public Sub UzytkownikDostajeGrupeAWbudowanegoKontaNieMoznaZmienic()
-        Dim grupa = NowaGrupa("NZ Grupa uzytkownika")
-        UzytkownikWGrupie("nz_jan", grupa)
+        Dim grupa = NowaGrupa("NZ Grupa uzytkownika"), druga = NowaGrupa("NZ Druga grupa uzytkownika")
+        UzytkownikWGrupie("nz_jan", grupa, druga)
         Assert.False(CBool(Wartosc("SELECT administrator FROM uzytkownicy WHERE uzytkownik = 'nz_jan'")))
-        Assert.Equal(grupa, CInt(Wartosc("SELECT uu.id_grupa_uprawnien FROM uprawnienia_uzytkownikow uu JOIN uzytkownicy u USING (id_uzytkownik) WHERE u.uzytkownik = 'nz_jan'")))
+        Assert.Equal(grupa & "," & druga, Wartosc("SELECT string_agg(uu.id_grupa_uprawnien::text, ',' ORDER BY uu.id_grupa_uprawnien) FROM uprawnienia_uzytkownikow uu JOIN uzytkownicy u USING (id_uzytkownik) WHERE u.uzytkownik = 'nz_jan'").ToString())
 
         Dim tylkoOdczyt As Boolean
         Dim komunikaty = Menu(Stan.oMdiForm.UzytkownicyToolStripMenuItem,
