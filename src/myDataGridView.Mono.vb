@@ -281,6 +281,28 @@ Partial Class myDataGridView
         e.Cancel = Not ZakonczEdycjeWiersza()
     End Sub
 
+    ' Mono's EndEdit, when the edited value is refused (its CommitEdit reports DataError, e.g. "abc"
+    ' for a rate), still ends the row's edit in the data source: a new row is added without the
+    ' value and throws (NoNullAllowedException). .NET keeps the cell in edit and the row as it is.
+    ' Right after such a DataError the grid finds no data source for that ending.
+    Private bWartoscOdrzucona As Boolean
+
+    Protected Overrides Sub OnDataError(ByVal displayErrorDialogIfNoHandler As Boolean, ByVal e As DataGridViewDataErrorEventArgs)
+        MyBase.OnDataError(displayErrorDialogIfNoHandler, e)
+        bWartoscOdrzucona = Not displayErrorDialogIfNoHandler AndAlso e.Context = DataGridViewDataErrorContexts.Commit AndAlso IsCurrentCellInEditMode
+    End Sub
+
+    Public Overrides Property BindingContext As BindingContext
+        Get
+            If Not bWartoscOdrzucona Then Return MyBase.BindingContext
+            bWartoscOdrzucona = False
+            Return Nothing
+        End Get
+        Set(ByVal value As BindingContext)
+            MyBase.BindingContext = value
+        End Set
+    End Property
+
     ' Mono's Rows.Remove takes a row off the grid only, also on a bound grid, where .NET removes
     ' the row's item from the data source (the DataRowView is deleted) and the grid drops the row
     ' as the list tells it. Bound rows are removed here as Mono's own Delete key removes them.

@@ -314,10 +314,33 @@ Public Class RozrachunkiTests
 
     <Fact>
     Public Sub OprocentowanieZapisujeSieIObowiazujeOdSwojejDaty()
-        NaFormularzu(New FormRozrachunkiOprocentowanie(),
-            Sub(f) Dopisz(f.GridMyDataGridView, f.DataSetRozrachunki.oprocentowanie, "data_oprocentowania", New Date(2047, 3, 1), "oprocentowanie", 11.5D))
-        Assert.Equal(11.5D, CDec(Wartosc("SELECT dbo.fk_rozrachunki_stopa(@p0)", New Date(2047, 3, 2))))
-        Assert.NotEqual(11.5D, CDec(Wartosc("SELECT dbo.fk_rozrachunki_stopa(@p0)", New Date(2047, 2, 28))))
+        Dim blad As String = Nothing
+        Dim komunikaty = NaFormularzu(New FormRozrachunkiOprocentowanie(),
+            Sub(f)
+                ' Three rates typed one after another into the new-row line (Enter moves on like
+                ' Tab and from the rate leaves the row, which saves it); a rate "abc" is answered.
+                Dim g = f.GridMyDataGridView
+                Dim enter = Sub() GetType(myDataGridView).GetMethod("ProcessDialogKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, New Object() {Keys.Enter})
+                Dim wpisz = Sub(tekst As String)
+                                g.BeginEdit(True)
+                                g.EditingControl.Text = tekst
+                                enter()
+                            End Sub
+                For Each m In {1, 3, 5}
+                    g.CurrentCell = g.Rows(g.NewRowIndex).Cells(f.DataoprocentowaniaDataGridViewTextBoxColumn.Index)
+                    wpisz(New Date(2047, m, 1).ToShortDateString())
+                    If m = 5 Then
+                        wpisz("abc")
+                        blad = TekstInfo()
+                    End If
+                    wpisz((10D + m / 4D).ToString())
+                Next
+            End Sub)
+        Assert.Empty(komunikaty)
+        Assert.Contains("Wprowadzono nieprawidłowe oprocentowanie !", blad)
+        Assert.Equal(10.25D, CDec(Wartosc("SELECT dbo.fk_rozrachunki_stopa(@p0)", New Date(2047, 2, 28))))
+        Assert.Equal(10.75D, CDec(Wartosc("SELECT dbo.fk_rozrachunki_stopa(@p0)", New Date(2047, 3, 1))))
+        Assert.Equal(11.25D, CDec(Wartosc("SELECT dbo.fk_rozrachunki_stopa(@p0)", New Date(2047, 5, 2))))
     End Sub
 
     <Fact>
