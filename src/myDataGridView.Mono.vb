@@ -13,6 +13,10 @@ Partial Class myDataGridView
         ' Cancelling an untouched new row while the current cell moves to another row, Mono puts
         ' the cell on its new-row line for a moment; no row is added for that.
         If nPoziom > 1 Then Return
+        ' A reload of the data source (Fill) moves its position before the grid has its rows again:
+        ' the current cell then lands on a new-row line the source already has an item for. No row
+        ' is added for that (the next position change committed it empty).
+        If zrodlo IsNot Nothing AndAlso zrodlo.Count > NewRowIndex Then Return
         If bPrzedPierwszymRysowaniem Then bWierszDodanyPrzedRysowaniem = True
         Dim nKolumna As Integer = If(CurrentCell Is Nothing, -1, CurrentCell.ColumnIndex)
         MyBase.OnUserAddedRow(e)

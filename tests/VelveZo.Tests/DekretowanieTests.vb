@@ -448,14 +448,16 @@ Public Class DekretowanieTests
     <Fact>
     Public Sub PowielenieWzorcaKopiujeGoZPozycjami()
         Wzorzec(1, "P45", "ZP45", "", {1, "401", "Netto", "Zawsze"}, {2, "KONTRAHENT", "Netto", "Zawsze"})
-        NaFormularzu(New FormDekretowanieWzorceKsiegowan(1),
+        Dim komunikaty = NaFormularzu(New FormDekretowanieWzorceKsiegowan(1),
             Sub(f)
                 Idz(f.GridMyDataGridView, f.WzorceksiegowanBindingSource, "symbol_wzorca_ksiegowania", "WP45")
-                ' Mono's grid would step onto its new-row line while the list reloads.
-                f.GridMyDataGridView.AllowUserToAddRows = False
                 Klawisz(f.GridMyDataGridView, Keys.F12)
                 Assert.Equal("WP45(K)", Trim(CType(f.WzorceksiegowanBindingSource.Current, DataRowView)("symbol_wzorca_ksiegowania")))
-            End Sub)
+                ' The reloaded window goes on: F5 opens the copy's lines, and it closes without a question.
+                Klawisz(f.GridMyDataGridView, Keys.F5)
+                f.Close()
+            End Sub, okno:=Sub(o) o.Close())
+        Assert.Equal({"Utworzyć kopię wskazanego wzorca księgowania?"}, komunikaty)
         Assert.Equal(2L, CLng(Wartosc("SELECT count(*) FROM wzorce_ksiegowan_pozycje p JOIN wzorce_ksiegowan w ON w.id_wzorzec_ksiegowania = p.id_wzorzec_ksiegowania WHERE w.symbol_wzorca_ksiegowania = 'WP45(K)'")))
     End Sub
 
@@ -464,12 +466,14 @@ Public Class DekretowanieTests
     Public Sub WzorzecEksportowanyDoXmlWracaImportemJakoNowyWzorzec()
         Wzorzec(1, "X45", "ZX45", "", {1, "402", "Brutto", "Kwota dodatnia"}, {2, "KONTRAHENT", "Brutto", "Zawsze"})
         Dim plik = Path.Combine(Path.GetTempPath(), "wzorzec_" & Guid.NewGuid().ToString("N") & ".xml")
-        NaFormularzu(New FormDekretowanieWzorceKsiegowan(1),
+        Dim komunikaty = NaFormularzu(New FormDekretowanieWzorceKsiegowan(1),
             Sub(f)
                 Idz(f.GridMyDataGridView, f.WzorceksiegowanBindingSource, "symbol_wzorca_ksiegowania", "WX45")
                 Klawisz(f.GridMyDataGridView, Keys.F3)
                 Klawisz(f.GridMyDataGridView, Keys.F4)
+                f.Close()
             End Sub, okno:=Sub(o) WskazPlik(o, plik))
+        Assert.Equal(2, komunikaty.Count)   ' the export's and the import's question only
 
         Dim xml = XDocument.Load(plik)
         Assert.Equal("WX45", xml.Root.Attribute("symbol").Value)

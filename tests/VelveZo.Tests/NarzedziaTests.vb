@@ -279,12 +279,7 @@ Public Class NarzedziaTests
                 If TypeOf f Is FormUprawnieniaGrupyUprawnien Then
                     Dim g = CType(f, FormUprawnieniaGrupyUprawnien)
                     Idz(g.GridMyDataGridView, "grupa_uprawnien", "NZ Do kopii")
-                    Try
-                        Klawisz(g.GridMyDataGridView, Keys.F12)
-                    Catch ex As TargetInvocationException When TypeOf ex.InnerException Is NoNullAllowedException
-                        ' Mono: after the reload the grid has opened its empty new row at once, and
-                        ' moving onto the copy commits it (on Windows the new row waits for typing).
-                    End Try
+                    Klawisz(g.GridMyDataGridView, Keys.F12)
                     Idz(g.GridMyDataGridView, "grupa_uprawnien", "NZ Do kopii - kopia")
                     Klawisz(g.GridMyDataGridView, Keys.F5)
                     Klawisz(g.GridMyDataGridView, Keys.F6)
