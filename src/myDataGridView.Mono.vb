@@ -293,7 +293,8 @@ Partial Class myDataGridView
 
     Protected Overrides Sub OnDataError(ByVal displayErrorDialogIfNoHandler As Boolean, ByVal e As DataGridViewDataErrorEventArgs)
         MyBase.OnDataError(displayErrorDialogIfNoHandler, e)
-        bWartoscOdrzucona = Not displayErrorDialogIfNoHandler AndAlso e.Context = DataGridViewDataErrorContexts.Commit AndAlso IsCurrentCellInEditMode
+        bWartoscOdrzucona = Not displayErrorDialogIfNoHandler AndAlso e.Context = DataGridViewDataErrorContexts.Commit _
+            AndAlso IsCurrentCellInEditMode AndAlso DataSource IsNot Nothing AndAlso Not e.ThrowException
     End Sub
 
     Public Overrides Property BindingContext As BindingContext
