@@ -13,6 +13,10 @@ Partial Class myDataGridView
         ' Cancelling an untouched new row while the current cell moves to another row, Mono puts
         ' the cell on its new-row line for a moment; no row is added for that.
         If nPoziom > 1 Then Return
+        ' A reload of the data source (Fill) moves its position before the grid has its rows again:
+        ' the current cell then lands on a new-row line the source already has an item for. No row
+        ' is added for that (the next position change committed it empty).
+        If zrodlo IsNot Nothing AndAlso zrodlo.Count > NewRowIndex Then Return
         If bPrzedPierwszymRysowaniem Then bWierszDodanyPrzedRysowaniem = True
         Dim nKolumna As Integer = If(CurrentCell Is Nothing, -1, CurrentCell.ColumnIndex)
         MyBase.OnUserAddedRow(e)
@@ -94,6 +98,12 @@ Partial Class myDataGridView
     Protected Overrides Sub OnEditingControlShowing(ByVal e As DataGridViewEditingControlShowingEventArgs)
         RemoveHandler e.Control.TextChanged, AddressOf EdycjaTekstZmieniony
         AddHandler e.Control.TextChanged, AddressOf EdycjaTekstZmieniony
+        ' Mono's combo box raises no TextChanged when an item is chosen.
+        Dim lista = TryCast(e.Control, ComboBox)
+        If lista IsNot Nothing Then
+            RemoveHandler lista.SelectedIndexChanged, AddressOf EdycjaTekstZmieniony
+            AddHandler lista.SelectedIndexChanged, AddressOf EdycjaTekstZmieniony
+        End If
         MyBase.OnEditingControlShowing(e)
     End Sub
 
@@ -295,6 +305,29 @@ Partial Class myDataGridView
         End If
         e.Cancel = Not ZakonczEdycjeWiersza()
     End Sub
+
+    ' Mono's EndEdit, when the edited value is refused (its CommitEdit reports DataError, e.g. "abc"
+    ' for a rate), still ends the row's edit in the data source: a new row is added without the
+    ' value and throws (NoNullAllowedException). .NET keeps the cell in edit and the row as it is.
+    ' Right after such a DataError the grid finds no data source for that ending.
+    Private bWartoscOdrzucona As Boolean
+
+    Protected Overrides Sub OnDataError(ByVal displayErrorDialogIfNoHandler As Boolean, ByVal e As DataGridViewDataErrorEventArgs)
+        MyBase.OnDataError(displayErrorDialogIfNoHandler, e)
+        bWartoscOdrzucona = Not displayErrorDialogIfNoHandler AndAlso e.Context = DataGridViewDataErrorContexts.Commit _
+            AndAlso IsCurrentCellInEditMode AndAlso DataSource IsNot Nothing AndAlso Not e.ThrowException
+    End Sub
+
+    Public Overrides Property BindingContext As BindingContext
+        Get
+            If Not bWartoscOdrzucona Then Return MyBase.BindingContext
+            bWartoscOdrzucona = False
+            Return Nothing
+        End Get
+        Set(ByVal value As BindingContext)
+            MyBase.BindingContext = value
+        End Set
+    End Property
 
     ' Mono's Rows.Remove takes a row off the grid only, also on a bound grid, where .NET removes
     ' the row's item from the data source (the DataRowView is deleted) and the grid drops the row
