@@ -218,6 +218,11 @@ Partial Public Class FormDokumentyEdycja
 
             ' ReadOnly is the inverse of the same three conditions.
             DekretyMyDataGridView.ReadOnly = par_zamkniety Or par_problemy Or Not uprawnienia.edycja
+            ' The designer makes each column read-only too, which .NET ignores in a read-only grid and
+            ' Mono keeps: the visible columns follow the grid (a hidden one may be a read-only field).
+            For Each kolumna As DataGridViewColumn In DekretyMyDataGridView.Columns
+                If kolumna.Visible Then kolumna.ReadOnly = DekretyMyDataGridView.ReadOnly
+            Next
             DekretyMyDataGridView.AllowUserToAddRows = (Not par_zamkniety) And (Not par_problemy) And (uprawnienia.edycja)
             DekretyMyDataGridView.AllowUserToDeleteRows = (Not par_zamkniety) And (Not par_problemy) And (uprawnienia.edycja)
             DataGridViewTextBoxColumn_numer_pozycji.ReadOnly = True
