@@ -259,6 +259,23 @@ Partial Class myDataGridView
     Private Shared ReadOnly poleWierszEdycji As Reflection.FieldInfo =
         GetType(DataGridView).GetField("editing_row", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
 
+    ' Mono raises Enter on the grid again each time the focus moves to the grid's own editing control
+    ' or back, as a cell's edit begins or ends; .NET raises it only when the focus comes from another
+    ' control. The document window saves its header on the grid's Enter and validates the grid, which
+    ' ended the edit just begun and committed the row being typed. A move inside the grid is no Enter.
+    Private bFokusWSiatce As Boolean
+
+    Protected Overrides Sub OnEnter(ByVal e As EventArgs)
+        If bFokusWSiatce Then Return
+        bFokusWSiatce = True
+        MyBase.OnEnter(e)
+    End Sub
+
+    Protected Overrides Sub OnLeave(ByVal e As EventArgs)
+        bFokusWSiatce = False
+        MyBase.OnLeave(e)
+    End Sub
+
     ' Mono's grid also keeps the current row's edit in its data source open when the focus leaves
     ' the grid, e.g. for a button of the form; .NET's grid ends it then, so the button reads what
     ' was ticked or typed from the table. A failure is reported as .NET reports it, by DataError.
