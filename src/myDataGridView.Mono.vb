@@ -1,4 +1,7 @@
 Partial Class myDataGridView
+    ' Number cells are parsed in any style, as on .NET (see myDecimalBox.Mono.vb).
+    Private Shared ReadOnly oKonwerterKwot As Object = myDecimalBox.oKonwerterKwot
+
     ' Under Mono the grid steps onto its new-row line before it is first painted, adds a row to its
     ' data source for it, and misses the rows its form loads meanwhile. At the first painting that
     ' added row is cancelled and the grid bound again, so it shows the rows as on .NET.

@@ -6,6 +6,23 @@ Partial Class myDecimalBox
     ' on, as on .NET.
     Private Shared ReadOnly bMono As Boolean = Type.GetType("Mono.Runtime") IsNot Nothing
 
+    ' Mono also turns a number's text back into the number with the type's converter, which takes
+    ' no group separator (.NET's bindings and grid cells parse it in any number style): 1230, shown
+    ' as "1 230,00" (N2; in pl-PL the separator is a no-break space), was refused and the amount
+    ' box kept the focus. Under Mono the Decimal converter reads any style; the grids use it too.
+    Friend Shared ReadOnly oKonwerterKwot As Object = If(bMono, System.ComponentModel.TypeDescriptor.AddAttributes(GetType(Decimal),
+        New System.ComponentModel.TypeConverterAttribute(GetType(KonwerterKwot))), Nothing)
+
+    Private Class KonwerterKwot
+        Inherits System.ComponentModel.DecimalConverter
+
+        Public Overrides Function ConvertFrom(ByVal context As System.ComponentModel.ITypeDescriptorContext, ByVal culture As Globalization.CultureInfo, ByVal value As Object) As Object
+            Dim wynik As Decimal
+            If TypeOf value Is String AndAlso Decimal.TryParse(CStr(value), Globalization.NumberStyles.Any, If(culture, Globalization.CultureInfo.CurrentCulture), wynik) Then Return wynik
+            Return MyBase.ConvertFrom(context, culture, value)
+        End Function
+    End Class
+
     Public Shadows Function ValidateText() As Object
         If Not bMono Then Return MyBase.ValidateText()
         Try

@@ -66,12 +66,29 @@ Public Class DokumentyTests
     ''' The header of a new document in FormDokumentyEdycja: the number the form proposes, the
     ''' text, the value, then the grid is entered, which saves the header.
     ''' </summary>
-    Private Shared Sub Naglowek(ByVal f As FormDokumentyEdycja, ByVal dokument As String, ByVal data As Date)
+    Private Shared Sub Naglowek(ByVal f As FormDokumentyEdycja, ByVal dokument As String, ByVal data As Date, Optional ByVal wartosc As String = "0")
         f.Numer_dokumentuMaskedTextBox.Select()
         f.Data_dokumentuDateTimePicker.Value = data
         f.DokumentMyStringBox.Text = dokument
-        f.WartoscDokumentuTb.Text = "0"
+        f.WartoscDokumentuTb.Select()
+        f.WartoscDokumentuTb.Text = wartosc
         f.DekretyMyDataGridView.Select()
+    End Sub
+
+    ''' <summary>
+    ''' Keys pressed in a grid as a user does: for each text the current cell's edit is begun (as a
+    ''' key begins it), the text typed, then Enter, which moves right (the message handed on as
+    ''' Mono's message loop does); Nothing is Enter alone.
+    ''' </summary>
+    Private Shared Sub Wpisz(ByVal g As DataGridView, ParamArray teksty() As String)
+        For Each tekst In teksty
+            If tekst IsNot Nothing Then
+                g.BeginEdit(False)
+                g.EditingControl.Text = tekst
+            End If
+            Dim m = Message.Create(g.Handle, &H100, New IntPtr(Keys.Enter), IntPtr.Zero)
+            If Not g.PreProcessMessage(m) Then GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, New Object() {m})
+        Next
     End Sub
 
     ''' <summary>
@@ -143,18 +160,25 @@ Public Class DokumentyTests
         Assert.Contains("Przenumerowano 0 dokumentów.", komunikaty)
         Dim id_dziennik = CInt(Wartosc("SELECT id_dziennik FROM dzienniki WHERE id_okres_bilansowy = @p0 AND dziennik = 'KP71' AND typ_dziennika = 1", ob))
 
-        ' Dokumenty księgowe: Ins opens a new document; header, two lines, close.
+        ' Dokumenty księgowe: Ins opens a new document; header (a value of 1 000 and more), two
+        ' lines typed into the grid, the second's amount typed over, the first line clicked, close.
         Dim wykaz As New FormDokumentyWykaz(ob, styczen, 1)
         komunikaty = NaFormularzu(wykaz,
             Sub(f)
                 f.MyComboBoxDziennik.SelectedValue = id_dziennik
                 Klawisz(f.DokumentyMyDataGridView, Keys.Insert)
                 Dim d = Edycja()
-                Naglowek(d, "FV 71/1990", New Date(1990, 1, 15))
+                Naglowek(d, "FV 71/1990", New Date(1990, 1, 15), "1500")
                 Assert.Equal("1", d.Numer_dokumentuMaskedTextBox.Text)
-                Linia(d, "100-71", "201-71", 150D, "Wplata FV 71")
-                Linia(d, "201-71", "401-71", 150D, "Sprzedaz FV 71")
-                Assert.Equal("300", d.ObrotyWnTextBox.Text.Replace(".00", ""))
+                Dim g = d.DekretyMyDataGridView
+                g.CurrentCell = g.Rows(g.NewRowIndex).Cells("DataGridViewTextBoxColumn_konto_wn")
+                Wpisz(g, "100-71", "201-71", "1500", Nothing, "Wplata FV 71", Nothing, Nothing, Nothing, Nothing, Nothing)
+                Wpisz(g, "201-71", "401-71", "1000", Nothing, "Sprzedaz FV 71", Nothing, Nothing, Nothing, Nothing)
+                g.CurrentCell = g.Rows(1).Cells("DataGridViewTextBoxColumn_kwota")
+                g.BeginEdit(False)
+                Wpisz(g, g.EditingControl.Text.Replace("000,", "500,"))
+                g.CurrentCell = g.Rows(0).Cells("DataGridViewTextBoxColumn_kwota")
+                Assert.Equal(3000D, CDec(d.ObrotyWnTextBox.Text))
                 Assert.Equal("", d.SaldoTextBox.Text)
                 d.Close()
                 Assert.Equal(1, f.DokumentyBindingSource.Count)
@@ -162,18 +186,19 @@ Public Class DokumentyTests
             End Sub)
         Assert.Empty(komunikaty)
         Dim id_dokument = CInt(Wartosc("SELECT id_dokument FROM dokumenty WHERE id_dziennik = @p0", id_dziennik))
+        Assert.Equal(1500D, CDec(Wartosc("SELECT wartosc_dokumentu FROM dokumenty WHERE id_dokument = @p0", id_dokument)))
         Assert.Equal(4L, CLng(Wartosc("SELECT count(*) FROM dekrety WHERE id_dokument = @p0", id_dokument)))
-        Assert.Equal(150D, CDec(Wartosc("SELECT sum(kwota) FROM dekrety d JOIN konta k USING (id_konto) WHERE d.id_dokument = @p0 AND k.konto = '201-71' AND d.strona = 1", id_dokument)))
+        Assert.Equal(1500D, CDec(Wartosc("SELECT sum(kwota) FROM dekrety d JOIN konta k USING (id_konto) WHERE d.id_dokument = @p0 AND k.konto = '201-71' AND d.strona = 1", id_dokument)))
 
-        ' Zestawienie dzienników of journal KP71: Wn = Ma = 300.
+        ' Zestawienie dzienników of journal KP71: Wn = Ma = 3000.
         NaFormularzu(New FormWydrukZestawienieDziennikow(ob, styczen),
             Sub(f)
                 f.myMaskedTextBoxDziennik.Text = "KP71"
                 f.myButtonPrzygotuj.PerformClick()
                 Dim t = f.DataSetDzienniki.fk_wydruk_dziennikow
                 Assert.Equal(4, t.Rows.Count)
-                Assert.Equal(300D, t.AsEnumerable().Sum(Function(r) CDec(r("wn"))))
-                Assert.Equal(300D, t.AsEnumerable().Sum(Function(r) CDec(r("ma"))))
+                Assert.Equal(3000D, t.AsEnumerable().Sum(Function(r) CDec(r("wn"))))
+                Assert.Equal(3000D, t.AsEnumerable().Sum(Function(r) CDec(r("ma"))))
             End Sub)
     End Sub
 
