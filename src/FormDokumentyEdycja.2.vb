@@ -171,6 +171,8 @@ Partial Public Class FormDokumentyEdycja
         ' Zapisz_naglowek. The row is then Unchanged, so ZmienionoNaglowek is not raised for these
         ' values.
         DokumentyTableAdapter.Update(dok)
+        ' Mono's bindings miss the changed row (.NET's show it): the header's boxes are given it.
+        DokumentyBindingSource.ResetBindings(False)
 
         Dim nrDok As String = (From ele In KsefDoc.Root.Descendants("NumerDokumentu")).FirstOrDefault()?.Value
         ' Needs a current grid row; the invoice number goes into the description of that posting.

@@ -383,6 +383,10 @@ Public Class DokumentyTests
                 d.DekretyMyDataGridView.CurrentCell = d.DekretyMyDataGridView.Rows(0).Cells("DataGridViewTextBoxColumn_konto_ma")
                 Klawisz(d.DekretyMyDataGridView, Keys.F8)
                 Assert.Equal("FZ 79/01/2026", CStr(d.DekretyMyDataGridView.Rows(0).Cells("DataGridViewTextBoxColumn_tresc").Value))
+                ' The header shows what was saved.
+                Assert.Equal(numer, d.NrKsefTb.Text)
+                Assert.Equal(1230D, d.WartoscDokumentuTb.myValue)
+                Assert.Equal(New Date(2026, 1, 18), d.Data_dokumentuDateTimePicker.Value.Date)
                 d.Close()
             End Sub)
         Dim id = CInt(Wartosc("SELECT max(id_dokument) FROM dokumenty WHERE id_dziennik = @p0", id_dziennik))
