@@ -647,7 +647,8 @@ CREATE FUNCTION dbo.fk_wydruk_transakcji_w_ukladzie_kont_analitycznych(id_okres_
 
 -- Turnover history of the accounts <konto_od>..<konto_do> (Zestawienie historii obrotów): the
 -- postings of months <id_okres_od>..<id_okres_do> in journals of type <typ_dziennika> (-1 =
--- both); nwn / nma = the account's running totals from the start of the year up to the row.
+-- both); nwn / nma = the account's running totals from the start of the year up to the row, in
+-- the order the window lists the rows (month, journal, document, line).
 CREATE FUNCTION dbo.fk_wydruk_historia_obrotow(id_okres_bilansowy integer, id_okres_od integer, id_okres_do integer,
         konto_od text, konto_do text, id_waluta integer, typ_dziennika integer, uzytkownik text)
     RETURNS TABLE (id_konto integer, numer_okresu integer, nazwa_okresu varchar, id_dekret integer, konto varchar,
@@ -670,15 +671,15 @@ CREATE FUNCTION dbo.fk_wydruk_historia_obrotow(id_okres_bilansowy integer, id_ok
          n AS (SELECT z.*,
                       sum(z.kwn) OVER w AS nwn, sum(z.kma) OVER w AS nma
                  FROM z
-               WINDOW w AS (PARTITION BY z.id_konto ORDER BY z.numer_okresu, z.data_dokumentu, z.dziennik,
-                                                            z.numer_dokumentu, z.numer_pozycji, z.strona, z.id_dekret
+               WINDOW w AS (PARTITION BY z.id_konto ORDER BY z.numer_okresu, z.dziennik, z.numer_dokumentu,
+                                                            z.numer_pozycji, z.strona, z.id_dekret
                             ROWS UNBOUNDED PRECEDING))
     SELECT n.id_konto, n.numer_okresu, n.nazwa_okresu, n.id_dekret, n.konto, n.nazwa_konta, n.dziennik,
            n.numer_dokumentu, n.numer_pozycji, n.data_dokumentu, n.termin_platnosci, n.kwn, n.kma, n.kierunek,
            n.tresc, n.uwagi::varchar(108), n.nwn, n.nma, dbo.fk_dokumenty_ukryte($8, $1, n.konto, n.dziennik)
       FROM n
      WHERE n.numer_okresu >= (SELECT g.od FROM g)
-     ORDER BY n.konto, n.numer_okresu, n.dziennik, n.numer_dokumentu, n.numer_pozycji
+     ORDER BY n.konto, n.numer_okresu, n.dziennik, n.numer_dokumentu, n.numer_pozycji, n.strona, n.id_dekret
     $$;
 
 -- Cash or bank report of account <id_konto> for the days <data_od>..<data_do> of month

@@ -288,6 +288,7 @@ Public Class DokumentyTests
     Public Sub WydrukiKontIDziennika()
         Dim ob = Stan.id_okres_bilansowy
         NowyDokument(ob, Stan.id_okres, "78", "KP 78", New Date(2026, 1, 8), {"100-x", "201-x", 50D}, {"401-x", "100-x", 20D})
+        NowyDokument(ob, Stan.id_okres, "78", "PK 78", New Date(2026, 1, 2), {"401-x", "201-x", 5D})
         Dim id_dziennik = CInt(Wartosc("SELECT id_dziennik FROM dzienniki WHERE id_okres_bilansowy = @p0 AND dziennik = 'D78'", ob))
         Dim id_kasa = CInt(Wartosc("SELECT id_konto FROM konta WHERE id_okres_bilansowy = @p0 AND konto = '100-78'", ob))
         NaFormularzu(New FormWydrukZestawienieDekretowZDziennikow(ob, Stan.id_okres),
@@ -316,6 +317,11 @@ Public Class DokumentyTests
                 Dim t = f.DataSetDzienniki.fk_wydruk_historia_obrotow
                 Assert.Equal(2, t.Rows.Count)
                 Assert.Equal(20D, CDec(t.Rows(t.Rows.Count - 1)("nma")))
+                ' The document numbered second but dated first is listed second: the totals grow down.
+                f.myMaskedTextBoxKontoOd.Text = "401-78"
+                f.myMaskedTextBoxKontoDo.Text = "401-78"
+                f.myButtonPrzygotuj.PerformClick()
+                Assert.Equal({20D, 25D}, t.AsEnumerable().Select(Function(r) CDec(r("nwn"))).ToArray())
             End Sub)
         NaFormularzu(New FormWydrukRaportKasowyZKonta(ob, Stan.id_okres),
             Sub(f)
