@@ -1,4 +1,7 @@
 Partial Class myDataGridView
+    ' Number cells are parsed in any style, as on .NET (see myDecimalBox.Mono.vb).
+    Private Shared ReadOnly oKonwerterKwot As Object = myDecimalBox.oKonwerterKwot
+
     ' Under Mono the grid steps onto its new-row line before it is first painted, adds a row to its
     ' data source for it, and misses the rows its form loads meanwhile. At the first painting that
     ' added row is cancelled and the grid bound again, so it shows the rows as on .NET.
@@ -64,6 +67,7 @@ Partial Class myDataGridView
     Protected Overrides Sub OnLeave(ByVal e As EventArgs)
         Dim okno = FindForm()
         If okno IsNot Nothing AndAlso okno.IsMdiChild AndAlso okno.ActiveControl Is Me AndAlso okno.MdiParent.ActiveControl Is okno Then Return
+        bFokusWSiatce = False
         MyBase.OnLeave(e)
     End Sub
 
@@ -289,6 +293,18 @@ Partial Class myDataGridView
 
     Private Shared ReadOnly poleWierszEdycji As Reflection.FieldInfo =
         GetType(DataGridView).GetField("editing_row", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+
+    ' Mono raises Enter on the grid again each time the focus moves to the grid's own editing control
+    ' or back, as a cell's edit begins or ends; .NET raises it only when the focus comes from another
+    ' control. The document window saves its header on the grid's Enter and validates the grid, which
+    ' ended the edit just begun and committed the row being typed. A move inside the grid is no Enter.
+    Private bFokusWSiatce As Boolean
+
+    Protected Overrides Sub OnEnter(ByVal e As EventArgs)
+        If bFokusWSiatce Then Return
+        bFokusWSiatce = True
+        MyBase.OnEnter(e)
+    End Sub
 
     ' Mono's grid also keeps the current row's edit in its data source open when the focus leaves
     ' the grid, e.g. for a button of the form; .NET's grid ends it then, so the button reads what
