@@ -312,13 +312,14 @@ Public Class RejestryVatTests
         Dim id_dziennik As Integer
         Dim dok = Dokument("VD", maj, "202-VD1", "FV 11/05", #5/12/2026#, id_dziennik)
         Dim naglowki As New List(Of String)
-        ' A main window for the windows to open in (the program's own signs in when shown).
+        ' A main window for the windows to open in (the program's own signs in when shown); a window
+        ' joining it gets its own binding context, as the program's main window gives it.
         Dim glowne As New Form With {.IsMdiContainer = True}
         glowne.Show()
         For i As Integer = 1 To 2
             ' The document opened from the month's list in the main window; F4 on its postings
             ' opens the invoice.
-            Dim komunikaty = NaFormularzu(New FormDokumentyWykaz(Stan.id_okres_bilansowy, maj, 1) With {.MdiParent = glowne},
+            Dim komunikaty = NaFormularzu(New FormDokumentyWykaz(Stan.id_okres_bilansowy, maj, 1) With {.BindingContext = New BindingContext(), .MdiParent = glowne},
                 Sub(f)
                     f.MyComboBoxDziennik.SelectedValue = id_dziennik
                     Dim otwarte = Application.OpenForms.OfType(Of FormDokumentyEdycja)().ToList()
