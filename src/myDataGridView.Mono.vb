@@ -85,12 +85,46 @@ Partial Class myDataGridView
         End If
     End Sub
 
+    ' Mono's CommitEdit raises CellValidated before it writes the edited value into the cell (.NET
+    ' after), and then writes it over what the form's handler put there: an account chosen from the
+    ' chart in CellValidated was lost to the typed text. As on .NET, the edited value is written
+    ' before the handler, and what the handler writes is put back after Mono's own write.
+    Private oWartoscZWalidacji As Object
+    Private bWalidacjaKomorki As Boolean
+
+    Protected Overrides Sub OnCellValidated(ByVal e As DataGridViewCellEventArgs)
+        bWalidacjaKomorki = False
+        If Not (IsCurrentCellInEditMode AndAlso CzyBiezacaKomorka(e.ColumnIndex, e.RowIndex)) Then
+            MyBase.OnCellValidated(e)
+            Return
+        End If
+        Dim komorka As DataGridViewCell = CurrentCell
+        komorka.Value = komorka.ParseFormattedValue(komorka.EditedFormattedValue, komorka.InheritedStyle, Nothing, Nothing)
+        Dim oWpisana As Object = WartoscWPozycji(komorka)
+        MyBase.OnCellValidated(e)
+        oWartoscZWalidacji = WartoscWPozycji(komorka)
+        bWalidacjaKomorki = Not Object.Equals(oWartoscZWalidacji, oWpisana)
+    End Sub
+
+    ' The cell's value in its row's item: on the row being added Mono's Value gives none.
+    Private Shared Function WartoscWPozycji(ByVal komorka As DataGridViewCell) As Object
+        Dim pozycja As Object = komorka.OwningRow.DataBoundItem
+        Dim wlasnosc = If(pozycja Is Nothing, Nothing, System.ComponentModel.TypeDescriptor.GetProperties(pozycja).Find(komorka.OwningColumn.DataPropertyName, True))
+        Return If(wlasnosc Is Nothing, komorka.Value, wlasnosc.GetValue(pozycja))
+    End Function
+
     Protected Overrides Sub OnCellValueChanged(ByVal e As DataGridViewCellEventArgs)
+        If bWalidacjaKomorki AndAlso CzyBiezacaKomorka(e.ColumnIndex, e.RowIndex) Then
+            bWalidacjaKomorki = False
+            CurrentCell.Value = oWartoscZWalidacji
+            Return
+        End If
         MyBase.OnCellValueChanged(e)
         If IsCurrentCellDirty AndAlso Not bWalidacjaWiersza AndAlso CzyBiezacaKomorka(e.ColumnIndex, e.RowIndex) Then NotifyCurrentCellDirty(False)
     End Sub
 
     Protected Overrides Sub OnCellEndEdit(ByVal e As DataGridViewCellEventArgs)
+        bWalidacjaKomorki = False
         If IsCurrentCellDirty Then NotifyCurrentCellDirty(False)
         MyBase.OnCellEndEdit(e)
         bSkokPoEdycji = DataSource IsNot Nothing AndAlso e.RowIndex = NewRowIndex

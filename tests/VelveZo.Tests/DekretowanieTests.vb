@@ -299,8 +299,21 @@ Public Class DekretowanieTests
                         Dim k = CType(o, FormDekretowanieWyciagowKonta)
                         Narysuj(k.GridMyDataGridView, k.KontabankoweBindingSource)
                         Assert.Equal(2, k.DataSetDekretowanie.konta_bankowe.Rows.Count)
+                        ' The first typed in its cell: 999 is not in the chart, which opens; 202-4501 is chosen there.
+                        Dim g = k.GridMyDataGridView
+                        g.CurrentCell = g.Rows.Cast(Of DataGridViewRow).First(Function(w) w.DataBoundItem IsNot Nothing AndAlso
+                                            CStr(CType(w.DataBoundItem, DataRowView)("konto_bankowe")) = "4510000001").Cells("konto_column")
+                        g.BeginEdit(True)
+                        g.EditingControl.Text = "999"
+                        Obsluz(Sub() g.EndEdit(), okno:=
+                            Sub(w)
+                                Dim wykaz = CType(w, FormKontaWykaz)
+                                wykaz.Definuj_Filtr("202-45")
+                                wykaz.KontaBindingSource.Position = wykaz.KontaBindingSource.Find("konto", "202-4501")
+                                wykaz.KontaMyBindingNavigator.BindingNavigatorEnt.PerformClick()
+                            End Sub)
                         For Each r In k.DataSetDekretowanie.konta_bankowe
-                            r.konto = If(r.konto_bankowe = "4510000001", "202-4501", "203-4501")
+                            If r.konto_bankowe <> "4510000001" Then r.konto = "203-4501"
                         Next
                         Zapisz(k.KontabankoweBindingSource)
                         k.Close()
@@ -539,13 +552,16 @@ Public Class DekretowanieTests
         Konto(id_ob, "700")
         Konto(id_ob, "222")
         Konto(id_ob, "100-45", "Kasa")
-        Faktura("SK45", 2, "201-4520", "FS 9/07/45", New Date(Rok, 7, 3), 1000D)
+        ' The counterparty's synthetic account is a settlement one: its open postings are offered to pay.
+        Dim ks As New DataSetKontaTableAdapters.konta_syntetyczneTableAdapter With {.Connection = Stan.oBazaDanych.ConnectionObject()}
+        ks.Insert(id_ob, "209", "Rozrachunki", True, False, False, True)
+        Faktura("SK45", 2, "209-4520", "FS 9/07/45", New Date(Rok, 7, 3), 1000D)
         Dim lipiec = Okres(id_ob, 7)
         ' The invoice in the books (scheme 01 through its adapter).
         Dim ab As New DataSetDekretowanieTableAdapters.fk_dekretowanie_buforTableAdapter With {.Connection = Stan.oBazaDanych.ConnectionObject()}
         Dim bufor = ab.GetDataBy_nazwa__data_od__data_do("fk_dekretowanie_wykonaj_dekret_01", New Date(Rok, 7, 1), New Date(Rok, 7, 31))
         ab.fk_dekretowanie_zapisz_dekret(bufor(0).data_wykonania_dekretu, lipiec, id_sprzedaz)
-        Dim id_dekret_faktury = CInt(Wartosc("SELECT min(x.id_dekret) FROM dekrety x JOIN konta k ON k.id_konto = x.id_konto WHERE k.konto = '201-4520' AND k.id_okres_bilansowy = @p0", id_ob))
+        Dim id_dekret_faktury = CInt(Wartosc("SELECT min(x.id_dekret) FROM dekrety x JOIN konta k ON k.id_konto = x.id_konto WHERE k.konto = '209-4520' AND k.id_okres_bilansowy = @p0", id_ob))
         Dim ids = Wzorzec(5, "K45", "KS45", "", {1, "100-45", "Kwota", "Zawsze"}, {2, "KONTRAHENT", "Kwota", "Zawsze"})
 
         Dim komunikaty = NaFormularzu(New FormDekretowanieSzablon_02(id_ob, lipiec, Nothing),
@@ -556,18 +572,33 @@ Public Class DekretowanieTests
                 Assert.Equal(id_kasa, CInt(f.MyComboBoxDziennik.SelectedValue))
                 f.MyComboBoxOkres.SelectedValue = lipiec
                 f.MyDataTimePickerData1.Value = New Date(Rok, 7, 20)
-                f.MyStringBoxKontrahent.Text = "201-4520"
+                f.MyStringBoxKontrahent.Text = "209-4520"
                 Waliduj(f.MyStringBoxKontrahent)
-                ' The line as the invoice picker (FormRozrachunkiTransakcjeDoZaplaty) returns it.
-                Wiersz(f.DataSetDekretowanie.dekrety, "tresc", "FS 9/07/45", "uwagi", "", "kwota", 1230D, "odsetki", 0D,
-                       "id_dekret_rozliczenia", id_dekret_faktury)
+                ' W typed as the line's invoice opens the invoice picker (FormRozrachunkiTransakcjeDoZaplaty);
+                ' the invoice chosen there is the line.
+                Dim g = f.MyDataGridViewDekrety
+                Narysuj(g, f.DekretyBindingSource)
+                Stan.id_okres_bilansowy = id_ob   ' the picker lists the invoices of the year worked in
+                g.CurrentCell = g.Rows(g.NewRowIndex).Cells("tresc_column2")
+                g.BeginEdit(True)
+                g.EditingControl.Text = "W"
+                Obsluz(Sub() g.EndEdit(), okno:=
+                    Sub(w)
+                        Dim wykaz = CType(w, FormRozrachunkiTransakcjeDoZaplaty)
+                        wykaz.FkrozrachunkiwykaztransakcjidozaplatyBindingSource.Position = wykaz.FkrozrachunkiwykaztransakcjidozaplatyBindingSource.Find("id_dekret", id_dekret_faktury)
+                        Klawisz(wykaz.RozliczeniaMyDataGridView, Keys.Enter Or Keys.Control)
+                    End Sub)
+                Dim linia = CType(g.Rows(0).DataBoundItem, DataRowView)
+                linia("uwagi") = ""
+                linia.EndEdit()
                 f.MyButtonKsieguj.PerformClick()
             End Sub)
 
         Assert.DoesNotContain(komunikaty, Function(k) k.StartsWith("Brak") OrElse k.Contains("problem"))
         Assert.Equal(1, Dokumentow(id_kasa))
-        Assert.Equal(1230D, Suma(id_kasa))
-        Assert.Equal(1230D, CDec(Wartosc("SELECT sum(t.wn) FROM rozliczenia_transakcje t WHERE t.id_dekret = @p0", id_dekret_faktury)))
+        Assert.Equal(1000D, Suma(id_kasa))
+        Assert.Equal("FS 9/07/45", CStr(Wartosc("SELECT min(x.tresc) FROM dekrety x JOIN dokumenty d ON d.id_dokument = x.id_dokument WHERE d.id_dziennik = @p0", id_kasa)).Trim())
+        Assert.Equal(1000D, CDec(Wartosc("SELECT sum(t.wn) FROM rozliczenia_transakcje t WHERE t.id_dekret = @p0", id_dekret_faktury)))
     End Sub
 
     ' ------------------------------------------------------------------ rules
