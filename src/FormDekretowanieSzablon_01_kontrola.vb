@@ -348,7 +348,9 @@ Public Class FormDekretowanieSzablon_01_kontrola
                     ' Every grid row is recalculated, because imported rows were added with netto
                     ' through procent set to 0.
                     For Each oGridRow As DataGridViewRow In Me.GridMyDataGridView.Rows
-                        Me.Oblicz(oGridRow)
+                        ' The new-row line has no item of its own to compute (under Mono its cells
+                        ' write into the table and fail without an item).
+                        If Not oGridRow.IsNewRow Then Me.Oblicz(oGridRow)
                     Next
 
                 End Using

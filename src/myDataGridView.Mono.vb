@@ -266,6 +266,7 @@ Partial Class myDataGridView
 
     Protected Overrides Sub OnDataBindingComplete(ByVal e As DataGridViewBindingCompleteEventArgs)
         If oListaSiatki IsNot Nothing Then RemoveHandler oListaSiatki.ListChanged, AddressOf ZmianaListy
+        If oListaSiatki IsNot Nothing Then RemoveHandler oListaSiatki.PositionChanged, AddressOf ZmianaPozycji
         oListaSiatki = Nothing
         If DataSource IsNot Nothing AndAlso BindingContext IsNot Nothing Then
             If oZmianaListyMono Is Nothing Then
@@ -276,6 +277,10 @@ Partial Class myDataGridView
             If oListaSiatki IsNot Nothing AndAlso oZmianaListyMono IsNot Nothing AndAlso poleWierszEdycji IsNot Nothing Then
                 RemoveHandler oListaSiatki.ListChanged, oZmianaListyMono
                 AddHandler oListaSiatki.ListChanged, AddressOf ZmianaListy
+                If oZmianaPozycjiMono Is Nothing Then oZmianaPozycjiMono = CType([Delegate].CreateDelegate(GetType(EventHandler), Me,
+                    GetType(DataGridView).GetMethod("OnListPositionChanged", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)), EventHandler)
+                RemoveHandler oListaSiatki.PositionChanged, oZmianaPozycjiMono
+                AddHandler oListaSiatki.PositionChanged, AddressOf ZmianaPozycji
             Else
                 oListaSiatki = Nothing
             End If
@@ -288,6 +293,20 @@ Partial Class myDataGridView
         If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded _
             AndAlso Rows.Count - If(poleWierszEdycji.GetValue(Me) Is Nothing, 0, 1) >= oListaSiatki.Count Then Return
         oZmianaListyMono(sender, e)
+        If bPozycjaOdlozona Then ZmianaPozycji(sender, EventArgs.Empty)
+    End Sub
+
+    ' Mono's currency manager moves its position onto an item added to an empty list before it
+    ' reports the item, and Mono's grid then puts its current cell on that row, still its new-row
+    ' line, and starts a new row there: rows imported into an empty sheet were left out of the grid
+    ' or failed in it. As on .NET, the grid follows such a position once it shows the item's row.
+    Private oZmianaPozycjiMono As EventHandler
+    Private bPozycjaOdlozona As Boolean
+
+    Private Sub ZmianaPozycji(ByVal sender As Object, ByVal e As EventArgs)
+        If DataSource Is Nothing OrElse BindingContext Is Nothing OrElse oListaSiatki IsNot BindingContext(DataSource, If(DataMember, "")) Then Return
+        bPozycjaOdlozona = poleWierszEdycji.GetValue(Me) IsNot Nothing AndAlso Rows.Count - 1 < oListaSiatki.Count
+        If Not bPozycjaOdlozona Then oZmianaPozycjiMono(sender, e)
     End Sub
 
     Private Shared ReadOnly poleWierszEdycji As Reflection.FieldInfo =

@@ -526,8 +526,6 @@ Public Class DekretowanieTests
                 ' F9: the control sheet; its F9 reads the file, its F12 hands the totals back.
                 Klawisz(f.MyDataGridViewVat, Keys.F9)
                 Dim arkusz = CType(GetType(FormDekretowanieSzablon_01).GetField("oForm_kontrola", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), FormDekretowanieSzablon_01_kontrola)
-                ' Mono's grid would step onto its new-row line when the import clears the sheet.
-                arkusz.GridMyDataGridView.AllowUserToAddRows = False
                 Narysuj(arkusz.GridMyDataGridView, arkusz.ArkuszkontrolnyBindingSource)
                 Obsluz(Sub() Klawisz(arkusz.GridMyDataGridView, Keys.F9), okno:=Sub(o) WskazPlik(o, plik))
                 ' Rate code 100 + rate, quantity, price: netto = quantity x price; zero quantity left out.
