@@ -120,12 +120,46 @@ Partial Class myDataGridView
         End If
     End Sub
 
+    ' Mono's CommitEdit raises CellValidated before it writes the edited value into the cell (.NET
+    ' after), and then writes it over what the form's handler put there: an account chosen from the
+    ' chart in CellValidated was lost to the typed text. As on .NET, the edited value is written
+    ' before the handler, and what the handler writes is put back after Mono's own write.
+    Private oWartoscZWalidacji As Object
+    Private bWalidacjaKomorki As Boolean
+
+    Protected Overrides Sub OnCellValidated(ByVal e As DataGridViewCellEventArgs)
+        bWalidacjaKomorki = False
+        If Not (IsCurrentCellInEditMode AndAlso CzyBiezacaKomorka(e.ColumnIndex, e.RowIndex)) Then
+            MyBase.OnCellValidated(e)
+            Return
+        End If
+        Dim komorka As DataGridViewCell = CurrentCell
+        komorka.Value = komorka.ParseFormattedValue(komorka.EditedFormattedValue, komorka.InheritedStyle, Nothing, Nothing)
+        Dim oWpisana As Object = WartoscWPozycji(komorka)
+        MyBase.OnCellValidated(e)
+        oWartoscZWalidacji = WartoscWPozycji(komorka)
+        bWalidacjaKomorki = Not Object.Equals(oWartoscZWalidacji, oWpisana)
+    End Sub
+
+    ' The cell's value in its row's item: on the row being added Mono's Value gives none.
+    Private Shared Function WartoscWPozycji(ByVal komorka As DataGridViewCell) As Object
+        Dim pozycja As Object = komorka.OwningRow.DataBoundItem
+        Dim wlasnosc = If(pozycja Is Nothing, Nothing, System.ComponentModel.TypeDescriptor.GetProperties(pozycja).Find(komorka.OwningColumn.DataPropertyName, True))
+        Return If(wlasnosc Is Nothing, komorka.Value, wlasnosc.GetValue(pozycja))
+    End Function
+
     Protected Overrides Sub OnCellValueChanged(ByVal e As DataGridViewCellEventArgs)
+        If bWalidacjaKomorki AndAlso CzyBiezacaKomorka(e.ColumnIndex, e.RowIndex) Then
+            bWalidacjaKomorki = False
+            CurrentCell.Value = oWartoscZWalidacji
+            Return
+        End If
         MyBase.OnCellValueChanged(e)
         If IsCurrentCellDirty AndAlso Not bWalidacjaWiersza AndAlso CzyBiezacaKomorka(e.ColumnIndex, e.RowIndex) Then NotifyCurrentCellDirty(False)
     End Sub
 
     Protected Overrides Sub OnCellEndEdit(ByVal e As DataGridViewCellEventArgs)
+        bWalidacjaKomorki = False
         If IsCurrentCellDirty Then NotifyCurrentCellDirty(False)
         MyBase.OnCellEndEdit(e)
         bSkokPoEdycji = DataSource IsNot Nothing AndAlso e.RowIndex = NewRowIndex
@@ -267,6 +301,7 @@ Partial Class myDataGridView
 
     Protected Overrides Sub OnDataBindingComplete(ByVal e As DataGridViewBindingCompleteEventArgs)
         If oListaSiatki IsNot Nothing Then RemoveHandler oListaSiatki.ListChanged, AddressOf ZmianaListy
+        If oListaSiatki IsNot Nothing Then RemoveHandler oListaSiatki.PositionChanged, AddressOf ZmianaPozycji
         oListaSiatki = Nothing
         If DataSource IsNot Nothing AndAlso BindingContext IsNot Nothing Then
             If oZmianaListyMono Is Nothing Then
@@ -277,6 +312,10 @@ Partial Class myDataGridView
             If oListaSiatki IsNot Nothing AndAlso oZmianaListyMono IsNot Nothing AndAlso poleWierszEdycji IsNot Nothing Then
                 RemoveHandler oListaSiatki.ListChanged, oZmianaListyMono
                 AddHandler oListaSiatki.ListChanged, AddressOf ZmianaListy
+                If oZmianaPozycjiMono Is Nothing Then oZmianaPozycjiMono = CType([Delegate].CreateDelegate(GetType(EventHandler), Me,
+                    GetType(DataGridView).GetMethod("OnListPositionChanged", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)), EventHandler)
+                RemoveHandler oListaSiatki.PositionChanged, oZmianaPozycjiMono
+                AddHandler oListaSiatki.PositionChanged, AddressOf ZmianaPozycji
             Else
                 oListaSiatki = Nothing
             End If
@@ -289,6 +328,20 @@ Partial Class myDataGridView
         If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded _
             AndAlso Rows.Count - If(poleWierszEdycji.GetValue(Me) Is Nothing, 0, 1) >= oListaSiatki.Count Then Return
         oZmianaListyMono(sender, e)
+        If bPozycjaOdlozona Then ZmianaPozycji(sender, EventArgs.Empty)
+    End Sub
+
+    ' Mono's currency manager moves its position onto an item added to an empty list before it
+    ' reports the item, and Mono's grid then puts its current cell on that row, still its new-row
+    ' line, and starts a new row there: rows imported into an empty sheet were left out of the grid
+    ' or failed in it. As on .NET, the grid follows such a position once it shows the item's row.
+    Private oZmianaPozycjiMono As EventHandler
+    Private bPozycjaOdlozona As Boolean
+
+    Private Sub ZmianaPozycji(ByVal sender As Object, ByVal e As EventArgs)
+        If DataSource Is Nothing OrElse BindingContext Is Nothing OrElse oListaSiatki IsNot BindingContext(DataSource, If(DataMember, "")) Then Return
+        bPozycjaOdlozona = poleWierszEdycji.GetValue(Me) IsNot Nothing AndAlso Rows.Count - 1 < oListaSiatki.Count
+        If Not bPozycjaOdlozona Then oZmianaPozycjiMono(sender, e)
     End Sub
 
     Private Shared ReadOnly poleWierszEdycji As Reflection.FieldInfo =
