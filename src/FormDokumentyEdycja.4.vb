@@ -119,10 +119,10 @@ Partial Public Class FormDokumentyEdycja
             ' The Wn side takes precedence; if neither side is set, the account fields of e keep
             ' their values.
             If Not dekretyRowView("id_dekret_wn") Is DBNull.Value Then
-                e.id_konto = dekretyRow.id_dekret_wn
+                e.id_konto = Stan.oBazaDanych.Podaj_id_konta(id_okres_bilansowy, dekretyRow.konto_wn)
                 e.konto = dekretyRow.konto_wn
             ElseIf Not dekretyRowView("id_dekret_ma") Is DBNull.Value Then
-                e.id_konto = dekretyRow.id_dekret_ma
+                e.id_konto = Stan.oBazaDanych.Podaj_id_konta(id_okres_bilansowy, dekretyRow.konto_ma)
                 e.konto = dekretyRow.konto_ma
             End If
             e.numer_faktury = dekretyRow.tresc

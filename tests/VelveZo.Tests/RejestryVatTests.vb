@@ -154,8 +154,8 @@ Public Class RejestryVatTests
 
     ''' <summary>
     ''' The header as a user fills it: the register, the position number field (which offers the
-    ''' next number; returned), the account, the invoice number, then the grid, which saves the
-    ''' header.
+    ''' next number; returned), the account (passed by when none is given), the invoice number,
+    ''' then the grid, which saves the header.
     ''' </summary>
     Private Function WypelnijNaglowek(ByVal v As FormRejestryVatFakturyEdycja, ByVal id_rejestr As Integer,
                                       ByVal konto As String, ByVal numer_faktury As String) As String
@@ -163,8 +163,10 @@ Public Class RejestryVatTests
         v.MyComboBoxRejestr.SelectedValue = id_rejestr
         v.MyMaskedTextBoxNumer_pozycji.Select()
         Dim oferowany = v.MyMaskedTextBoxNumer_pozycji.Text.Trim()
-        v.MyMaskedTextBoxKonto.Select()
-        If konto IsNot Nothing Then v.MyMaskedTextBoxKonto.Text = konto
+        If konto IsNot Nothing Then
+            v.MyMaskedTextBoxKonto.Select()
+            v.MyMaskedTextBoxKonto.Text = konto
+        End If
         v.MyStringBoxNumer_faktury.Select()
         If numer_faktury IsNot Nothing Then v.MyStringBoxNumer_faktury.Text = numer_faktury
         v.MyStringBoxDotyczy_faktury.Select()
@@ -294,7 +296,7 @@ Public Class RejestryVatTests
                                                   New FormKontaWykaz(Stan.id_okres_bilansowy, FormKontaWykaz.LadowanieDanych.Nie))
         AddHandler v.PobierzNaglowek,
             Sub(sender, e)
-                e.id_konto = CInt(Wartosc("SELECT id_dekret FROM dekrety WHERE id_dokument = @p0", id_dokument))
+                e.id_konto = CInt(Wartosc("SELECT id_konto FROM dekrety WHERE id_dokument = @p0", id_dokument))
                 e.konto = konto
                 e.numer_faktury = tresc
                 e.data1 = data
@@ -309,6 +311,9 @@ Public Class RejestryVatTests
         Dim maj = Miesiac(5)
         Dim rd = Rejestr("RD", 1)
         Dim id_konto = Konto("202-VD1", "5260000041")
+        ' The posting's id is not the account's (F4 gave it to the invoice as its account).
+        Dim kolejny = "SELECT nextval(pg_get_serial_sequence('dbo.dekrety', 'id_dekret'))"
+        If CInt(Wartosc(kolejny)) + 1 = id_konto Then Wartosc(kolejny)
         Dim id_dziennik As Integer
         Dim dok = Dokument("VD", maj, "202-VD1", "FV 11/05", #5/12/2026#, id_dziennik)
         Dim naglowki As New List(Of String)
