@@ -521,7 +521,7 @@ Partial Public Class FormDokumentyEdycja
                         .id_okres = id_okres
                         .numer_dokumentu = CType(oDataRow("numer_dokumentu"), Integer)
                         .data_dokumentu = CType(oDataRow("data_dokumentu"), Date)
-                        .termin_platnosci = CType(oDataRow("termin_platnosci"), Date)
+                        .termin_platnosci = If(IsDBNull(oDataRow("termin_platnosci")), Nothing, oDataRow("termin_platnosci"))
                         .dokument = CType(oDataRow("dokument"), String)
                     End With
 

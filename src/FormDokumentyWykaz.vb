@@ -220,6 +220,14 @@ Public Class FormDokumentyWykaz
             For Each b As Binding In c.DataBindings
                 b.FormattingEnabled = True
                 If TypeOf c Is ComboBox Then AddHandler b.Parse, AddressOf WartoscPokazanejPozycji
+                ' Mono writes every box into the row when the header is validated, .NET only a box
+                ' changed since the row was shown in it: an opened document's box is written from its
+                ' first change on (an empty payment date was saved as the box's 01.01.2008).
+                If oTryb = FormDokumentyEdycja.Tryb.Modyfikacja Then
+                    Dim wiazanie As Binding = b, tryb As DataSourceUpdateMode = b.DataSourceUpdateMode
+                    AddHandler b.BindingComplete, Sub(o, e) If e.BindingCompleteContext = BindingCompleteContext.ControlUpdate Then wiazanie.DataSourceUpdateMode = DataSourceUpdateMode.Never
+                    System.ComponentModel.TypeDescriptor.GetEvents(c).Find(b.PropertyName & "Changed", False).AddEventHandler(c, New EventHandler(Sub(o, e) wiazanie.DataSourceUpdateMode = tryb))
+                End If
             Next
             If TypeOf c Is ComboBox AndAlso pole IsNot Nothing AndAlso pole.GetValue(c) IsNot Nothing Then
                 Dim lista = CType(c, ComboBox)

@@ -207,6 +207,8 @@ Public Class DokumentyTests
         Dim ob = Stan.id_okres_bilansowy
         Dim id = NowyDokument(ob, Stan.id_okres, "72", "FV 72", New Date(2026, 1, 10), {"100-x", "201-x", 100D}, {"201-x", "401-x", 100D})
         Dim id_dziennik = CInt(Wartosc("SELECT id_dziennik FROM dokumenty WHERE id_dokument = @p0", id))
+        ' Without a payment date, a kind and an operation date (as the opening balance leaves them).
+        Wartosc("UPDATE dokumenty SET termin_platnosci = NULL, id_rodzaj_dokumentu = NULL, data_operacji = NULL WHERE id_dokument = @p0", id)
         Dim komunikaty = NaFormularzu(New FormDokumentyWykaz(ob, Stan.id_okres, 1),
             Sub(f)
                 f.MyComboBoxDziennik.SelectedValue = id_dziennik
@@ -222,6 +224,7 @@ Public Class DokumentyTests
                 d.Close()
             End Sub)
         Assert.Contains("Skasować bieżącą pozycje?", komunikaty)
+        Assert.Equal(1L, CLng(Wartosc("SELECT count(*) FROM dokumenty WHERE id_dokument = @p0 AND termin_platnosci IS NULL AND id_rodzaj_dokumentu IS NULL", id)))
         Assert.Equal(2L, CLng(Wartosc("SELECT count(*) FROM dekrety WHERE id_dokument = @p0", id)))
         Assert.Equal(240D, CDec(Wartosc("SELECT sum(kwota) FROM dekrety WHERE id_dokument = @p0 AND numer_pozycji = 1", id)))
     End Sub
