@@ -245,7 +245,11 @@ Partial Class myDataGridView
     ' Mono's Tab from a row's last visible column goes on to a hidden column after it (e.g. the id)
     ' and then clears the current cell; .NET's goes to the next row's first visible cell. Enter
     ' does the same, as myDataGridView sends it as Tab.
+    ' Mono's Esc in a cell's edit takes the editing control away while it has the focus, which goes
+    ' on to the window's next control (the document's journal box, the postings' keys greyed);
+    ' .NET's grid keeps the focus, as Mono's does when an edit ends.
     Protected Overrides Function ProcessDataGridViewKey(ByVal e As KeyEventArgs) As Boolean
+        If e.KeyData = Keys.Escape AndAlso EditingControl IsNot Nothing AndAlso EditingControl.ContainsFocus Then Focus()
         If e.KeyData = Keys.Tab AndAlso Not StandardTab AndAlso CurrentCell IsNot Nothing Then
             Dim widoczne = Columns.Cast(Of DataGridViewColumn).Where(Function(k) k.Visible).OrderBy(Function(k) k.DisplayIndex).ToList()
             If widoczne.Count > 0 AndAlso CurrentCell.ColumnIndex = widoczne.Last().Index Then

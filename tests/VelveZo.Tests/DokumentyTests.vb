@@ -214,6 +214,14 @@ Public Class DokumentyTests
                 f.MyComboBoxDziennik.SelectedValue = id_dziennik
                 Klawisz(f.DokumentyMyDataGridView, Keys.Enter Or Keys.Control)
                 Dim d = Edycja()
+                ' Esc in a cell's edit (the key as Mono's message loop hands it on) leaves the
+                ' postings with the focus and their keys.
+                Dim g = d.DekretyMyDataGridView
+                g.CurrentCell = g.Rows(0).Cells("DataGridViewTextBoxColumn_uwagi")
+                g.BeginEdit(False)
+                g.EditingControl.PreProcessMessage(Message.Create(g.EditingControl.Handle, &H100, New IntPtr(Keys.Escape), IntPtr.Zero))
+                Assert.Same(g, d.ActiveControl)
+                Assert.True(d.DekretyMyBindingNavigator.OdblokowaneF4)
                 Dim w = CType(d.DekretyBindingSource(0), DataRowView)
                 w("kwota") = 120D
                 w.EndEdit()
