@@ -34,6 +34,14 @@ Partial Class myDataGridViewComboBoxColumn
             Return MyBase.GetFormattedValue(value, rowIndex, cellStyle, valueTypeConverter, formattedValueTypeConverter, context)
         End Function
 
+        ' Mono's cell gives its editing combo box the data source but not the cell's item, so the
+        ' box showed the list's first item ("0" for a line at 23 %), which the line then saved.
+        Public Overrides Sub InitializeEditingControl(ByVal rowIndex As Integer, ByVal initialFormattedValue As Object, ByVal dataGridViewCellStyle As DataGridViewCellStyle)
+            MyBase.InitializeEditingControl(rowIndex, initialFormattedValue, dataGridViewCellStyle)
+            Dim lista = TryCast(DataGridView.EditingControl, ComboBox)
+            If lista IsNot Nothing AndAlso DataSource IsNot Nothing Then lista.SelectedIndex = lista.FindStringExact(CStr(initialFormattedValue))
+        End Sub
+
         Public Overrides Function ParseFormattedValue(ByVal formattedValue As Object, ByVal cellStyle As DataGridViewCellStyle, ByVal formattedValueTypeConverter As System.ComponentModel.TypeConverter, ByVal valueTypeConverter As System.ComponentModel.TypeConverter) As Object
             Dim p As Object = Pozycja(DisplayMember, formattedValue)
             If p IsNot Nothing Then Return Pole(p, ValueMember)

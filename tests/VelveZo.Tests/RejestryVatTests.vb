@@ -345,6 +345,10 @@ Public Class RejestryVatTests
                     If naglowki.Count = 1 Then
                         WypelnijNaglowek(v, rd, Nothing, Nothing)
                         DodajLinie(v, "23", 100D)
+                    Else
+                        ' The line's rate begun to edit (as F2 or a key begins it), then the window closed.
+                        v.GridMyDataGridView.CurrentCell = v.GridMyDataGridView.Rows(0).Cells("id_stawka_vat_column")
+                        v.GridMyDataGridView.BeginEdit(True)
                     End If
                     Obsluz(Sub() v.Close())
                 End Sub)
@@ -357,6 +361,7 @@ Public Class RejestryVatTests
         Assert.Equal(1L, CLng(Wartosc("SELECT count(*) FROM faktury WHERE id_dokument = @p0", dok)))
         Assert.Equal(id_konto, CInt(Wartosc("SELECT id_konto FROM faktury WHERE id_dokument = @p0 AND id_rejestr = @p1 AND numer_pozycji = 1 AND id_okres = @p2", dok, rd, maj)))
         Assert.Equal(23D, CDec(Wartosc("SELECT sum(v.vat) FROM vat v JOIN faktury f ON f.id_faktura = v.id_faktura WHERE f.id_dokument = @p0", dok)))
+        Assert.Equal(Stawka("23"), CInt(Wartosc("SELECT v.id_stawka_vat FROM vat v JOIN faktury f ON f.id_faktura = v.id_faktura WHERE f.id_dokument = @p0", dok)))
     End Sub
 
     <Fact>
