@@ -307,19 +307,17 @@ Partial Class myDataGridView
     End Sub
 
     ' Mono's grid also keeps the current row's edit in its data source open when the focus leaves
-    ' the grid, e.g. for a button of the form; .NET's grid ends it then, so the button reads what
-    ' was ticked or typed from the table. A failure is reported as .NET reports it, by DataError.
+    ' the grid, e.g. for a button of the form or the closing of its window; .NET's grid then
+    ' validates the row (RowValidating, where a form fills in its defaults, e.g. rate 0) and ends
+    ' its edit, so the button reads what was ticked or typed from the table. A failure is reported
+    ' as .NET reports it, by DataError.
     Protected Overrides Sub OnValidating(ByVal e As System.ComponentModel.CancelEventArgs)
         MyBase.OnValidating(e)
         If e.Cancel OrElse DataSource Is Nothing OrElse CurrentRow Is Nothing OrElse CurrentRow.IsNewRow Then Return
         ' An untouched item Mono added for the new-row line is not committed empty.
         Dim pozycja = TryCast(CurrentRow.DataBoundItem, DataRowView)
         If pozycja IsNot Nothing AndAlso pozycja.IsNew AndAlso Not bWierszZmieniony AndAlso Not IsCurrentCellDirty Then Return
-        If Not EndEdit() Then
-            e.Cancel = True
-            Return
-        End If
-        e.Cancel = Not ZakonczEdycjeWiersza()
+        e.Cancel = Not OpuscWiersz()
     End Sub
 
     ' Mono's EndEdit, when the edited value is refused (its CommitEdit reports DataError, e.g. "abc"

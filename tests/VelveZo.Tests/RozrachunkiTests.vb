@@ -388,9 +388,16 @@ Public Class RozrachunkiTests
                     End If
                     wpisz((10D + m / 4D).ToString())
                 Next
+                ' A date without a rate, and the window closed: the row is checked as when it is
+                ' left (rate 0) and saved, and the window closes.
+                g.CurrentCell = g.Rows(g.NewRowIndex).Cells(f.DataoprocentowaniaDataGridViewTextBoxColumn.Index)
+                wpisz(New Date(2047, 7, 1).ToShortDateString())
+                f.Close()
+                Assert.True(f.IsDisposed)
             End Sub)
         Assert.Empty(komunikaty)
         Assert.Contains("Wprowadzono nieprawidłowe oprocentowanie !", blad)
+        Assert.Equal(0D, CDec(Wartosc("SELECT dbo.fk_rozrachunki_stopa(@p0)", New Date(2047, 7, 2))))
         Assert.Equal(10.25D, CDec(Wartosc("SELECT dbo.fk_rozrachunki_stopa(@p0)", New Date(2047, 2, 28))))
         Assert.Equal(10.75D, CDec(Wartosc("SELECT dbo.fk_rozrachunki_stopa(@p0)", New Date(2047, 3, 1))))
         Assert.Equal(11.25D, CDec(Wartosc("SELECT dbo.fk_rozrachunki_stopa(@p0)", New Date(2047, 5, 2))))
