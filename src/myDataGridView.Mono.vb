@@ -136,6 +136,60 @@ Partial Class myDataGridView
         MyBase.OnCurrentCellChanged(e)
     End Sub
 
+    ' Mono's check box cell takes only a Boolean value as ticked (it draws and toggles from the raw
+    ' value); .NET's formats any value to the box's state and parses an unticked box of another type
+    ' back to the empty value. The settlements' mark is a byte, 1 or empty: under Mono a marked row
+    ' showed an empty box and a click could not clear it. The grid's check box columns get cells
+    ' that do as .NET's for such values.
+    Private Shared ReadOnly bMono As Boolean = Type.GetType("Mono.Runtime") IsNot Nothing
+
+    Protected Overrides Sub OnColumnAdded(ByVal e As DataGridViewColumnEventArgs)
+        If bMono AndAlso TypeOf e.Column Is DataGridViewCheckBoxColumn AndAlso e.Column.CellTemplate.GetType() Is GetType(DataGridViewCheckBoxCell) Then
+            e.Column.CellTemplate = New KomorkaWyboru()
+        End If
+        MyBase.OnColumnAdded(e)
+    End Sub
+
+    Private Class KomorkaWyboru
+        Inherits DataGridViewCheckBoxCell
+
+        Private Function Obca(ByVal wartosc As Object) As Boolean
+            Return Not ThreeState AndAlso Not EditingCellValueChanged AndAlso Not TypeOf wartosc Is Boolean
+        End Function
+
+        Protected Overrides Function GetFormattedValue(ByVal value As Object, ByVal rowIndex As Integer, ByRef cellStyle As DataGridViewCellStyle, ByVal valueTypeConverter As System.ComponentModel.TypeConverter, ByVal formattedValueTypeConverter As System.ComponentModel.TypeConverter, ByVal context As DataGridViewDataErrorContexts) As Object
+            If ThreeState OrElse TypeOf value Is Boolean Then Return MyBase.GetFormattedValue(value, rowIndex, cellStyle, valueTypeConverter, formattedValueTypeConverter, context)
+            Return value IsNot Nothing AndAlso Not IsDBNull(value) AndAlso Convert.ToBoolean(value)
+        End Function
+
+        Protected Overrides Sub Paint(ByVal graphics As Graphics, ByVal clipBounds As Rectangle, ByVal cellBounds As Rectangle, ByVal rowIndex As Integer, ByVal elementState As DataGridViewElementStates, ByVal value As Object, ByVal formattedValue As Object, ByVal errorText As String, ByVal cellStyle As DataGridViewCellStyle, ByVal advancedBorderStyle As DataGridViewAdvancedBorderStyle, ByVal paintParts As DataGridViewPaintParts)
+            If Not Obca(value) Then
+                MyBase.Paint(graphics, clipBounds, cellBounds, rowIndex, elementState, value, formattedValue, errorText, cellStyle, advancedBorderStyle, paintParts)
+                Return
+            End If
+            MyBase.Paint(graphics, clipBounds, cellBounds, rowIndex, elementState, value, formattedValue, errorText, cellStyle, advancedBorderStyle, paintParts And Not DataGridViewPaintParts.ContentForeground)
+            If (paintParts And DataGridViewPaintParts.ContentForeground) <> 0 Then
+                CheckBoxRenderer.DrawCheckBox(graphics, New Point(cellBounds.X + (cellBounds.Width - 13) \ 2, cellBounds.Y + (cellBounds.Height - 13) \ 2),
+                    If(CBool(formattedValue), VisualStyles.CheckBoxState.CheckedNormal, VisualStyles.CheckBoxState.UncheckedNormal))
+            End If
+        End Sub
+
+        ' Mono toggles a clicked box from its changed editing value, otherwise from the raw value.
+        Protected Overrides Sub OnContentClick(ByVal e As DataGridViewCellEventArgs)
+            If Not [ReadOnly] AndAlso Obca(Value) Then
+                If Not IsInEditMode Then DataGridView.BeginEdit(False)
+                EditingCellFormattedValue = FormattedValue
+                EditingCellValueChanged = True
+            End If
+            MyBase.OnContentClick(e)
+        End Sub
+
+        Public Overrides Function ParseFormattedValue(ByVal formattedValue As Object, ByVal cellStyle As DataGridViewCellStyle, ByVal formattedValueTypeConverter As System.ComponentModel.TypeConverter, ByVal valueTypeConverter As System.ComponentModel.TypeConverter) As Object
+            If Object.Equals(formattedValue, False) AndAlso Not ThreeState AndAlso Not TypeOf Value Is Boolean Then Return cellStyle.DataSourceNullValue
+            Return MyBase.ParseFormattedValue(formattedValue, cellStyle, formattedValueTypeConverter, valueTypeConverter)
+        End Function
+    End Class
+
     ' Mono's grid never raises RowValidating and RowValidated, and leaves the edit of the row the
     ' current cell leaves open in its data source, so a row typed into the new-row line stays a
     ' pending new item: no row reaches the table, and BindingSource.CurrentChanged, on which

@@ -157,8 +157,16 @@ Public Class RozrachunkiTests
         Dim id_konto = FakturaIWplata("201-02", "FV/2/41")
         NaFormularzu(New FormRozrachunkiTransakcjeNierozliczone(ob, Miesiac(1), id_konto),
             Sub(f)
-                Assert.Equal(2, f.RozliczeniaMyDataGridView.Rows.Count)
+                Dim g = f.RozliczeniaMyDataGridView
+                Assert.Equal(2, g.Rows.Count)
+                ' A box clicked shows ticked and marks its row; clicked again it is cleared.
+                Zaznacz(g, g.Rows(0))
+                Assert.Equal({True, False}, Zaznaczone(g))
+                Zaznacz(g, g.Rows(0))
+                Assert.Equal({False, False}, Zaznaczone(g))
+                Assert.IsType(Of DBNull)(g.Rows(0).Cells("checkbox_column").Value)
                 f.KontaMyBindingNavigator.BindingNavigatorF12.PerformClick()
+                Assert.Equal({True, True}, Zaznaczone(g))
                 Assert.True(f.MyButtonRozlicz.Enabled)
                 f.MyButtonRozlicz.PerformClick()
                 Assert.Equal(1, f.RozliczeniaMyDataGridView.Rows.Count)
@@ -267,6 +275,19 @@ Public Class RozrachunkiTests
         siatka.CurrentCell = wiersz.Cells("checkbox_column")
         GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(siatka, {New DataGridViewCellEventArgs(siatka.CurrentCell.ColumnIndex, wiersz.Index)})
     End Sub
+
+    ''' <summary>Which rows' check boxes the grid draws ticked (a dark mark inside the box).</summary>
+    Private Function Zaznaczone(ByVal siatka As DataGridView) As Boolean()
+        Using obraz As New Drawing.Bitmap(siatka.Width, siatka.Height)
+            siatka.DrawToBitmap(obraz, New Drawing.Rectangle(0, 0, siatka.Width, siatka.Height))
+            Return siatka.Rows.Cast(Of DataGridViewRow).Select(
+                Function(w)
+                    Dim r = siatka.GetCellDisplayRectangle(siatka.Columns("checkbox_column").Index, w.Index, False)
+                    Dim x = r.X + (r.Width - 13) \ 2, y = r.Y + (r.Height - 13) \ 2
+                    Return Enumerable.Range(3, 7).Any(Function(i) Enumerable.Range(3, 7).Any(Function(j) obraz.GetPixel(x + i, y + j).GetBrightness() < 0.3))
+                End Function).ToArray()
+        End Using
+    End Function
 
     Private Function Eksport(ByVal id_faktura As Integer, ByVal id_rachunek As Integer, ByVal plik As String) As List(Of String)
         ' The save dialog: cancelled, or the file name typed and Save pressed.
