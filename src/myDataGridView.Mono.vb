@@ -170,6 +170,60 @@ Partial Class myDataGridView
         MyBase.OnCurrentCellChanged(e)
     End Sub
 
+    ' Mono's check box cell takes only a Boolean value as ticked (it draws and toggles from the raw
+    ' value); .NET's formats any value to the box's state and parses an unticked box of another type
+    ' back to the empty value. The settlements' mark is a byte, 1 or empty: under Mono a marked row
+    ' showed an empty box and a click could not clear it. The grid's check box columns get cells
+    ' that do as .NET's for such values.
+    Private Shared ReadOnly bMono As Boolean = Type.GetType("Mono.Runtime") IsNot Nothing
+
+    Protected Overrides Sub OnColumnAdded(ByVal e As DataGridViewColumnEventArgs)
+        If bMono AndAlso TypeOf e.Column Is DataGridViewCheckBoxColumn AndAlso e.Column.CellTemplate.GetType() Is GetType(DataGridViewCheckBoxCell) Then
+            e.Column.CellTemplate = New KomorkaWyboru()
+        End If
+        MyBase.OnColumnAdded(e)
+    End Sub
+
+    Private Class KomorkaWyboru
+        Inherits DataGridViewCheckBoxCell
+
+        Private Function Obca(ByVal wartosc As Object) As Boolean
+            Return Not ThreeState AndAlso Not EditingCellValueChanged AndAlso Not TypeOf wartosc Is Boolean
+        End Function
+
+        Protected Overrides Function GetFormattedValue(ByVal value As Object, ByVal rowIndex As Integer, ByRef cellStyle As DataGridViewCellStyle, ByVal valueTypeConverter As System.ComponentModel.TypeConverter, ByVal formattedValueTypeConverter As System.ComponentModel.TypeConverter, ByVal context As DataGridViewDataErrorContexts) As Object
+            If ThreeState OrElse TypeOf value Is Boolean Then Return MyBase.GetFormattedValue(value, rowIndex, cellStyle, valueTypeConverter, formattedValueTypeConverter, context)
+            Return value IsNot Nothing AndAlso Not IsDBNull(value) AndAlso Convert.ToBoolean(value)
+        End Function
+
+        Protected Overrides Sub Paint(ByVal graphics As Graphics, ByVal clipBounds As Rectangle, ByVal cellBounds As Rectangle, ByVal rowIndex As Integer, ByVal elementState As DataGridViewElementStates, ByVal value As Object, ByVal formattedValue As Object, ByVal errorText As String, ByVal cellStyle As DataGridViewCellStyle, ByVal advancedBorderStyle As DataGridViewAdvancedBorderStyle, ByVal paintParts As DataGridViewPaintParts)
+            If Not Obca(value) Then
+                MyBase.Paint(graphics, clipBounds, cellBounds, rowIndex, elementState, value, formattedValue, errorText, cellStyle, advancedBorderStyle, paintParts)
+                Return
+            End If
+            MyBase.Paint(graphics, clipBounds, cellBounds, rowIndex, elementState, value, formattedValue, errorText, cellStyle, advancedBorderStyle, paintParts And Not DataGridViewPaintParts.ContentForeground)
+            If (paintParts And DataGridViewPaintParts.ContentForeground) <> 0 Then
+                CheckBoxRenderer.DrawCheckBox(graphics, New Point(cellBounds.X + (cellBounds.Width - 13) \ 2, cellBounds.Y + (cellBounds.Height - 13) \ 2),
+                    If(CBool(formattedValue), VisualStyles.CheckBoxState.CheckedNormal, VisualStyles.CheckBoxState.UncheckedNormal))
+            End If
+        End Sub
+
+        ' Mono toggles a clicked box from its changed editing value, otherwise from the raw value.
+        Protected Overrides Sub OnContentClick(ByVal e As DataGridViewCellEventArgs)
+            If Not [ReadOnly] AndAlso Obca(Value) Then
+                If Not IsInEditMode Then DataGridView.BeginEdit(False)
+                EditingCellFormattedValue = FormattedValue
+                EditingCellValueChanged = True
+            End If
+            MyBase.OnContentClick(e)
+        End Sub
+
+        Public Overrides Function ParseFormattedValue(ByVal formattedValue As Object, ByVal cellStyle As DataGridViewCellStyle, ByVal formattedValueTypeConverter As System.ComponentModel.TypeConverter, ByVal valueTypeConverter As System.ComponentModel.TypeConverter) As Object
+            If Object.Equals(formattedValue, False) AndAlso Not ThreeState AndAlso Not TypeOf Value Is Boolean Then Return cellStyle.DataSourceNullValue
+            Return MyBase.ParseFormattedValue(formattedValue, cellStyle, formattedValueTypeConverter, valueTypeConverter)
+        End Function
+    End Class
+
     ' Mono's grid never raises RowValidating and RowValidated, and leaves the edit of the row the
     ' current cell leaves open in its data source, so a row typed into the new-row line stays a
     ' pending new item: no row reaches the table, and BindingSource.CurrentChanged, on which
@@ -364,19 +418,17 @@ Partial Class myDataGridView
     End Sub
 
     ' Mono's grid also keeps the current row's edit in its data source open when the focus leaves
-    ' the grid, e.g. for a button of the form; .NET's grid ends it then, so the button reads what
-    ' was ticked or typed from the table. A failure is reported as .NET reports it, by DataError.
+    ' the grid, e.g. for a button of the form or the closing of its window; .NET's grid then
+    ' validates the row (RowValidating, where a form fills in its defaults, e.g. rate 0) and ends
+    ' its edit, so the button reads what was ticked or typed from the table. A failure is reported
+    ' as .NET reports it, by DataError.
     Protected Overrides Sub OnValidating(ByVal e As System.ComponentModel.CancelEventArgs)
         MyBase.OnValidating(e)
         If e.Cancel OrElse DataSource Is Nothing OrElse CurrentRow Is Nothing OrElse CurrentRow.IsNewRow Then Return
         ' An untouched item Mono added for the new-row line is not committed empty.
         Dim pozycja = TryCast(CurrentRow.DataBoundItem, DataRowView)
         If pozycja IsNot Nothing AndAlso pozycja.IsNew AndAlso Not bWierszZmieniony AndAlso Not IsCurrentCellDirty Then Return
-        If Not EndEdit() Then
-            e.Cancel = True
-            Return
-        End If
-        e.Cancel = Not ZakonczEdycjeWiersza()
+        e.Cancel = Not OpuscWiersz()
     End Sub
 
     ' Mono's EndEdit, when the edited value is refused (its CommitEdit reports DataError, e.g. "abc"
