@@ -13,12 +13,18 @@ Public Class OkresyTests
 
     <Fact>
     Public Sub NowyRokBilansowyPowstajeZMiesiacamiRazTylko()
-        Dim komunikaty = NaFormularzu(New FormOkresBilansowyNowy(),
+        ' Shown modally and dropped undisposed, as the start-up and the menu show it. Its answered
+        ' message box stays owned by no window: under Mono the finalizer that parts the two laid the
+        ' collected window out off the window thread, and the program died.
+        Dim oNowy As New FormOkresBilansowyNowy
+        Dim komunikaty As List(Of String) = Nothing
+        Obsluz(Sub() oNowy.ShowDialog(), okno:=
             Sub(f)
-                f.myMaskedTextBoxRok.Text = "2030"
-                f.OK_Button.PerformClick()
+                oNowy.myMaskedTextBoxRok.Text = "2030"
+                komunikaty = Obsluz(Sub() oNowy.OK_Button.PerformClick())
             End Sub)
         Assert.Contains("Rok bilansowy został utworzony! ", komunikaty)
+        Assert.Empty(oNowy.OwnedForms)
         Dim id = CInt(Wartosc("SELECT id_okres_bilansowy FROM okresy_bilansowe WHERE rok_od = 2030"))
         Assert.Equal(12, LiczbaMiesiecy(id))
 
