@@ -330,11 +330,11 @@ Public Class myDataGridView
             End If
         End If
         ' If the current cell disappeared with a removed row, the cursor falls back to the first
-        ' row in the same column.
+        ' row in the same column (none when no row is left, e.g. the reverted row's filter hides it).
         Try
             Me.CurrentCell.Selected = True
         Catch rEx As Exception
-            Me.CurrentCell = Me.Rows(0).Cells(nCell)
+            If Me.Rows.Count > 0 Then Me.CurrentCell = Me.Rows(0).Cells(nCell)
         End Try
 PropertyC:
         Me.Select()

@@ -267,6 +267,15 @@ Public Class RozrachunkiTests
                 Assert.Equal({"FV/ZAK/1"}, Wiersze(f).Select(Function(r) CStr(r.Cells("tresc_column").Value).Trim()).ToArray())
                 f.MyButtonUsunFiltr.PerformClick()
                 Assert.True(Wiersze(f).Count >= 2)
+                ' Only the marked ones (the click on the box leaves the grid); Esc reverts the one mark,
+                ' the filter hides its row and the grid is left empty.
+                Zaznacz(f.RozliczeniaMyDataGridView, Wiersze(f).First(Function(r) CStr(r.Cells("tresc_column").Value).Trim() = "FV/ZAK/1"))
+                GetType(Control).GetMethod("OnValidating", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.RozliczeniaMyDataGridView, {New ComponentModel.CancelEventArgs()})
+                f.MyCheckBoxTylkoZaznaczone.Checked = True
+                GetType(Control).GetMethod("OnMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.MyCheckBoxTylkoZaznaczone, {New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0)})
+                Assert.Single(Wiersze(f))
+                Klawisz(f.RozliczeniaMyDataGridView, Keys.Escape)
+                Assert.Empty(Wiersze(f))
             End Sub)
     End Sub
 
