@@ -336,8 +336,24 @@ Partial Class myDataGridView
     ' Mono's Esc in a cell's edit takes the editing control away while it has the focus, which goes
     ' on to the window's next control (the document's journal box, the postings' keys greyed);
     ' .NET's grid keeps the focus, as Mono's does when an edit ends.
+    ' Mono's Space toggles a check box cell after the grid's KeyDown, also one that a KeyDown handler
+    ' has just toggled itself (the settlement windows mark the row on Space): the two cancelled out.
+    ' .NET's cell toggles its own edit state, which that change leaves as it was, so the box changes
+    ' once. A Space whose KeyDown changed the cell's value is not toggled again; the cell's edit
+    ' state (from which Mono toggles on the next click) follows the value, as .NET's toggle keeps it.
+    Private oWartoscPrzedKlawiszem As Object
+
+    Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
+        oWartoscPrzedKlawiszem = If(TypeOf CurrentCell Is DataGridViewCheckBoxCell, CurrentCell.Value, Nothing)
+        MyBase.OnKeyDown(e)
+    End Sub
+
     Protected Overrides Function ProcessDataGridViewKey(ByVal e As KeyEventArgs) As Boolean
         If e.KeyData = Keys.Escape AndAlso EditingControl IsNot Nothing AndAlso EditingControl.ContainsFocus Then Focus()
+        If e.KeyData = Keys.Space AndAlso TypeOf CurrentCell Is DataGridViewCheckBoxCell AndAlso Not Object.Equals(CurrentCell.Value, oWartoscPrzedKlawiszem) Then
+            CType(CurrentCell, DataGridViewCheckBoxCell).EditingCellFormattedValue = CurrentCell.FormattedValue
+            Return True
+        End If
         If e.KeyData = Keys.Tab AndAlso Not StandardTab AndAlso CurrentCell IsNot Nothing Then
             Dim widoczne = Columns.Cast(Of DataGridViewColumn).Where(Function(k) k.Visible).OrderBy(Function(k) k.DisplayIndex).ToList()
             If widoczne.Count > 0 AndAlso CurrentCell.ColumnIndex = widoczne.Last().Index Then

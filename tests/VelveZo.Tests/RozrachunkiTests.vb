@@ -165,6 +165,13 @@ Public Class RozrachunkiTests
                 Zaznacz(g, g.Rows(0))
                 Assert.Equal({False, False}, Zaznaczone(g))
                 Assert.IsType(Of DBNull)(g.Rows(0).Cells("checkbox_column").Value)
+                ' Space on the box (the window marks the row itself) does the same.
+                Klawisz(g, Keys.Space)
+                Assert.Equal({True, False}, Zaznaczone(g))
+                Klawisz(g, Keys.Space)
+                Assert.Equal({False, False}, Zaznaczone(g))
+                Zaznacz(g, g.Rows(0))
+                Assert.Equal({True, False}, Zaznaczone(g))
                 f.KontaMyBindingNavigator.BindingNavigatorF12.PerformClick()
                 Assert.Equal({True, True}, Zaznaczone(g))
                 Assert.True(f.MyButtonRozlicz.Enabled)
