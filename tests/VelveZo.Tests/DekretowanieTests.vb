@@ -601,9 +601,8 @@ Public Class DekretowanieTests
                         wykaz.FkrozrachunkiwykaztransakcjidozaplatyBindingSource.Position = wykaz.FkrozrachunkiwykaztransakcjidozaplatyBindingSource.Find("id_dekret", id_dekret_faktury)
                         Klawisz(wykaz.RozliczeniaMyDataGridView, Keys.Enter Or Keys.Control)
                     End Sub)
-                Dim linia = CType(g.Rows(0).DataBoundItem, DataRowView)
-                linia("uwagi") = ""
-                linia.EndEdit()
+                ' The click leaves the grid: the line's row is checked (its empty remarks become "") and ends.
+                Waliduj(g)
                 f.MyButtonKsieguj.PerformClick()
             End Sub)
 
