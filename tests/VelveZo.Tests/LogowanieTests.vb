@@ -41,52 +41,26 @@ Public Class LogowanieTests
     <Fact>
     Public Sub StartProgramuDochodziDoWyboruOkresu()
         Dim id = RokBilansowy(2036)
-        Dim plik = System.IO.Path.Combine(My.Application.Info.DirectoryPath, "Konfiguracja.xml")
-        Dim oryginal = System.IO.File.ReadAllText(plik)
-        Dim glowne = Stan.oMdiForm
-        Dim okno As New FormVelveZo
-        ' As at the program's start: no year or month chosen yet.
-        Stan.id_okres_bilansowy = 0
-        Stan.id_okres = 0
-        Try
-            System.IO.File.WriteAllText(plik, oryginal.Replace("InitialCatalog=""velvezo""", "InitialCatalog=""" & BazaTestowa & """"))
-            Dim komunikaty = Obsluz(Sub() okno.Show(), okno:=
-                Sub(f)
-                    If TypeOf f Is FormLogin Then
-                        Dim l = CType(f, FormLogin)
-                        l.MyMaskedTextBoxUzytkownik.Text = "admin"
-                        l.MyMaskedTextBoxHaslo.Text = "admin"
-                        l.ButtonOK.PerformClick()
-                    ElseIf TypeOf f Is FormOkresWybor Then
-                        Dim w = CType(f, FormOkresWybor)
-                        w.MyComboBoxWyborOkresuBilansowego.SelectedValue = id
-                        w.ButtonOK.PerformClick()
-                    End If
-                End Sub)
-            Assert.Empty(komunikaty)
-            Assert.Equal("Serwer: 127.0.0.1,14330", okno.Naglowek.Napis1.Text)
-            Assert.Equal("Baza: " & BazaTestowa.ToUpper(), okno.Naglowek.Napis2.Text)
-            Assert.Equal(id, Stan.id_okres_bilansowy)
-            Assert.Equal("Rok bilansowy: 2036", okno.Naglowek.Napis3.Text)
-            Assert.True(okno.MenuStrip.Enabled)
+        ZProgramem(id,
+            Sub(okno, komunikaty)
+                Assert.Empty(komunikaty)
+                Assert.Equal("Serwer: 127.0.0.1,14330", okno.Naglowek.Napis1.Text)
+                Assert.Equal("Baza: " & BazaTestowa.ToUpper(), okno.Naglowek.Napis2.Text)
+                Assert.Equal(id, Stan.id_okres_bilansowy)
+                Assert.Equal("Rok bilansowy: 2036", okno.Naglowek.Napis3.Text)
+                Assert.True(okno.MenuStrip.Enabled)
 
-            System.IO.File.Delete(plik)
-            Dim bez As New FormVelveZo
-            ' The window closes itself in its Load; under Mono Show then meets the disposed window.
-            komunikaty = Obsluz(Sub()
-                                    Try
-                                        bez.Show()
-                                    Catch ex As ObjectDisposedException
-                                    End Try
-                                End Sub)
-            Assert.Equal("Wystapił problem z odczytem pliku konfiguracyjnego !", komunikaty.First())
-            Assert.False(bez.Visible)
-        Finally
-            System.IO.File.WriteAllText(plik, oryginal)
-            Obsluz(Sub() okno.Dispose())
-            Stan.oMdiForm = glowne
-            Stan.id_okres_bilansowy = 0
-            Stan.id_okres = 0
-        End Try
+                System.IO.File.Delete(System.IO.Path.Combine(My.Application.Info.DirectoryPath, "Konfiguracja.xml"))
+                Dim bez As New FormVelveZo
+                ' The window closes itself in its Load; under Mono Show then meets the disposed window.
+                komunikaty = Obsluz(Sub()
+                                        Try
+                                            bez.Show()
+                                        Catch ex As ObjectDisposedException
+                                        End Try
+                                    End Sub)
+                Assert.Equal("Wystapił problem z odczytem pliku konfiguracyjnego !", komunikaty.First())
+                Assert.False(bez.Visible)
+            End Sub)
     End Sub
 End Class

@@ -86,44 +86,20 @@ Public Class RozrachunkiTests
     ''' window takes the main window's binding context, which a window made alone never does.
     ''' </summary>
     Private Function ZMenu(Of T As Form)(ByVal pozycja As Func(Of FormVelveZo, ToolStripItem), ByVal akcja As Action(Of T)) As List(Of String)
-        Dim plik = Path.Combine(My.Application.Info.DirectoryPath, "Konfiguracja.xml")
-        Dim profil = File.ReadAllText(plik)
-        Dim poprzednie = {Stan.id_okres_bilansowy, Stan.id_okres}
-        Dim testowe = Stan.oMdiForm
-        Dim program As New FormVelveZo
-        ' As at the program's start: no year or month chosen yet.
-        Stan.id_okres_bilansowy = 0
-        Stan.id_okres = 0
-        Try
-            File.WriteAllText(plik, profil.Replace("InitialCatalog=""velvezo""", "InitialCatalog=""" & BazaTestowa & """"))
-            Dim teksty = Obsluz(Sub() program.Show(), okno:=
-                Sub(f)
-                    Dim logowanie = TryCast(f, FormLogin)
-                    If logowanie Is Nothing Then
-                        CType(f, FormOkresWybor).MyComboBoxWyborOkresuBilansowego.SelectedValue = ob
-                        CType(f, FormOkresWybor).ButtonOK.PerformClick()
-                        Return
-                    End If
-                    logowanie.MyMaskedTextBoxUzytkownik.Text = "admin"
-                    logowanie.MyMaskedTextBoxHaslo.Text = "admin"
-                    logowanie.ButtonOK.PerformClick()
-                End Sub)
-            ' The chart of accounts looked at first: the first window of a session is told of the
-            ' main window's binding context as it is made, the later ones are not.
-            teksty.AddRange(Obsluz(Sub()
-                                       program.KontaKsiegoweToolStripMenuItem.PerformClick()
-                                       program.MdiChildren.Single().Close()
-                                   End Sub))
-            teksty.AddRange(Obsluz(Sub() pozycja(program).PerformClick()))
-            teksty.AddRange(Obsluz(Sub() akcja(program.MdiChildren.OfType(Of T)().Single())))
-            Return teksty
-        Finally
-            File.WriteAllText(plik, profil)
-            Obsluz(Sub() program.Dispose())
-            Stan.oMdiForm = testowe
-            Stan.id_okres_bilansowy = poprzednie(0)
-            Stan.id_okres = poprzednie(1)
-        End Try
+        Dim teksty As List(Of String) = Nothing
+        ZProgramem(ob,
+            Sub(program, start)
+                teksty = start
+                ' The chart of accounts looked at first: the first window of a session is told of the
+                ' main window's binding context as it is made, the later ones are not.
+                teksty.AddRange(Obsluz(Sub()
+                                           program.KontaKsiegoweToolStripMenuItem.PerformClick()
+                                           program.MdiChildren.Single().Close()
+                                       End Sub))
+                teksty.AddRange(Obsluz(Sub() pozycja(program).PerformClick()))
+                teksty.AddRange(Obsluz(Sub() akcja(program.MdiChildren.OfType(Of T)().Single())))
+            End Sub)
+        Return teksty
     End Function
 
     ''' <summary>Invoice Wn 1000 and a payment Ma 400 on a new counterparty of 201.</summary>

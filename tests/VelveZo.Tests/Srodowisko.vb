@@ -48,6 +48,44 @@ Public Module Srodowisko
     End Sub
 
     ''' <summary>
+    ''' The program started as its user starts it: the shipped profile pointed at the test
+    ''' database, no year or month chosen yet, signed in as admin and the year ob chosen. akcja gets
+    ''' the main window and the texts of the start's message boxes; then the profile, the window
+    ''' and the chosen period are put back.
+    ''' </summary>
+    Public Sub ZProgramem(ByVal ob As Integer, ByVal akcja As Action(Of FormVelveZo, List(Of String)))
+        Dim plik = IO.Path.Combine(My.Application.Info.DirectoryPath, "Konfiguracja.xml")
+        Dim profil = IO.File.ReadAllText(plik)
+        Dim poprzednie = {Stan.id_okres_bilansowy, Stan.id_okres}
+        Dim testowe = Stan.oMdiForm
+        Dim program As New FormVelveZo
+        Stan.id_okres_bilansowy = 0
+        Stan.id_okres = 0
+        Try
+            IO.File.WriteAllText(plik, profil.Replace("InitialCatalog=""velvezo""", "InitialCatalog=""" & BazaTestowa & """"))
+            Dim teksty = Obsluz(Sub() program.Show(), okno:=
+                Sub(f)
+                    Dim logowanie = TryCast(f, FormLogin)
+                    If logowanie Is Nothing Then
+                        CType(f, FormOkresWybor).MyComboBoxWyborOkresuBilansowego.SelectedValue = ob
+                        CType(f, FormOkresWybor).ButtonOK.PerformClick()
+                        Return
+                    End If
+                    logowanie.MyMaskedTextBoxUzytkownik.Text = "admin"
+                    logowanie.MyMaskedTextBoxHaslo.Text = "admin"
+                    logowanie.ButtonOK.PerformClick()
+                End Sub)
+            akcja(program, teksty)
+        Finally
+            IO.File.WriteAllText(plik, profil)
+            Obsluz(Sub() program.Dispose())
+            Stan.oMdiForm = testowe
+            Stan.id_okres_bilansowy = poprzednie(0)
+            Stan.id_okres = poprzednie(1)
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' Signed in, with the fiscal year 2026 and its months, and January chosen.
     ''' </summary>
     Public Sub UruchomZRokiem()
