@@ -450,8 +450,15 @@ Partial Class myDataGridView
     ' Mono's EndEdit, when the edited value is refused (its CommitEdit reports DataError, e.g. "abc"
     ' for a rate), still ends the row's edit in the data source: a new row is added without the
     ' value and throws (NoNullAllowedException). .NET keeps the cell in edit and the row as it is.
-    ' Right after such a DataError the grid finds no data source for that ending.
+    ' Right after such a DataError the grid finds no data source for that ending. So also after a
+    ' CellValidating the form cancelled ("Dozwolone W,Z !" for a posting's X): Mono ended the new
+    ' row's edit without the value, the row was saved in it and the table's index broke.
     Private bWartoscOdrzucona As Boolean
+
+    Protected Overrides Sub OnCellValidating(ByVal e As DataGridViewCellValidatingEventArgs)
+        MyBase.OnCellValidating(e)
+        bWartoscOdrzucona = e.Cancel AndAlso IsCurrentCellInEditMode AndAlso DataSource IsNot Nothing
+    End Sub
 
     Protected Overrides Sub OnDataError(ByVal displayErrorDialogIfNoHandler As Boolean, ByVal e As DataGridViewDataErrorEventArgs)
         MyBase.OnDataError(displayErrorDialogIfNoHandler, e)

@@ -172,7 +172,12 @@ Public Class DokumentyTests
                 Assert.Equal("1", d.Numer_dokumentuMaskedTextBox.Text)
                 Dim g = d.DekretyMyDataGridView
                 g.CurrentCell = g.Rows(g.NewRowIndex).Cells("DataGridViewTextBoxColumn_konto_wn")
-                Wpisz(g, "100-71", "201-71", "1500", Nothing, "Wplata FV 71", Nothing, Nothing, Nothing, Nothing, Nothing)
+                ' A wrong W/Z is refused: the cell keeps its edit and nothing is saved until it is right.
+                Wpisz(g, "100-71", "201-71", "1500", "X")
+                Assert.StartsWith("Dozwolone W,Z !", TekstInfo())
+                Assert.True(g.IsCurrentCellInEditMode AndAlso g.CurrentCell.OwningColumn Is d.kierunek)
+                Assert.Equal(0L, CLng(Wartosc("SELECT count(*) FROM dekrety JOIN dokumenty USING (id_dokument) WHERE id_dziennik = @p0", id_dziennik)))
+                Wpisz(g, "w", "Wplata FV 71", Nothing, Nothing, Nothing, Nothing, Nothing)
                 Wpisz(g, "201-71", "401-71", "1000", Nothing, "Sprzedaz FV 71", Nothing, Nothing, Nothing, Nothing)
                 g.CurrentCell = g.Rows(1).Cells("DataGridViewTextBoxColumn_kwota")
                 g.BeginEdit(False)
@@ -189,6 +194,7 @@ Public Class DokumentyTests
         Assert.Equal(1500D, CDec(Wartosc("SELECT wartosc_dokumentu FROM dokumenty WHERE id_dokument = @p0", id_dokument)))
         Assert.Equal(4L, CLng(Wartosc("SELECT count(*) FROM dekrety WHERE id_dokument = @p0", id_dokument)))
         Assert.Equal(1500D, CDec(Wartosc("SELECT sum(kwota) FROM dekrety d JOIN konta k USING (id_konto) WHERE d.id_dokument = @p0 AND k.konto = '201-71' AND d.strona = 1", id_dokument)))
+        Assert.Equal(2L, CLng(Wartosc("SELECT count(*) FROM dekrety WHERE id_dokument = @p0 AND kierunek = 'W'", id_dokument)))
 
         ' Zestawienie dzienników of journal KP71: Wn = Ma = 3000.
         NaFormularzu(New FormWydrukZestawienieDziennikow(ob, styczen),
