@@ -1048,8 +1048,9 @@ CREATE FUNCTION dbo.fk_dekretowanie_import_wzorca_ksiegowania(wzorzec_ksiegowani
 
 -- ---------------------------------------------------------------- templates 01 and 02
 -- Writes one document from the lines a template computed (temp table
--- fk_dekretowanie_pozycje_szablonu, one posting side a line); checks the month, the journal, the
--- accounts and that the document balances. Returns the new id_dokument.
+-- fk_dekretowanie_pozycje_szablonu, one posting side a line; sides of one lp share a document
+-- position); checks the month, the journal, the accounts and that the document balances. Returns
+-- the new id_dokument.
 CREATE FUNCTION dbo.fk_dekretowanie_zapisz_dokument_szablonu(id_okres integer, id_dziennik integer,
         dokument text, data_dokumentu timestamp, data_ksiegowania timestamp, termin_platnosci timestamp,
         sposob_zaplaty text, wartosc_dokumentu numeric, data_operacji timestamp) RETURNS integer
@@ -1097,7 +1098,7 @@ BEGIN
     UPDATE fk_dekretowanie_pozycje_szablonu p SET id_dekret = nextval(pg_get_serial_sequence('dbo.dekrety', 'id_dekret'));
     INSERT INTO dbo.dekrety (id_dekret, id_dokument, id_konto, numer_pozycji, strona, kwota, tresc, uwagi, kierunek,
                              kwota_waluty, id_waluta, kurs)
-    SELECT p.id_dekret, n_id_dokument, k.id_konto, p.lp, p.strona, p.kwota, left(coalesce(p.tresc, ''), 40),
+    SELECT p.id_dekret, n_id_dokument, k.id_konto, dense_rank() OVER (ORDER BY p.lp), p.strona, p.kwota, left(coalesce(p.tresc, ''), 40),
            left(coalesce(p.uwagi, ''), 60), left(coalesce(p.kierunek, ''), 1),
            coalesce(p.kwota_waluty, 0), p.id_waluta, coalesce(p.kurs, 0)
     FROM fk_dekretowanie_pozycje_szablonu p
@@ -1204,7 +1205,9 @@ $$;
 -- Template 02: a cash document (KP/KW) of up to ten lines. Each line goes through the pattern
 -- of the place (cash desk) and operation: amount elements Kwota, Odsetki, Razem (in zloty),
 -- Kwota waluty, Odsetki w walucie (in the currency, converted at kurs). A line that pays an
--- invoice (id_dekret_rozliczenia) is settled with it on the counterparty account.
+-- invoice (id_dekret_rozliczenia) is settled with it on the counterparty account. A line's n-th
+-- Wn and n-th Ma side share a document position, as a position typed in a document does (the
+-- KP/KW slip names the counterparty from the cash account's position).
 CREATE FUNCTION dbo.fk_dekretowanie_zapisz_szablon_02(id_miejsce integer, id_operacja integer, id_okres_bilansowy integer,
         id_okres integer, id_dziennik integer, konto_kontrahenta text, data timestamp, id_waluta integer, kurs numeric,
         konto_kosztow text,
@@ -1250,7 +1253,7 @@ BEGIN
     PERFORM dbo.fk_dekretowanie_utworz_pozycje_szablonu();
     INSERT INTO fk_dekretowanie_pozycje_szablonu (lp, strona, konto, kwota, tresc, uwagi, kierunek, kwota_waluty, id_waluta,
                                                   kurs, id_dekret_rozliczenia)
-    SELECT row_number() OVER (ORDER BY l.nr, w.id_wzorzec_ksiegowania_pozycja), w.strona,
+    SELECT l.nr * 100 + row_number() OVER (PARTITION BY l.nr, w.strona ORDER BY w.id_wzorzec_ksiegowania_pozycja), w.strona,
            dbo.fk_dekretowanie_konto_wzorca(w.konto, NULL, NULL, trim(konto_kontrahenta), trim(konto_kosztow), NULL),
            a.kwota,
            CASE w.symbol_elementu_tresc::text WHEN 'Operacja' THEN w.nazwa_operacji ELSE l.tresc END,

@@ -611,6 +611,9 @@ Public Class DekretowanieTests
         Assert.Equal(1000D, Suma(id_kasa))
         Assert.Equal("FS 9/07/45", CStr(Wartosc("SELECT min(x.tresc) FROM dekrety x JOIN dokumenty d ON d.id_dokument = x.id_dokument WHERE d.id_dziennik = @p0", id_kasa)).Trim())
         Assert.Equal(1000D, CDec(Wartosc("SELECT sum(t.wn) FROM rozliczenia_transakcje t WHERE t.id_dekret = @p0", id_dekret_faktury)))
+        ' Its KP slip (Księguj i drukuj) names who paid.
+        Dim kpkw As New DataSetDziennikiTableAdapters.fk_wydruk_kpkwTableAdapter With {.Connection = Stan.oBazaDanych.ConnectionObject()}
+        Assert.Equal("209-4520", kpkw.GetData(CInt(Wartosc("SELECT id_dokument FROM dokumenty WHERE id_dziennik = @p0", id_kasa))).Single().konto)
     End Sub
 
     ' ------------------------------------------------------------------ rules
