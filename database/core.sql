@@ -559,11 +559,13 @@ CREATE FUNCTION dbo.fk_wspolne_okresy_bilansowe()
             FROM dbo.okresy_bilansowe b
            ORDER BY b.numer_okresu_bilansowego $$;
 
+-- rok, miesiac: the calendar month of the period's documents (the forms make their dates of it):
+-- December for the year-end closing period (13)
 CREATE FUNCTION dbo.fk_wspolne_okresy(id_okres_bilansowy integer)
     RETURNS TABLE (id_okres integer, id_okres_bilansowy integer, nazwa_okresu varchar, rok integer, miesiac integer,
                    zamkniety boolean, numer_okresu integer, v_nazwa_okresu varchar)
     LANGUAGE sql STABLE
-    AS $$ SELECT o.id_okres, o.id_okres_bilansowy, o.nazwa_okresu, o.rok, o.miesiac, o.zamkniety, o.numer_okresu,
+    AS $$ SELECT o.id_okres, o.id_okres_bilansowy, o.nazwa_okresu, o.rok, least(o.miesiac, 12), o.zamkniety, o.numer_okresu,
                  (o.nazwa_okresu || CASE WHEN o.zamkniety THEN ' (zamknięty)' ELSE '' END)::varchar(45)
             FROM dbo.okresy o
            WHERE o.id_okres_bilansowy = $1

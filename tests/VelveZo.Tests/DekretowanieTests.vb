@@ -614,6 +614,16 @@ Public Class DekretowanieTests
         ' Its KP slip (Księguj i drukuj) names who paid.
         Dim kpkw As New DataSetDziennikiTableAdapters.fk_wydruk_kpkwTableAdapter With {.Connection = Stan.oBazaDanych.ConnectionObject()}
         Assert.Equal("209-4520", kpkw.GetData(CInt(Wartosc("SELECT id_dokument FROM dokumenty WHERE id_dziennik = @p0", id_kasa))).Single().konto)
+
+        ' In the year-end closing period (13) Dalej gives a document date in December (it ended the program).
+        Dim ao As New DataSetOkresyTableAdapters.okresyTableAdapter With {.Connection = Stan.oBazaDanych.ConnectionObject()}
+        NaFormularzu(New FormDekretowanieSzablon_02(id_ob, ao.fk_utworz_okres(id_ob, 13).Value, Nothing),
+            Sub(f)
+                f.MyComboBoxMiejsce.SelectedValue = ids(0)
+                f.MyComboBoxOperacja.SelectedValue = ids(1)
+                f.MyButtonDalej.PerformClick()
+                Assert.Equal(New Date(Rok, 12, 31), f.MyDataTimePickerData1.MaxDate)
+            End Sub)
     End Sub
 
     ' ------------------------------------------------------------------ rules
