@@ -25,20 +25,28 @@ Partial Class myDecimalBox
 
     Public Shadows Function ValidateText() As Object
         If Not bMono Then Return MyBase.ValidateText()
+        Return TekstJakoTyp(Me)
+    End Function
+
+    Protected Overrides Sub OnValidating(ByVal e As System.ComponentModel.CancelEventArgs)
+        If bMono Then e.Cancel = WalidacjaTypu(Me, AddressOf TypeValidationCompletedHandler)
+        MyBase.OnValidating(e)
+    End Sub
+
+    ' (also for the number box, myIntegerBox.Mono.vb) The box's text as its ValidatingType, or Nothing.
+    Friend Shared Function TekstJakoTyp(ByVal pole As MaskedTextBox) As Object
         Try
-            Return Convert.ChangeType(Text, ValidatingType, Globalization.CultureInfo.CurrentCulture)
+            Return Convert.ChangeType(pole.Text, pole.ValidatingType, Globalization.CultureInfo.CurrentCulture)
         Catch ex As Exception
             Return Nothing
         End Try
     End Function
 
-    Protected Overrides Sub OnValidating(ByVal e As System.ComponentModel.CancelEventArgs)
-        If bMono Then
-            Dim wartosc As Object = ValidateText()
-            Dim zdarzenie As New TypeValidationEventArgs(ValidatingType, wartosc IsNot Nothing, wartosc, If(wartosc Is Nothing, "Nieprawidłowa liczba", Nothing))
-            TypeValidationCompletedHandler(Me, zdarzenie)
-            e.Cancel = zdarzenie.Cancel
-        End If
-        MyBase.OnValidating(e)
-    End Sub
+    ' The box's handler of the type validation is run on its text; returns whether it cancels.
+    Friend Shared Function WalidacjaTypu(ByVal pole As MaskedTextBox, ByVal obsluga As TypeValidationEventHandler) As Boolean
+        Dim wartosc As Object = TekstJakoTyp(pole)
+        Dim zdarzenie As New TypeValidationEventArgs(pole.ValidatingType, wartosc IsNot Nothing, wartosc, If(wartosc Is Nothing, "Nieprawidłowa liczba", Nothing))
+        obsluga(pole, zdarzenie)
+        Return zdarzenie.Cancel
+    End Function
 End Class

@@ -567,6 +567,13 @@ Public Class RozrachunkiTests
             Sub(f)
                 Zakres(f.myMaskedTextBoxKontoOd, f.myMaskedTextBoxKontoDo, "201-14", f.MyComboBoxWaluta)
                 f.MyDataTimePickerNaDzien.Value = New Date(Rok, 4, 15)
+                ' A threshold typed wrong is refused on leaving the box; Esc there makes it 0.
+                f.MyIntegerBoxProg1.Text = "3a"
+                Dim wyjscie As New ComponentModel.CancelEventArgs()
+                GetType(Control).GetMethod("OnValidating", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.MyIntegerBoxProg1, {wyjscie})
+                Assert.True(wyjscie.Cancel)
+                Klawisz(f.MyIntegerBoxProg1, Keys.Escape)
+                Assert.Equal("0", f.MyIntegerBoxProg1.Text)
                 f.MyIntegerBoxProg1.Text = "30"
                 f.MyIntegerBoxProg2.Text = "60"
                 f.MyIntegerBoxProg3.Text = "90"
