@@ -349,6 +349,13 @@ Partial Class myDataGridView
     End Sub
 
     Protected Overrides Function ProcessDataGridViewKey(ByVal e As KeyEventArgs) As Boolean
+        ' Mono's Ctrl+Enter goes on to the last row; .NET's ends the cell's edit and stays. A list
+        ' opens its row on it (also on Enter): closed, the list stood on its last row (F2 then printed
+        ' the last document, not the one opened).
+        If e.KeyData = (Keys.Enter Or Keys.Control) Then
+            EndEdit()
+            Return True
+        End If
         If e.KeyData = Keys.Escape AndAlso EditingControl IsNot Nothing AndAlso EditingControl.ContainsFocus Then Focus()
         If e.KeyData = Keys.Space AndAlso TypeOf CurrentCell Is DataGridViewCheckBoxCell AndAlso Not Object.Equals(CurrentCell.Value, oWartoscPrzedKlawiszem) Then
             CType(CurrentCell, DataGridViewCheckBoxCell).EditingCellFormattedValue = CurrentCell.FormattedValue

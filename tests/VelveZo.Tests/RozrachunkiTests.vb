@@ -115,6 +115,7 @@ Public Class RozrachunkiTests
     <Fact>
     Public Sub KontoZNierozliczonymiPozycjamiJestNaLiscie()
         FakturaIWplata("201-01", "FV/1/41")
+        FakturaIWplata("201-18", "FV/18/41")
         FakturaZakupu("202-01", "FV/ZAK/01", New Date(Rok, 2, 10))
         ZMenu(Of FormRozrachunkiWykazNierozliczonych)(Function(p) p.TransakcjeNierozliczoneToolStripMenuItem,
             Sub(f)
@@ -122,6 +123,11 @@ Public Class RozrachunkiTests
                 Assert.Equal(1000D, wiersz.wn)
                 Assert.Equal(400D, wiersz.ma)
                 Assert.Equal(600D, wiersz.saldo)
+                ' Enter opens the account's transactions; closed, the list stays on the account.
+                Dim g = f.KontaMyDataGridView
+                g.CurrentCell = g.Rows(0).Cells("konto_column")
+                Obsluz(Sub() Klawisz(g, Keys.Enter Or Keys.Control), okno:=Sub(o) o.Close())
+                Assert.Equal(0, g.CurrentCell.RowIndex)
                 ' The suppliers' accounts are reached through the account symbol box.
                 f.MyComboBoxWyborKonta.SelectedValue = "202"
                 Assert.Equal(-1000D, f.DataSetRozrachunki.fk_rozrachunki_wykaz_kont_z_obrotami.Single(Function(r) r.konto = "202-01").saldo)
