@@ -115,6 +115,7 @@ Public Class RozrachunkiTests
     <Fact>
     Public Sub KontoZNierozliczonymiPozycjamiJestNaLiscie()
         FakturaIWplata("201-01", "FV/1/41")
+        FakturaIWplata("201-18", "FV/18/41")
         FakturaZakupu("202-01", "FV/ZAK/01", New Date(Rok, 2, 10))
         ZMenu(Of FormRozrachunkiWykazNierozliczonych)(Function(p) p.TransakcjeNierozliczoneToolStripMenuItem,
             Sub(f)
@@ -122,6 +123,11 @@ Public Class RozrachunkiTests
                 Assert.Equal(1000D, wiersz.wn)
                 Assert.Equal(400D, wiersz.ma)
                 Assert.Equal(600D, wiersz.saldo)
+                ' Enter opens the account's transactions; closed, the list stays on the account.
+                Dim g = f.KontaMyDataGridView
+                g.CurrentCell = g.Rows(0).Cells("konto_column")
+                Obsluz(Sub() Klawisz(g, Keys.Enter Or Keys.Control), okno:=Sub(o) o.Close())
+                Assert.Equal(0, g.CurrentCell.RowIndex)
                 ' The suppliers' accounts are reached through the account symbol box.
                 f.MyComboBoxWyborKonta.SelectedValue = "202"
                 Assert.Equal(-1000D, f.DataSetRozrachunki.fk_rozrachunki_wykaz_kont_z_obrotami.Single(Function(r) r.konto = "202-01").saldo)
@@ -567,6 +573,13 @@ Public Class RozrachunkiTests
             Sub(f)
                 Zakres(f.myMaskedTextBoxKontoOd, f.myMaskedTextBoxKontoDo, "201-14", f.MyComboBoxWaluta)
                 f.MyDataTimePickerNaDzien.Value = New Date(Rok, 4, 15)
+                ' A threshold typed wrong is refused on leaving the box; Esc there makes it 0.
+                f.MyIntegerBoxProg1.Text = "3a"
+                Dim wyjscie As New ComponentModel.CancelEventArgs()
+                GetType(Control).GetMethod("OnValidating", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.MyIntegerBoxProg1, {wyjscie})
+                Assert.True(wyjscie.Cancel)
+                Klawisz(f.MyIntegerBoxProg1, Keys.Escape)
+                Assert.Equal("0", f.MyIntegerBoxProg1.Text)
                 f.MyIntegerBoxProg1.Text = "30"
                 f.MyIntegerBoxProg2.Text = "60"
                 f.MyIntegerBoxProg3.Text = "90"
