@@ -218,8 +218,9 @@ Partial Class myDataGridView
             MyBase.OnContentClick(e)
         End Sub
 
+        ' (Mono gives a cell of the row being added no value: its item's value tells the type.)
         Public Overrides Function ParseFormattedValue(ByVal formattedValue As Object, ByVal cellStyle As DataGridViewCellStyle, ByVal formattedValueTypeConverter As System.ComponentModel.TypeConverter, ByVal valueTypeConverter As System.ComponentModel.TypeConverter) As Object
-            If Object.Equals(formattedValue, False) AndAlso Not ThreeState AndAlso Not TypeOf Value Is Boolean Then Return cellStyle.DataSourceNullValue
+            If Object.Equals(formattedValue, False) AndAlso Not ThreeState AndAlso Not TypeOf If(Value, WartoscWPozycji(Me)) Is Boolean Then Return cellStyle.DataSourceNullValue
             Return MyBase.ParseFormattedValue(formattedValue, cellStyle, formattedValueTypeConverter, valueTypeConverter)
         End Function
     End Class

@@ -260,7 +260,7 @@ Public Class KontaTests
     ' ---------------------------------------------------------------- J14
     <Fact>
     Public Sub KontoSyntetyczneZapisujeSieIKasuje()
-        Dim rozrachunkowe As Object = Nothing
+        Dim rozrachunkowe As Object = Nothing, wynikowe As Object = Nothing
         Dim komunikaty = NaFormularzu(New FormKontaSyntetyczneWykaz(rok),
             Sub(f)
                 Czekaj()
@@ -279,10 +279,26 @@ Public Class KontaTests
                     g.CurrentCell.Value = True
                     enter()
                 Next
+                ' A fourth reached with Down from the last row: its "Wynikowe" ticked and cleared
+                ' with Space (a slip), then its symbol; Up leaves the row.
+                Dim klawisz = Sub(k As Keys)
+                                  Dim m = Message.Create(g.Handle, &H100, New IntPtr(k), IntPtr.Zero)
+                                  If Not g.PreProcessMessage(m) Then GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, New Object() {m})
+                              End Sub
+                g.CurrentCell = g.Rows(g.NewRowIndex - 1).Cells(f.BilansoweDataGridViewCheckBoxColumn.Index)
+                For Each k In {Keys.Down, Keys.Tab, Keys.Space, Keys.Space}
+                    klawisz(k)
+                Next
+                g.CurrentCell = g.CurrentRow.Cells(f.KontoSyntetyczneDataGridViewTextBoxColumn.Index)
+                g.BeginEdit(True)
+                g.EditingControl.Text = "2TA"
+                klawisz(Keys.Up)
                 rozrachunkowe = Wartosc("SELECT count(*) FROM konta_syntetyczne WHERE id_okres_bilansowy = @p0 AND konto_syntetyczne IN ('2T7', '2T8', '2T9') AND rozrachunkowe", rok)
+                wynikowe = Wartosc("SELECT wynikowe FROM konta_syntetyczne WHERE id_okres_bilansowy = @p0 AND konto_syntetyczne = '2TA'", rok)
             End Sub)
         Assert.Empty(komunikaty)
         Assert.Equal(3, CInt(rozrachunkowe))
+        Assert.Equal(CObj(False), wynikowe)
 
         NaFormularzu(New FormKontaSyntetyczneWykaz(rok),
             Sub(f)
