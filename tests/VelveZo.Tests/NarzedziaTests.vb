@@ -289,7 +289,7 @@ Public Class NarzedziaTests
         adapter.Update(New DataSetUprawnienia.uprawnienia_do_danychDataTable().Adduprawnienia_do_danychRow(grupa, 1, "4%", False))
 
         Dim bilans As Object = Nothing, maska As String = Nothing
-        Menu(Stan.oMdiForm.GrupyUprawnienToolStripMenuItem,
+        Dim komunikaty = Menu(Stan.oMdiForm.GrupyUprawnienToolStripMenuItem,
             Sub(f)
                 If TypeOf f Is FormUprawnieniaGrupyUprawnien Then
                     Dim g = CType(f, FormUprawnieniaGrupyUprawnien)
@@ -298,6 +298,16 @@ Public Class NarzedziaTests
                     Idz(g.GridMyDataGridView, "grupa_uprawnien", "NZ Do kopii - kopia")
                     Klawisz(g.GridMyDataGridView, Keys.F5)
                     Klawisz(g.GridMyDataGridView, Keys.F6)
+                    ' The window used after the copy: a group typed into the new-row line, Down saves it.
+                    Dim s = g.GridMyDataGridView
+                    Wewnatrz(
+                        Sub()
+                            s.CurrentCell = s.Rows(s.NewRowIndex).Cells(g.grupa_uprawnienColumn.Index)
+                            s.BeginEdit(True)
+                            s.EditingControl.Text = "NZ Po kopii"
+                            Dim m = Message.Create(s.Handle, &H100, New IntPtr(Keys.Down), IntPtr.Zero)
+                            If Not s.PreProcessMessage(m) Then GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(s, New Object() {m})
+                        End Sub)
                     Zamknij(g)
                 ElseIf TypeOf f Is FormUprawnieniaGrupyUprawnienPozycje Then
                     Dim p = CType(f, FormUprawnieniaGrupyUprawnienPozycje)
@@ -310,8 +320,10 @@ Public Class NarzedziaTests
                 End If
             End Sub)
         Assert.Equal(2, CInt(Wartosc("SELECT count(*) FROM grupy_uprawnien WHERE grupa_uprawnien LIKE 'NZ Do kopii%'")))
+        Assert.Equal(1, CInt(Wartosc("SELECT count(*) FROM grupy_uprawnien WHERE grupa_uprawnien = 'NZ Po kopii'")))
         Assert.Equal(False, bilans)
         Assert.Equal("4%=False", maska)
+        Assert.DoesNotContain(komunikaty, Function(k) k.StartsWith("Tabela zawiera"))
     End Sub
 
     ''' <summary>
