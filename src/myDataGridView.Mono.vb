@@ -356,9 +356,10 @@ Partial Class myDataGridView
             Return True
         End If
         ' Mono shows no new-row line below the row being added until its cell's edit ends, so Down
-        ' typed there went nowhere and the row was not saved; .NET's goes to that line.
+        ' typed there went nowhere and the row was not saved; .NET's goes to that line (a combo box
+        ' in edit takes Down for its next item).
         If e.KeyData = Keys.Down AndAlso IsCurrentCellInEditMode AndAlso DataSource IsNot Nothing AndAlso CurrentCell.RowIndex = NewRowIndex _
-            AndAlso (bWierszZmieniony OrElse IsCurrentCellDirty) AndAlso Not EndEdit() Then Return True
+            AndAlso (bWierszZmieniony OrElse IsCurrentCellDirty) AndAlso Not TypeOf EditingControl Is ComboBox AndAlso Not EndEdit() Then Return True
         If e.KeyData = Keys.Tab AndAlso Not StandardTab AndAlso CurrentCell IsNot Nothing Then
             Dim widoczne = Columns.Cast(Of DataGridViewColumn).Where(Function(k) k.Visible).OrderBy(Function(k) k.DisplayIndex).ToList()
             If widoczne.Count > 0 AndAlso CurrentCell.ColumnIndex = widoczne.Last().Index Then

@@ -36,10 +36,15 @@ Partial Class myDataGridViewComboBoxColumn
 
         ' Mono's cell gives its editing combo box the data source but not the cell's item, so the
         ' box showed the list's first item ("0" for a line at 23 %), which the line then saved.
+        ' No item (a new row's) is set twice: Mono's box hands -1 on to the list's currency manager,
+        ' which moves to its first item and has the box select it (a group nobody chose was saved).
         Public Overrides Sub InitializeEditingControl(ByVal rowIndex As Integer, ByVal initialFormattedValue As Object, ByVal dataGridViewCellStyle As DataGridViewCellStyle)
             MyBase.InitializeEditingControl(rowIndex, initialFormattedValue, dataGridViewCellStyle)
             Dim lista = TryCast(DataGridView.EditingControl, ComboBox)
-            If lista IsNot Nothing AndAlso DataSource IsNot Nothing Then lista.SelectedIndex = lista.FindStringExact(CStr(initialFormattedValue))
+            If lista Is Nothing OrElse DataSource Is Nothing Then Return
+            Dim n As Integer = lista.FindStringExact(CStr(initialFormattedValue))
+            lista.SelectedIndex = n
+            If n = -1 Then lista.SelectedIndex = -1
         End Sub
 
         Public Overrides Function ParseFormattedValue(ByVal formattedValue As Object, ByVal cellStyle As DataGridViewCellStyle, ByVal formattedValueTypeConverter As System.ComponentModel.TypeConverter, ByVal valueTypeConverter As System.ComponentModel.TypeConverter) As Object

@@ -148,6 +148,8 @@ Public Class NarzedziaTests
     ''' Narzędzia › Użytkownicy: a new user (or an existing one), F5 and the groups chosen one after
     ''' another in the combo box of the grid's new row (Enter leaves the row, which saves it).
     ''' </summary>
+    Private pusta As String
+
     Private Sub UzytkownikWGrupie(ByVal login As String, ParamArray grupy() As Integer)
         Menu(Stan.oMdiForm.UzytkownicyToolStripMenuItem,
             Sub(f)
@@ -170,6 +172,10 @@ Public Class NarzedziaTests
                                 CType(g.EditingControl, ComboBox).SelectedValue = id
                                 GetType(myDataGridView).GetMethod("ProcessDialogKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, New Object() {Keys.Enter})
                             Next
+                            ' The new-row line's combo box, begun to edit after them, shows no group yet.
+                            g.BeginEdit(True)
+                            pusta = g.EditingControl.Text
+                            g.CancelEdit()
                         End Sub)
                     Zamknij(p)
                 End If
@@ -184,6 +190,7 @@ Public Class NarzedziaTests
     Public Sub UzytkownikDostajeGrupeAWbudowanegoKontaNieMoznaZmienic()
         Dim grupa = NowaGrupa("NZ Grupa uzytkownika"), druga = NowaGrupa("NZ Druga grupa uzytkownika")
         UzytkownikWGrupie("nz_jan", grupa, druga)
+        Assert.Equal("", pusta)
         Assert.False(CBool(Wartosc("SELECT administrator FROM uzytkownicy WHERE uzytkownik = 'nz_jan'")))
         Assert.Equal(grupa & "," & druga, Wartosc("SELECT string_agg(uu.id_grupa_uprawnien::text, ',' ORDER BY uu.id_grupa_uprawnien) FROM uprawnienia_uzytkownikow uu JOIN uzytkownicy u USING (id_uzytkownik) WHERE u.uzytkownik = 'nz_jan'").ToString())
 
