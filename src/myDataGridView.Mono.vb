@@ -165,6 +165,14 @@ Partial Class myDataGridView
         bSkokPoEdycji = DataSource IsNot Nothing AndAlso e.RowIndex = NewRowIndex
     End Sub
 
+    ' Mono's CancelEdit (Esc in a cell's edit) ends the edit without CellEndEdit and leaves the cell
+    ' dirty: each later Esc "reverted" the row again, and neither Esc nor "Anuluj (Esc)" closed the
+    ' window. The cell is clean once its editing control is taken away, as after .NET's CancelEdit.
+    Protected Overrides Sub OnControlRemoved(ByVal e As ControlEventArgs)
+        MyBase.OnControlRemoved(e)
+        If IsCurrentCellDirty AndAlso Not IsCurrentCellInEditMode Then NotifyCurrentCellDirty(False)
+    End Sub
+
     Protected Overrides Sub OnCurrentCellChanged(ByVal e As EventArgs)
         If IsCurrentCellDirty Then NotifyCurrentCellDirty(False)
         MyBase.OnCurrentCellChanged(e)

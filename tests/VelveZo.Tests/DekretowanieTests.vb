@@ -279,6 +279,7 @@ Public Class DekretowanieTests
                                 "2045-04-04;410.50;45 1000 0002;Żółw Sp. z o.o.;WPL;Wpłata;Należność FS 7" & vbCrLf,
                           CSV.MazoviaEncoding.Mazovia)
         Dim kwiecien = Okres(id_ob, 4)
+        Dim zamkniete As Boolean
 
         Dim komunikaty = NaFormularzu(New FormDekretowanieWyciagow(id_ob, kwiecien),
             Sub(f)
@@ -316,8 +317,20 @@ Public Class DekretowanieTests
                             If r.konto_bankowe <> "4510000001" Then r.konto = "203-4501"
                         Next
                         Zapisz(k.KontabankoweBindingSource)
+                        ' A slip: 998 typed over it, the chart closed without a choice; Esc takes the
+                        ' typing back, and Esc then closes the window.
+                        g.CurrentCell = g.Rows(0).Cells("konto_column")
+                        g.BeginEdit(True)
+                        g.EditingControl.Text = "998"
+                        Obsluz(Sub() g.EndEdit(), okno:=Sub(w) w.Close())
+                        For Each c In New Control() {g.EditingControl, g}
+                            Dim m = Message.Create(c.Handle, &H100, New IntPtr(Keys.Escape), IntPtr.Zero)
+                            If Not c.PreProcessMessage(m) Then GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {m})
+                        Next
+                        zamkniete = Not k.Visible
                         k.Close()
                     End Sub)
+                Assert.True(zamkniete)
 
                 f.ButtonPrzygotuj_dekret.PerformClick()
                 Assert.Equal(0, f.DataSetDekretowanie.fk_dekretowanie_wykaz_brakujacych_kont.Rows.Count)
