@@ -144,12 +144,13 @@ Public Class NarzedziaTests
         Return CInt(Wartosc("SELECT max(id_grupa_uprawnien) FROM grupy_uprawnien WHERE grupa_uprawnien = @p0", nazwa))
     End Function
 
+    ' What the groups' new-row combo box shows once begun to edit after the groups chosen.
+    Private pusta As String
+
     ''' <summary>
     ''' Narzędzia › Użytkownicy: a new user (or an existing one), F5 and the groups chosen one after
     ''' another in the combo box of the grid's new row (Enter leaves the row, which saves it).
     ''' </summary>
-    Private pusta As String
-
     Private Sub UzytkownikWGrupie(ByVal login As String, ParamArray grupy() As Integer)
         Menu(Stan.oMdiForm.UzytkownicyToolStripMenuItem,
             Sub(f)
