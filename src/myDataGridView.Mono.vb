@@ -165,6 +165,14 @@ Partial Class myDataGridView
         bSkokPoEdycji = DataSource IsNot Nothing AndAlso e.RowIndex = NewRowIndex
     End Sub
 
+    ' Mono's CancelEdit (Esc in a cell's edit) ends the edit without CellEndEdit and leaves the cell
+    ' dirty: each later Esc "reverted" the row again, and neither Esc nor "Anuluj (Esc)" closed the
+    ' window. The cell is clean once its editing control is taken away, as after .NET's CancelEdit.
+    Protected Overrides Sub OnControlRemoved(ByVal e As ControlEventArgs)
+        MyBase.OnControlRemoved(e)
+        If IsCurrentCellDirty AndAlso Not IsCurrentCellInEditMode Then NotifyCurrentCellDirty(False)
+    End Sub
+
     Protected Overrides Sub OnCurrentCellChanged(ByVal e As EventArgs)
         If IsCurrentCellDirty Then NotifyCurrentCellDirty(False)
         MyBase.OnCurrentCellChanged(e)
@@ -218,8 +226,9 @@ Partial Class myDataGridView
             MyBase.OnContentClick(e)
         End Sub
 
+        ' (Mono gives a cell of the row being added no value: its item's value tells the type.)
         Public Overrides Function ParseFormattedValue(ByVal formattedValue As Object, ByVal cellStyle As DataGridViewCellStyle, ByVal formattedValueTypeConverter As System.ComponentModel.TypeConverter, ByVal valueTypeConverter As System.ComponentModel.TypeConverter) As Object
-            If Object.Equals(formattedValue, False) AndAlso Not ThreeState AndAlso Not TypeOf Value Is Boolean Then Return cellStyle.DataSourceNullValue
+            If Object.Equals(formattedValue, False) AndAlso Not ThreeState AndAlso Not TypeOf If(Value, WartoscWPozycji(Me)) Is Boolean Then Return cellStyle.DataSourceNullValue
             Return MyBase.ParseFormattedValue(formattedValue, cellStyle, formattedValueTypeConverter, valueTypeConverter)
         End Function
     End Class
@@ -361,6 +370,11 @@ Partial Class myDataGridView
             CType(CurrentCell, DataGridViewCheckBoxCell).EditingCellFormattedValue = CurrentCell.FormattedValue
             Return True
         End If
+        ' Mono shows no new-row line below the row being added until its cell's edit ends, so Down
+        ' typed there went nowhere and the row was not saved; .NET's goes to that line (a combo box
+        ' in edit takes Down for its next item).
+        If e.KeyData = Keys.Down AndAlso IsCurrentCellInEditMode AndAlso DataSource IsNot Nothing AndAlso CurrentCell.RowIndex = NewRowIndex _
+            AndAlso (bWierszZmieniony OrElse IsCurrentCellDirty) AndAlso Not TypeOf EditingControl Is ComboBox AndAlso Not EndEdit() Then Return True
         If e.KeyData = Keys.Tab AndAlso Not StandardTab AndAlso CurrentCell IsNot Nothing Then
             Dim widoczne = Columns.Cast(Of DataGridViewColumn).Where(Function(k) k.Visible).OrderBy(Function(k) k.DisplayIndex).ToList()
             If widoczne.Count > 0 AndAlso CurrentCell.ColumnIndex = widoczne.Last().Index Then

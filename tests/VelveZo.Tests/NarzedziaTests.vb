@@ -144,6 +144,9 @@ Public Class NarzedziaTests
         Return CInt(Wartosc("SELECT max(id_grupa_uprawnien) FROM grupy_uprawnien WHERE grupa_uprawnien = @p0", nazwa))
     End Function
 
+    ' What the groups' new-row combo box shows once begun to edit after the groups chosen.
+    Private pusta As String
+
     ''' <summary>
     ''' Narzędzia › Użytkownicy: a new user (or an existing one), F5 and the groups chosen one after
     ''' another in the combo box of the grid's new row (Enter leaves the row, which saves it).
@@ -170,6 +173,10 @@ Public Class NarzedziaTests
                                 CType(g.EditingControl, ComboBox).SelectedValue = id
                                 GetType(myDataGridView).GetMethod("ProcessDialogKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, New Object() {Keys.Enter})
                             Next
+                            ' The new-row line's combo box, begun to edit after them, shows no group yet.
+                            g.BeginEdit(True)
+                            pusta = g.EditingControl.Text
+                            g.CancelEdit()
                         End Sub)
                     Zamknij(p)
                 End If
@@ -184,6 +191,7 @@ Public Class NarzedziaTests
     Public Sub UzytkownikDostajeGrupeAWbudowanegoKontaNieMoznaZmienic()
         Dim grupa = NowaGrupa("NZ Grupa uzytkownika"), druga = NowaGrupa("NZ Druga grupa uzytkownika")
         UzytkownikWGrupie("nz_jan", grupa, druga)
+        Assert.Equal("", pusta)
         Assert.False(CBool(Wartosc("SELECT administrator FROM uzytkownicy WHERE uzytkownik = 'nz_jan'")))
         Assert.Equal(grupa & "," & druga, Wartosc("SELECT string_agg(uu.id_grupa_uprawnien::text, ',' ORDER BY uu.id_grupa_uprawnien) FROM uprawnienia_uzytkownikow uu JOIN uzytkownicy u USING (id_uzytkownik) WHERE u.uzytkownik = 'nz_jan'").ToString())
 
@@ -289,7 +297,7 @@ Public Class NarzedziaTests
         adapter.Update(New DataSetUprawnienia.uprawnienia_do_danychDataTable().Adduprawnienia_do_danychRow(grupa, 1, "4%", False))
 
         Dim bilans As Object = Nothing, maska As String = Nothing
-        Menu(Stan.oMdiForm.GrupyUprawnienToolStripMenuItem,
+        Dim komunikaty = Menu(Stan.oMdiForm.GrupyUprawnienToolStripMenuItem,
             Sub(f)
                 If TypeOf f Is FormUprawnieniaGrupyUprawnien Then
                     Dim g = CType(f, FormUprawnieniaGrupyUprawnien)
@@ -298,6 +306,16 @@ Public Class NarzedziaTests
                     Idz(g.GridMyDataGridView, "grupa_uprawnien", "NZ Do kopii - kopia")
                     Klawisz(g.GridMyDataGridView, Keys.F5)
                     Klawisz(g.GridMyDataGridView, Keys.F6)
+                    ' The window used after the copy: a group typed into the new-row line, Down saves it.
+                    Dim s = g.GridMyDataGridView
+                    Wewnatrz(
+                        Sub()
+                            s.CurrentCell = s.Rows(s.NewRowIndex).Cells(g.grupa_uprawnienColumn.Index)
+                            s.BeginEdit(True)
+                            s.EditingControl.Text = "NZ Po kopii"
+                            Dim m = Message.Create(s.Handle, &H100, New IntPtr(Keys.Down), IntPtr.Zero)
+                            If Not s.PreProcessMessage(m) Then GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(s, New Object() {m})
+                        End Sub)
                     Zamknij(g)
                 ElseIf TypeOf f Is FormUprawnieniaGrupyUprawnienPozycje Then
                     Dim p = CType(f, FormUprawnieniaGrupyUprawnienPozycje)
@@ -310,8 +328,10 @@ Public Class NarzedziaTests
                 End If
             End Sub)
         Assert.Equal(2, CInt(Wartosc("SELECT count(*) FROM grupy_uprawnien WHERE grupa_uprawnien LIKE 'NZ Do kopii%'")))
+        Assert.Equal(1, CInt(Wartosc("SELECT count(*) FROM grupy_uprawnien WHERE grupa_uprawnien = 'NZ Po kopii'")))
         Assert.Equal(False, bilans)
         Assert.Equal("4%=False", maska)
+        Assert.DoesNotContain(komunikaty, Function(k) k.StartsWith("Tabela zawiera"))
     End Sub
 
     ''' <summary>
