@@ -429,10 +429,20 @@ Public Class FormRejestryVatFakturyEdycja
         End If
     End Sub
 
+    ' Mono: ShowDialog makes the main window the owner, also when the window passed is one inside
+    ' it (the document whose F4 opened this one) or none is passed (the register list); .NET's
+    ' owner is the window passed, or none. F8 cast the main window and ended in the quit question.
+    Private oWlasciciel As Form
+
+    Public Overloads Function ShowDialog(ByVal owner As IWin32Window) As DialogResult
+        oWlasciciel = TryCast(owner, Form)
+        Return MyBase.ShowDialog(owner)
+    End Function
+
     Private Sub LoadVatTable()
         ' F8 only works when the owner is a FormDokumentyEdycja whose KsefDoc holds the e-invoice
         ' XML.
-        Dim frm = CType(Me.Owner, FormDokumentyEdycja)
+        Dim frm = TryCast(oWlasciciel, FormDokumentyEdycja)
 
         If frm Is Nothing OrElse frm.KsefDoc Is Nothing Then
             MessageBox.Show("Pobierz fakturę z KSeF", "Błąd", MessageBoxButtons.OK, MessageBoxIcon.Warning)

@@ -388,11 +388,14 @@ Public Class RejestryVatTests
         Dim poprzednia = baza.wartosc
         baza.wartosc = katalog
         konfiguracja.Update(baza)
+        ' The document in the main window, as the program shows it.
+        Dim glowne As New Form With {.IsMdiContainer = True}
+        glowne.Show()
         Try
             ' The document form fetches the seller's KSeF invoice (its F8, by the account's NIP)
             ' and owns the invoice form, whose F8 reads the VAT summaries of that invoice.
             Dim komunikaty = NaFormularzu(New FormDokumentyEdycja(Stan.id_okres_bilansowy, maj, id_dziennik, 1, dok, FormDokumentyEdycja.Tryb.Modyfikacja,
-                                                                  New FormKontaWykaz(Stan.id_okres_bilansowy, FormKontaWykaz.LadowanieDanych.Nie)),
+                                                                  New FormKontaWykaz(Stan.id_okres_bilansowy, FormKontaWykaz.LadowanieDanych.Nie)) With {.BindingContext = New BindingContext(), .MdiParent = glowne},
                 Sub(d)
                     d.Id_dziennikComboBox.SelectedValue = id_dziennik
                     Dim numer As String = Nothing
@@ -410,6 +413,7 @@ Public Class RejestryVatTests
                 End Sub)
             Assert.Empty(komunikaty)
         Finally
+            glowne.Dispose()
             baza.wartosc = poprzednia
             konfiguracja.Update(baza)
             Directory.Delete(katalog, True)
