@@ -427,10 +427,18 @@ Partial Class myDataGridView
     ' ended the edit just begun and committed the row being typed. A move inside the grid is no Enter.
     Private bFokusWSiatce As Boolean
 
+    ' A grid without a current cell (only its new-row line: a new document's postings, a new
+    ' invoice's VAT lines) entered by the keyboard kept none under Mono, and took no key until a
+    ' cell was clicked; .NET's makes its first shown cell current.
     Protected Overrides Sub OnEnter(ByVal e As EventArgs)
         If bFokusWSiatce Then Return
         bFokusWSiatce = True
         MyBase.OnEnter(e)
+        Dim pierwsza = Columns.Cast(Of DataGridViewColumn).Where(Function(k) k.Visible).OrderBy(Function(k) k.DisplayIndex).FirstOrDefault()
+        If CurrentCell Is Nothing AndAlso Not bPrzedPierwszymRysowaniem AndAlso FindForm() IsNot Nothing AndAlso FindForm().ActiveControl Is Me _
+            AndAlso Control.MouseButtons = MouseButtons.None AndAlso Rows.GetFirstRow(DataGridViewElementStates.Visible) >= 0 AndAlso pierwsza IsNot Nothing Then
+            CurrentCell = Rows(Rows.GetFirstRow(DataGridViewElementStates.Visible)).Cells(pierwsza.Index)
+        End If
     End Sub
 
     ' Mono's grid also keeps the current row's edit in its data source open when the focus leaves

@@ -168,10 +168,14 @@ Public Class DokumentyTests
                 f.MyComboBoxDziennik.SelectedValue = id_dziennik
                 Klawisz(f.DokumentyMyDataGridView, Keys.Insert)
                 Dim d = Edycja()
+                ' As a user sees it: shown.
+                Application.DoEvents()
                 Naglowek(d, "FV 71/1990", New Date(1990, 1, 15), "1500")
                 Assert.Equal("1", d.Numer_dokumentuMaskedTextBox.Text)
                 Dim g = d.DekretyMyDataGridView
-                g.CurrentCell = g.Rows(g.NewRowIndex).Cells("DataGridViewTextBoxColumn_konto_wn")
+                ' Entered from the header, the grid stands on its new line's first cell; Enter goes on.
+                Wpisz(g, New String() {Nothing})
+                Assert.Equal("DataGridViewTextBoxColumn_konto_wn", g.CurrentCell.OwningColumn.Name)
                 ' A wrong W/Z is refused: the cell keeps its edit and nothing is saved until it is right.
                 Wpisz(g, "100-71", "201-71", "1500", "X")
                 Assert.StartsWith("Dozwolone W,Z !", TekstInfo())
