@@ -216,12 +216,14 @@ Public Class DokumentyTests
     Public Sub LiniaPoprawionaIUsunietaWDokumencie()
         Dim ob = Stan.id_okres_bilansowy
         Dim id = NowyDokument(ob, Stan.id_okres, "72", "FV 72", New Date(2026, 1, 10), {"100-x", "201-x", 100D}, {"201-x", "401-x", 100D})
+        Dim id2 = NowyDokument(ob, Stan.id_okres, "72", "FV 72b", New Date(2026, 1, 11), {"100-x", "201-x", 50D})
         Dim id_dziennik = CInt(Wartosc("SELECT id_dziennik FROM dokumenty WHERE id_dokument = @p0", id))
         ' Without a payment date, a kind and an operation date (as the opening balance leaves them).
         Wartosc("UPDATE dokumenty SET termin_platnosci = NULL, id_rodzaj_dokumentu = NULL, data_operacji = NULL WHERE id_dokument = @p0", id)
         Dim komunikaty = NaFormularzu(New FormDokumentyWykaz(ob, Stan.id_okres, 1),
             Sub(f)
                 f.MyComboBoxDziennik.SelectedValue = id_dziennik
+                f.DokumentyBindingSource.Position = f.DokumentyBindingSource.Find("id_dokument", id)
                 Klawisz(f.DokumentyMyDataGridView, Keys.Enter Or Keys.Control)
                 Dim d = Edycja()
                 ' Esc in a cell's edit (the key as Mono's message loop hands it on) leaves the
@@ -240,8 +242,14 @@ Public Class DokumentyTests
                 Klawisz(d.DekretyMyDataGridView, Keys.Delete)
                 Assert.Equal("120", d.ObrotyWnTextBox.Text.Replace(".00", ""))
                 d.Close()
+                ' Del on the list: the second document goes, and only it leaves the list.
+                f.DokumentyBindingSource.Position = f.DokumentyBindingSource.Find("id_dokument", id2)
+                Klawisz(f.DokumentyMyDataGridView, Keys.Delete)
+                Assert.Equal(1, f.DokumentyBindingSource.Count)
             End Sub)
         Assert.Contains("Skasować bieżącą pozycje?", komunikaty)
+        Assert.Contains("Skasować bieżący dokument razem z jego pozycjami?", komunikaty)
+        Assert.Equal(0L, CLng(Wartosc("SELECT count(*) FROM dekrety WHERE id_dokument = @p0", id2)))
         Assert.Equal(1L, CLng(Wartosc("SELECT count(*) FROM dokumenty WHERE id_dokument = @p0 AND termin_platnosci IS NULL AND id_rodzaj_dokumentu IS NULL", id)))
         Assert.Equal(2L, CLng(Wartosc("SELECT count(*) FROM dekrety WHERE id_dokument = @p0", id)))
         Assert.Equal(240D, CDec(Wartosc("SELECT sum(kwota) FROM dekrety WHERE id_dokument = @p0 AND numer_pozycji = 1", id)))
