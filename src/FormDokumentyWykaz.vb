@@ -234,6 +234,11 @@ Public Class FormDokumentyWykaz
                 AddHandler CType(pole.GetValue(c), Control).KeyPress, Sub(o, e) If e.KeyChar = ChrW(13) AndAlso lista.SelectedIndex < 0 Then lista.SelectedIndex = lista.FindStringExact(lista.Text)
             End If
         Next
+        ' The journal and number boxes keep the focus when their check refuses them (a wrong journal
+        ' symbol, number 0). Not the payment box: Mono shows no item there for an empty payment,
+        ' which its check refuses.
+        myComboBox.ZachowajAnulowanie(frm.Id_dziennikComboBox)
+        myComboBox.ZachowajAnulowanie(frm.Numer_dokumentuMaskedTextBox)
         frm.MdiParent = Me.MdiParent
         frm.Show()
         Return frm

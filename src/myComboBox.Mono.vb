@@ -27,4 +27,32 @@ Partial Class myComboBox
         MyBase.SetItemsCore(value)
         If DataManager IsNot Nothing AndAlso DataManager.Count > 0 AndAlso SelectedIndex < 0 Then SelectedIndex = DataManager.Position
     End Sub
+
+    ' Mono's Binding sets the Cancel of its control's Validating to its own result, False when it
+    ' could write the value, also over a Cancel that the window's own check, run before it, had set;
+    ' .NET's binding only sets it when the value is refused. A wrong journal symbol in a document
+    ' or an empty register of a VAT invoice passed its check ("Wprowadź prawidłowy symbol dziennika
+    ' !"), the empty value was written and the header's save failed (NoNullAllowedException: the
+    ' document window closed, the invoice ended in the quit question). The binding's handlers of a
+    ' control are wrapped so that they keep a Cancel set before them.
+    Friend Shared Sub ZachowajAnulowanie(ByVal c As Control)
+        Dim pole = GetType(Control).GetField("ValidatingEvent", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)
+        Dim zdarzenia = CType(GetType(System.ComponentModel.Component).GetProperty("Events", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(c), System.ComponentModel.EventHandlerList)
+        Dim obsluga = If(pole Is Nothing, Nothing, zdarzenia(pole.GetValue(Nothing)))
+        If obsluga Is Nothing Then Return
+        For Each d As System.ComponentModel.CancelEventHandler In obsluga.GetInvocationList()
+            If Not TypeOf d.Target Is Binding Then Continue For
+            RemoveHandler c.Validating, d
+            AddHandler c.Validating, Sub(o, e)
+                                         Dim bAnulowane As Boolean = e.Cancel
+                                         d(o, e)
+                                         e.Cancel = e.Cancel OrElse bAnulowane
+                                     End Sub
+        Next
+    End Sub
+
+    Protected Overrides Sub OnCreateControl()
+        MyBase.OnCreateControl()
+        ZachowajAnulowanie(Me)
+    End Sub
 End Class

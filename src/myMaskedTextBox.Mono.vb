@@ -23,4 +23,11 @@ Partial Class myMaskedTextBox
             If Not Object.Equals(wartosc, pole.GetValue(lista.Current)) Then b.WriteValue()
         Next
     End Sub
+
+    ' A check of the box that refuses its text keeps the focus in it under Mono too (see
+    ' myComboBox.ZachowajAnulowanie: a VAT invoice's position 0 passed).
+    Protected Overrides Sub OnCreateControl()
+        MyBase.OnCreateControl()
+        myComboBox.ZachowajAnulowanie(Me)
+    End Sub
 End Class

@@ -170,6 +170,13 @@ Public Class DokumentyTests
                 Dim d = Edycja()
                 ' As a user sees it: shown.
                 Application.DoEvents()
+                ' A wrong journal symbol is refused: the focus stays in its box.
+                d.Id_dziennikComboBox.SelectedIndex = -1
+                d.Id_dziennikComboBox.Text = "XX"
+                d.Numer_dokumentuMaskedTextBox.Select()
+                Assert.Same(d.Id_dziennikComboBox, d.ActiveControl)
+                Assert.StartsWith("Wprowadź prawidłowy symbol dziennika !", TekstInfo())
+                d.Id_dziennikComboBox.SelectedValue = id_dziennik
                 Naglowek(d, "FV 71/1990", New Date(1990, 1, 15), "1500")
                 Assert.Equal("1", d.Numer_dokumentuMaskedTextBox.Text)
                 Dim g = d.DekretyMyDataGridView

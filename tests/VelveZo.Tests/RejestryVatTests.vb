@@ -320,6 +320,7 @@ Public Class RejestryVatTests
         ' A main window for the windows to open in (the program's own signs in when shown); a window
         ' joining it gets its own binding context, as the program's main window gives it.
         Dim glowne As New Form With {.IsMdiContainer = True}
+        AddHandler glowne.Controls.OfType(Of MdiClient)().Single().ControlAdded, Sub(o, a) a.Control.BindingContext = New BindingContext()
         glowne.Show()
         For i As Integer = 1 To 2
             ' The document opened from the month's list in the main window; F4 on its postings
@@ -515,8 +516,11 @@ Public Class RejestryVatTests
         Dim komunikaty = NaFormularzu(New FormRejestryVatFakturyEdycja(Stan.id_okres_bilansowy, lipiec, 0, 1, 0, 0, FormRejestryVatFakturyEdycja.TrybEdycji.Wprowadzanie,
                                                                        New FormKontaWykaz(Stan.id_okres_bilansowy, FormKontaWykaz.LadowanieDanych.Nie)),
             Sub(v)
-                ' The register is chosen and the grid clicked at once, the account never entered.
+                ' An empty register is refused: Enter keeps the focus in it.
                 v.MyComboBoxRejestr.Select()
+                Klawisz(v.MyComboBoxRejestr, Keys.Enter)
+                Assert.Same(v.MyComboBoxRejestr, v.ActiveControl)
+                ' The register is chosen and the grid clicked at once, the account never entered.
                 v.MyComboBoxRejestr.SelectedValue = rb
                 Dim g = v.GridMyDataGridView
                 Dim r = g.GetCellDisplayRectangle(1, g.NewRowIndex, False)
