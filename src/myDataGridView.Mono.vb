@@ -357,7 +357,7 @@ Partial Class myDataGridView
         ' Mono's OnKeyDown also processes a key its KeyDown handlers have handled (.NET's does not):
         ' after the Delete that myDataGridView asks about, Mono removed the selected rows of a list
         ' itself, also when "Skasować …?" was answered No (the document left the list, not the base).
-        If e.Handled Then Return True
+        If e.Handled AndAlso e.KeyCode = Keys.Delete Then Return True
         If e.KeyData = Keys.Tab AndAlso Not StandardTab AndAlso CurrentCell IsNot Nothing Then
             Dim widoczne = Columns.Cast(Of DataGridViewColumn).Where(Function(k) k.Visible).OrderBy(Function(k) k.DisplayIndex).ToList()
             If widoczne.Count > 0 AndAlso CurrentCell.ColumnIndex = widoczne.Last().Index Then
