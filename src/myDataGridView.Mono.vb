@@ -126,6 +126,7 @@ Partial Class myDataGridView
     ' before the handler, and what the handler writes is put back after Mono's own write.
     Private oWartoscZWalidacji As Object
     Private bWalidacjaKomorki As Boolean
+    Private oKomorkaBezZapisu As DataGridViewCell
 
     Protected Overrides Sub OnCellValidated(ByVal e As DataGridViewCellEventArgs)
         bWalidacjaKomorki = False
@@ -134,6 +135,14 @@ Partial Class myDataGridView
             Return
         End If
         Dim komorka As DataGridViewCell = CurrentCell
+        ' Mono then writes also a cell the user did not change into its row (.NET writes only a
+        ' changed one): merely going through the built-in admin's name gave "Nie można edytować
+        ' wbudowanego konta…" and the users' window could not be left. That write is left out.
+        If Not IsCurrentCellDirty Then
+            MyBase.OnCellValidated(e)
+            oKomorkaBezZapisu = komorka
+            Return
+        End If
         komorka.Value = komorka.ParseFormattedValue(komorka.EditedFormattedValue, komorka.InheritedStyle, Nothing, Nothing)
         Dim oWpisana As Object = WartoscWPozycji(komorka)
         MyBase.OnCellValidated(e)
@@ -188,6 +197,8 @@ Partial Class myDataGridView
     Protected Overrides Sub OnColumnAdded(ByVal e As DataGridViewColumnEventArgs)
         If bMono AndAlso TypeOf e.Column Is DataGridViewCheckBoxColumn AndAlso e.Column.CellTemplate.GetType() Is GetType(DataGridViewCheckBoxCell) Then
             e.Column.CellTemplate = New KomorkaWyboru()
+        ElseIf bMono AndAlso TypeOf e.Column Is DataGridViewTextBoxColumn AndAlso e.Column.CellTemplate.GetType() Is GetType(DataGridViewTextBoxCell) Then
+            e.Column.CellTemplate = New KomorkaTekstu()
         End If
         MyBase.OnColumnAdded(e)
     End Sub
@@ -230,6 +241,29 @@ Partial Class myDataGridView
         Public Overrides Function ParseFormattedValue(ByVal formattedValue As Object, ByVal cellStyle As DataGridViewCellStyle, ByVal formattedValueTypeConverter As System.ComponentModel.TypeConverter, ByVal valueTypeConverter As System.ComponentModel.TypeConverter) As Object
             If Object.Equals(formattedValue, False) AndAlso Not ThreeState AndAlso Not TypeOf If(Value, WartoscWPozycji(Me)) Is Boolean Then Return cellStyle.DataSourceNullValue
             Return MyBase.ParseFormattedValue(formattedValue, cellStyle, formattedValueTypeConverter, valueTypeConverter)
+        End Function
+    End Class
+
+    ' Mono's text cell parses an emptied number with its type's converter, which throws: the card
+    ' number emptied in Wypłaty gave "Wprowadzono nieprawidłowy numer magazynu !". .NET's gives
+    ' the style's DataSourceNullValue (DBNull) for an empty text; so here for a bound cell of a
+    ' type other than String (Mono's text there stays as it was).
+    Private Class KomorkaTekstu
+        Inherits DataGridViewTextBoxCell
+
+        Public Overrides Function ParseFormattedValue(ByVal formattedValue As Object, ByVal cellStyle As DataGridViewCellStyle, ByVal formattedValueTypeConverter As System.ComponentModel.TypeConverter, ByVal valueTypeConverter As System.ComponentModel.TypeConverter) As Object
+            Dim pozycja As Object = OwningRow.DataBoundItem
+            Dim wlasnosc = If(pozycja Is Nothing, Nothing, System.ComponentModel.TypeDescriptor.GetProperties(pozycja).Find(OwningColumn.DataPropertyName, True))
+            If Object.Equals(formattedValue, "") AndAlso wlasnosc IsNot Nothing AndAlso wlasnosc.PropertyType IsNot GetType(String) Then Return cellStyle.DataSourceNullValue
+            Return MyBase.ParseFormattedValue(formattedValue, cellStyle, formattedValueTypeConverter, valueTypeConverter)
+        End Function
+
+        ' (Mono's write of a cell the user did not change, see OnCellValidated)
+        Protected Overrides Function SetValue(ByVal rowIndex As Integer, ByVal value As Object) As Boolean
+            Dim siatka = TryCast(DataGridView, myDataGridView)
+            If siatka Is Nothing OrElse siatka.oKomorkaBezZapisu IsNot Me Then Return MyBase.SetValue(rowIndex, value)
+            siatka.oKomorkaBezZapisu = Nothing
+            Return False
         End Function
     End Class
 

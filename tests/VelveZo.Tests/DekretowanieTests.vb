@@ -765,9 +765,20 @@ Public Class DekretowanieTests
         id_ob = RokBilansowy(2048)
         Dim id_dziennik = Dziennik("PR48")
         Dim ids = Wzorzec(2, "R48", "PR48", "", {1, "404", "Kwota", "Zawsze"}, {2, "231", "Kwota", "Zawsze"})
-        BazaObca(ids(0), Nothing, "", "reguly48", WstawWyplate,
+        BazaObca(ids(0), 1, "", "reguly48", WstawWyplate,
                  {1, "LP 5/48", New Date(2048, 5, 31), "OR48", "", "", "", "Wynagrodzenie", 100D},
                  {2, "LN 5/48", New Date(2048, 5, 31), "LP", "", "", "", "Nagroda", 50D})
+        ' Płace › Wypłaty: the place's card number emptied (no card: the lists of every card).
+        Assert.Empty(NaFormularzu(New FormDekretowanieMiejsca(2),
+            Sub(f)
+                Dim g = f.GridMyDataGridView
+                Idz(g, f.MiejscaBindingSource, "symbol_miejsca", "MR48")
+                g.CurrentCell = g.CurrentRow.Cells(f.numer_magazynu_column.Index)
+                g.BeginEdit(True)
+                g.EditingControl.Text = ""
+                g.EndEdit()
+                g.myHasError()
+            End Sub))
         Dim ab As New DataSetDekretowanieTableAdapters.fk_dekretowanie_buforTableAdapter With {.Connection = Stan.oBazaDanych.ConnectionObject()}
         Dim dekret = Function() ab.GetDataBy_nazwa__data_od__data_do("fk_dekretowanie_wykonaj_dekret_03", New Date(2048, 5, 1), New Date(2048, 5, 31))
 

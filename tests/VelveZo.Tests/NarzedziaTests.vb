@@ -201,6 +201,9 @@ Public Class NarzedziaTests
                 If TypeOf f Is FormUprawnieniaUzytkownicy Then
                     Dim u = CType(f, FormUprawnieniaUzytkownicy)
                     Idz(u.GridMyDataGridView, "uzytkownik", "admin")
+                    ' Going through its name unchanged edits nothing: F5 opens its groups.
+                    u.GridMyDataGridView.BeginEdit(True)
+                    u.GridMyDataGridView.EndEdit()
                     Klawisz(u.GridMyDataGridView, Keys.F5)
                     Wewnatrz(
                         Sub()
