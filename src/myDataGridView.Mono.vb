@@ -250,6 +250,7 @@ Partial Class myDataGridView
     Private bSkokPoEdycji As Boolean
 
     Protected Overrides Function SetCurrentCellAddressCore(ByVal columnIndex As Integer, ByVal rowIndex As Integer, ByVal setAnchorCellAddress As Boolean, ByVal validateCurrentCell As Boolean, ByVal throughMouseClick As Boolean) As Boolean
+        If bAnulowanieWiersza AndAlso columnIndex < 0 Then Return True
         If bSkokPoEdycji Then
             bSkokPoEdycji = False
             If rowIndex = NewRowIndex AndAlso CurrentCell IsNot Nothing AndAlso CurrentCell.RowIndex = rowIndex - 1 Then Return True
@@ -351,6 +352,9 @@ Partial Class myDataGridView
     ' once. A Space whose KeyDown changed the cell's value is not toggled again; the cell's edit
     ' state (from which Mono toggles on the next click) follows the value, as .NET's toggle keeps it.
     Private oWartoscPrzedKlawiszem As Object
+    Private bAnulowanieWiersza As Boolean
+    Private Shared ReadOnly poleBiezacaKomorka As Reflection.FieldInfo =
+        GetType(DataGridView).GetField("currentCell", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
 
     Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
         oWartoscPrzedKlawiszem = If(TypeOf CurrentCell Is DataGridViewCheckBoxCell, CurrentCell.Value, Nothing)
@@ -366,6 +370,25 @@ Partial Class myDataGridView
             Return True
         End If
         If e.KeyData = Keys.Escape AndAlso EditingControl IsNot Nothing AndAlso EditingControl.ContainsFocus Then Focus()
+        ' Mono's Esc in a cell's edit of the row being added drops the row's item; when it was the
+        ' grid's only row, Mono clears the current cell with it and then reads the cell (a
+        ' NullReferenceException ended the program); .NET's cell stays on the new-row line. The cell
+        ' is kept while Mono cancels and then put on the line.
+        If e.KeyData = Keys.Escape AndAlso IsCurrentCellInEditMode AndAlso DataSource IsNot Nothing AndAlso CurrentCell.RowIndex = NewRowIndex Then
+            Dim nKolumna As Integer = CurrentCell.ColumnIndex
+            Dim bWynik As Boolean
+            bAnulowanieWiersza = True
+            Try
+                bWynik = MyBase.ProcessDataGridViewKey(e)
+            Finally
+                bAnulowanieWiersza = False
+            End Try
+            If CurrentCell IsNot Nothing AndAlso Not Rows.Contains(CurrentCell.OwningRow) Then
+                poleBiezacaKomorka.SetValue(Me, Nothing)
+                CurrentCell = Rows(NewRowIndex).Cells(nKolumna)
+            End If
+            Return bWynik
+        End If
         If e.KeyData = Keys.Space AndAlso TypeOf CurrentCell Is DataGridViewCheckBoxCell AndAlso Not Object.Equals(CurrentCell.Value, oWartoscPrzedKlawiszem) Then
             CType(CurrentCell, DataGridViewCheckBoxCell).EditingCellFormattedValue = CurrentCell.FormattedValue
             Return True

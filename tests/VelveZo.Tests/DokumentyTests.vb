@@ -183,6 +183,11 @@ Public Class DokumentyTests
                 ' Entered from the header, the grid stands on its new line's first cell; Enter goes on.
                 Wpisz(g, New String() {Nothing})
                 Assert.Equal("DataGridViewTextBoxColumn_konto_wn", g.CurrentCell.OwningColumn.Name)
+                ' Esc in the edit of the new line's first account drops the line begun; typing goes on there.
+                g.BeginEdit(False)
+                g.EditingControl.Text = "1"
+                g.EditingControl.PreProcessMessage(Message.Create(g.EditingControl.Handle, &H100, New IntPtr(Keys.Escape), IntPtr.Zero))
+                Assert.Equal(0, d.DataSetDokumentyEdycja.dekrety.Rows.Count)
                 ' A wrong W/Z is refused: the cell keeps its edit and nothing is saved until it is right.
                 Wpisz(g, "100-71", "201-71", "1500", "X")
                 Assert.StartsWith("Dozwolone W,Z !", TekstInfo())
