@@ -152,9 +152,14 @@ Partial Class myDataGridView
 
     ' The cell's value in its row's item: on the row being added Mono's Value gives none.
     Private Shared Function WartoscWPozycji(ByVal komorka As DataGridViewCell) As Object
+        Dim wlasnosc = WlasnoscPozycji(komorka)
+        Return If(wlasnosc Is Nothing, komorka.Value, wlasnosc.GetValue(komorka.OwningRow.DataBoundItem))
+    End Function
+
+    ' The property of the row's item that the cell's column is bound to, or Nothing.
+    Private Shared Function WlasnoscPozycji(ByVal komorka As DataGridViewCell) As System.ComponentModel.PropertyDescriptor
         Dim pozycja As Object = komorka.OwningRow.DataBoundItem
-        Dim wlasnosc = If(pozycja Is Nothing, Nothing, System.ComponentModel.TypeDescriptor.GetProperties(pozycja).Find(komorka.OwningColumn.DataPropertyName, True))
-        Return If(wlasnosc Is Nothing, komorka.Value, wlasnosc.GetValue(pozycja))
+        Return If(pozycja Is Nothing, Nothing, System.ComponentModel.TypeDescriptor.GetProperties(pozycja).Find(komorka.OwningColumn.DataPropertyName, True))
     End Function
 
     Protected Overrides Sub OnCellValueChanged(ByVal e As DataGridViewCellEventArgs)
@@ -252,8 +257,7 @@ Partial Class myDataGridView
         Inherits DataGridViewTextBoxCell
 
         Public Overrides Function ParseFormattedValue(ByVal formattedValue As Object, ByVal cellStyle As DataGridViewCellStyle, ByVal formattedValueTypeConverter As System.ComponentModel.TypeConverter, ByVal valueTypeConverter As System.ComponentModel.TypeConverter) As Object
-            Dim pozycja As Object = OwningRow.DataBoundItem
-            Dim wlasnosc = If(pozycja Is Nothing, Nothing, System.ComponentModel.TypeDescriptor.GetProperties(pozycja).Find(OwningColumn.DataPropertyName, True))
+            Dim wlasnosc = WlasnoscPozycji(Me)
             If Object.Equals(formattedValue, "") AndAlso wlasnosc IsNot Nothing AndAlso wlasnosc.PropertyType IsNot GetType(String) Then Return cellStyle.DataSourceNullValue
             Return MyBase.ParseFormattedValue(formattedValue, cellStyle, formattedValueTypeConverter, valueTypeConverter)
         End Function
