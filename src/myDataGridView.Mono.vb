@@ -441,7 +441,7 @@ Partial Class myDataGridView
         ' itself, also when "Skasować …?" was answered No (the document left the list, not the base).
         If e.Handled AndAlso e.KeyCode = Keys.Delete Then Return True
         If e.KeyData = Keys.Tab AndAlso Not StandardTab AndAlso CurrentCell IsNot Nothing Then
-            Dim widoczne = Columns.Cast(Of DataGridViewColumn).Where(Function(k) k.Visible).OrderBy(Function(k) k.DisplayIndex).ToList()
+            Dim widoczne = WidoczneKolumny()
             If widoczne.Count > 0 AndAlso CurrentCell.ColumnIndex = widoczne.Last().Index Then
                 ' (the row being added gets its new-row line below when its cell's edit ends)
                 If IsCurrentCellInEditMode AndAlso CurrentCell.RowIndex = NewRowIndex AndAlso Not EndEdit() Then Return True
@@ -520,12 +520,17 @@ Partial Class myDataGridView
         If bFokusWSiatce Then Return
         bFokusWSiatce = True
         MyBase.OnEnter(e)
-        Dim pierwsza = Columns.Cast(Of DataGridViewColumn).Where(Function(k) k.Visible).OrderBy(Function(k) k.DisplayIndex).FirstOrDefault()
         If CurrentCell Is Nothing AndAlso Not bPrzedPierwszymRysowaniem AndAlso FindForm() IsNot Nothing AndAlso FindForm().ActiveControl Is Me _
-            AndAlso Control.MouseButtons = MouseButtons.None AndAlso Rows.GetFirstRow(DataGridViewElementStates.Visible) >= 0 AndAlso pierwsza IsNot Nothing Then
-            CurrentCell = Rows(Rows.GetFirstRow(DataGridViewElementStates.Visible)).Cells(pierwsza.Index)
+            AndAlso Control.MouseButtons = MouseButtons.None AndAlso Rows.GetFirstRow(DataGridViewElementStates.Visible) >= 0 Then
+            Dim widoczne = WidoczneKolumny()
+            If widoczne.Count > 0 Then CurrentCell = Rows(Rows.GetFirstRow(DataGridViewElementStates.Visible)).Cells(widoczne(0).Index)
         End If
     End Sub
+
+    ' The visible columns in the order shown (Mono's Columns.GetFirstColumn and the like give none).
+    Private Function WidoczneKolumny() As List(Of DataGridViewColumn)
+        Return Columns.Cast(Of DataGridViewColumn).Where(Function(k) k.Visible).OrderBy(Function(k) k.DisplayIndex).ToList()
+    End Function
 
     ' Mono's grid also keeps the current row's edit in its data source open when the focus leaves
     ' the grid, e.g. for a button of the form or the closing of its window; .NET's grid then
