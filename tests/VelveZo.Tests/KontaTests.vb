@@ -359,20 +359,49 @@ Public Class KontaTests
     <Fact>
     Public Sub ZnacznikiPokazujeBezZmian()
         ' No form enters markers: they come with the database.
-        Wartosc("INSERT INTO znaczniki_bilansowe (symbol, opis) SELECT 'TK.A', 'Aktywa testowe' WHERE NOT EXISTS (SELECT 1 FROM znaczniki_bilansowe WHERE symbol = 'TK.A')")
-        Wartosc("INSERT INTO znaczniki_bilansowe (symbol, opis) SELECT 'TK.B', 'Pasywa testowe' WHERE NOT EXISTS (SELECT 1 FROM znaczniki_bilansowe WHERE symbol = 'TK.B')")
+        Const opis As String = "Aktywa A.I.1. Koszty zakończonych prac rozwojowych"
         NaFormularzu(New FormZnaczniki(),
             Sub(f)
                 Dim bilansowe = f.DataSetKontaWykaz.znaczniki_bilansowe
                 Assert.Equal(CInt(Wartosc("SELECT count(*) FROM znaczniki_bilansowe")), f.BilansoweDataGridView.Rows.Count)
-                Assert.Equal("Aktywa testowe", CStr(bilansowe.Select("symbol = 'TK.A'")(0)("opis")))
+                Assert.Equal(opis, CStr(bilansowe.Select("symbol = 'BILANS_Akt_AI1'")(0)("opis")))
+                Assert.Equal(2, f.PodatkoweDataGridView.Rows.Count)
                 ' Neither F2 nor typing opens a cell for editing.
-                f.BilansoweDataGridView.CurrentCell = f.BilansoweDataGridView.Rows(f.ZnacznikibilansoweBindingSource.Find("symbol", "TK.A")).Cells(1)
+                f.BilansoweDataGridView.CurrentCell = f.BilansoweDataGridView.Rows(f.ZnacznikibilansoweBindingSource.Find("symbol", "BILANS_Akt_AI1")).Cells(1)
                 Klawisz(f.BilansoweDataGridView, Keys.F2)
                 Klawisz(f.BilansoweDataGridView, Keys.X)
                 Assert.False(f.BilansoweDataGridView.IsCurrentCellInEditMode)
             End Sub)
-        Assert.Equal("Aktywa testowe", CStr(Wartosc("SELECT opis FROM znaczniki_bilansowe WHERE symbol = 'TK.A'")))
+        Assert.Equal(opis, CStr(Wartosc("SELECT opis FROM znaczniki_bilansowe WHERE symbol = 'BILANS_Akt_AI1'")))
+    End Sub
+
+    ''' <summary>
+    ''' J13/J17: a shipped marker chosen in each marker column of Konta księgowe is saved when the
+    ''' row is left and shown again in the reopened window.
+    ''' </summary>
+    <Fact>
+    Public Sub KontoPrzyjmujeZnacznikiIJeZachowuje()
+        Konto("011-01", "Grunty") : Konto("700-01", "Sprzedaż produktów")
+        Dim znaczniki = {"011-01", "znacznik_bilansowy", "BILANS_Akt_AII1a", "700-01", "znacznik_rzis", "RZSK_A1", "700-01", "znacznik_podatkowy", "PRZYCHOD"}
+        Dim komorka = Function(f As FormKontaWykaz, i As Integer) f.KontaMyDataGridView.Rows(f.KontaBindingSource.Find("konto", znaczniki(i))).Cells(znaczniki(i + 1) & "_column")
+        NaFormularzu(New FormKontaWykaz(rok, FormKontaWykaz.LadowanieDanych.Tak),
+            Sub(f)
+                Czekaj()
+                For i = 0 To 6 Step 3
+                    f.KontaMyDataGridView.CurrentCell = komorka(f, i)
+                    f.KontaMyDataGridView.BeginEdit(True)
+                    CType(f.KontaMyDataGridView.EditingControl, ComboBox).SelectedValue = znaczniki(i + 2)
+                    f.KontaMyDataGridView.EndEdit()
+                Next
+                f.KontaBindingSource.Position = f.KontaBindingSource.Find("konto", "011-01")
+            End Sub)
+        NaFormularzu(New FormKontaWykaz(rok, FormKontaWykaz.LadowanieDanych.Tak),
+            Sub(f)
+                Czekaj()
+                For i = 0 To 6 Step 3
+                    Assert.Equal(znaczniki(i + 2), komorka(f, i).FormattedValue)
+                Next
+            End Sub)
     End Sub
 
     ' ---------------------------------------------------------------- J13c
