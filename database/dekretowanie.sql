@@ -924,7 +924,25 @@ CREATE FUNCTION dbo.fk_dekretowanie_wzorce_ksiegowania_dekrety(id_miejsce intege
     WHERE pk.id_miejsce = $1 AND pk.id_operacja = $2
 $$;
 
--- Copy of a pattern with its lines; returns the new id.
+-- The symbol when the place type has no pattern of it, else the symbol marked "(<znak>)", "(<znak>2)", ...
+CREATE FUNCTION dbo.fk_dekretowanie_wolny_symbol_wzorca(typ_miejsca integer, symbol text, znak text) RETURNS text
+    LANGUAGE plpgsql STABLE
+    AS $$
+DECLARE
+    s text := left(rtrim(symbol), 20);
+    n integer := 1;
+BEGIN
+    WHILE EXISTS (SELECT 1 FROM dbo.wzorce_ksiegowan w WHERE w.typ_miejsca = fk_dekretowanie_wolny_symbol_wzorca.typ_miejsca
+                     AND rtrim(w.symbol_wzorca_ksiegowania) = s) LOOP
+        s := '(' || znak || CASE WHEN n > 1 THEN n::text ELSE '' END || ')';
+        s := left(rtrim(symbol), 20 - length(s)) || s;
+        n := n + 1;
+    END LOOP;
+    RETURN s;
+END
+$$;
+
+-- Copy of a pattern with its lines (its symbol marked "(K)"); returns the new id.
 CREATE FUNCTION dbo.fk_dekretowanie_powiel_wzorzec_ksiegowania(id_wzorzec_ksiegowania integer) RETURNS integer
     LANGUAGE plpgsql
     AS $$
@@ -932,7 +950,8 @@ DECLARE
     n_id integer;
 BEGIN
     INSERT INTO dbo.wzorce_ksiegowan (typ_miejsca, symbol_wzorca_ksiegowania, nazwa_wzorca_ksiegowania, kierunek)
-    SELECT w.typ_miejsca, left(w.symbol_wzorca_ksiegowania, 17) || '(K)', w.nazwa_wzorca_ksiegowania, w.kierunek
+    SELECT w.typ_miejsca, dbo.fk_dekretowanie_wolny_symbol_wzorca(w.typ_miejsca, w.symbol_wzorca_ksiegowania, 'K'),
+           w.nazwa_wzorca_ksiegowania, w.kierunek
     FROM dbo.wzorce_ksiegowan w
     WHERE w.id_wzorzec_ksiegowania = fk_dekretowanie_powiel_wzorzec_ksiegowania.id_wzorzec_ksiegowania
     RETURNING wzorce_ksiegowan.id_wzorzec_ksiegowania INTO n_id;
@@ -975,8 +994,8 @@ CREATE FUNCTION dbo.fk_dekretowanie_eksport_wzorca_ksiegowania(id_wzorzec_ksiego
 $$;
 
 -- Reads a pattern exported by fk_dekretowanie_eksport_wzorca_ksiegowania as a new pattern of the
--- given place type; returns its id. Element symbols the place type lacks stop the import; an
--- empty symbol takes the type's default element.
+-- given place type (a symbol the type already has is marked "(I)"); returns its id. Element
+-- symbols the place type lacks stop the import; an empty symbol takes the type's default element.
 CREATE FUNCTION dbo.fk_dekretowanie_import_wzorca_ksiegowania(wzorzec_ksiegowania text, typ_miejsca integer) RETURNS integer
     LANGUAGE plpgsql
     AS $$
@@ -1022,7 +1041,8 @@ BEGIN
 
     INSERT INTO dbo.wzorce_ksiegowan (typ_miejsca, symbol_wzorca_ksiegowania, nazwa_wzorca_ksiegowania, kierunek)
     SELECT fk_dekretowanie_import_wzorca_ksiegowania.typ_miejsca,
-           left(coalesce((xpath('/wzorzec_ksiegowania/@symbol', x))[1]::text, ''), 20),
+           dbo.fk_dekretowanie_wolny_symbol_wzorca(fk_dekretowanie_import_wzorca_ksiegowania.typ_miejsca,
+               coalesce((xpath('/wzorzec_ksiegowania/@symbol', x))[1]::text, ''), 'I'),
            left(coalesce((xpath('/wzorzec_ksiegowania/@nazwa', x))[1]::text, ''), 50),
            left(coalesce((xpath('/wzorzec_ksiegowania/@kierunek', x))[1]::text, ''), 1)
     RETURNING wzorce_ksiegowan.id_wzorzec_ksiegowania INTO n_id;

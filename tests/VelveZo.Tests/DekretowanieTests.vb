@@ -136,6 +136,13 @@ Public Class DekretowanieTests
         Zapisz(bs)
     End Sub
 
+    ''' <summary>The row added twice: the database refuses the repeat, which keeps the window's reason.</summary>
+    Private Sub DodajDwaRazy(ByVal siatka As myDataGridView, ByVal bs As BindingSource, ByVal powod As String, ByVal ParamArray pola() As Object)
+        Dodaj(siatka, bs, pola)
+        Dodaj(siatka, bs, pola)
+        Assert.Contains(powod, CType(bs.List, DataView).Table.Rows.Cast(Of DataRow).Last().RowError)
+    End Sub
+
     ''' <summary>The current row moves: the grid's save pass (myDataGridView's CurrentChanged handler) runs.</summary>
     Private Sub Zapisz(ByVal bs As BindingSource)
         GetType(BindingSource).GetMethod("OnCurrentChanged", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(bs, {EventArgs.Empty})
@@ -435,10 +442,11 @@ Public Class DekretowanieTests
     ' ------------------------------------------------------------------ J38a–e
     <Fact>
     Public Sub SlownikiMiejscOperacjiWzorcowIPolecenTworzaDekretSzablonu()
-        NaFormularzu(New FormDekretowanieMiejsca(1), Sub(f) Dodaj(f.GridMyDataGridView, f.MiejscaBindingSource, "symbol_miejsca", "MS45", "nazwa_miejsca", "Sklep 45", "id_baza", -1))
-        NaFormularzu(New FormDekretowanieOperacje(1), Sub(f) Dodaj(f.GridMyDataGridView, f.OperacjeBindingSource, "symbol_operacji", "OS45", "nazwa_operacji", "Zakup towaru"))
+        ' Each symbol (the posting order: place and operation) typed twice; the repeat is refused.
+        NaFormularzu(New FormDekretowanieMiejsca(1), Sub(f) DodajDwaRazy(f.GridMyDataGridView, f.MiejscaBindingSource, "- powtórzony jest symbol miejsca,", "symbol_miejsca", "MS45", "nazwa_miejsca", "Sklep 45", "id_baza", -1))
+        NaFormularzu(New FormDekretowanieOperacje(1), Sub(f) DodajDwaRazy(f.GridMyDataGridView, f.OperacjeBindingSource, "- powtórzony jest symbol operacji,", "symbol_operacji", "OS45", "nazwa_operacji", "Zakup towaru"))
         NaFormularzu(New FormDekretowanieWzorceKsiegowan(1),
-            Sub(f) Dodaj(f.GridMyDataGridView, f.WzorceksiegowanBindingSource, "symbol_wzorca_ksiegowania", "WS45", "nazwa_wzorca_ksiegowania", "Zakup", "kierunek", ""))
+            Sub(f) DodajDwaRazy(f.GridMyDataGridView, f.WzorceksiegowanBindingSource, "- powtórzony jest symbol wzorca księgowania,", "symbol_wzorca_ksiegowania", "WS45", "nazwa_wzorca_ksiegowania", "Zakup", "kierunek", ""))
         NaFormularzu(New FormDekretowanieWzorceKsiegowan(1),
             Sub(f)
                 Idz(f.GridMyDataGridView, f.WzorceksiegowanBindingSource, "symbol_wzorca_ksiegowania", "WS45")
@@ -458,8 +466,8 @@ Public Class DekretowanieTests
         Dim id_operacja = CInt(Wartosc("SELECT id_operacja FROM operacje WHERE symbol_operacji = 'OS45'"))
         Dim id_wzorzec = CInt(Wartosc("SELECT id_wzorzec_ksiegowania FROM wzorce_ksiegowan WHERE symbol_wzorca_ksiegowania = 'WS45'"))
         NaFormularzu(New FormDekretowaniePoleceniaKsiegowania(1),
-            Sub(f) Dodaj(f.GridMyDataGridView, f.PoleceniaksiegowaniaBindingSource, "id_miejsce", id_miejsce, "id_operacja", id_operacja,
-                         "id_wzorzec_ksiegowania", id_wzorzec, "dziennik", "ZS45", "rejestr", "", "infiks_yy", ""))
+            Sub(f) DodajDwaRazy(f.GridMyDataGridView, f.PoleceniaksiegowaniaBindingSource, "- powtórzony jest symbol miejsca i symbol operacji,", "id_miejsce", id_miejsce,
+                                "id_operacja", id_operacja, "id_wzorzec_ksiegowania", id_wzorzec, "dziennik", "ZS45", "rejestr", "", "infiks_yy", ""))
 
         Dim a As New DataSetDekretowanieTableAdapters.fk_dekretowanie_wzorce_ksiegowania_dekretyTableAdapter With {.Connection = Stan.oBazaDanych.ConnectionObject()}
         Dim linie = a.GetData(id_miejsce, id_operacja, id_ob)
@@ -479,11 +487,15 @@ Public Class DekretowanieTests
                 Idz(f.GridMyDataGridView, f.WzorceksiegowanBindingSource, "symbol_wzorca_ksiegowania", "WP45")
                 Klawisz(f.GridMyDataGridView, Keys.F12)
                 Assert.Equal("WP45(K)", Trim(CType(f.WzorceksiegowanBindingSource.Current, DataRowView)("symbol_wzorca_ksiegowania")))
+                ' A second copy of the pattern takes the next free symbol.
+                Idz(f.GridMyDataGridView, f.WzorceksiegowanBindingSource, "symbol_wzorca_ksiegowania", "WP45")
+                Klawisz(f.GridMyDataGridView, Keys.F12)
+                Assert.Equal("WP45(K2)", Trim(CType(f.WzorceksiegowanBindingSource.Current, DataRowView)("symbol_wzorca_ksiegowania")))
                 ' The reloaded window goes on: F5 opens the copy's lines, and it closes without a question.
                 Klawisz(f.GridMyDataGridView, Keys.F5)
                 f.Close()
             End Sub, okno:=Sub(o) o.Close())
-        Assert.Equal({"Utworzyć kopię wskazanego wzorca księgowania?"}, komunikaty)
+        Assert.Equal({"Utworzyć kopię wskazanego wzorca księgowania?", "Utworzyć kopię wskazanego wzorca księgowania?"}, komunikaty)
         Assert.Equal(2L, CLng(Wartosc("SELECT count(*) FROM wzorce_ksiegowan_pozycje p JOIN wzorce_ksiegowan w ON w.id_wzorzec_ksiegowania = p.id_wzorzec_ksiegowania WHERE w.symbol_wzorca_ksiegowania = 'WP45(K)'")))
     End Sub
 
@@ -504,10 +516,9 @@ Public Class DekretowanieTests
         Dim xml = XDocument.Load(plik)
         Assert.Equal("WX45", xml.Root.Attribute("symbol").Value)
         Assert.Equal({"Kwota dodatnia", "Zawsze"}, xml.Root.Elements("pozycja").Select(Function(p) p.Attribute("warunek").Value).ToArray())
-        ' The import made a second pattern of the same symbol with the same lines.
-        Assert.Equal(2L, CLng(Wartosc("SELECT count(*) FROM wzorce_ksiegowan WHERE symbol_wzorca_ksiegowania = 'WX45'")))
-        Assert.Equal(4L, CLng(Wartosc("SELECT count(*) FROM wzorce_ksiegowan_pozycje p JOIN wzorce_ksiegowan w ON w.id_wzorzec_ksiegowania = p.id_wzorzec_ksiegowania WHERE w.symbol_wzorca_ksiegowania = 'WX45'")))
-        Assert.Equal(2L, CLng(Wartosc("SELECT count(*) FROM wzorce_ksiegowan_pozycje p JOIN wzorce_ksiegowan w ON w.id_wzorzec_ksiegowania = p.id_wzorzec_ksiegowania JOIN elementy e ON e.id_element = p.id_element_warunek WHERE w.symbol_wzorca_ksiegowania = 'WX45' AND e.symbol_elementu = 'Kwota dodatnia'")))
+        ' The import made a second pattern with the same lines, its symbol marked (the type has WX45).
+        Assert.Equal(2L, CLng(Wartosc("SELECT count(*) FROM wzorce_ksiegowan_pozycje p JOIN wzorce_ksiegowan w ON w.id_wzorzec_ksiegowania = p.id_wzorzec_ksiegowania WHERE w.symbol_wzorca_ksiegowania = 'WX45(I)'")))
+        Assert.Equal(2L, CLng(Wartosc("SELECT count(*) FROM wzorce_ksiegowan_pozycje p JOIN wzorce_ksiegowan w ON w.id_wzorzec_ksiegowania = p.id_wzorzec_ksiegowania JOIN elementy e ON e.id_element = p.id_element_warunek WHERE w.symbol_wzorca_ksiegowania IN ('WX45', 'WX45(I)') AND e.symbol_elementu = 'Kwota dodatnia'")))
     End Sub
 
     ' ------------------------------------------------------------------ J40, J40a
