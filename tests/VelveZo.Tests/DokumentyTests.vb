@@ -277,6 +277,11 @@ Public Class DokumentyTests
             Sub(f)
                 f.MyComboBoxOkres.SelectedValue = styczen
                 WybierzDziennik(f, "D74")
+                ' A second "D74" is refused and keeps the window's reason.
+                Dim r = f.DataSetDzienniki.dzienniki.AdddziennikiRow(ob, "D74", 1, "Drugi")
+                Assert.True(f.GridMyDataGridView.myHasError())
+                Assert.Contains("- powtórzony symbol dziennika,", r.RowError)
+                f.DataSetDzienniki.dzienniki.RemovedziennikiRow(r)
                 Klawisz(f.GridMyDataGridView, Keys.F5)
             End Sub)
         Assert.Contains("Przenumerowano 2 dokumentów.", komunikaty)

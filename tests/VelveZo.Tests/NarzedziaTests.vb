@@ -269,7 +269,7 @@ Public Class NarzedziaTests
         Assert.Equal(CInt(Wartosc("SELECT count(*) FROM funkcje")), CInt(Wartosc("SELECT count(*) FROM uprawnienia WHERE id_grupa_uprawnien = @p0", grupa)))
         Assert.Equal("10101", CStr(Wartosc("SELECT CASE WHEN przegladanie THEN '1' ELSE '0' END || CASE WHEN edycja THEN '1' ELSE '0' END || CASE WHEN dodawanie THEN '1' ELSE '0' END || CASE WHEN usuwanie THEN '1' ELSE '0' END || CASE WHEN uruchamianie THEN '1' ELSE '0' END FROM uprawnienia WHERE id_grupa_uprawnien = @p0 AND id_funkcja = @p1", grupa, IdFunkcji("KONTA_ANALITYCZNE"))))
 
-        Dim naglowki As New List(Of String)
+        Dim naglowki As New List(Of String), odrzucone As New List(Of String)
         Menu(Stan.oMdiForm.GrupyUprawnienToolStripMenuItem,
             Sub(f)
                 If TypeOf f Is FormUprawnieniaGrupyUprawnien Then
@@ -282,10 +282,15 @@ Public Class NarzedziaTests
                     Dim d = CType(f, FormUprawnieniaGrupyUprawnienDoDanych)
                     naglowki.Add(d.Text)
                     Wpisz(d.GridMyDataGridView, "dana", If(d.Text.Contains("kont"), "2[01]%", "NZ%"))
+                    ' The same right again (in small letters) is refused, found by the save pass of the window's closing check.
+                    Wpisz(d.GridMyDataGridView, "dana", If(d.Text.Contains("kont"), "2[01]%", "nz%"))
+                    d.GridMyDataGridView.myHasError()
+                    odrzucone.Add(d.DataSetUprawnienia.uprawnienia_do_danych.Rows.Cast(Of DataRow).Last().RowError)
                     Zamknij(d)
                 End If
             End Sub)
         Assert.Equal({"Uprawnienia do kont księgowych", "Uprawnienia do dzienników"}, naglowki)
+        Assert.All(odrzucone, Sub(t) Assert.Contains("- powtórzony jest funkcja,", t))
         Assert.Equal("2[01]%", CStr(Wartosc("SELECT dana FROM uprawnienia_do_danych WHERE id_grupa_uprawnien = @p0 AND typ = 1 AND przegladanie", grupa)))
         Assert.Equal("NZ%", CStr(Wartosc("SELECT dana FROM uprawnienia_do_danych WHERE id_grupa_uprawnien = @p0 AND typ = 2 AND przegladanie", grupa)))
     End Sub

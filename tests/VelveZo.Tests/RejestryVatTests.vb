@@ -246,6 +246,11 @@ Public Class RejestryVatTests
                 CzekajAz(Function() g.Rows.Count > i)
                 g.CurrentCell = g.Rows(i).Cells("rejestr_column")
                 Assert.False(g.myHasError())
+                ' "rz" is refused: a register's symbol, in either case, is kept once in its year.
+                Dim r2 = w.DataSetRejestryVAT.rejestry.AddrejestryRow(rok, "rz", 1, "Drugi")
+                Assert.True(g.myHasError())
+                Assert.Contains("- powtórzony symbol rejestru,", r2.RowError)
+                w.DataSetRejestryVAT.rejestry.RemoverejestryRow(r2)
             End Sub)
         Assert.Empty(komunikaty)
         Assert.Equal("Zakupy krajowe", Wartosc("SELECT nazwa_rejestru FROM rejestry WHERE id_okres_bilansowy = @p0 AND rejestr = 'RZ' AND typ_rejestru = 1", rok))
