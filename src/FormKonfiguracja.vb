@@ -63,6 +63,8 @@ Public Class FormKonfiguracja
         ' The grid stays read-only after any load failure or without edit rights, so no edits can
         ' be made that the closing check would then skip.
         KonfiguracjaDataGridView.ReadOnly = problemy Or (Not uprawnienia.edycja)
+        ' Mono: the rows Fill binds do not size the description column (AllCells) as on .NET.
+        KonfiguracjaDataGridView.AutoResizeColumn(OpisDataGridViewTextBoxColumn.Index)
 
         If opcja = Opcje.DaneFirmy Then
             Text = "Dane firmy"
@@ -74,6 +76,10 @@ Public Class FormKonfiguracja
 
     Private Sub FormKonfiguracja_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         If Not problemy Then
+            ' Mono's closing does not end the grid's edit (.NET's validates the active control
+            ' first) and its Validate() does nothing: the cell still in edit is committed here.
+            KonfiguracjaDataGridView.EndEdit()
+            KonfiguracjaBindingSource.EndEdit()
             ' GetChanges returns Nothing when no row was changed, so unchanged data closes without
             ' a question.
             If DataSetNarzedzia.konfiguracja.GetChanges() IsNot Nothing Then

@@ -521,6 +521,31 @@ Public Class NarzedziaTests
     End Sub
 
     ''' <summary>
+    ''' J57: the descriptions show whole as the window opens; a value typed and the window closed at
+    ''' once, its cell still in edit (no Enter), is asked about and saved.
+    ''' </summary>
+    <Fact>
+    Public Sub KonfiguracjaZamknietaWEdycjiZapisujeWartosc()
+        Dim komunikaty = NaFormularzu(New FormKonfiguracja(FormKonfiguracja.Opcje.DaneKonfiguracyjne),
+            Sub(f)
+                Dim g = f.KonfiguracjaDataGridView
+                Application.DoEvents()
+                Assert.Equal(g.Rows.Cast(Of DataGridViewRow).Max(Function(w) w.Cells(0).PreferredSize.Width), g.Columns(0).Width)
+                Idz(g, "klucz", "serwer_raportow")
+                g.CurrentCell = g.CurrentRow.Cells(1)
+                g.BeginEdit(True)
+                g.EditingControl.Text = "http://raporty"
+                f.Close()
+            End Sub)
+        Try
+            Assert.Equal({"Zapisać zmiany ?"}, komunikaty)
+            Assert.Equal("http://raporty", CStr(Wartosc("SELECT wartosc FROM konfiguracja WHERE klucz = 'serwer_raportow'")))
+        Finally
+            UstawKlucz(FormKonfiguracja.Opcje.DaneKonfiguracyjne, "serwer_raportow", "")
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' J60: a letter's text edited in FormTeksty shows in the letter.
     ''' </summary>
     <Fact>
