@@ -200,6 +200,7 @@ Partial Class myDataGridView
     Private Shared ReadOnly bMono As Boolean = Type.GetType("Mono.Runtime") IsNot Nothing
 
     Protected Overrides Sub OnColumnAdded(ByVal e As DataGridViewColumnEventArgs)
+        If bMono AndAlso Not TypeOf RowTemplate.HeaderCell Is NaglowekWiersza Then RowTemplate.HeaderCell = New NaglowekWiersza()
         If bMono AndAlso TypeOf e.Column Is DataGridViewCheckBoxColumn AndAlso e.Column.CellTemplate.GetType() Is GetType(DataGridViewCheckBoxCell) Then
             e.Column.CellTemplate = New KomorkaWyboru()
         ElseIf bMono AndAlso TypeOf e.Column Is DataGridViewTextBoxColumn AndAlso e.Column.CellTemplate.GetType() Is GetType(DataGridViewTextBoxCell) Then
@@ -207,6 +208,27 @@ Partial Class myDataGridView
         End If
         MyBase.OnColumnAdded(e)
     End Sub
+
+    ' Mono's row header shows only the row's own ErrorText; .NET's, where that is empty, shows the
+    ' error of the row's item (a DataRow's RowError, through IDataErrorInfo) as the icon and its text
+    ' as the tooltip. The window's reason why a row's save failed ("... - powtórzony symbol
+    ' dziennika, ...") was never shown, only "Tabela zawiera niezapisane pozycje !" on closing. The
+    ' grid's rows get header cells that show it, as .NET's, until the RowError is cleared.
+    Private Class NaglowekWiersza
+        Inherits DataGridViewRowHeaderCell
+
+        Protected Overrides Function GetErrorText(ByVal rowIndex As Integer) As String
+            Dim sTekst As String = MyBase.GetErrorText(rowIndex)
+            Dim pozycja = TryCast(If(sTekst = "" AndAlso DataGridView IsNot Nothing AndAlso rowIndex >= 0, OwningRow.DataBoundItem, Nothing), System.ComponentModel.IDataErrorInfo)
+            Return If(pozycja Is Nothing, sTekst, pozycja.Error)
+        End Function
+
+        ' (Mono places the icon only for the row's own ErrorText.)
+        Protected Overrides Function GetErrorIconBounds(ByVal graphics As Graphics, ByVal cellStyle As DataGridViewCellStyle, ByVal rowIndex As Integer) As Rectangle
+            If DataGridView Is Nothing OrElse ErrorText = "" Then Return Rectangle.Empty
+            Return New Rectangle(Size.Width - 17, (Size.Height - 11) \ 2, 12, 11)
+        End Function
+    End Class
 
     Private Class KomorkaWyboru
         Inherits DataGridViewCheckBoxCell

@@ -281,6 +281,8 @@ Public Class DokumentyTests
                 Dim r = f.DataSetDzienniki.dzienniki.AdddziennikiRow(ob, "D74", 1, "Drugi")
                 Assert.True(f.GridMyDataGridView.myHasError())
                 Assert.Contains("- powtórzony symbol dziennika,", r.RowError)
+                ' The grid marks its row with the reason (the row header's icon and tooltip).
+                Assert.Contains("- powtórzony symbol dziennika,", f.GridMyDataGridView.Rows(f.GridMyDataGridView.RowCount - 1).HeaderCell.ErrorText)
                 f.DataSetDzienniki.dzienniki.RemovedziennikiRow(r)
                 Klawisz(f.GridMyDataGridView, Keys.F5)
             End Sub)
