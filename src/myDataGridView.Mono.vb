@@ -396,7 +396,13 @@ Partial Class myDataGridView
 
     Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
         oWartoscPrzedKlawiszem = If(TypeOf CurrentCell Is DataGridViewCheckBoxCell, CurrentCell.Value, Nothing)
+        Dim bFokus As Boolean = Focused
         MyBase.OnKeyDown(e)
+        ' A key of the grid opened a modal window (Ctrl+Enter on a list's account): as it closed, Mono
+        ' gave the focus back to no control (only a window manager activates its owner, and a click
+        ' then gives no focus either), so the list took no key until it was closed and opened again.
+        ' On .NET the owner is activated and the grid has the focus again.
+        If bFokus AndAlso Not Focused AndAlso CanFocus AndAlso Not Application.OpenForms.Cast(Of Form)().Any(Function(f) f.ContainsFocus) Then Focus()
     End Sub
 
     Protected Overrides Function ProcessDataGridViewKey(ByVal e As KeyEventArgs) As Boolean

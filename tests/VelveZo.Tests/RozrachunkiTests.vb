@@ -135,6 +135,29 @@ Public Class RozrachunkiTests
     End Sub
 
     <Fact>
+    Public Sub ListaMaFokusPoZamknieciuTransakcjiKonta()
+        FakturaIWplata("201-19", "FV/19/41")
+        ZMenu(Of FormRozrachunkiWykazNierozliczonych)(Function(p) p.TransakcjeNierozliczoneToolStripMenuItem,
+            Sub(f)
+                Dim g = f.KontaMyDataGridView
+                g.CurrentCell = g.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells("konto_column").Value) = "201-19").Cells("konto_column")
+                g.Focus()
+                ' Ctrl+Enter, the invoice settled in part against the payment (F5), the window closed:
+                ' the list has the focus back and takes its keys.
+                Obsluz(Sub() Klawisz(g, Keys.Enter Or Keys.Control), okno:=
+                    Sub(o)
+                        Dim t = CType(o, FormRozrachunkiTransakcjeNierozliczone).RozliczeniaMyDataGridView
+                        Zaznacz(t, t.Rows(0))
+                        Zaznacz(t, t.Rows(1))
+                        Klawisz(t, Keys.F5)
+                        o.Close()
+                    End Sub)
+                Assert.Equal(600D, CDec(g.CurrentRow.Cells("saldo_column").Value))
+                Assert.True(g.Focused)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub WplataRozliczonaZFakturaZostawiaReszteOtwarta()
         Dim id_konto = FakturaIWplata("201-02", "FV/2/41")
         NaFormularzu(New FormRozrachunkiTransakcjeNierozliczone(ob, Miesiac(1), id_konto),
