@@ -601,6 +601,8 @@ Public Class FormRozrachunkiTransakcjeNierozliczone
                             oRozliczenie.row1.Cells("ma_column").Value = oRozliczenie.ma1_nowa_wartosc
                             oRozliczenie.row1.Cells("wn_waluta_column").Value = oRozliczenie.wn1_nowa_wartosc_waluta
                             oRozliczenie.row1.Cells("ma_waluta_column").Value = oRozliczenie.ma1_nowa_wartosc_waluta
+                            ' The new amounts are in the database already: Esc must not put the old ones back.
+                            CType(oRozliczenie.row1.DataBoundItem, DataRowView).Row.AcceptChanges()
                         End If
 
                         'Dekret 2  wyksięgowany 
@@ -611,6 +613,7 @@ Public Class FormRozrachunkiTransakcjeNierozliczone
                             oRozliczenie.row2.Cells("ma_column").Value = oRozliczenie.ma2_nowa_wartosc
                             oRozliczenie.row2.Cells("wn_waluta_column").Value = oRozliczenie.wn2_nowa_wartosc_waluta
                             oRozliczenie.row2.Cells("ma_waluta_column").Value = oRozliczenie.ma2_nowa_wartosc_waluta
+                            CType(oRozliczenie.row2.DataBoundItem, DataRowView).Row.AcceptChanges()
                         End If
 
                     Else

@@ -142,15 +142,16 @@ Public Class RozrachunkiTests
                 Dim g = f.KontaMyDataGridView
                 g.CurrentCell = g.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells("konto_column").Value) = "201-19").Cells("konto_column")
                 g.Focus()
-                ' Ctrl+Enter, the invoice settled in part against the payment (F5), the window closed:
-                ' the list has the focus back and takes its keys.
+                ' Ctrl+Enter, the invoice settled in part against the payment (F5), one Esc closes the
+                ' window: the list has the focus back and takes its keys.
                 Obsluz(Sub() Klawisz(g, Keys.Enter Or Keys.Control), okno:=
                     Sub(o)
                         Dim t = CType(o, FormRozrachunkiTransakcjeNierozliczone).RozliczeniaMyDataGridView
                         Zaznacz(t, t.Rows(0))
                         Zaznacz(t, t.Rows(1))
                         Klawisz(t, Keys.F5)
-                        o.Close()
+                        Klawisz(t, Keys.Escape)
+                        Assert.Equal(600D, CDec(t.Rows(0).Cells("wn_column").Value))
                     End Sub)
                 Assert.Equal(600D, CDec(g.CurrentRow.Cells("saldo_column").Value))
                 Assert.True(g.Focused)
