@@ -47,6 +47,14 @@ Partial Class myDataGridViewComboBoxColumn
             If n = -1 Then lista.SelectedIndex = -1
         End Sub
 
+        ' A press on the current cell begins its edit, and Mono's cell passes it on to the editing
+        ' combo box, whose list then drops wherever the cell was pressed (a line's rate clicked and
+        ' then its button closed the list again). As on .NET, only a press on the cell's button
+        ' drops the list.
+        Protected Overrides Sub OnMouseDown(ByVal e As DataGridViewCellMouseEventArgs)
+            If IsInEditMode AndAlso e.X >= Size.Width - SystemInformation.HorizontalScrollBarThumbWidth - 2 Then CType(DataGridView.EditingControl, ComboBox).DroppedDown = True
+        End Sub
+
         Public Overrides Function ParseFormattedValue(ByVal formattedValue As Object, ByVal cellStyle As DataGridViewCellStyle, ByVal formattedValueTypeConverter As System.ComponentModel.TypeConverter, ByVal valueTypeConverter As System.ComponentModel.TypeConverter) As Object
             Dim p As Object = Pozycja(DisplayMember, formattedValue)
             If p IsNot Nothing Then Return Pole(p, ValueMember)
