@@ -262,6 +262,15 @@ Partial Class myDataGridView
             Return MyBase.ParseFormattedValue(formattedValue, cellStyle, formattedValueTypeConverter, valueTypeConverter)
         End Function
 
+        ' Mono's row being added stays the new-row line until an edit ends, and its cells give no
+        ' value; .NET's is a row of its item (F12 in a new posting line copied nothing from above).
+        Protected Overrides Function GetValue(ByVal rowIndex As Integer) As Object
+            Dim wartosc As Object = MyBase.GetValue(rowIndex)
+            If wartosc IsNot Nothing OrElse OwningRow Is Nothing OrElse Not OwningRow.IsNewRow Then Return wartosc
+            Dim wlasnosc = WlasnoscPozycji(Me)
+            Return If(wlasnosc Is Nothing, wartosc, wlasnosc.GetValue(OwningRow.DataBoundItem))
+        End Function
+
         ' (Mono's write of a cell the user did not change, see OnCellValidated)
         Protected Overrides Function SetValue(ByVal rowIndex As Integer, ByVal value As Object) As Boolean
             Dim siatka = TryCast(DataGridView, myDataGridView)
