@@ -559,6 +559,59 @@ Public Class DekretowanieTests
         Assert.Equal(25.4D, CDec(Wartosc("SELECT sum(v.vat) FROM vat v JOIN faktury f ON f.id_faktura = v.id_faktura WHERE f.numer_faktury = 'FH 45/06'")))
     End Sub
 
+    <Fact>
+    Public Sub ArkuszKontrolnyWpisanyRecznieOddajeObieLinie()
+        Dziennik("FA45")
+        Rejestr("RA45", 1)
+        Konto(id_ob, "330")
+        Dim ids = Wzorzec(1, "A45", "FA45", "RA45", {1, "330", "Netto", "Zawsze"}, {2, "KONTRAHENT", "Brutto", "Zawsze"})
+        NaFormularzu(New FormDekretowanieSzablon_01(id_ob, Okres(id_ob, 6), Nothing),
+            Sub(f)
+                f.MyComboBoxMiejsce.SelectedValue = ids(0)
+                f.MyComboBoxOperacja.SelectedValue = ids(1)
+                f.MyButtonDalej.PerformClick()
+                ' The control sheet, shown as its F9 shows it.
+                Dim arkusz = CType(GetType(FormDekretowanieSzablon_01).GetField("oForm_kontrola", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), FormDekretowanieSzablon_01_kontrola)
+                arkusz.Show()
+                Dim g = arkusz.GridMyDataGridView
+                Narysuj(g, arkusz.ArkuszkontrolnyBindingSource)
+                g.Focus()
+                g.CurrentCell = g.Rows(0).Cells(0)
+                ' A line typed: rate, packs, pieces, prices; Tab from the last onto the grey column
+                ' sends the caret (by keys) to the next line's rate.
+                For Each linia In {New String() {"23", "2", "6", "10", "2,50"}, New String() {"8", "5", "1", "40", "50"}}
+                    Dim r = g.CurrentCell.RowIndex
+                    Assert.Equal({r, 0}, {g.CurrentCell.RowIndex, g.CurrentCell.ColumnIndex})
+                    ' Pressed on its text the current rate begins its edit; its list drops only from its button.
+                    Dim komorka = g.GetCellDisplayRectangle(0, r, False)
+                    Dim lista = Function(x As Integer) As ComboBox
+                                    g.BeginEdit(True)
+                                    GetType(DataGridView).GetMethod("OnCellMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g,
+                                        {New DataGridViewCellMouseEventArgs(0, r, x, 5, New MouseEventArgs(MouseButtons.Left, 1, komorka.X + x, komorka.Y + 5, 0))})
+                                    Return CType(g.EditingControl, ComboBox)
+                                End Function
+                    Assert.False(lista(5).DroppedDown)
+                    Dim c = lista(komorka.Width - 8)
+                    Assert.True(c.DroppedDown)
+                    c.SelectedIndex = c.FindStringExact(linia(0))
+                    c.DroppedDown = False
+                    For i = 1 To 4
+                        g.CurrentCell = g.Rows(r).Cells(i)
+                        g.BeginEdit(True)
+                        g.EditingControl.Text = linia(i)
+                    Next
+                    g.CurrentCell = g.Rows(r).Cells("x")
+                    Dim koniec = Date.Now.AddSeconds(5)
+                    While g.CurrentCell.RowIndex = r AndAlso Date.Now < koniec
+                        Application.DoEvents()
+                    End While
+                Next
+                ' F12 with the caret on the line after them hands both back.
+                Klawisz(g, Keys.F12)
+                Assert.Equal({20D, 200D}, f.DataSetDekretowanie.vat.OrderBy(Function(v) v.netto).Select(Function(v) v.netto).ToArray())
+            End Sub)
+    End Sub
+
     ' ------------------------------------------------------------------ J41
     <Fact>
     Public Sub SzablonKasowyKPZaplatyFakturyRozliczaJa()

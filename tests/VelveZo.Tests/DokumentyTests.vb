@@ -529,6 +529,36 @@ Public Class DokumentyTests
     End Sub
 
     ''' <summary>
+    ''' F12 in the empty account of a new posting line types the account of the line above (by keys).
+    ''' </summary>
+    <Fact>
+    Public Sub F12WNowejLiniiPrzepisujeKontoZLiniiPowyzej()
+        Dim ob = Stan.id_okres_bilansowy
+        Konto(ob, "100-83", True, False)
+        Konto(ob, "401-83", False, False)
+        Dim id_dziennik = Dziennik(ob, "D83")
+        NaFormularzu(NowaEdycja(ob, Stan.id_okres, id_dziennik),
+            Sub(d)
+                Application.DoEvents()
+                Naglowek(d, "PK 83", New Date(2026, 1, 13))
+                Dim g = d.DekretyMyDataGridView
+                Wpisz(g, Nothing, "100-83", "401-83", "83")
+                Klawisz(g, Keys.Down)
+                Dim komorka = g.Rows(g.NewRowIndex).Cells("DataGridViewTextBoxColumn_konto_wn")
+                g.CurrentCell = komorka
+                g.Focus()
+                Klawisz(g, Keys.F12)
+                Dim koniec = Date.Now.AddSeconds(5)
+                While CStr(komorka.EditedFormattedValue) <> "100-83" AndAlso Date.Now < koniec
+                    Application.DoEvents()
+                End While
+                Assert.Equal("100-83", CStr(komorka.EditedFormattedValue))
+                g.CancelEdit()
+                d.DataSetDokumentyEdycja.dekrety.RejectChanges()
+            End Sub, DialogResult.No)
+    End Sub
+
+    ''' <summary>
     ''' The next document of a journal gets the next number; closing a document that posts the same
     ''' invoice on a settlement account again warns about the duplicate.
     ''' </summary>
