@@ -1,0 +1,44 @@
+Namespace My
+    ' My.Computer.Keyboard.SendKeys hands the keys to Mono's SendKeys, which sends them to the window
+    ' that the window manager names active, or else to the one holding X's input focus; on a display
+    ' without a window manager (xvfb-run) it finds none and drops them. The keys the program sends
+    ' (the control sheet's move from its grey column to the next line, the Enters after an invoice
+    ' chosen for a cash line, a posting's cell copied from the line above) went nowhere. Here they go
+    ' to the focused control after the handler that sent them, as typed: each key through the
+    ' window loop, its characters before the next key (Mono's loop takes them last).
+    Partial Friend Class MyComputer
+        Public Shadows ReadOnly Property Keyboard As Klawiatura
+            Get
+                Return New Klawiatura
+            End Get
+        End Property
+    End Class
+
+    Friend Class Klawiatura
+        Inherits Microsoft.VisualBasic.Devices.Keyboard
+        Private Shared ReadOnly bMono As Boolean = Type.GetType("Mono.Runtime") IsNot Nothing
+
+        Public Overloads Sub SendKeys(ByVal keys As String)
+            If Not bMono Then
+                MyBase.SendKeys(keys)
+                Return
+            End If
+            Dim flagi = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static
+            Dim typ = GetType(System.Windows.Forms.SendKeys)
+            typ.GetMethod("Parse", flagi).Invoke(Nothing, New Object() {keys})
+            Dim kolejka = CType(typ.GetField("keys", flagi).GetValue(Nothing), Queue)
+            Dim oKlawisze As New Queue(kolejka)
+            kolejka.Clear()
+            Dim wyslij = GetType(Control).Assembly.GetType("System.Windows.Forms.XplatUI").GetMethod("SendInput", flagi)
+            Dim okno As Form = Application.OpenForms(0)
+            Dim nastepny As MethodInvoker = Nothing
+            nastepny = Sub()
+                           If oKlawisze.Count = 0 Then Return
+                           wyslij.Invoke(Nothing, New Object() {okno.Handle, New Queue(New Object() {oKlawisze.Dequeue()})})
+                           ' Taken, the key queues its characters; the next key comes behind them.
+                           okno.BeginInvoke(New MethodInvoker(Sub() okno.BeginInvoke(nastepny)))
+                       End Sub
+            okno.BeginInvoke(nastepny)
+        End Sub
+    End Class
+End Namespace
