@@ -30,7 +30,8 @@ Namespace My
             Dim oKlawisze As New Queue(kolejka)
             kolejka.Clear()
             Dim wyslij = GetType(Control).Assembly.GetType("System.Windows.Forms.XplatUI").GetMethod("SendInput", flagi)
-            Dim okno As Form = Application.OpenForms(0)
+            ' Any open window's loop takes them (a window closed in its own Load stays listed without one).
+            Dim okno As Form = Application.OpenForms.Cast(Of Form)().First(Function(o) o.IsHandleCreated)
             Dim nastepny As MethodInvoker = Nothing
             nastepny = Sub()
                            If oKlawisze.Count = 0 Then Return
