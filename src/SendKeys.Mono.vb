@@ -29,13 +29,37 @@ Namespace My
             Dim kolejka = CType(typ.GetField("keys", flagi).GetValue(Nothing), Queue)
             Dim oKlawisze As New Queue(kolejka)
             kolejka.Clear()
-            Dim wyslij = GetType(Control).Assembly.GetType("System.Windows.Forms.XplatUI").GetMethod("SendInput", flagi)
+            Dim xplat = GetType(Control).Assembly.GetType("System.Windows.Forms.XplatUI")
+            Dim wyslij = xplat.GetMethod("SendInput", flagi)
+            Dim typMsg = xplat.Assembly.GetType("System.Windows.Forms.Msg")
+            Dim postuj = xplat.GetMethod("PostMessage", flagi, Nothing, New Type() {GetType(IntPtr), typMsg, GetType(IntPtr), GetType(IntPtr)}, Nothing)
+            Dim pola = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+            Dim bShift As Boolean = False
+            Dim bKlawiszF As Boolean = False
             ' Any open window's loop takes them (a window closed in its own Load stays listed without one).
             Dim okno As Form = Application.OpenForms.Cast(Of Form)().First(Function(o) o.IsHandleCreated)
             Dim nastepny As MethodInvoker = Nothing
             nastepny = Sub()
                            If oKlawisze.Count = 0 Then Return
-                           wyslij.Invoke(Nothing, New Object() {okno.Handle, New Queue(New Object() {oKlawisze.Dequeue()})})
+                           Dim klawisz As Object = oKlawisze.Dequeue()
+                           Dim kod As Integer = CType(klawisz.GetType.GetField("wParam", pola).GetValue(klawisz), IntPtr).ToInt32
+                           Dim wiadomosc As Object = klawisz.GetType.GetField("message", pola).GetValue(klawisz)
+                           Dim bWcisniety As Boolean = (CInt(wiadomosc) = &H100)
+                           If kod = System.Windows.Forms.Keys.ShiftKey Then bShift = bWcisniety
+                           ' Mono's X keyboard has no key for F1-F16 ({F2} came out as "q") nor for a letter
+                           ' without a key of its own (ł, ó, ...): the focused control gets the F key's
+                           ' messages, or on a letter's press the letter itself (upper case on Shift). Only a
+                           ' key name's press has lParam 1 (a "|" has the code of F13).
+                           If bWcisniety Then bKlawiszF = (kod >= &H70 AndAlso kod <= &H7F AndAlso CType(klawisz.GetType.GetField("lParam", pola).GetValue(klawisz), IntPtr).ToInt32 = 1)
+                           If bKlawiszF OrElse (kod >= &HA0 AndAlso bWcisniety) Then
+                               If Not bKlawiszF Then
+                                   wiadomosc = [Enum].ToObject(typMsg, &H102)
+                                   kod = AscW(If(bShift, ChrW(kod), Char.ToLower(ChrW(kod))))
+                               End If
+                               postuj.Invoke(Nothing, New Object() {xplat.GetMethod("GetFocus", flagi).Invoke(Nothing, Nothing), wiadomosc, New IntPtr(kod), IntPtr.Zero})
+                           ElseIf kod < &HA0 Then
+                               wyslij.Invoke(Nothing, New Object() {okno.Handle, New Queue(New Object() {klawisz})})
+                           End If
                            ' Taken, the key queues its characters; the next key comes behind them.
                            okno.BeginInvoke(New MethodInvoker(Sub() okno.BeginInvoke(nastepny)))
                        End Sub

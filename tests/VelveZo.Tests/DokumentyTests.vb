@@ -536,10 +536,11 @@ Public Class DokumentyTests
     End Sub
 
     ''' <summary>
-    ''' F12 in the empty account of a new posting line types the account of the line above (by keys).
+    ''' F12 in an empty cell of a new posting line types the cell above by keys: the account, and a
+    ''' text with Polish letters whole (its first letter after {F2}).
     ''' </summary>
     <Fact>
-    Public Sub F12WNowejLiniiPrzepisujeKontoZLiniiPowyzej()
+    Public Sub F12WNowejLiniiPrzepisujeKontoITekstZLiniiPowyzej()
         Dim ob = Stan.id_okres_bilansowy
         Konto(ob, "100-83", True, False)
         Konto(ob, "401-83", False, False)
@@ -549,18 +550,21 @@ Public Class DokumentyTests
                 Application.DoEvents()
                 Naglowek(d, "PK 83", New Date(2026, 1, 13))
                 Dim g = d.DekretyMyDataGridView
-                Wpisz(g, Nothing, "100-83", "401-83", "83")
+                Wpisz(g, Nothing, "100-83", "401-83", "83", Nothing, "Łódź żółć")
                 Klawisz(g, Keys.Down)
-                Dim komorka = g.Rows(g.NewRowIndex).Cells("DataGridViewTextBoxColumn_konto_wn")
-                g.CurrentCell = komorka
-                g.Focus()
-                Klawisz(g, Keys.F12)
-                Dim koniec = Date.Now.AddSeconds(5)
-                While CStr(komorka.EditedFormattedValue) <> "100-83" AndAlso Date.Now < koniec
-                    Application.DoEvents()
-                End While
-                Assert.Equal("100-83", CStr(komorka.EditedFormattedValue))
-                g.CancelEdit()
+                For Each para In {({"DataGridViewTextBoxColumn_konto_wn", "100-83"}), ({"DataGridViewTextBoxColumn_tresc", "Łódź żółć"})}
+                    Dim komorka = g.Rows(g.NewRowIndex).Cells(para(0))
+                    Dim powyzej = para(1)
+                    g.CurrentCell = komorka
+                    g.Focus()
+                    Klawisz(g, Keys.F12)
+                    Dim koniec = Date.Now.AddSeconds(5)
+                    While CStr(komorka.EditedFormattedValue) <> powyzej AndAlso Date.Now < koniec
+                        Application.DoEvents()
+                    End While
+                    Assert.Equal(powyzej, CStr(komorka.EditedFormattedValue))
+                    g.CancelEdit()
+                Next
                 d.DataSetDokumentyEdycja.dekrety.RejectChanges()
             End Sub, DialogResult.No)
     End Sub
