@@ -33,7 +33,12 @@ Namespace My
             Dim wyslij = xplat.GetMethod("SendInput", flagi)
             Dim typMsg = xplat.Assembly.GetType("System.Windows.Forms.Msg")
             Dim postuj = xplat.GetMethod("PostMessage", flagi, Nothing, New Type() {GetType(IntPtr), typMsg, GetType(IntPtr), GetType(IntPtr)}, Nothing)
+            Dim fokus = xplat.GetMethod("GetFocus", flagi)
             Dim pola = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+            Dim typKlawisza = xplat.Assembly.GetType("System.Windows.Forms.MSG")
+            Dim poleWParam = typKlawisza.GetField("wParam", pola)
+            Dim poleLParam = typKlawisza.GetField("lParam", pola)
+            Dim poleMessage = typKlawisza.GetField("message", pola)
             Dim bShift As Boolean = False
             Dim bKlawiszF As Boolean = False
             ' Any open window's loop takes them (a window closed in its own Load stays listed without one).
@@ -42,21 +47,21 @@ Namespace My
             nastepny = Sub()
                            If oKlawisze.Count = 0 Then Return
                            Dim klawisz As Object = oKlawisze.Dequeue()
-                           Dim kod As Integer = CType(klawisz.GetType.GetField("wParam", pola).GetValue(klawisz), IntPtr).ToInt32
-                           Dim wiadomosc As Object = klawisz.GetType.GetField("message", pola).GetValue(klawisz)
+                           Dim kod As Integer = CType(poleWParam.GetValue(klawisz), IntPtr).ToInt32
+                           Dim wiadomosc As Object = poleMessage.GetValue(klawisz)
                            Dim bWcisniety As Boolean = (CInt(wiadomosc) = &H100)
                            If kod = System.Windows.Forms.Keys.ShiftKey Then bShift = bWcisniety
                            ' Mono's X keyboard has no key for F1-F16 ({F2} came out as "q") nor for a letter
                            ' without a key of its own (ł, ó, ...): the focused control gets the F key's
                            ' messages, or on a letter's press the letter itself (upper case on Shift). Only a
                            ' key name's press has lParam 1 (a "|" has the code of F13).
-                           If bWcisniety Then bKlawiszF = (kod >= &H70 AndAlso kod <= &H7F AndAlso CType(klawisz.GetType.GetField("lParam", pola).GetValue(klawisz), IntPtr).ToInt32 = 1)
+                           If bWcisniety Then bKlawiszF = (kod >= &H70 AndAlso kod <= &H7F AndAlso CType(poleLParam.GetValue(klawisz), IntPtr).ToInt32 = 1)
                            If bKlawiszF OrElse (kod >= &HA0 AndAlso bWcisniety) Then
                                If Not bKlawiszF Then
                                    wiadomosc = [Enum].ToObject(typMsg, &H102)
                                    kod = AscW(If(bShift, ChrW(kod), Char.ToLower(ChrW(kod))))
                                End If
-                               postuj.Invoke(Nothing, New Object() {xplat.GetMethod("GetFocus", flagi).Invoke(Nothing, Nothing), wiadomosc, New IntPtr(kod), IntPtr.Zero})
+                               postuj.Invoke(Nothing, New Object() {fokus.Invoke(Nothing, Nothing), wiadomosc, New IntPtr(kod), IntPtr.Zero})
                            ElseIf kod < &HA0 Then
                                wyslij.Invoke(Nothing, New Object() {okno.Handle, New Queue(New Object() {klawisz})})
                            End If
