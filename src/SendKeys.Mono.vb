@@ -41,6 +41,7 @@ Namespace My
             Dim poleMessage = typKlawisza.GetField("message", pola)
             Dim bShift As Boolean = False
             Dim bKlawiszF As Boolean = False
+            Dim bZnak As Boolean = False
             ' Any open window's loop takes them (a window closed in its own Load stays listed without one).
             Dim okno As Form = Application.OpenForms.Cast(Of Form)().First(Function(o) o.IsHandleCreated)
             Dim nastepny As MethodInvoker = Nothing
@@ -51,18 +52,21 @@ Namespace My
                            Dim wiadomosc As Object = poleMessage.GetValue(klawisz)
                            Dim bWcisniety As Boolean = (CInt(wiadomosc) = &H100)
                            If kod = System.Windows.Forms.Keys.ShiftKey Then bShift = bWcisniety
-                           ' Mono's X keyboard has no key for F1-F16 ({F2} came out as "q") nor for a letter
-                           ' without a key of its own (ł, ó, ...): the focused control gets the F key's
-                           ' messages, or on a letter's press the letter itself (upper case on Shift). Only a
-                           ' key name's press has lParam 1 (a "|" has the code of F13).
-                           If bWcisniety Then bKlawiszF = (kod >= &H70 AndAlso kod <= &H7F AndAlso CType(poleLParam.GetValue(klawisz), IntPtr).ToInt32 = 1)
-                           If bKlawiszF OrElse (kod >= &HA0 AndAlso bWcisniety) Then
+                           ' Mono's X keyboard has no key for F1-F16 ({F2} came out as "q") and types a character
+                           ' as the key of its code ('"' as Page Down, ':' as ';', ł as none): the focused
+                           ' control gets the F key's messages, or on a character's press the character itself
+                           ' (a letter upper case on Shift). Only a key name's press has lParam 1 (a "|" has
+                           ' the code of F13); a character's release and its Shift's keep apart by code.
+                           Dim lParam As Integer = CType(poleLParam.GetValue(klawisz), IntPtr).ToInt32
+                           If bWcisniety Then bKlawiszF = (kod >= &H70 AndAlso kod <= &H7F AndAlso lParam = 1)
+                           If bWcisniety Then bZnak = (kod >= &H20 AndAlso lParam = 0)
+                           If bKlawiszF OrElse (bZnak AndAlso bWcisniety) Then
                                If Not bKlawiszF Then
                                    wiadomosc = [Enum].ToObject(typMsg, &H102)
                                    kod = AscW(If(bShift, ChrW(kod), Char.ToLower(ChrW(kod))))
                                End If
                                postuj.Invoke(Nothing, New Object() {fokus.Invoke(Nothing, Nothing), wiadomosc, New IntPtr(kod), IntPtr.Zero})
-                           ElseIf kod < &HA0 Then
+                           ElseIf Not bZnak OrElse kod < &H20 Then
                                wyslij.Invoke(Nothing, New Object() {okno.Handle, New Queue(New Object() {klawisz})})
                            End If
                            ' Taken, the key queues its characters; the next key comes behind them.
