@@ -198,14 +198,18 @@ Public Class BazaDanych
         param = New SqlParameter("@par_klucz", SqlDbType.VarChar, 32)
         param.Value = pom_klucz
         sqlCmd.Parameters.Add(param)
+        Dim otwarte As Boolean = False
         Try
             ' Uses the field that ConnectionObject filled on the line above; the command holds the
             ' same object.
             sqlConnection.Open()
+            otwarte = True
             WartoscKluczaTabeliKonfiguracja = sqlCmd.ExecuteScalar
             sqlConnection.Close()
         Catch ex As Exception
             WartoscKluczaTabeliKonfiguracja = ""
+        Finally
+            If otwarte Then sqlConnection.Close()
         End Try
         sqlCmd.Dispose()
     End Function
@@ -218,13 +222,17 @@ Public Class BazaDanych
         param = New SqlParameter("@par_id_okres", SqlDbType.Int)
         param.Value = pom_id_okres
         sqlCmd.Parameters.Add(param)
+        Dim otwarte As Boolean = False
         Try
             sqlConnection.Open()
+            otwarte = True
             CzyOkresZamkniety = sqlCmd.ExecuteScalar
             sqlConnection.Close()
         Catch ex As Exception
             ' On error the period counts as closed, the opposite of CzyOkresBilansowyJestOtwarty.
             CzyOkresZamkniety = True
+        Finally
+            If otwarte Then sqlConnection.Close()
         End Try
         sqlCmd.Dispose()
 
@@ -277,13 +285,17 @@ Public Class BazaDanych
         par = New SqlParameter("@par_id_konto", SqlDbType.Int)
         par.Value = pom_id_konto
         cmd.Parameters.Add(par)
+        Dim otwarte As Boolean = False
         Try
             cmd.Connection.Open()
+            otwarte = True
             CzyKontoPosiadaZapisy = cmd.ExecuteScalar <> 0
             cmd.Connection.Close()
         Catch ex As Exception
             ' On error the account is treated as having entries.
             CzyKontoPosiadaZapisy = True
+        Finally
+            If otwarte Then cmd.Connection.Close()
         End Try
         cmd.Dispose()
         Return CzyKontoPosiadaZapisy
@@ -325,13 +337,17 @@ Public Class BazaDanych
         par = New SqlParameter("@par_konto", SqlDbType.VarChar, 15)
         par.Value = pom_konto
         cmd.Parameters.Add(par)
+        Dim otwarte As Boolean = False
         Try
             cmd.Connection.Open()
+            otwarte = True
             ' Only exactly one match is True; zero, several or an error give False.
             CzyKontoIstnieje = cmd.ExecuteScalar = 1
             cmd.Connection.Close()
         Catch ex As Exception
             CzyKontoIstnieje = False
+        Finally
+            If otwarte Then cmd.Connection.Close()
         End Try
         cmd.Dispose()
     End Function
