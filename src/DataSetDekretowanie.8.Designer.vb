@@ -77,8 +77,8 @@ Partial Public Class DataSetDekretowanie
             MyBase.Columns.Add(Me.columnkierunek)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnid_wzorzec_ksiegowania}, true))
             Me.columnid_wzorzec_ksiegowania.AutoIncrement = true
-            Me.columnid_wzorzec_ksiegowania.AutoIncrementSeed = 1
-            Me.columnid_wzorzec_ksiegowania.AutoIncrementStep = 10
+            Me.columnid_wzorzec_ksiegowania.AutoIncrementSeed = -1
+            Me.columnid_wzorzec_ksiegowania.AutoIncrementStep = -1
             Me.columnid_wzorzec_ksiegowania.AllowDBNull = false
             Me.columnid_wzorzec_ksiegowania.ReadOnly = true
             Me.columnid_wzorzec_ksiegowania.Unique = true
