@@ -135,7 +135,7 @@ Namespace DataSetDekretowanieTableAdapters
             Me._commandCollection(1) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(1).Connection = Me.Connection
             Me._commandCollection(1).CommandText = "SELECT adres, atrybut, kod_pocztowy, komentarz, konto, konto_bankowe, miejscowosc"& _ 
-                ", nazwa_konta, nip, rodzaj_atrybutu,komentarz FROM dbo.fk_dekretowanie_wykaz_atry"& _ 
+                ", nazwa_konta, nip, rodzaj_atrybutu FROM dbo.fk_dekretowanie_wykaz_atry"& _ 
                 "butow_do_dodania(@data_wykonania_dekretu, @id_okres_bilansowy) AS fk_dekretowani"& _ 
                 "e_wykaz_atrybutow_do_dodania_1 ORDER BY rodzaj_atrybutu, konto"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
@@ -273,7 +273,7 @@ Namespace DataSetDekretowanieTableAdapters
         
         Public Sub mySetCommandTimeout(ByVal par_Connectiontimeout As Integer)
             Dim i As Integer
-            For i = 0 To Me._commandCollection.Length - 1
+            For i = 0 To Me.CommandCollection.Length - 1
                 Me._commandCollection(i).CommandTimeout = par_Connectiontimeout
             Next
         End Sub
