@@ -318,7 +318,7 @@ Namespace DataSetDziennikiTableAdapters
         '''</summary>
         Public Sub mySetCommandTimeout(ByVal par_Connectiontimeout As Integer)
             Dim i As Integer = 0
-            Do While (i < Me._commandCollection.Length)
+            Do While (i < Me.CommandCollection.Length)
                 Me._commandCollection(i).CommandTimeout = par_Connectiontimeout
                 i = (i + 1)
             Loop
@@ -524,7 +524,7 @@ Namespace DataSetDziennikiTableAdapters
         '''</summary>
         Public Sub mySetCommandTimeout(ByVal par_Connectiontimeout As Integer)
             Dim i As Integer = 0
-            Do While (i < Me._commandCollection.Length)
+            Do While (i < Me.CommandCollection.Length)
                 Me._commandCollection(i).CommandTimeout = par_Connectiontimeout
                 i = (i + 1)
             Loop
