@@ -218,7 +218,7 @@ Namespace DataSetDziennikiTableAdapters
         '''</summary>
         Public Sub mySetCommandTimeout(ByVal par_Connectiontimeout As Integer)
             Dim i As Integer
-            For i = 0 To _commandCollection.Length - 1
+            For i = 0 To Me.CommandCollection.Length - 1
                 _commandCollection(i).CommandTimeout = par_Connectiontimeout
             Next
         End Sub
@@ -420,7 +420,7 @@ Namespace DataSetDziennikiTableAdapters
         '''</summary>
         Public Sub mySetCommandTimeout(ByVal par_Connectiontimeout As Integer)
             Dim i As Integer
-            For i = 0 To _commandCollection.Length - 1
+            For i = 0 To Me.CommandCollection.Length - 1
                 _commandCollection(i).CommandTimeout = par_Connectiontimeout
             Next
         End Sub
