@@ -219,7 +219,7 @@ Namespace DataSetRejestryVATTableAdapters
         Sub mySetCommandTimeout(ByVal par_Connectiontimeout As Integer)
             Dim i As Integer
             With Me._commandCollection
-                For i = 0 To _commandCollection.Length - 1
+                For i = 0 To Me.CommandCollection.Length - 1
                     _commandCollection(i).CommandTimeout = par_Connectiontimeout
                 Next
             End With
@@ -448,7 +448,7 @@ Namespace DataSetRejestryVATTableAdapters
         Sub mySetCommandTimeout(ByVal par_Connectiontimeout As Integer)
             Dim i As Integer
             With Me._commandCollection
-                For i = 0 To _commandCollection.Length - 1
+                For i = 0 To Me.CommandCollection.Length - 1
                     _commandCollection(i).CommandTimeout = par_Connectiontimeout
                 Next
             End With
