@@ -183,8 +183,8 @@ Namespace DataSetRejestryVATTableAdapters
         
         Public Sub mySetCommandTimeout(ByVal par_Connectiontimeout As Integer)
             Dim i As Integer
-            For i = 0 To Me._commandCollection.Length - 1 Step 1
-                Me._commandCollection(i).CommandTimeout = par_Connectiontimeout
+            For i = 0 To Me.CommandCollection.Length - 1 Step 1
+                Me.CommandCollection(i).CommandTimeout = par_Connectiontimeout
             Next
         End Sub
     End Class
@@ -372,8 +372,8 @@ Namespace DataSetRejestryVATTableAdapters
         
         Public Sub mySetCommandTimeout(ByVal par_Connectiontimeout As Integer)
             Dim i As Integer
-            For i = 0 To Me._commandCollection.Length - 1 Step 1
-                Me._commandCollection(i).CommandTimeout = par_Connectiontimeout
+            For i = 0 To Me.CommandCollection.Length - 1 Step 1
+                Me.CommandCollection(i).CommandTimeout = par_Connectiontimeout
             Next
         End Sub
     End Class
