@@ -175,8 +175,8 @@ Namespace DataSetRozrachunkiTableAdapters
         
         Public Sub mySetCommandTimeout(ByVal par_Connectiontimeout As Integer)
             Dim n As Integer
-            For n = 0 To Me._commandCollection.Length - 1
-                Me._commandCollection(n).CommandTimeout = par_Connectiontimeout
+            For n = 0 To Me.CommandCollection.Length - 1
+                Me.CommandCollection(n).CommandTimeout = par_Connectiontimeout
             Next
         End Sub
     End Class
