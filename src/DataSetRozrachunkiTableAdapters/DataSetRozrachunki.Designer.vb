@@ -207,7 +207,7 @@ Namespace DataSetRozrachunkiTableAdapters
         
         Public Sub mySetCommandTimeout(ByVal par_Connectiontimeout As Integer)
             Dim i As Integer = 0
-            Do While (i <= (Me._commandCollection.Length - 1))
+            Do While (i <= (Me.CommandCollection.Length - 1))
                 Me._commandCollection(i).CommandTimeout = par_Connectiontimeout
                 i = (i + 1)
             Loop
@@ -416,7 +416,7 @@ Namespace DataSetRozrachunkiTableAdapters
         
         Public Sub mySetCommandTimeout(ByVal par_Connectiontimeout As Integer)
             Dim i As Integer = 0
-            Do While (i <= (Me._commandCollection.Length - 1))
+            Do While (i <= (Me.CommandCollection.Length - 1))
                 Me._commandCollection(i).CommandTimeout = par_Connectiontimeout
                 i = (i + 1)
             Loop
