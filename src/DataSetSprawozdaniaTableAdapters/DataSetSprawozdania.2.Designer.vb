@@ -209,8 +209,8 @@ Namespace DataSetSprawozdaniaTableAdapters
         
         Public Sub mySetCommandTimeout(ByVal par_Connectiontimeout As Integer)
             Dim i As Integer
-            For i = 0 To (Me._commandCollection.Length - 1)
-                Me._commandCollection(i).CommandTimeout = par_Connectiontimeout
+            For i = 0 To (Me.CommandCollection.Length - 1)
+                Me.CommandCollection(i).CommandTimeout = par_Connectiontimeout
             Next
         End Sub
     End Class
@@ -518,8 +518,8 @@ Namespace DataSetSprawozdaniaTableAdapters
         
         Public Sub mySetCommandTimeout(ByVal par_Connectiontimeout As Integer)
             Dim i As Integer
-            For i = 0 To (Me._commandCollection.Length - 1)
-                Me._commandCollection(i).CommandTimeout = par_Connectiontimeout
+            For i = 0 To (Me.CommandCollection.Length - 1)
+                Me.CommandCollection(i).CommandTimeout = par_Connectiontimeout
             Next
         End Sub
     End Class
