@@ -381,7 +381,7 @@ Namespace DataSetSprawozdaniaTableAdapters
         
         Public Sub mySetCommandTimeout(ByVal par_Connectiontimeout As Integer)
             Dim i As Integer
-            For i = 0 To _commandCollection.Length - 1
+            For i = 0 To Me.CommandCollection.Length - 1
                 _commandCollection(i).CommandTimeout = par_Connectiontimeout
             Next
         End Sub
@@ -596,7 +596,7 @@ Namespace DataSetSprawozdaniaTableAdapters
         
         Public Sub mySetCommandTimeout(ByVal par_Connectiontimeout As Integer)
             Dim i As Integer
-            For i = 0 To _commandCollection.Length - 1
+            For i = 0 To Me.CommandCollection.Length - 1
                 _commandCollection(i).CommandTimeout = par_Connectiontimeout
             Next
         End Sub
