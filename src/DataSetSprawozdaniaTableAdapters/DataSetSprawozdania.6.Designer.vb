@@ -212,7 +212,7 @@ Namespace DataSetSprawozdaniaTableAdapters
         
         Public Sub mySetCommandTimeout(ByVal par_Connectiontimeout As Integer)
             Dim i As Integer
-            For i = 0 To Me._commandCollection.Length - 1 Step 1
+            For i = 0 To Me.CommandCollection.Length - 1 Step 1
                 
                 Me._commandCollection(i).CommandTimeout = par_Connectiontimeout
                 
@@ -432,7 +432,7 @@ Namespace DataSetSprawozdaniaTableAdapters
         
         Public Sub mySetCommandTimeout(ByVal par_Connectiontimeout As Integer)
             Dim i As Integer
-            For i = 0 To Me._commandCollection.Length - 1 Step 1
+            For i = 0 To Me.CommandCollection.Length - 1 Step 1
                 
                 Me._commandCollection(i).CommandTimeout = par_Connectiontimeout
                 
