@@ -578,8 +578,8 @@ Namespace DataSetSprawozdaniaTableAdapters
         
         Public Sub mySetCommandTimeout(par_Connectiontimeout As Integer)
             Dim i As Integer
-            For i = 0 To _commandCollection.Length - 1
-                _commandCollection(i).CommandTimeout = par_Connectiontimeout
+            For i = 0 To Me.CommandCollection.Length - 1
+                Me.CommandCollection(i).CommandTimeout = par_Connectiontimeout
             Next
         End Sub
     End Class
