@@ -90,6 +90,7 @@ Public Class FormDekretowanie
                 ' The journal list was just refilled, so any earlier selection is dropped before
                 ' matching.
                 ComboBoxDziennik.SelectedValue = 0
+                ButtonZapisz_dekret.Enabled = False
 
                 Fk_dekretowanie_buforTableAdapter.FillBy_nazwa__data_od__data_do(DataSetDekretowanie.fk_dekretowanie_bufor, ComboBoxDekret.SelectedValue, DateTimePickerData_od.Value, DateTimePickerData_do.Value)
                 ReportViewerPolecenieKsiegowania.RefreshReport()

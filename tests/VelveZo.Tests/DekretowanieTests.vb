@@ -709,8 +709,8 @@ Public Class DekretowanieTests
         Dim id_dziennik = Dziennik("SE45")
         Faktura("SE45", 2, "201-4540", "FS 1/11/45", New Date(Rok, 11, 8), 10D)
         Dim listopad = Okres(id_ob, 11)
-        ' Saved once; a second prepare over a range with no invoices leaves the buffer empty, the
-        ' save stays offered (a journal is chosen) and writes nothing.
+        ' Saved once; a second prepare over a range with no invoices leaves the buffer empty, and
+        ' the save is no longer offered (it would run on the first prepare's date).
         Dim komunikaty = NaFormularzu(New FormDekretowanie(id_ob, listopad),
             Sub(f)
                 f.ComboBoxDekret.SelectedValue = "fk_dekretowanie_wykonaj_dekret_01"
@@ -722,9 +722,10 @@ Public Class DekretowanieTests
                 f.DateTimePickerData_do.Value = New Date(Rok, 12, 31)
                 f.ButtonPrzygotuj_dekret.PerformClick()
                 Assert.Equal(0, f.DataSetDekretowanie.fk_dekretowanie_bufor.Rows.Count)
+                Assert.False(f.ButtonZapisz_dekret.Enabled)
                 f.ButtonZapisz_dekret.PerformClick()
             End Sub)
-        Assert.Equal(2, komunikaty.Where(Function(k) k.StartsWith("Zapisać dekret")).Count())
+        Assert.Equal(1, komunikaty.Where(Function(k) k.StartsWith("Zapisać dekret")).Count())
         Assert.Equal(1, komunikaty.Where(Function(k) k = "Dekret został zapisany.").Count())
         Assert.Equal(1, Dokumentow(id_dziennik))
         Dim ab As New DataSetDekretowanieTableAdapters.fk_dekretowanie_buforTableAdapter With {.Connection = Stan.oBazaDanych.ConnectionObject()}
