@@ -237,6 +237,8 @@ Partial Public Class FormDekretowanieSzablon_01
                 Next
                 If Me.DataSetDekretowanie.fk_dekretowanie_wzorce_ksiegowania_dekrety.Rows.Count <> 0 Then
                     Me.MyButtonDalej.Enabled = Blokada
+                Else
+                    Me.MyButtonDalej.Enabled = False
                 End If
                 Funkcje.Message_Clear()
             Catch ex As Exception
