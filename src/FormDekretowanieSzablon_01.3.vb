@@ -71,7 +71,7 @@ Partial Public Class FormDekretowanieSzablon_01
          MyComboBoxRejestr.SelectedValue = 0
          ' A null or blank register in the template hides all register fields, so the checks in
          ' Ksieguj that test Visible skip them.
-         If oRow_dekrety.rejestr IsNot DBNull.Value Then
+         If Not oRow_dekrety.IsNull("rejestr") Then
             bJestRejestr = oRow_dekrety.rejestr.Trim <> ""
          End If
 
@@ -164,9 +164,9 @@ Partial Public Class FormDekretowanieSzablon_01
             ' VAT is calculated only while the cell holds 0, so an amount typed by hand is kept.
             ' To recalculate after changing netto or the rate, the user must set VAT back to 0.
             If oRow.Cells("vat_column").Value = 0 Then
-               ' Math.Round here rounds half to even. Netto 0.50 at 5% gives 0.025, which becomes
-               ' 0.02, while netto 100.00 at 23% gives exactly 23.00.
-               oRow.Cells("vat_column").Value = Math.Round((oRow.Cells("netto_column").Value * decStawka) / 100, 2)
+               ' Math.Round here rounds half away from zero. Netto 0.50 at 5% gives 0.025, which becomes
+               ' 0.03, while netto 100.00 at 23% gives exactly 23.00.
+               oRow.Cells("vat_column").Value = Math.Round(CDec((oRow.Cells("netto_column").Value * decStawka) / 100), 2, MidpointRounding.AwayFromZero)
             End If
 
          End If
@@ -557,9 +557,12 @@ Partial Public Class FormDekretowanieSzablon_01
       'Jesli mamy komplet danych to zapisz
       If bCzy_zapisac Then
          decWartosc = 0
-         ' Text that cannot be parsed in the current culture leaves decWartosc at 0, and 0 is
-         ' still sent.
-         Decimal.TryParse(WartoscDokTb.Text, decWartosc)
+         ' An empty field sends 0. Text that cannot be parsed in the current culture stops the
+         ' save with a message.
+         If Not Decimal.TryParse(WartoscDokTb.Text, decWartosc) AndAlso WartoscDokTb.Text.Trim <> "" Then
+            Funkcje.MessageBox_Komunikat("Nieprawidłowa wartość dokumentu !")
+            Exit Sub
+         End If
          ' The procedure returns the new document id, and 0 means failure. A nonzero id also makes
          ' FormClosing save the settings instead of asking.
          id_dokument = Me.Fk_dekretowanie_wzorce_ksiegowania_dekretyTableAdapter.fk_dekretowanie_zapisz_szablon_01(id_miejsce, id_operacja, id_okres_bilansowy, id_okres, id_okres_rejestru, MyComboBoxDziennik.SelectedValue, MyComboBoxRejestr.SelectedValue, MyStringBoxKontrahent.Text, MyStringBoxNumer_faktury.Text, MyStringBoxDotyczy_faktury.Text, MyStringBoxUwagi.Text, DokumentTB.Text, DataDokumentuPicker.Value, DataDostWykPicker.Value, DataWplywuTb.Value, MyDataKsiegPicker.Value, MyDataTimePickerTermin.Value, MyComboBoxSposob_platnosci.Text, MyStringBoxKonto_kosztow.Text, MyStringBoxKonto_pracownika.Text, decWartosc, id_stawka_vat_1, netto_1, vat_1, detaliczna_1, id_stawka_vat_2, netto_2, vat_2, detaliczna_2, id_stawka_vat_3, netto_3, vat_3, detaliczna_3, id_stawka_vat_4, netto_4, vat_4, detaliczna_4, id_stawka_vat_5, netto_5, vat_5, detaliczna_5, id_stawka_vat_6, netto_6, vat_6, detaliczna_6)
