@@ -143,9 +143,14 @@ Partial Public Class FormDekretowanieSzablon_01
             Dim wartosc = Decimal.Parse(podsumowanie.Element("Wartosc").Value)
             Dim vat = Decimal.Parse(podsumowanie.Element("Vat").Value)
 
+            ' A rate symbol with no matching Opis is reported and skipped.
+            If Not stawkiVat.Contains(symbolStawki) Then
+                MessageBox.Show("Brak stawki vat '" & symbolStawki & "'", "Błąd", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                Continue For
+            End If
+
             rowVat = Me.DataSetDekretowanie.vat.NewRow
             rowVat.id_faktura = 1
-            ' A rate symbol with no matching Opis gives an empty group, so First() throws.
             rowVat.id_stawka_vat = stawkiVat(symbolStawki).First()?.Id
             rowVat.netto = wartosc
             rowVat.vat = vat
@@ -169,6 +174,10 @@ Partial Public Class FormDekretowanieSzablon_01
         For Each transakcja In transakcje
             Dim row As DataSetDekretowanie.arkusz_kontrolnyRow = oForm_kontrola.DataSetDekretowanie.arkusz_kontrolny.NewRow()
             Dim symbolStawki = transakcja.Element("StawkaVat").Value
+            If Not stawkiVat.Contains(symbolStawki) Then
+                MessageBox.Show("Brak stawki vat '" & symbolStawki & "'", "Błąd", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                Continue For
+            End If
             Dim ilosc = Decimal.Parse(transakcja.Element("Ilosc").Value)
             Dim wartoscTransakcyjna = Decimal.Parse(transakcja.Element("WartoscTransakcyjna").Value)
             ' Purchase price is value per unit, e.g. 250 / 4 = 62.5.
