@@ -288,9 +288,8 @@ Public Class FormDekretowanieSzablon_01_kontrola
 
                     Do While Not MyReader.EndOfData
 
-                        ' Only malformed lines are reported and skipped. A field that fails to
-                        ' convert throws out of the loop, and the file is then not moved to the
-                        ' archive.
+                        ' Malformed lines, lines with a field that fails to convert and lines
+                        ' with an unknown rate code are reported and skipped.
                         Try
 
                             Dim currentRow As String() = (MyReader.ReadFields())
@@ -308,13 +307,20 @@ Public Class FormDekretowanieSzablon_01_kontrola
 
                                 Dim currentCtr As DataGridViewRow = Me.GridMyDataGridView.CurrentRow
 
+                                Dim znaleziono As Boolean = False
+
                                 For Each k In Me.DataSetWspolne.fk_wspolne_stawki_vat
 
                                     If k.stawka_vat = kod_stawki_vat Then
                                         id_stawka_vat = k.id_stawka_vat
+                                        znaleziono = True
                                     End If
 
                                 Next
+
+                                If Not znaleziono Then
+                                    Throw New FormatException()
+                                End If
 
                                 Dim oNewArkuszKontrolny As DataSetDekretowanie.arkusz_kontrolnyRow = Me.DataSetDekretowanie.arkusz_kontrolny.NewRow()
                                 oNewArkuszKontrolny.id_stawka_vat = id_stawka_vat
@@ -341,6 +347,8 @@ Public Class FormDekretowanieSzablon_01_kontrola
 
                         Catch ex As Microsoft.VisualBasic.FileIO.MalformedLineException
                             MsgBox("Linia " & ex.LineNumber & " zawiera błąd i została pominięta.")
+                        Catch ex As FormatException
+                            MsgBox("Linia zawiera błąd i została pominięta.")
                         End Try
 
                     Loop
@@ -366,7 +374,12 @@ Public Class FormDekretowanieSzablon_01_kontrola
 
                     End Try
                     ' File.Move throws if a file with the same name was already archived that day.
-                    System.IO.File.Move(NazwaPliku, System.IO.Path.GetDirectoryName(NazwaPliku) & "\arch\" & Format(Now, "yyyy-MM-dd") & "\" & System.IO.Path.GetFileName(NazwaPliku))
+                    ' The file then stays in place and the error is shown.
+                    Try
+                        System.IO.File.Move(NazwaPliku, System.IO.Path.GetDirectoryName(NazwaPliku) & "\arch\" & Format(Now, "yyyy-MM-dd") & "\" & System.IO.Path.GetFileName(NazwaPliku))
+                    Catch ex As Exception
+                        Funkcje.MessageBox_Error(ex)
+                    End Try
                 End If
 
             End If
