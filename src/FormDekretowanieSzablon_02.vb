@@ -315,6 +315,8 @@ Public Class FormDekretowanieSzablon_02
                 ' exists.
                 If Me.DataSetDekretowanie.fk_dekretowanie_wzorce_ksiegowania_dekrety.Rows.Count <> 0 Then
                     MyButtonDalej.Enabled = poprawnosc
+                Else
+                    MyButtonDalej.Enabled = False
                 End If
 
                 Funkcje.Message_Clear()
@@ -796,6 +798,7 @@ Public Class FormDekretowanieSzablon_02
         ' Set before the shared save path so the print flag travels with the saved document.
         drukuj = True
         MyButtonKsieguj_Click(sender, e)
+        If id_dokument = 0 Then drukuj = False
 
     End Sub
 
