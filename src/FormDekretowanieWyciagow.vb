@@ -263,6 +263,7 @@ Public Class FormDekretowanieWyciagow
         Dim o As New FormDekretowanieWyciagowKonta(id_okres_bilansowy, data_wykonania_dekretu, Mid(e.ReportPath, 1, InStr(e.ReportPath, ",") - 1), Mid(e.ReportPath, InStr(e.ReportPath, ",") + 1),
                                                    "", 1, oFormKontaWykaz)
         o.ShowDialog()
+        o.Dispose()
         ' Cancelling stops the viewer from opening a drill-through report; the modal dialog above
         ' is shown instead.
         e.Cancel = True
@@ -278,6 +279,7 @@ Public Class FormDekretowanieWyciagow
         Dim o As New FormDekretowanieWyciagowKonta(id_okres_bilansowy, data_wykonania_dekretu, "", "",
                                                    "", 0, oFormKontaWykaz)
         o.ShowDialog()
+        o.Dispose()
     End Sub
 
 
