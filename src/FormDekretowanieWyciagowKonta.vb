@@ -265,9 +265,9 @@ Public Class FormDekretowanieWyciagowKonta
                 Dim sText As String
 
                 sText = ""
-                sText += e.Context.ToString() + Chr(130) + vbLf + Chr(130) + vbLf
-                sText += e.Exception.GetType().ToString() + Chr(130) + vbLf + Chr(130) + vbLf
-                sText += e.Exception.ToString() + Chr(130) + vbLf + Chr(130) + vbLf
+                sText += e.Context.ToString() + Chr(13) + vbLf + Chr(13) + vbLf
+                sText += e.Exception.GetType().ToString() + Chr(13) + vbLf + Chr(13) + vbLf
+                sText += e.Exception.ToString() + Chr(13) + vbLf + Chr(13) + vbLf
                 MessageBox.Show(sText)
                 e.ThrowException = False
 
