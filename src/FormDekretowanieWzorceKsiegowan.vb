@@ -145,6 +145,7 @@ Public Class FormDekretowanieWzorceKsiegowan
                 If (Not GridMyDataGridView.CurrentRow Is Nothing) AndAlso (GridMyDataGridView.CurrentRow.IsNewRow = False) AndAlso Not GridMyDataGridView.myZapisz() Then
                     Dim nForm As New FormDekretowanieWzorceKsiegowanPozycje(CInt(GridMyDataGridView.CurrentRow.Cells("id_wzorzec_ksiegowania_column").Value), typ_miejsca)
                     nForm.ShowDialog()
+                    nForm.Dispose()
                 End If
             ElseIf e.KeyCode = Keys.F12 Then
                 If (Not GridMyDataGridView.CurrentRow Is Nothing) AndAlso (GridMyDataGridView.CurrentRow.IsNewRow = False) AndAlso (Funkcje.MessageBox_Pytanie("Utworzyć kopię wskazanego wzorca księgowania?") = DialogResult.Yes) Then
@@ -153,6 +154,7 @@ Public Class FormDekretowanieWzorceKsiegowan
                         id_wzorzec_ksiegowania = Wzorce_ksiegowanTableAdapter.fk_dekretowanie_powiel_wzorzec_ksiegowania(GridMyDataGridView.CurrentRow.Cells("id_wzorzec_ksiegowania_column").Value)
 
                     Catch SQLexc As Exception
+                        Funkcje.MessageBox_Error("Wystąpił problem z powieleniem wzorca księgowania !", SQLexc)
 
                     End Try
 
