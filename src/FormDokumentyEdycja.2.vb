@@ -68,13 +68,13 @@ Partial Public Class FormDokumentyEdycja
         nip = rx.Replace(nip, "")
 
         'inicjalizacja obiektu ksef
-        oKsef = CreateObject("ksef.ksef")
         ksefBaza = Stan.oBazaDanych.WartoscKluczaTabeliKonfiguracja("KSeF Baza")
         ksefDni = Stan.oBazaDanych.WartoscKluczaTabeliKonfiguracja("KSeF Dni")
-        Call oKsef.oleInit(ksefBaza)
+        oKsef = CreateObject("ksef.ksef")
 
         'odczyt xml o wybranym numerze Ksef
         Try
+            Call oKsef.oleInit(ksefBaza)
             Dim xml As String
             ' A non-numeric "KSeF Dni" value throws here, inside the Try, so Finally still closes
             ' the COM session.
@@ -167,12 +167,12 @@ Partial Public Class FormDokumentyEdycja
 
         dok.data_operacji = DateTime.Parse(terminOper)
 
-        ' The header row is written to the database here, straight away and not through
-        ' Zapisz_naglowek. The row is then Unchanged, so ZmienionoNaglowek is not raised for these
-        ' values.
-        DokumentyTableAdapter.Update(dok)
-        ' Mono's bindings miss the changed row (.NET's show it): the header's boxes are given it.
+        ' Mono's bindings miss the changed row (.NET's show it): the header's boxes are given it,
+        ' before Zapisz_naglowek validates them and so writes them back into the row.
         DokumentyBindingSource.ResetBindings(False)
+        ' The header row is written to the database here through Zapisz_naglowek, which validates
+        ' it, sets the document id and raises ZmienionoNaglowek for these values.
+        Zapisz_naglowek()
 
         Dim nrDok As String = (From ele In KsefDoc.Root.Descendants("NumerDokumentu")).FirstOrDefault()?.Value
         ' Needs a current grid row; the invoice number goes into the description of that posting.
