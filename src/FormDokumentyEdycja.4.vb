@@ -49,9 +49,9 @@ Partial Public Class FormDokumentyEdycja
                 Case Else
                     Dim n As String
                     n = ""
-                    n = n & e.Context.ToString & Chr(130) & vbLf & Chr(130) & vbLf
-                    n = n & e.Exception.GetType.ToString() & Chr(130) & vbLf & Chr(130) & vbLf
-                    n = n & e.Exception.ToString() & Chr(130) & vbLf & Chr(130) & vbLf
+                    n = n & e.Context.ToString & vbCr & vbLf & vbCr & vbLf
+                    n = n & e.Exception.GetType.ToString() & vbCr & vbLf & vbCr & vbLf
+                    n = n & e.Exception.ToString() & vbCr & vbLf & vbCr & vbLf
                     MessageBox.Show(n)
                     e.ThrowException = False
                     e.Cancel = True
