@@ -379,6 +379,8 @@ Partial Public Class FormDokumentyEdycja
                     Dim oFormRejestryVatFakturyEdycja As New FormRejestryVatFakturyEdycja(id_okres_bilansowy, id_okres, 0, 0, 0, id_dokument, FormRejestryVatFakturyEdycja.TrybEdycji.Nieokreslony, oFormKontaWykaz)
                     AddHandler oFormRejestryVatFakturyEdycja.PobierzNaglowek, AddressOf PobierzNaglowekHandler
                     oFormRejestryVatFakturyEdycja.ShowDialog(Me)
+                    RemoveHandler oFormRejestryVatFakturyEdycja.PobierzNaglowek, AddressOf PobierzNaglowekHandler
+                    oFormRejestryVatFakturyEdycja.Dispose()
 
                 ElseIf e.KeyCode = Keys.F8 Then
                     GetFromKsef()
@@ -412,6 +414,7 @@ Partial Public Class FormDokumentyEdycja
                                                                                         id_konta_wn, _
                                                                                         id_dekret_wn)
                                     x.ShowDialog()
+                                    x.Dispose()
                                 End If
                             End If
 
@@ -424,6 +427,7 @@ Partial Public Class FormDokumentyEdycja
                                                                                         id_konta_ma, _
                                                                                         id_dekret_ma)
                                     x.ShowDialog()
+                                    x.Dispose()
                                 End If
                             End If
                         Catch ex As Exception
@@ -451,7 +455,7 @@ Partial Public Class FormDokumentyEdycja
                             ' The source is the same column one row above, taken as its formatted
                             ' display text. On the first row the index is -1, so the lookup
                             ' throws, the empty Catch below ends the key and nothing is sent.
-                            copy_cell = Trim(DekretyMyDataGridView.Rows(myCurrentCellRowIndex - 1).Cells(myCurrentCellColumnIndex).EditedFormattedValue.ToString())
+                            copy_cell = UjmijZnakiSendKeys(Trim(DekretyMyDataGridView.Rows(myCurrentCellRowIndex - 1).Cells(myCurrentCellColumnIndex).EditedFormattedValue.ToString()))
                             ' When the text starts with a Polish diacritic, {F2} is sent first to
                             ' put the cell into edit mode before typing.
                             If special_chars.IndexOf(Mid(copy_cell, 1, 1)) > -1 Then
@@ -464,8 +468,8 @@ Partial Public Class FormDokumentyEdycja
                             End If
                             ' The text is sent as keystrokes followed by Enter, which commits the
                             ' cell. For example, "201-03" above an empty cell types 201-03 and
-                            ' then Enter. SendKeys reads +, ^, %, ~, parentheses and braces in the
-                            ' text as key codes, not as literal characters.
+                            ' then Enter. The +, ^, %, ~, parentheses, brackets and braces in the
+                            ' text are enclosed in braces, so SendKeys types them as literal characters.
                             My.Computer.Keyboard.SendKeys(copy_cell & Chr(13))
                         End If
                     Catch ex As Exception
@@ -479,4 +483,16 @@ Partial Public Class FormDokumentyEdycja
             Me.Close()
         End Try
     End Sub
+
+    Private Function UjmijZnakiSendKeys(ByVal tekst As String) As String
+        Dim sb As New System.Text.StringBuilder()
+        For Each c As Char In tekst
+            If "+^%~(){}[]".IndexOf(c) > -1 Then
+                sb.Append("{"c).Append(c).Append("}"c)
+            Else
+                sb.Append(c)
+            End If
+        Next
+        Return sb.ToString()
+    End Function
 End Class

@@ -23,6 +23,12 @@ Namespace My
                 MyBase.SendKeys(keys)
                 Return
             End If
+            ' Mono's parser knows none of .NET's signs in braces ({+} came as Shift, {(} threw): each goes
+            ' through it as a private-use character and reaches the focused control as the sign itself.
+            Const sZnaki As String = "+^%~(){}[]"
+            For i As Integer = 0 To sZnaki.Length - 1
+                keys = keys.Replace("{" & sZnaki(i) & "}", ChrW(&HE000 + i))
+            Next
             Dim flagi = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static
             Dim typ = GetType(System.Windows.Forms.SendKeys)
             typ.GetMethod("Parse", flagi).Invoke(Nothing, New Object() {keys})
@@ -64,6 +70,7 @@ Namespace My
                                If Not bKlawiszF Then
                                    wiadomosc = [Enum].ToObject(typMsg, &H102)
                                    kod = AscW(If(bShift, ChrW(kod), Char.ToLower(ChrW(kod))))
+                                   If kod >= &HE000 AndAlso kod < &HE000 + sZnaki.Length Then kod = AscW(sZnaki(kod - &HE000))
                                End If
                                postuj.Invoke(Nothing, New Object() {fokus.Invoke(Nothing, Nothing), wiadomosc, New IntPtr(kod), IntPtr.Zero})
                            ElseIf Not bZnak OrElse kod < &H20 Then
