@@ -10,10 +10,10 @@ Public Class FormKontaEdycja
         Wprowadzanie = 2
     End Enum
     ''' <summary>
-    ''' Shared, so every open instance of this form uses the last source assigned. FormClosing
+    ''' Each open instance of this form keeps its own source. FormClosing
     ''' clears it, which is what Fill checks.
     ''' </summary>
-    Friend Shared WithEvents KontaBindingSource As BindingSource
+    Friend WithEvents KontaBindingSource As BindingSource
     Friend WithEvents KontaTableAdapter As DataSetKontaWykazTableAdapters.kontaTableAdapter
     Friend WithEvents DataSetKontaWykaz As VelveZo.DataSetKontaWykaz
     Public Sub New(par_id_okres_bilansowy As Integer, ByVal par_KontaBindingSource As BindingSource, ByVal par_DataSetKontaWykaz As VelveZo.DataSetKontaWykaz, ByVal par_KontaTableAdapter As DataSetKontaWykazTableAdapters.kontaTableAdapter, ByVal par_Tryb As Tryb)
@@ -145,11 +145,14 @@ Public Class FormKontaEdycja
     Private Sub Fill(kontrahent As GusKontrahent)
         ' The callback is marshalled onto the form's UI thread. If the form has already closed,
         ' the source is Nothing and the result is dropped.
-        BeginInvoke(Sub()
-                        If Not KontaBindingSource Is Nothing Then
-                            FillFormFromGus(kontrahent)
-                        End If
-                    End Sub)
+        Try
+            BeginInvoke(Sub()
+                            If Not KontaBindingSource Is Nothing Then
+                                FillFormFromGus(kontrahent)
+                            End If
+                        End Sub)
+        Catch ex As InvalidOperationException
+        End Try
     End Sub
     Private Sub FillFormFromGus(ByVal kontrahent As GusKontrahent)
         ' A Nothing name means the registry found no match, and the row is left untouched.
