@@ -5,7 +5,7 @@ Public Class FormOkresWybor
 
     Private Sub ButtonOK_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonOK.Click
 
-        If MyComboBoxWyborOkresuBilansowego.SelectedItem IsNot Nothing Then
+        If MyComboBoxWyborOkresuBilansowego.SelectedItem IsNot Nothing AndAlso MyComboBoxWyborOkresu.SelectedItem IsNot Nothing Then
             Stan.id_okres_bilansowy = MyComboBoxWyborOkresuBilansowego.SelectedValue
             Stan.nazwa_okresu_bilansowego = MyComboBoxWyborOkresuBilansowego.Text
             Stan.id_okres = MyComboBoxWyborOkresu.SelectedValue
