@@ -319,7 +319,7 @@ Public Class FormRejestryVatFakturyEdycja
             Return False
         ElseIf MyMaskedTextBoxNumer_pozycji.Text = "" Then
             Funkcje.MessageBox_Ostrzezenie("Brak numeru pozycji!")
-            MyMaskedTextBoxKonto.Select()
+            MyMaskedTextBoxNumer_pozycji.Select()
             Return False
         Else
             ' EndEdit pushes the bound controls into the row so that RowState reflects the user's
@@ -453,9 +453,9 @@ Public Class FormRejestryVatFakturyEdycja
         Dim dataDokumentu = vaatDoc.Root.Descendants("DataDokumentu").FirstOrDefault()?.Value
         Me.MyDataTimePickerData1.Value = Date.Parse(dataDokumentu)
         Dim dataZakupu = vaatDoc.Root.Descendants("DataZakupu").FirstOrDefault()?.Value
-        Me.MyDataTimePickerData2.Value = Date.Parse(dataDokumentu)
+        Me.MyDataTimePickerData2.Value = Date.Parse(If(dataZakupu, dataDokumentu))
         Dim DataWplywu = vaatDoc.Root.Descendants("DataDokumentuDostawy").FirstOrDefault()?.Value
-        Me.MyDataTimePickerData3.Value = Date.Parse(dataDokumentu)
+        Me.MyDataTimePickerData3.Value = Date.Parse(If(DataWplywu, dataDokumentu))
 
         If vaatDoc Is Nothing Then
             MessageBox.Show("Brak dokumentu xml")
@@ -475,10 +475,11 @@ Public Class FormRejestryVatFakturyEdycja
 
         Dim vatTable = vatDataSet.vat
         ' Every existing VAT line is deleted and each delete is written to the database at once,
-        ' before any summary is read. The rows added afterwards only go into the DataTable; this
-        ' method makes no adapter update for them.
+        ' before any summary is read. The rows added afterwards are written to the database with
+        ' one adapter update of the table.
         ClearVatTable(vatTable)
         WypelnijPodsumowania(podsumowania, rowFaktura, vatTable)
+        Me.VatTableAdapter.Update(vatTable)
 
         oBindingSource.ResumeBinding()
 
