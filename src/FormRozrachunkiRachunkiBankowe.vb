@@ -386,9 +386,9 @@ Public Class FormRozrachunkiRachunkiBankowe
             Case Else
                 ' wyciągamy informację systemu o błędzie
                 Dim komunikat As String = ""
-                komunikat = komunikat & e.Context.ToString & Chr(130) & vbLf & Chr(130) & vbLf
-                komunikat = komunikat & e.Exception.GetType.ToString & Chr(130) & vbLf & Chr(130) & vbLf
-                komunikat = komunikat & e.Exception.ToString & Chr(130) & vbLf & Chr(130) & vbLf
+                komunikat = komunikat & e.Context.ToString & Chr(13) & vbLf & Chr(13) & vbLf
+                komunikat = komunikat & e.Exception.GetType.ToString & Chr(13) & vbLf & Chr(13) & vbLf
+                komunikat = komunikat & e.Exception.ToString & Chr(13) & vbLf & Chr(13) & vbLf
 
                 System.Windows.Forms.MessageBox.Show(komunikat)
 
