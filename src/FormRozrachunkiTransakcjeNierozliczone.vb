@@ -845,6 +845,9 @@ Public Class FormRozrachunkiTransakcjeNierozliczone
         If e.Handled = False Then
 
             If e.KeyCode = Keys.F5 Then
+                If problemy OrElse zamkniety OrElse Not uprawnienia.edycja Then
+                    Exit Sub
+                End If
                 ' Commits any pending checkbox edit so Oblicz sees it.
                 RozliczeniaMyDataGridView.EndEdit()
                 Rozlicz()
