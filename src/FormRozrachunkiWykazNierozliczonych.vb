@@ -225,6 +225,7 @@ Public Class FormRozrachunkiWykazNierozliczonych
             AddHandler frm.Zakonczono, AddressOf Me.RozliczonoHandler
 
             frm.ShowDialog()
+            frm.Dispose()
 
           End If
         End If
@@ -249,6 +250,8 @@ Public Class FormRozrachunkiWykazNierozliczonych
                   String.Format("Rozliczone zostało {0} transakcji.", (ilosc - 1) * 2))
           End If
         Catch ex As Exception
+          Stan.oMdiForm.WyswietlKomunikat("", 0)
+          Funkcje.MessageBox_Error(ex)
         End Try
       ElseIf e.KeyCode = Keys.F11 Then
         Laduj_dane()
