@@ -65,6 +65,7 @@ Public Class FormRozrachunkiWykazRozliczonych
 
     Private Sub Laduj_dane()
         Try
+            problemy = False
             Funkcje.Message_Connecting()
             zamkniety = Funkcje.SQL.fk_wspolne_stan_okresu_bilansowego(id_okres_bilansowy)
             ' Permissions are read again on every load. When browsing is denied, Fill is skipped
@@ -99,8 +100,8 @@ Public Class FormRozrachunkiWykazRozliczonych
             KontaMyBindingNavigator.OdblokowaneDEL = False
             KontaMyBindingNavigator.OdblokowaneINS = False
             KontaMyBindingNavigator.OdblokowaneESC = True
-            ' problemy is only ever set here, never cleared. After one failed load these keys stay
-            ' locked, even after a successful F11 refresh.
+            ' problemy is cleared at the start of each load and set again when it fails. After a
+            ' failed load these keys stay locked until a later load succeeds.
             KontaMyBindingNavigator.OdblokowaneENT = Not problemy
             KontaMyBindingNavigator.OdblokowaneF7 = Not problemy
             KontaMyBindingNavigator.OdblokowaneF8 = Not problemy
@@ -177,6 +178,7 @@ Public Class FormRozrachunkiWykazRozliczonych
                         ' when the event arrives.
                         AddHandler form.UsunietoRozliczenie, New FormRozrachunkiTransakcjeRozliczone.UsunietoRozliczenieEventHandler(AddressOf UsunietoRozliczenieHandler)
                         form.ShowDialog()
+                        form.Dispose()
                     End If
                 End If
             ElseIf (e.KeyCode = Keys.F7) Then
