@@ -175,6 +175,8 @@ Public Class FormUprawnieniaGrupyUprawnien
                             Try
                                 Nr_id_grupa_uprawnien = Grupy_uprawnienTableAdapter.fk_uprawnienia_powiel_grupe_uprawnien(GridMyDataGridView.CurrentRow.Cells("id_grupa_uprawnienColumn").Value)
                             Catch ex As Exception
+                                Funkcje.Message_Clear()
+                                Funkcje.MessageBox_Error(ex)
                             End Try
                             ' This reloads both the rights and the table, so the copy appears in
                             ' the grid and the key states are recalculated.
