@@ -210,7 +210,7 @@ Public Class FormUprawnieniaGrupyUprawnienDoDanych
     myCell = myGrid.Rows(e.RowIndex).Cells(e.ColumnIndex)
     Select Case LCase(myGrid.Columns(e.ColumnIndex).DataPropertyName)
       Case "id_uprawnienie", "id_grupa_uprawnien", "typ"
-      Case "dane"
+      Case "dana"
         Call Funkcje.MessageBox_Error("Brak prawidłowo wprowadzonego filtru !" & vbNewLine & "Na przykład: " & vbNewLine & "200" & vbNewLine & "1%" & vbNewLine & "[12][1-9]%")
         e.Cancel = True
         Exit Sub
