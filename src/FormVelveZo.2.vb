@@ -69,6 +69,7 @@ Partial Public Class FormVelveZo
                 FormaBazy = New FormBazy(oKonfiguracja.PodajListeBazDanych(oKolekcjaKonfiguracji))
                 DRes = FormaBazy.ShowDialog
                 If DRes = Windows.Forms.DialogResult.OK Then oKonfiguracja = oKolekcjaKonfiguracji(FormaBazy.indeks + 1)
+                FormaBazy.Dispose()
             End If
 
             If DRes = Windows.Forms.DialogResult.OK Then
@@ -110,6 +111,7 @@ Partial Public Class FormVelveZo
                                 ' Cancelling it ends start-up.
                                 Dim oftbd As New FormOkresBilansowyNowy
                                 DRes = oftbd.ShowDialog
+                                oftbd.Dispose()
 
                                 Anulowano = Not (DRes = Windows.Forms.DialogResult.OK)
                             End If
@@ -171,6 +173,9 @@ Partial Public Class FormVelveZo
             Anulowano = True
             Funkcje.MessageBox_Error("Wystapił problem z odczytem pliku konfiguracyjnego !")
         End If
+
+        FormaLogin.Dispose()
+        oknoOkresy.Dispose()
 
         ' Every cancel or failure path above sets Anulowano. Closing here shuts the shell without
         ' a fiscal year being selected.
