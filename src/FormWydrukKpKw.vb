@@ -82,6 +82,7 @@ Public Class FormWydrukKpKw
     Private Sub ReportViewer1_Drillthrough(sender As Object, e As Microsoft.Reporting.WinForms.DrillthroughEventArgs) Handles ReportViewer1.Drillthrough
         Dim doswiadczenia As FormTeksty = New FormTeksty(e.ReportPath, e.ReportPath, uprawnienia.edycja)
         doswiadczenia.ShowDialog()
+        doswiadczenia.Dispose()
         ' Cancelling stops the viewer from opening the drill-through report itself, so only the
         ' text window appears.
         e.Cancel = True
