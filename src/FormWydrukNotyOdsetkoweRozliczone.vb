@@ -156,8 +156,9 @@ Public Class FormWydrukNotyOdsetkoweRozliczone
 
     Private Sub ReportViewer1_Drillthrough(sender As Object, e As Microsoft.Reporting.WinForms.DrillthroughEventArgs) Handles ReportViewer1.Drillthrough
 
-        Dim oFormTeksty As New FormTeksty("nota_odsetkowa_rozliczone", "Nota odsetkowa", uprawnienia.edycja)
-        oFormTeksty.ShowDialog()
+        Using oFormTeksty As New FormTeksty("nota_odsetkowa_rozliczone", "Nota odsetkowa", uprawnienia.edycja)
+            oFormTeksty.ShowDialog()
+        End Using
 
         ' Cancelling stops the viewer from navigating to a drill-through report; the editor dialog
         ' replaces that navigation.
