@@ -84,6 +84,7 @@ Public Class FormWydrukPk
     Private Sub ReportViewer1_Drillthrough(sender As Object, e As Microsoft.Reporting.WinForms.DrillthroughEventArgs) Handles ReportViewer1.Drillthrough
         Dim oForm As New FormTeksty(e.ReportPath, e.ReportPath, uprawnienia.edycja)
         oForm.ShowDialog()
+        oForm.Dispose()
 
         ' Cancelling stops the viewer from opening the linked report, so the click only opens the
         ' text editor for that item.
