@@ -137,8 +137,9 @@ Public Class FormWydrukPotwierdzeniaSald
     End Sub
 
     Private Sub ReportViewer1_Drillthrough(ByVal sender As Object, ByVal e As Microsoft.Reporting.WinForms.DrillthroughEventArgs) Handles ReportViewer1.Drillthrough
-        Dim okno As New FormTeksty("potwierdzenie_salda", "Potwierdzenie salda", Me.uprawnienia.edycja)
-        okno.ShowDialog()
+        Using okno As New FormTeksty("potwierdzenie_salda", "Potwierdzenie salda", Me.uprawnienia.edycja)
+            okno.ShowDialog()
+        End Using
         ' Cancelling stops the viewer from navigating to a drillthrough report. The link opens the
         ' text editor instead, which may edit only if this form grants edit rights.
         e.Cancel = True
