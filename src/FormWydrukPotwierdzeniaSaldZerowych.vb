@@ -126,8 +126,9 @@ Public Class FormWydrukPotwierdzeniaSaldZerowych
     ''' allowed only with the edit permission.
     ''' </summary>
     Private Sub ReportViewer1_Drillthrough(sender As Object, e As Microsoft.Reporting.WinForms.DrillthroughEventArgs) Handles ReportViewer1.Drillthrough
-        Dim oForm As New FormTeksty("potwierdzenie_salda", "Potwierdzenie salda", uprawnienia.edycja)
-        oForm.ShowDialog()
+        Using oForm As New FormTeksty("potwierdzenie_salda", "Potwierdzenie salda", uprawnienia.edycja)
+            oForm.ShowDialog()
+        End Using
 
         ' Ustawianie, że zdarzenie jest obsłużone
         e.Cancel = True ' należy to ustawić, jeżeli oprogramowanie ma samo nie otwierać raportu
