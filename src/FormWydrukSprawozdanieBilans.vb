@@ -116,6 +116,7 @@ Public Class FormWydrukSprawozdanieBilans
         ' month still selected here.
         AddHandler Forma.Oblicz, AddressOf Me.ObliczHandler
         Forma.ShowDialog()
+        Forma.Dispose()
         ' Cancelling stops the viewer from opening the drillthrough target itself. The definition
         ' form replaces it.
         e.Cancel = True
