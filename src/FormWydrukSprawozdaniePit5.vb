@@ -138,6 +138,7 @@ Public Class FormWydrukSprawozdaniePit5
         ' calculation and report. Each dialog is new, so the handler is attached once per dialog.
         AddHandler oForm.Oblicz, AddressOf ObliczHandler
         oForm.ShowDialog()
+        oForm.Dispose()
 
         ' Cancelling stops the viewer from navigating to the drillthrough report itself, so the
         ' current report stays on screen and the definition dialog replaces that navigation.
@@ -154,23 +155,27 @@ Public Class FormWydrukSprawozdaniePit5
         Dim oForm As New FormSprawozdaniaDefinicja(id_okres_bilansowy, id_okres, symbol, "stawka1", Me.Text, uprawnienia.edycja, FormSprawozdaniaDefinicja.TypyDanych.Definicje, "")
         AddHandler oForm.Oblicz, AddressOf ObliczHandler
         oForm.ShowDialog()
+        oForm.Dispose()
     End Sub
 
     Private Sub MyDecimalBox_Stawka2_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyDecimalBox_Stawka2.MouseClick
         Dim oForm As New FormSprawozdaniaDefinicja(id_okres_bilansowy, id_okres, symbol, "stawka2", Me.Text, uprawnienia.edycja, FormSprawozdaniaDefinicja.TypyDanych.Definicje, "")
         AddHandler oForm.Oblicz, AddressOf ObliczHandler
         oForm.ShowDialog()
+        oForm.Dispose()
     End Sub
 
     Private Sub MyDecimalBox_Prog_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyDecimalBox_Prog.MouseClick
         Dim oForm As New FormSprawozdaniaDefinicja(id_okres_bilansowy, id_okres, symbol, "prog", Me.Text, uprawnienia.edycja, FormSprawozdaniaDefinicja.TypyDanych.Definicje, "")
         AddHandler oForm.Oblicz, AddressOf ObliczHandler
         oForm.ShowDialog()
+        oForm.Dispose()
     End Sub
 
     Private Sub MyDecimalBox_Ulga_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyDecimalBox_Ulga.MouseClick
         Dim oForm As New FormSprawozdaniaDefinicja(id_okres_bilansowy, id_okres, symbol, "ulga", Me.Text, uprawnienia.edycja, FormSprawozdaniaDefinicja.TypyDanych.Definicje, "")
         AddHandler oForm.Oblicz, AddressOf ObliczHandler
         oForm.ShowDialog()
+        oForm.Dispose()
     End Sub
 End Class
