@@ -124,6 +124,8 @@ Public Class FormWydrukSprawozdaniePit5L
         ' recomputes and redraws this report right away.
         AddHandler frmReportType.Oblicz, AddressOf ObliczHandler
         frmReportType.ShowDialog()
+        RemoveHandler frmReportType.Oblicz, AddressOf ObliczHandler
+        frmReportType.Dispose()
         ' Cancelling stops the viewer from opening the drillthrough report itself; the definition
         ' editor is shown instead and the current report stays in place.
         e.Cancel = True
