@@ -133,6 +133,8 @@ Public Class FormWydrukSprawozdaniePomocnicze1
         Form = New FormSprawozdaniaDefinicja(id_okres_bilansowy, id_okres, symbol, drillthroughPath, Me.Text, uprawnienia.edycja, FormSprawozdaniaDefinicja.TypyDanych.Definicje, "")
         AddHandler Form.Oblicz, AddressOf ObliczHandler   'rejestracja klasy obsługującej zdarzenie Oblicz
         Form.ShowDialog()
+        RemoveHandler Form.Oblicz, AddressOf ObliczHandler
+        Form.Dispose()
 
         ' Cancel the URL jump (the drillthrough report will show in the viewer).
         e.Cancel = True
@@ -147,6 +149,8 @@ Public Class FormWydrukSprawozdaniePomocnicze1
         Form = New FormSprawozdaniaDefinicja(id_okres_bilansowy, id_okres, symbol, "dzialalnosc", Me.Text, uprawnienia.edycja, FormSprawozdaniaDefinicja.TypyDanych.Placowki, NaglowekWydruku)
         AddHandler Form.Oblicz, AddressOf ObliczHandler   'rejestracja klasy obsługującej zdarzenie Oblicz
         Form.ShowDialog()
+        RemoveHandler Form.Oblicz, AddressOf ObliczHandler
+        Form.Dispose()
 
         ' Only the activity list is refilled so the combo shows the edits. Rights, periods and
         ' headers are kept.
