@@ -107,6 +107,7 @@ Public Class FormWydrukSprawozdaniePomocnicze2
         Dim oForm As New FormSprawozdaniaDefinicja(id_okres_bilansowy, id_okres, symbol, e.ReportPath, Me.Text, uprawnienia.edycja, FormSprawozdaniaDefinicja.TypyDanych.Definicje, "")
         AddHandler oForm.Oblicz, AddressOf ObliczHandler
         oForm.ShowDialog()
+        oForm.Dispose()
         ' Cancelling keeps the viewer from opening the target report; the drill-through link opens
         ' the definition editor instead.
         e.Cancel = True
@@ -121,6 +122,7 @@ Public Class FormWydrukSprawozdaniePomocnicze2
         ' The editor can ask for a recalculation through its Oblicz event while it is open.
         AddHandler oForm.Oblicz, AddressOf ObliczHandler
         oForm.ShowDialog()
+        oForm.Dispose()
         ' Only the unit list is refetched after the editor closes, so edits show in the combo box
         ' while periods, headers and rights stay as loaded.
         Laduj_dane(OpcjeLadowaniaDanych.Dzialalnosci)
