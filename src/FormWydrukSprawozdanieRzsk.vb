@@ -108,11 +108,12 @@ Public Class FormWydrukSprawozdanieRzsk
     Private Sub ReportViewer1_Drillthrough(sender As Object, e As Microsoft.Reporting.WinForms.DrillthroughEventArgs) Handles ReportViewer1.Drillthrough
         ' Editing in the definition form is allowed only if the user holds the edit right for this
         ' report.
-        Dim form = New FormSprawozdaniaDefinicja(id_okres_bilansowy, id_okres, symbol, e.ReportPath, Me.Text, uprawnienia.edycja, FormSprawozdaniaDefinicja.TypyDanych.Definicje, "")
-        ' When the definition form raises Oblicz, the statement is recalculated so that edits to
-        ' the definition show at once.
-        AddHandler form.Oblicz, AddressOf ObliczHandler
-        form.ShowDialog()
+        Using form = New FormSprawozdaniaDefinicja(id_okres_bilansowy, id_okres, symbol, e.ReportPath, Me.Text, uprawnienia.edycja, FormSprawozdaniaDefinicja.TypyDanych.Definicje, "")
+            ' When the definition form raises Oblicz, the statement is recalculated so that edits to
+            ' the definition show at once.
+            AddHandler form.Oblicz, AddressOf ObliczHandler
+            form.ShowDialog()
+        End Using
         ' Cancelling stops the viewer from opening the drillthrough report itself, so only the
         ' definition form is shown and the current statement stays in view.
         CType(e, System.ComponentModel.CancelEventArgs).Cancel = True
