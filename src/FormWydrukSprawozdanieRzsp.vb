@@ -134,6 +134,7 @@ Public Class FormWydrukSprawozdanieRzsp
         ' data fill happen again.
         AddHandler newForm.Oblicz, AddressOf Me.ObliczHandler
         newForm.ShowDialog()
+        newForm.Dispose()
         ' Cancelling stops the viewer from opening the linked report itself; the definition dialog
         ' is shown in its place.
         CType(e, CancelEventArgs).Cancel = True
