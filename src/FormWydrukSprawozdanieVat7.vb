@@ -124,6 +124,7 @@ Public Class FormWydrukSprawozdanieVat7
         ' chosen in the combo box.
         AddHandler oFormSprawozdaniaDefinicja.Oblicz, AddressOf ObliczHandler
         oFormSprawozdaniaDefinicja.ShowDialog()
+        oFormSprawozdaniaDefinicja.Dispose()
         ' Cancelling stops the viewer from opening the drillthrough report itself; the clicked
         ' line's report path goes to the definition dialog instead.
         CType(e, System.ComponentModel.CancelEventArgs).Cancel = True
