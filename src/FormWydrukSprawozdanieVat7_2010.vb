@@ -111,6 +111,7 @@ Public Class FormWydrukSprawozdanieVat7_2010
         ' The dialog is modal, and any Oblicz it raises while open refills and refreshes this
         ' report behind it, so the handler must be attached before this call.
         formDefinicjaFunkcji.ShowDialog()
+        formDefinicjaFunkcji.Dispose()
         ' Cancelling stops the viewer from opening the drillthrough report itself; the definitions
         ' dialog is shown in its place.
         e.Cancel = True
