@@ -95,11 +95,12 @@ Public Class FormWydrukSprawozdanieVat7_2011
     Private Sub ReportViewer1_Drillthrough(ByVal sender As Object, ByVal e As Microsoft.Reporting.WinForms.DrillthroughEventArgs) Handles ReportViewer1.Drillthrough
         ' This passes the period given to the constructor, not the month currently chosen in the
         ' combo box.
-        Dim frm As New FormSprawozdaniaDefinicja(id_okres_bilansowy, id_okres, CStr(symbol), e.ReportPath, Me.Text, uprawnienia.edycja, FormSprawozdaniaDefinicja.TypyDanych.Definicje, "")
-        ' After definitions are edited, the dialog can raise Oblicz to rebuild this report for the
-        ' month still selected.
-        AddHandler frm.Oblicz, AddressOf ObliczHandler
-        frm.ShowDialog()
+        Using frm As New FormSprawozdaniaDefinicja(id_okres_bilansowy, id_okres, CStr(symbol), e.ReportPath, Me.Text, uprawnienia.edycja, FormSprawozdaniaDefinicja.TypyDanych.Definicje, "")
+            ' After definitions are edited, the dialog can raise Oblicz to rebuild this report for the
+            ' month still selected.
+            AddHandler frm.Oblicz, AddressOf ObliczHandler
+            frm.ShowDialog()
+        End Using
         ' Cancelling stops the viewer from opening the drillthrough target itself; the definitions
         ' dialog is shown in its place.
         e.Cancel = True
