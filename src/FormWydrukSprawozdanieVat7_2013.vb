@@ -123,6 +123,7 @@ Public Class FormWydrukSprawozdanieVat7_2013
         ' Lets the definition form ask this window to recalculate the report.
         AddHandler fm_def.Oblicz, AddressOf ObliczHandler
         fm_def.ShowDialog()
+        fm_def.Dispose()
 
         ' Cancelling stops the viewer from opening the drillthrough report itself; the item's
         ' definition form is shown instead, identified by e.ReportPath.
