@@ -110,6 +110,8 @@ Public Class FormWydrukSprawozdanieVat7_2013_2
         ' after each change to a definition.
         AddHandler fFormSprawozdaniaDefinicja.Oblicz, AddressOf ObliczHandler
         fFormSprawozdaniaDefinicja.ShowDialog()
+        RemoveHandler fFormSprawozdaniaDefinicja.Oblicz, AddressOf ObliczHandler
+        fFormSprawozdaniaDefinicja.Dispose()
         ' Cancelling stops the viewer from opening the drillthrough report itself; the cell click
         ' only opens the definition form.
         DirectCast(e, System.ComponentModel.CancelEventArgs).Cancel = True
