@@ -172,6 +172,7 @@ Public Class FormWydrukSprawozdanieWynikiDzialalnosci
 
             'wyswietla sie modalnie na pozycji uzytkownika
             wyniki_dzialalnosci.ShowDialog()
+            wyniki_dzialalnosci.Dispose()
         End If
 
         ' Always cancelled, so the viewer never navigates to a drillthrough report. A cell click
@@ -192,6 +193,7 @@ Public Class FormWydrukSprawozdanieWynikiDzialalnosci
 
         'wyswietla sie modalnie na pozycji uzytkownika
         wyniki_dzialalnosci.ShowDialog()
+        wyniki_dzialalnosci.Dispose()
         ' Reloads only the activity list so activities added in the dialog appear. Periods,
         ' headers and permissions are kept.
         Laduj_dane(OpcjeLadowaniaDanych.Dzialalnosci)
