@@ -169,16 +169,15 @@ Public Class FormWydrukZestawienieObrotowSaldIBilansuOtwarcia
         Dim oMyMaskedTextBox As MaskedTextBox = sender
         Dim sValue As String = oMyMaskedTextBox.Text.Trim
 
-        If Asc(e.KeyChar) = 8 Or Asc(e.KeyChar) = 46 Then
+        If Asc(e.KeyChar) = 8 Then
             'backspace
-            'delete
         Else
             'Zasady wpisywania nipu: 
             'jeśli wpisywane cyfry to 10 maksymalnie, jesli litery to 2 maksymalnie
             'nie zezwala na wpisanie cyfry przed litera
             'zezwala na wpisanie litery na pierwszym miejscu tylko w przypadku pierwszego wcisniecia klawisza
 
-            If sValue.Length > 11 Then
+            If sValue.Length > 11 OrElse (Char.IsDigit(e.KeyChar) AndAlso sValue.Count(Function(c) Char.IsDigit(c)) >= 10) Then
                 e.Handled = True
             End If
 
@@ -205,7 +204,7 @@ Public Class FormWydrukZestawienieObrotowSaldIBilansuOtwarcia
                 End If
             End If
 
-            ' After '*', every key except codes 8 and 46 is rejected.
+            ' After '*', every key except code 8 is rejected.
             If sValue.Contains("*") Then
                 e.Handled = True
             End If
