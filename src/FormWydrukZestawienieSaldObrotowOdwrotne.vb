@@ -247,13 +247,13 @@ Public Class FormWydrukZestawienieSaldObrotowOdwrotne
 
         nip = maskedTextBox.Text.Trim
 
-        ' Backspace (8) and code 46 skip every rule below, so they are never blocked by this
+        ' Backspace (8) skips every rule below, so it is never blocked by this
         ' handler.
-        If Asc(e.KeyChar) <> 8 And Asc(e.KeyChar) <> 46 Then
+        If Asc(e.KeyChar) <> 8 Then
 
-            ' The length is that of the text before this key is added, so a key is refused only
-            ' once more than 11 characters are already typed.
-            If nip.Length > 11 Then
+            ' The length is that of the text before this key is added, so a key is refused once
+            ' more than 11 characters are already typed, and a digit once ten digits are.
+            If nip.Length > 11 OrElse (Char.IsDigit(e.KeyChar) AndAlso nip.Count(Function(c) Char.IsDigit(c)) >= 10) Then
                 e.Handled = True 'Dziesieciocyfrowy NIP
             End If
 
@@ -280,7 +280,7 @@ Public Class FormWydrukZestawienieSaldObrotowOdwrotne
                 End If
             End If
 
-            ' Once a '*' is present, every further key except codes 8 and 46 is blocked.
+            ' Once a '*' is present, every further key except code 8 is blocked.
             If nip.Contains("*") Then e.Handled = True 'Nowy NIP nie moze zawierac gwiazdki
 
         End If
