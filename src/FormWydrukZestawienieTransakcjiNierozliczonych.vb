@@ -111,7 +111,7 @@ Public Class FormWydrukZestawienieTransakcjiNierozliczonych
                 'Parametry raportu
                 Dim ListaParametrow(10) As Microsoft.Reporting.WinForms.ReportParameter
                 ' ListaParametrow holds 11 slots (0 to 10), so adding a report parameter means
-                ' raising the array bound. Slots 7 and 8 are filled only when a header row exists.
+                ' raising the array bound. Slots 7 and 8 are empty when no header row exists.
                 ListaParametrow(0) = New Microsoft.Reporting.WinForms.ReportParameter("id_okres_bilansowy", Trim(id_okres_bilansowy.ToString), False)
                 ' With no month selected, SelectedValue is Nothing and ToString throws, which ends
                 ' in the error box below. The Fill call above turns such selections into 0 through
@@ -126,6 +126,9 @@ Public Class FormWydrukZestawienieTransakcjiNierozliczonych
                 If (DataSetWspolne.fk_wspolne_naglowek_wydrukow.Rows.Count > 0) Then
                     ListaParametrow(7) = New Microsoft.Reporting.WinForms.ReportParameter("naglowek1", Me.DataSetWspolne.fk_wspolne_naglowek_wydrukow.Rows(0).Item("naglowek1").ToString, False)
                     ListaParametrow(8) = New Microsoft.Reporting.WinForms.ReportParameter("naglowek2", Me.DataSetWspolne.fk_wspolne_naglowek_wydrukow.Rows(0).Item("naglowek2").ToString, False)
+                Else
+                    ListaParametrow(7) = New Microsoft.Reporting.WinForms.ReportParameter("naglowek1", "", False)
+                    ListaParametrow(8) = New Microsoft.Reporting.WinForms.ReportParameter("naglowek2", "", False)
                 End If
                 ListaParametrow(9) = New Microsoft.Reporting.WinForms.ReportParameter("miesiac", Trim(myComboBoxMiesiac.Text), False)
                 ListaParametrow(10) = New Microsoft.Reporting.WinForms.ReportParameter("waluta", Trim(MyComboBoxWaluta.Text), False)
