@@ -81,8 +81,8 @@ Public Class FormWydrukZestawienieZlychDlugow
                 Fk_wydruk_transakcji_zlych_dlugowTableAdapter.Fill(DataSetRozrachunki.fk_wydruk_transakcji_zlych_dlugow, id_okres_bilansowy, Val(myComboBoxMiesiac.SelectedValue),
                                                                    Val(myComboBoxKontoSyntetyczne.SelectedValue), myMaskedTextBoxKontoOd.Text, myMaskedTextBoxKontoDo.Text, Val(MyComboBoxTyp.SelectedValue))
 
-                ' Ten slots, indices 0 to 9; slots 7 and 8 are filled only when a print-header row
-                ' exists.
+                ' Ten slots, indices 0 to 9; slots 7 and 8 take the print-header row, or empty text
+                ' when there is none.
                 Dim parametry(9) As ReportParameter
                 parametry(0) = New ReportParameter("id_okres_bilansowy", Trim(id_okres_bilansowy.ToString), False)
                 ' With no month selected, ToString throws here and the outer Catch reports it.
@@ -95,6 +95,9 @@ Public Class FormWydrukZestawienieZlychDlugow
                 If Me.DataSetWspolne.fk_wspolne_naglowek_wydrukow.Rows.Count > 0 Then
                     parametry(7) = New ReportParameter("naglowek1", Me.DataSetWspolne.fk_wspolne_naglowek_wydrukow.Rows.Item(0)("naglowek1").ToString, False)
                     parametry(8) = New ReportParameter("naglowek2", Me.DataSetWspolne.fk_wspolne_naglowek_wydrukow.Rows.Item(0)("naglowek2").ToString, False)
+                Else
+                    parametry(7) = New ReportParameter("naglowek1", "", False)
+                    parametry(8) = New ReportParameter("naglowek2", "", False)
                 End If
                 parametry(9) = New ReportParameter("miesiac", Trim(myComboBoxMiesiac.Text), False)
                 ReportViewer1.LocalReport.SetParameters(parametry)
