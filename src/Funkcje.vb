@@ -136,9 +136,9 @@ Module Funkcje
     Public Sub MessageBox_Error(ByVal e As DataGridViewDataErrorEventArgs)
         Dim pom As String = ""
         Try
-            pom = pom + e.Context.ToString + Chr(130) + vbLf + Chr(130) + vbLf
-            pom = pom + e.Exception.GetType.ToString + Chr(130) + vbLf + Chr(130) + vbLf
-            pom = pom + e.Exception.ToString + Chr(130) + vbLf + Chr(130) + vbLf
+            pom = pom + e.Context.ToString + Chr(13) + vbLf + Chr(13) + vbLf
+            pom = pom + e.Exception.GetType.ToString + Chr(13) + vbLf + Chr(13) + vbLf
+            pom = pom + e.Exception.ToString + Chr(13) + vbLf + Chr(13) + vbLf
             MessageBox_Error(pom)
         Catch ex As Exception
             MessageBox.Show("ERROR !!!", "ERROR !!!", _
