@@ -44,6 +44,7 @@ Public Class StatusStripInfo
     Public Sub Start(ByVal max As Integer)
         ProgressBar.Minimum = 0
         ProgressBar.Maximum = max
+        ProgressBar.Value = ProgressBar.Minimum
         ProgressBar.Step = 1
         ProgressBar.Visible = True
         Refresh()
