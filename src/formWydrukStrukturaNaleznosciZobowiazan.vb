@@ -155,7 +155,7 @@ Public Class FormWydrukStrukturaNaleznosciZobowiazan
                                                                                  , Me.MyIntegerBoxProg2.myValue _
                                                                                  , Me.MyIntegerBoxProg3.myValue)
 
-                ' Fifteen slots, indices 0 to 14. Slots 11 and 12 are left Nothing when the header
+                ' Fifteen slots, indices 0 to 14. Slots 11 and 12 get empty text when the header
                 ' table has no rows.
                 Dim param(14) As ReportParameter
                 'Naglowek strony
@@ -177,6 +177,9 @@ Public Class FormWydrukStrukturaNaleznosciZobowiazan
                 If Me.DataSetWspolne.fk_wspolne_naglowek_wydrukow.Rows.Count > 0 Then
                     param(11) = New ReportParameter("naglowek1", Me.DataSetWspolne.fk_wspolne_naglowek_wydrukow.Rows(0).Item("naglowek1").ToString, False)
                     param(12) = New ReportParameter("naglowek2", Me.DataSetWspolne.fk_wspolne_naglowek_wydrukow.Rows(0).Item("naglowek2").ToString, False)
+                Else
+                    param(11) = New ReportParameter("naglowek1", "", False)
+                    param(12) = New ReportParameter("naglowek2", "", False)
                 End If
 
                 param(13) = New ReportParameter("miesiac", Trim(Me.myComboBoxMiesiac.Text), False)
