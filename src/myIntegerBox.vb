@@ -92,7 +92,7 @@ Public Class myIntegerBox
     'Obsługa klawiszy do przesuwania po formatce
     Private Sub KeyDownHandler(ByVal sender As Object, ByVal e As KeyEventArgs) Handles MyBase.KeyDown
         ' Any key press hides a warning still on screen.
-        oToolTip.Hide(Me)
+        oToolTip.Hide(Me.Parent)
         RaiseEvent KeyDown(sender, e)
 
         If e.Handled Then Exit Sub
@@ -115,7 +115,7 @@ Public Class myIntegerBox
             If iValue Is Nothing Then
                 ' Text that will not parse as Integer, including empty text, is reset to 0.
                 e.Handled = True
-                oToolTip.Hide(Me)
+                oToolTip.Hide(Me.Parent)
                 myValue = 0
                 Exit Sub
             End If
@@ -123,7 +123,7 @@ Public Class myIntegerBox
             ' A parsable value within the length limit is left as typed.
             If Not SprawdzZakres(CInt(iValue)) Then
                 e.Handled = True
-                oToolTip.Hide(Me)
+                oToolTip.Hide(Me.Parent)
                 myValue = 0
             End If
         End If
@@ -161,6 +161,12 @@ Public Class myIntegerBox
     Private Sub LeaveHandler(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Leave
         RaiseEvent Leave(sender, e)
         Me.BackColor = ColorLeave
+    End Sub
+#End Region
+
+#Region "Disposed event"
+    Private Sub DisposedHandler(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Disposed
+        oToolTip.Dispose()
     End Sub
 #End Region
 
