@@ -51,7 +51,7 @@ Public Class myStringBox
     ''' Any key hides the length warning, so it stays only until the next keystroke.
     ''' </summary>
     Private Sub KeyDownHandler(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
-        oToolTip.Hide(Me)
+        oToolTip.Hide(Parent)
 
         'to sluzy do przechwytywania naciskania klawiszy ktore zostawia metoda dla siebie (Handled = True) 
         'oraz wywolywania przez nia metod tutaj zadeklarowanych, przed ich wywolaniem inne klawisze
@@ -106,7 +106,7 @@ Public Class myStringBox
                 ' box.
                 oToolTip.Show("Koniec pola !", Parent, New Point(CInt(Location.X + Height * 0.4), CInt(Location.Y + Height * 1.2)), 2000)
             Else
-                oToolTip.Hide(Me)
+                oToolTip.Hide(Parent)
             End If
         End If
     End Sub
@@ -149,6 +149,7 @@ Public Class myStringBox
         AddHandler MyBase.Leave, AddressOf Me.LeaveHandler
 
         Me.InitializeComponent()
+        components.Add(oToolTip)
 
     End Sub
 
