@@ -274,10 +274,9 @@ Public Class FormWydrukZestawienieBilansuOtwarcia
 
     ''' <summary>
     ''' Checks each key typed into the NIP field against the trimmed text as it was before the key.
-    ''' Backspace (8) and '.' (46, the character the keypad Del/. key types) skip every check. Any
-    ''' other key, Enter included, is refused when the text is longer than 11 characters or already
-    ''' holds a '*'. Enter always runs Funkcje.WyczyscNip at the end, even when the checks refused
-    ''' it.
+    ''' Backspace (8) skips every check. Any other key, Enter included, is refused when the text is
+    ''' longer than 11 characters or already holds a '*', and a digit after ten digits. Enter
+    ''' always runs Funkcje.WyczyscNip at the end, even when the checks refused it.
     ''' </summary>
     Private Sub MyMaskedTextBoxNip_KeyPress(sender As Object, e As KeyPressEventArgs) Handles MyMaskedTextBoxNip.KeyPress
         Dim oPoleMaskowane As MaskedTextBox
@@ -305,24 +304,21 @@ Public Class FormWydrukZestawienieBilansuOtwarcia
         ' kod ascii klawisza BACKSPACE ma wartosc 8. jezeli w tekstnie pola
         ' edycyjny przycisnieto ten klawisz to zdarzenie to jest oanlizowane
         '
-        ' kod ascii klawisza DELETE z subklawiatury numerycznej ma wartosc 46. jezeli w tekstnie pola
-        ' edycyjny przycisnieto ten klawisz to zdarzenie to jest oanlizowane
-        '
         ' w warunku 6. gwiazdka moze wystapic tylko jeden raz
         '
         ' SPRAWDZENIE WPROWADZANYCH DANYCH
         '
         ' sprawdzane tylko gdy pole edycyjne nie jest puste
         ' 
-        ' jezel przycisnieto klawisz BACKSPACE lub DELETE to nie nalezy weryfikowac wprowadzanych danych
+        ' jezel przycisnieto klawisz BACKSPACE to nie nalezy weryfikowac wprowadzanych danych
         '
         ' RESZTA PRZYPADKÓW OBSLUGIWANA JEST PRZEZ MASKE
         '
-        If Asc(e.KeyChar) <> 8 And Asc(e.KeyChar) <> 46 Then
+        If Asc(e.KeyChar) <> 8 Then
             '
             ' CHECK 3 5 7
             '
-            If Pattern.Length > 11 Then e.Handled = True
+            If Pattern.Length > 11 OrElse (Char.IsDigit(e.KeyChar) AndAlso Pattern.Count(Function(c) Char.IsDigit(c)) >= 10) Then e.Handled = True
 
             '
             ' WARUNKI SPRAWDZENIA 4,1,6
@@ -360,8 +356,7 @@ Public Class FormWydrukZestawienieBilansuOtwarcia
                     e.Handled = True
                 Else
                     ' '*' is taken only after two letters, so "PL" accepts it but "12" does not.
-                    ' After that, the Contains check below refuses every key except Backspace and
-                    ' '.'.
+                    ' After that, the Contains check below refuses every key except Backspace.
                     If Not Char.IsLetter(Pattern(0)) Or Not Char.IsLetter(Pattern(1)) Then
                         e.Handled = True
                     End If
