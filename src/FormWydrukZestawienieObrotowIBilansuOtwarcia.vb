@@ -189,12 +189,11 @@ Public Class FormWydrukZestawienieObrotowIBilansuOtwarcia
     Private Sub MyMaskedTextBoxNip_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MyMaskedTextBoxNip.KeyPress
         Dim oControl As MaskedTextBox = CType(sender, MaskedTextBox)
         Dim sTekst As String = oControl.Text.Trim
-        ' Character codes 8 and 46 always pass; every other key is checked against the rules
-        ' below.
-        If Not Asc(e.KeyChar) = 8 And Not Asc(e.KeyChar) = 46 Then
+        ' Character code 8 always passes; every other key is checked against the rules below.
+        If Not Asc(e.KeyChar) = 8 Then
             ' Once the trimmed text holds more than 11 characters, no further key is accepted. At
-            ' exactly 11, one more is still allowed.
-            If sTekst.Length > 11 Then e.Handled = True
+            ' exactly 11, one more is still allowed. No digit is accepted after ten digits.
+            If sTekst.Length > 11 OrElse (Char.IsDigit(e.KeyChar) AndAlso sTekst.Count(Function(c) Char.IsDigit(c)) >= 10) Then e.Handled = True
             ' A value that starts with a digit takes no letters. After a single leading letter, a
             ' digit is refused, so letters must come in a pair.
             If sTekst.Length > 0 AndAlso (Char.IsDigit(sTekst(0)) And Char.IsLetter(e.KeyChar) Or sTekst.Length = 1 And Char.IsLetter(sTekst(0)) And Char.IsDigit(e.KeyChar)) Then
