@@ -197,12 +197,12 @@ Public Class FormWydrukZestawieniePlanuKont
         Dim TextLen As Integer = txt.Text.Trim.Length
         Dim TextValue As String = txt.Text.Trim
 
-        ' Backspace (8) and '.' (46) skip every check below, so they are always accepted.
-        If Not Microsoft.VisualBasic.Asc(e.KeyChar) = 8 And Not Microsoft.VisualBasic.Asc(e.KeyChar) = 46 Then
+        ' Backspace (8) skips every check below, so it is always accepted.
+        If Not Microsoft.VisualBasic.Asc(e.KeyChar) = 8 Then
 
             ' TextLen is the length before this key is added. At 11 characters a 12th is still
-            ' accepted, and from 12 on all further input is blocked.
-            If TextLen > 11 Then e.Handled = True
+            ' accepted, and from 12 on all further input is blocked; after ten digits no digit.
+            If TextLen > 11 OrElse (Char.IsDigit(e.KeyChar) AndAlso TextValue.Count(Function(c) Char.IsDigit(c)) >= 10) Then e.Handled = True
             ' And binds tighter than Or. Text that starts with a digit takes no letters, and a
             ' single leading letter takes no digit, so a letter prefix must be two letters long.
             If TextLen > 0 AndAlso (Char.IsDigit(TextValue.Chars(0)) And Char.IsLetter(e.KeyChar) _
