@@ -152,9 +152,9 @@ Public Class FormWydrukZestawienieSald
         Dim sText As String = tbNip.Text.Trim()
 
         'reguly wprowadzania nieprawidlowych/nielegalnych danych
-        If Asc(e.KeyChar) <> 8 And Asc(e.KeyChar) <> 46 Then
+        If Asc(e.KeyChar) <> 8 Then
             ' obsługa pojedynekza
-            If sText.Length() > 11 Then
+            If sText.Length() > 11 OrElse (Char.IsDigit(e.KeyChar) AndAlso sText.Count(Function(c) Char.IsDigit(c)) >= 10) Then
                 e.Handled = True
             End If
             'obsługa złożoneg
