@@ -146,10 +146,10 @@ Public Class FormWydrukZestawienieSaldObrotow
         Dim MyMaskedTextBox As MaskedTextBox
         MyMaskedTextBox = CType(sender, MaskedTextBox)
         Dim wartosc As String = MyMaskedTextBox.Text.Trim
-        ' All checks use the trimmed text before the keypress and ignore the caret position; codes
-        ' 8 and 46 always pass.
-        If Asc(e.KeyChar) <> 8 AndAlso Asc(e.KeyChar) <> 46 Then
-            If wartosc.Length > 11 Then
+        ' All checks use the trimmed text before the keypress and ignore the caret position; code
+        ' 8 always passes.
+        If Asc(e.KeyChar) <> 8 Then
+            If wartosc.Length > 11 OrElse (Char.IsDigit(e.KeyChar) AndAlso wartosc.Count(Function(c) Char.IsDigit(c)) >= 10) Then
                 e.Handled = True
             End If
             ' A value that starts with a digit takes no letters, and a single leading letter
@@ -168,7 +168,7 @@ Public Class FormWydrukZestawienieSaldObrotow
             ElseIf wartosc.Length = 2 AndAlso Char.IsLetter(e.KeyChar) Then
                 e.Handled = True
             End If
-            ' Once '*' is in the text, every further character except codes 8 and 46 is rejected.
+            ' Once '*' is in the text, every further character except code 8 is rejected.
             If wartosc.Contains("*") Then
                 e.Handled = True
             End If
