@@ -168,6 +168,7 @@ Public Class FormWydrukWezwanDoZaplaty
         Dim oform As FormTeksty
         oform = New FormTeksty("wezwanie_do_zaplaty", "Wezwanie do zapłaty", uprawnienia.edycja)
         oform.ShowDialog()
+        oform.Dispose()
         ' Cancelling stops the viewer from navigating. Drillthrough is used only to open the text
         ' editor, which allows editing only with the edycja right.
         e.Cancel = True
