@@ -680,4 +680,21 @@ Public Class RozrachunkiTests
                 Assert.Equal(New Date(Rok, 6, 9), dlug.data_zlego_dlugu)
             End Sub)
     End Sub
+
+    <Fact>
+    Public Sub WydrukiRozrachunkowBezNaglowkaFirmy()
+        ' With no print-header row the prints still come out, their header lines empty.
+        Konto("201-20", "Odbiorca bez nagłówka", "")
+        Dokument(New Date(Rok, 1, 5), New Date(Rok, 1, 10), "201-20", "130", 800D, "FV/20/41")
+        For Each wydruk As Form In {New FormWydrukZestawienieZlychDlugow(ob, Miesiac(6)), New FormWydrukZestawienieTransakcjiNierozliczonych(ob, Miesiac(6)),
+                                    New formWydrukStrukturaNaleznosciZobowiazan(ob, Miesiac(6))}
+            Assert.Empty(NaFormularzu(wydruk,
+                Sub(f)
+                    Dim pole = Function(nazwa As String) f.GetType().GetProperty(nazwa, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
+                    Zakres(pole("myMaskedTextBoxKontoOd"), pole("myMaskedTextBoxKontoDo"), "201-20", If(TypeOf f Is FormWydrukZestawienieZlychDlugow, Nothing, pole("MyComboBoxWaluta")))
+                    pole("DataSetWspolne").fk_wspolne_naglowek_wydrukow.Clear()
+                    pole("myButtonPrzygotuj").PerformClick()
+                End Sub))
+        Next
+    End Sub
 End Class
