@@ -243,15 +243,19 @@ Public Class BazaDanych
     Public Function CzyBazaJestDostepna() As Boolean
         Dim cmd As SqlClient.SqlCommand = New SqlClient.SqlCommand()
         CzyBazaJestDostepna = True
+        Dim otwarte As Boolean = False
         Try
             ' The result is ignored; only a successful open and query on konfiguracja matter.
             cmd.CommandText = "Select wartosc from konfiguracja where klucz=''"
             cmd.Connection = Me.ConnectionObject
             cmd.Connection.Open()  '(*1)
+            otwarte = True
             cmd.ExecuteScalar() '(*2)
             cmd.Connection.Close()
         Catch ex As Exception
             CzyBazaJestDostepna = False
+        Finally
+            If otwarte Then cmd.Connection.Close()
         End Try
         cmd.Dispose()
         Return CzyBazaJestDostepna
@@ -261,13 +265,17 @@ Public Class BazaDanych
         CzyBazaZawieraOkresBilansowy = True
         cmd.CommandText = "select dbo.fk_czy_baza_zawiera_okres_bilansowy() "
         cmd.Connection = Me.ConnectionObject()
+        Dim otwarte As Boolean = False
         Try
             cmd.Connection.Open()
+            otwarte = True
             CzyBazaZawieraOkresBilansowy = cmd.ExecuteScalar > 0
             cmd.Connection.Close()
         Catch ex As Exception
             ' On error the database is reported as having a balance period.
             CzyBazaZawieraOkresBilansowy = True
+        Finally
+            If otwarte Then cmd.Connection.Close()
         End Try
         cmd.Dispose()
         Return CzyBazaZawieraOkresBilansowy
@@ -310,13 +318,17 @@ Public Class BazaDanych
         par = New SqlParameter("@par_id_okres_bilansowy", SqlDbType.Int)
         par.Value = pom_id_okres_bilansowy
         cmd.Parameters.Add(par)
+        Dim otwarte As Boolean = False
         Try
             cmd.Connection.Open()
+            otwarte = True
             CzyOkresBilansowyJestOtwarty = cmd.ExecuteScalar <> 0
             cmd.Connection.Close()
         Catch ex As Exception
             ' On error the balance period is treated as open.
             CzyOkresBilansowyJestOtwarty = True
+        Finally
+            If otwarte Then cmd.Connection.Close()
         End Try
         cmd.Dispose()
         Return CzyOkresBilansowyJestOtwarty
@@ -364,13 +376,17 @@ Public Class BazaDanych
         par = New SqlParameter("@par_konto", SqlDbType.VarChar, 15)
         par.Value = pom_konto
         cmd.Parameters.Add(par)
+        Dim otwarte As Boolean = False
         Try
             cmd.Connection.Open()
+            otwarte = True
             ' True only for more than one match; errors give False.
             CzyKilkaKontIstnieje = cmd.ExecuteScalar > 1
             cmd.Connection.Close()
         Catch ex As Exception
             CzyKilkaKontIstnieje = False
+        Finally
+            If otwarte Then cmd.Connection.Close()
         End Try
         cmd.Dispose()
     End Function
@@ -388,14 +404,18 @@ Public Class BazaDanych
         par = New SqlParameter("@par_konto", SqlDbType.VarChar, 15)
         par.Value = pom_konto
         cmd.Parameters.Add(par)
+        Dim otwarte As Boolean = False
         Try
             cmd.Connection.Open()
+            otwarte = True
             ' A scalar function always returns one row, so a NULL result arrives as DBNull.Value,
             ' the same as an error.
             Podaj_nazwe_konta = cmd.ExecuteScalar()
             cmd.Connection.Close()
         Catch ex As Exception
             Podaj_nazwe_konta = DBNull.Value
+        Finally
+            If otwarte Then cmd.Connection.Close()
         End Try
         cmd.Dispose()
         Return Podaj_nazwe_konta
@@ -414,12 +434,16 @@ Public Class BazaDanych
         par = New SqlParameter("@par_konto", SqlDbType.VarChar, 15)
         par.Value = pom_konto
         cmd.Parameters.Add(par)
+        Dim otwarte As Boolean = False
         Try
             cmd.Connection.Open()
+            otwarte = True
             Podaj_id_konta = cmd.ExecuteScalar()
             cmd.Connection.Close()
         Catch ex As Exception
             Podaj_id_konta = DBNull.Value
+        Finally
+            If otwarte Then cmd.Connection.Close()
         End Try
         cmd.Dispose()
         Return Podaj_id_konta
@@ -438,12 +462,16 @@ Public Class BazaDanych
         par = New SqlParameter("@par_id_dziennik", SqlDbType.Int)
         par.Value = pom_id_dziennik
         cmd.Parameters.Add(par)
+        Dim otwarte As Boolean = False
         Try
             cmd.Connection.Open()
+            otwarte = True
             PodajOstatniNumerDokumentu = cmd.ExecuteScalar()
             cmd.Connection.Close()
         Catch ex As Exception
             PodajOstatniNumerDokumentu = DBNull.Value
+        Finally
+            If otwarte Then cmd.Connection.Close()
         End Try
         cmd.Dispose()
         Return PodajOstatniNumerDokumentu
