@@ -187,7 +187,7 @@ Namespace DataSetKontaTableAdapters
         
         Public Sub mySetCommandTimeout(ByVal par_Connectiontimeout As Integer)
             Dim iCount As Integer
-            For iCount = 0 To _commandCollection.Length - 1 Step 1
+            For iCount = 0 To Me.CommandCollection.Length - 1 Step 1
                 _commandCollection(iCount).CommandTimeout = par_Connectiontimeout
             Next iCount
         End Sub
