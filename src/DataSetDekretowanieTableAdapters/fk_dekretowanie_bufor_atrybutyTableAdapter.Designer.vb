@@ -214,7 +214,7 @@ Namespace DataSetDekretowanieTableAdapters
         
         Public Sub mySetCommandTimeout(ByVal par_Connectiontimeout As Integer)
             Dim i As Integer
-            For i = 0 To Me._commandCollection.Length - 1
+            For i = 0 To Me.CommandCollection.Length - 1
                 Me._commandCollection(i).CommandTimeout = par_Connectiontimeout
             Next
         End Sub
