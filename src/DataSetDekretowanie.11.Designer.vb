@@ -39,8 +39,8 @@ Partial Public Class DataSetDekretowanie
             MyBase.Columns.Add(Me.columnskladnik)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnid_wzorzec_ksiegowania_pozycja}, true))
             Me.columnid_wzorzec_ksiegowania_pozycja.AutoIncrement = true
-            Me.columnid_wzorzec_ksiegowania_pozycja.AutoIncrementSeed = 1
-            Me.columnid_wzorzec_ksiegowania_pozycja.AutoIncrementStep = 10
+            Me.columnid_wzorzec_ksiegowania_pozycja.AutoIncrementSeed = -1
+            Me.columnid_wzorzec_ksiegowania_pozycja.AutoIncrementStep = -1
             Me.columnid_wzorzec_ksiegowania_pozycja.AllowDBNull = false
             Me.columnid_wzorzec_ksiegowania_pozycja.ReadOnly = true
             Me.columnid_wzorzec_ksiegowania_pozycja.Unique = true
