@@ -362,8 +362,8 @@ Partial Public Class DataSetDekretowanie
             MyBase.Columns.Add(Me.columnbaza)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnid_baza}, true))
             Me.columnid_baza.AutoIncrement = true
-            Me.columnid_baza.AutoIncrementSeed = 1
-            Me.columnid_baza.AutoIncrementStep = 10
+            Me.columnid_baza.AutoIncrementSeed = -1
+            Me.columnid_baza.AutoIncrementStep = -1
             Me.columnid_baza.AllowDBNull = false
             Me.columnid_baza.ReadOnly = true
             Me.columnid_baza.Unique = true
