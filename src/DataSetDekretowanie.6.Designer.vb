@@ -325,8 +325,8 @@ Partial Public Class DataSetDekretowanie
             MyBase.Columns.Add(Me.columninfiks_xx)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnid_miejsce}, true))
             Me.columnid_miejsce.AutoIncrement = true
-            Me.columnid_miejsce.AutoIncrementSeed = 1
-            Me.columnid_miejsce.AutoIncrementStep = 10
+            Me.columnid_miejsce.AutoIncrementSeed = -1
+            Me.columnid_miejsce.AutoIncrementStep = -1
             Me.columnid_miejsce.AllowDBNull = false
             Me.columnid_miejsce.ReadOnly = true
             Me.columnid_miejsce.Unique = true
