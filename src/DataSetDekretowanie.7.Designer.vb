@@ -171,8 +171,8 @@ Partial Public Class DataSetDekretowanie
             MyBase.Columns.Add(Me.columnnazwa_operacji)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnid_operacja}, true))
             Me.columnid_operacja.AutoIncrement = true
-            Me.columnid_operacja.AutoIncrementSeed = 1
-            Me.columnid_operacja.AutoIncrementStep = 10
+            Me.columnid_operacja.AutoIncrementSeed = -1
+            Me.columnid_operacja.AutoIncrementStep = -1
             Me.columnid_operacja.AllowDBNull = false
             Me.columnid_operacja.ReadOnly = true
             Me.columnid_operacja.Unique = true
