@@ -83,8 +83,8 @@ Partial Public Class DataSetDekretowanie
             MyBase.Columns.Add(Me.columntyp_miejsca)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnid_polecenie_ksiegowania}, true))
             Me.columnid_polecenie_ksiegowania.AutoIncrement = true
-            Me.columnid_polecenie_ksiegowania.AutoIncrementSeed = 1
-            Me.columnid_polecenie_ksiegowania.AutoIncrementStep = 10
+            Me.columnid_polecenie_ksiegowania.AutoIncrementSeed = -1
+            Me.columnid_polecenie_ksiegowania.AutoIncrementStep = -1
             Me.columnid_polecenie_ksiegowania.AllowDBNull = false
             Me.columnid_polecenie_ksiegowania.ReadOnly = true
             Me.columnid_polecenie_ksiegowania.Unique = true
