@@ -162,8 +162,8 @@ Partial Public Class DataSetDzienniki
             MyBase.Columns.Add(Me.columnnazwa_dziennika)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnid_dziennik}, true))
             Me.columnid_dziennik.AutoIncrement = true
-            Me.columnid_dziennik.AutoIncrementSeed = 1
-            Me.columnid_dziennik.AutoIncrementStep = 10
+            Me.columnid_dziennik.AutoIncrementSeed = -1
+            Me.columnid_dziennik.AutoIncrementStep = -1
             Me.columnid_dziennik.AllowDBNull = false
             Me.columnid_dziennik.ReadOnly = true
             Me.columnid_dziennik.Unique = true
