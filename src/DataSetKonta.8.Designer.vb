@@ -241,7 +241,8 @@ Partial Public Class DataSetKonta
             MyBase.Columns.Add(Me.columnatrybut_konta)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnid_atrybut_konta}, true))
             Me.columnid_atrybut_konta.AutoIncrement = true
-            Me.columnid_atrybut_konta.AutoIncrementStep = 10
+            Me.columnid_atrybut_konta.AutoIncrementSeed = -1
+            Me.columnid_atrybut_konta.AutoIncrementStep = -1
             Me.columnid_atrybut_konta.AllowDBNull = false
             Me.columnid_atrybut_konta.ReadOnly = true
             Me.columnid_atrybut_konta.Unique = true
