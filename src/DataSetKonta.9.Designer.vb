@@ -70,7 +70,8 @@ Partial Public Class DataSetKonta
             MyBase.Columns.Add(Me.columnrodzaj_atrybutu)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnid_rodzaj_atrybutu}, true))
             Me.columnid_rodzaj_atrybutu.AutoIncrement = true
-            Me.columnid_rodzaj_atrybutu.AutoIncrementStep = 10
+            Me.columnid_rodzaj_atrybutu.AutoIncrementSeed = -1
+            Me.columnid_rodzaj_atrybutu.AutoIncrementStep = -1
             Me.columnid_rodzaj_atrybutu.AllowDBNull = false
             Me.columnid_rodzaj_atrybutu.ReadOnly = true
             Me.columnid_rodzaj_atrybutu.Unique = true
