@@ -74,8 +74,8 @@ Partial Public Class DataSetRejestryVAT
             MyBase.Columns.Add(Me.columnbrutto)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnid_vat}, true))
             Me.columnid_vat.AutoIncrement = true
-            Me.columnid_vat.AutoIncrementSeed = 1
-            Me.columnid_vat.AutoIncrementStep = 10
+            Me.columnid_vat.AutoIncrementSeed = -1
+            Me.columnid_vat.AutoIncrementStep = -1
             Me.columnid_vat.AllowDBNull = false
             Me.columnid_vat.ReadOnly = true
             Me.columnid_vat.Unique = true
