@@ -59,8 +59,8 @@ Partial Public Class DataSetRozrachunki
             MyBase.Columns.Add(Me.columndolaczanie_uwag)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnid_rachunek_bankowy}, true))
             Me.columnid_rachunek_bankowy.AutoIncrement = true
-            Me.columnid_rachunek_bankowy.AutoIncrementSeed = 1
-            Me.columnid_rachunek_bankowy.AutoIncrementStep = 10
+            Me.columnid_rachunek_bankowy.AutoIncrementSeed = -1
+            Me.columnid_rachunek_bankowy.AutoIncrementStep = -1
             Me.columnid_rachunek_bankowy.AllowDBNull = false
             Me.columnid_rachunek_bankowy.ReadOnly = true
             Me.columnid_rachunek_bankowy.Unique = true
