@@ -74,8 +74,8 @@ Partial Public Class DataSetSprawozdania
             MyBase.Columns.Add(Me.columnopis)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnid_sprawozdanie}, true))
             Me.columnid_sprawozdanie.AutoIncrement = true
-            Me.columnid_sprawozdanie.AutoIncrementSeed = 1
-            Me.columnid_sprawozdanie.AutoIncrementStep = 10
+            Me.columnid_sprawozdanie.AutoIncrementSeed = -1
+            Me.columnid_sprawozdanie.AutoIncrementStep = -1
             Me.columnid_sprawozdanie.AllowDBNull = false
             Me.columnid_sprawozdanie.ReadOnly = true
             Me.columnid_sprawozdanie.Unique = true
