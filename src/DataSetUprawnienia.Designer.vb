@@ -608,8 +608,8 @@ Partial Public Class DataSetUprawnienia
             MyBase.Columns.Add(Me.columnadministrator)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnid_uzytkownik}, true))
             Me.columnid_uzytkownik.AutoIncrement = true
-            Me.columnid_uzytkownik.AutoIncrementSeed = 1
-            Me.columnid_uzytkownik.AutoIncrementStep = 10
+            Me.columnid_uzytkownik.AutoIncrementSeed = -1
+            Me.columnid_uzytkownik.AutoIncrementStep = -1
             Me.columnid_uzytkownik.AllowDBNull = false
             Me.columnid_uzytkownik.ReadOnly = true
             Me.columnid_uzytkownik.Unique = true
@@ -1267,8 +1267,8 @@ Partial Public Class DataSetUprawnienia
             MyBase.Columns.Add(Me.columnid_grupa_uprawnien)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnid_uprawnienie_uzytkownika}, true))
             Me.columnid_uprawnienie_uzytkownika.AutoIncrement = true
-            Me.columnid_uprawnienie_uzytkownika.AutoIncrementSeed = 1
-            Me.columnid_uprawnienie_uzytkownika.AutoIncrementStep = 10
+            Me.columnid_uprawnienie_uzytkownika.AutoIncrementSeed = -1
+            Me.columnid_uprawnienie_uzytkownika.AutoIncrementStep = -1
             Me.columnid_uprawnienie_uzytkownika.AllowDBNull = false
             Me.columnid_uprawnienie_uzytkownika.ReadOnly = true
             Me.columnid_uprawnienie_uzytkownika.Unique = true
@@ -1560,8 +1560,8 @@ Partial Public Class DataSetUprawnienia
             MyBase.Columns.Add(Me.columnadministrator)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnid_grupa_uprawnien}, true))
             Me.columnid_grupa_uprawnien.AutoIncrement = true
-            Me.columnid_grupa_uprawnien.AutoIncrementSeed = 1
-            Me.columnid_grupa_uprawnien.AutoIncrementStep = 10
+            Me.columnid_grupa_uprawnien.AutoIncrementSeed = -1
+            Me.columnid_grupa_uprawnien.AutoIncrementStep = -1
             Me.columnid_grupa_uprawnien.AllowDBNull = false
             Me.columnid_grupa_uprawnien.ReadOnly = true
             Me.columnid_grupa_uprawnien.Unique = true
@@ -2175,8 +2175,8 @@ Partial Public Class DataSetUprawnienia
             MyBase.Columns.Add(Me.columnprzegladanie)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnid_uprawnienie_do_danych}, true))
             Me.columnid_uprawnienie_do_danych.AutoIncrement = true
-            Me.columnid_uprawnienie_do_danych.AutoIncrementSeed = 1
-            Me.columnid_uprawnienie_do_danych.AutoIncrementStep = 10
+            Me.columnid_uprawnienie_do_danych.AutoIncrementSeed = -1
+            Me.columnid_uprawnienie_do_danych.AutoIncrementStep = -1
             Me.columnid_uprawnienie_do_danych.AllowDBNull = false
             Me.columnid_uprawnienie_do_danych.ReadOnly = true
             Me.columnid_uprawnienie_do_danych.Unique = true
