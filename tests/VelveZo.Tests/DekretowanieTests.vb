@@ -865,4 +865,21 @@ Public Class DekretowanieTests
         Assert.Equal(150D, Suma(id_dziennik))
         Assert.Equal(0, dekret().Rows.Count)
     End Sub
+
+    ''' <summary>
+    ''' A pattern refused (its symbol repeated) keeps its temporary key in the window; the patterns
+    ''' typed after it are all saved, also the one whose key from the database reaches that key.
+    ''' </summary>
+    <Fact>
+    Public Sub WzorcePoOdrzuconymZapisujaSie()
+        NaFormularzu(New FormDekretowanieWzorceKsiegowan(1),
+            Sub(f)
+                DodajDwaRazy(f.GridMyDataGridView, f.WzorceksiegowanBindingSource, "- powtórzony jest symbol wzorca księgowania,", "symbol_wzorca_ksiegowania", "WO45", "kierunek", "")
+                For i As Integer = 1 To 18
+                    Dodaj(f.GridMyDataGridView, f.WzorceksiegowanBindingSource, "symbol_wzorca_ksiegowania", "WO45-" & i, "kierunek", "")
+                Next
+                Assert.Equal(1, f.DataSetDekretowanie.wzorce_ksiegowan.Rows.Cast(Of DataRow).Count(Function(r) r.HasErrors))
+            End Sub)
+        Assert.Equal(19L, CLng(Wartosc("SELECT count(*) FROM wzorce_ksiegowan WHERE symbol_wzorca_ksiegowania LIKE 'WO45%'")))
+    End Sub
 End Class
