@@ -535,7 +535,7 @@ Public Class FormDekretowanieSzablon_01_kontrola
                 ' detaliczna is 30.00, vat_detaliczny 5.61, marza 4.39 and procent 0.180. Each
                 ' step is rounded to 2 places before the next step reads it.
                 .Cells("netto_column").Value = Math.Round(.Cells("ilosc_column").Value * .Cells("cena_zakupu_column").Value, 2)
-                .Cells("vat_column").Value = Math.Round(.Cells("netto_column").Value * val_Stawka_VAT / 100, 2)
+                .Cells("vat_column").Value = Math.Round(CDec(.Cells("netto_column").Value * val_Stawka_VAT / 100), 2, MidpointRounding.AwayFromZero)
                 .Cells("brutto_column").Value = Math.Round(.Cells("netto_column").Value + .Cells("vat_column").Value, 2)
 
                 .Cells("detaliczna_column").Value = Math.Round(.Cells("ilosc_column").Value * .Cells("ilosc_w_opakowaniu_column").Value * .Cells("cena_detaliczna_column").Value, 2)
