@@ -233,9 +233,9 @@ Public Class FormKontaAtrybutyKont
                 e.Cancel = True
             Case Else
                 Dim msg As String = ""
-                msg &= e.Context.ToString & Chr(130) & vbLf & Chr(130) & vbLf
-                msg &= e.Exception.GetType.ToString & Chr(130) & vbLf & Chr(130) & vbLf
-                msg &= e.Exception.ToString & Chr(130) & vbLf & Chr(130) & vbLf
+                msg &= e.Context.ToString & Chr(13) & vbLf & Chr(13) & vbLf
+                msg &= e.Exception.GetType.ToString & Chr(13) & vbLf & Chr(13) & vbLf
+                msg &= e.Exception.ToString & Chr(13) & vbLf & Chr(13) & vbLf
                 MessageBox.Show(msg)
                 e.ThrowException = False
                 e.Cancel = True
