@@ -623,6 +623,31 @@ Public Class DekretowanieTests
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub VatPolGroszaWGoreAZleLinieArkuszaPominiete()
+        Konto(id_ob, "330")
+        Dim ids = Wzorzec(1, "G45", "FG45", "", {1, "330", "Netto", "Zawsze"}, {2, "KONTRAHENT", "Brutto", "Zawsze"})
+        Dim plik = Path.Combine(Path.GetTempPath(), "arkusz_" & Guid.NewGuid().ToString("N") & ".csv")
+        ' 5% of 0.50; a rate code with no rate; a quantity that is no number.
+        File.WriteAllText(plik, "105,1,0.50" & vbCrLf & "199,1,10" & vbCrLf & "123,x,10" & vbCrLf)
+        NaFormularzu(New FormDekretowanieSzablon_01(id_ob, Okres(id_ob, 7), Nothing),
+            Sub(f)
+                f.MyComboBoxMiejsce.SelectedValue = ids(0)
+                f.MyComboBoxOperacja.SelectedValue = ids(1)
+                f.MyButtonDalej.PerformClick()
+                Dim arkusz = CType(GetType(FormDekretowanieSzablon_01).GetField("oForm_kontrola", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), FormDekretowanieSzablon_01_kontrola)
+                arkusz.Show()
+                Narysuj(arkusz.GridMyDataGridView, arkusz.ArkuszkontrolnyBindingSource)
+                Obsluz(Sub() Klawisz(arkusz.GridMyDataGridView, Keys.F9), okno:=Sub(o) WskazPlik(o, plik))
+                Klawisz(arkusz.GridMyDataGridView, Keys.F12)
+                ' A line typed in the template: 23% of 1.50 is 0.345; VAT is worked out on entering its cell.
+                Narysuj(f.MyDataGridViewVat, f.VatBindingSource)
+                Wiersz(f.DataSetDekretowanie.vat, "id_faktura", 1, "id_stawka_vat", Stawka23(), "netto", 1.5D, "vat", 0D)
+                f.MyDataGridViewVat.CurrentCell = f.MyDataGridViewVat.Rows(1).Cells("vat_column")
+                Assert.Equal({0.03D, 0.35D}, f.DataSetDekretowanie.vat.Select(Function(r) r.vat).ToArray())
+            End Sub)
+    End Sub
+
     ' ------------------------------------------------------------------ J41
     <Fact>
     Public Sub SzablonKasowyKPZaplatyFakturyRozliczaJa()
