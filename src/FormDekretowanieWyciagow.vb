@@ -102,6 +102,7 @@ Public Class FormDekretowanieWyciagow
                     Message_Connecting("Przygotowanie dekretu. Proszę czekać ...")
                     Fk_wspolne_dziennikiTableAdapter.FillBy__id_okres_bilansowy__typ_dziennika(DataSetWspolne.fk_wspolne_dzienniki, id_okres_bilansowy, 1)
                     MyComboBoxDziennik.SelectedValue = 0
+                    ButtonZapisz_dekret.Enabled = False
                     '
                     Dim strona_kodowa$ = DataSetWspolne.fk_wspolne_rachunki_bankowe.FindByid_rachunek_bankowy(CInt(MyComboBoxRachunekBankowy.SelectedValue)).strona_kodowa_importu
                     ' An empty code page falls back to windows-1250.
