@@ -537,7 +537,7 @@ Public Class DokumentyTests
 
     ''' <summary>
     ''' F12 in an empty cell of a new posting line types the cell above by keys: the account, and a
-    ''' text with Polish letters, quotes and punctuation whole (its first letter after {F2}).
+    ''' text with Polish letters, quotes, punctuation and the keys' signs whole (its first letter after {F2}).
     ''' </summary>
     <Fact>
     Public Sub F12WNowejLiniiPrzepisujeKontoITekstZLiniiPowyzej()
@@ -550,9 +550,9 @@ Public Class DokumentyTests
                 Application.DoEvents()
                 Naglowek(d, "PK 83", New Date(2026, 1, 13))
                 Dim g = d.DekretyMyDataGridView
-                Wpisz(g, Nothing, "100-83", "401-83", "83", Nothing, "Łódź ""żółć"": #1'a'!")
+                Wpisz(g, Nothing, "100-83", "401-83", "83", Nothing, "Łódź ""żółć"": #1'a'! (1+2)%^~{a}[b]")
                 Klawisz(g, Keys.Down)
-                For Each para In {({"DataGridViewTextBoxColumn_konto_wn", "100-83"}), ({"DataGridViewTextBoxColumn_tresc", "Łódź ""żółć"": #1'a'!"})}
+                For Each para In {({"DataGridViewTextBoxColumn_konto_wn", "100-83"}), ({"DataGridViewTextBoxColumn_tresc", "Łódź ""żółć"": #1'a'! (1+2)%^~{a}[b]"})}
                     Dim komorka = g.Rows(g.NewRowIndex).Cells(para(0))
                     Dim powyzej = para(1)
                     g.CurrentCell = komorka
