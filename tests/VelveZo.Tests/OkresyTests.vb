@@ -116,6 +116,19 @@ Public Class OkresyTests
             Obsluz(Sub() Stan.oMdiForm.ZmienOkresToolStripMenuItem.PerformClick(), okno:=Sub(f) CType(f, FormOkresWybor).ButtonCancel.PerformClick())
             Assert.Equal(id2034, Stan.id_okres_bilansowy)
             Assert.Equal(styczen2034, Stan.id_okres)
+
+            ' A year without months offers no month: OK keeps the window open, Cancel keeps the period.
+            Dim id2039 = RokBilansowy(2039)
+            Wartosc("DELETE FROM okresy WHERE id_okres_bilansowy = @p0", id2039)
+            Obsluz(Sub() Stan.oMdiForm.ZmienOkresToolStripMenuItem.PerformClick(), okno:=
+                Sub(f)
+                    Dim w = CType(f, FormOkresWybor)
+                    w.MyComboBoxWyborOkresuBilansowego.SelectedValue = id2039
+                    w.ButtonOK.PerformClick()
+                    If w.DialogResult = DialogResult.None Then w.ButtonCancel.PerformClick()
+                End Sub)
+            Assert.Equal(id2034, Stan.id_okres_bilansowy)
+            Assert.Equal(styczen2034, Stan.id_okres)
         Finally
             Stan.id_okres_bilansowy = 0
             Stan.id_okres = 0
