@@ -169,6 +169,7 @@ Partial Public Class FormVelveZo
         Dim About As New FormOProgramie
 
         About.ShowDialog()
+        About.Dispose()
 
     End Sub
 
@@ -492,6 +493,7 @@ Partial Public Class FormVelveZo
         ' before working in other windows.
         Dim OkresNowy As New FormOkresNowy(Stan.id_okres_bilansowy, Stan.nazwa_okresu_bilansowego)
         OkresNowy.ShowDialog()
+        OkresNowy.Dispose()
 
     End Sub
 
@@ -499,6 +501,7 @@ Partial Public Class FormVelveZo
 
         Dim OkresZamkniety As New FormOkresZamknij(Stan.id_okres_bilansowy)
         OkresZamkniety.ShowDialog()
+        OkresZamkniety.Dispose()
 
     End Sub
 
@@ -506,6 +509,7 @@ Partial Public Class FormVelveZo
 
         Dim OkresOtworz As New FormOkresOtworz(Stan.id_okres_bilansowy)
         OkresOtworz.ShowDialog()
+        OkresOtworz.Dispose()
 
     End Sub
 
@@ -513,6 +517,7 @@ Partial Public Class FormVelveZo
 
         Dim OkresDelete As New FormOkresUsun(Stan.id_okres_bilansowy)
         OkresDelete.ShowDialog()
+        OkresDelete.Dispose()
 
     End Sub
 
@@ -525,6 +530,7 @@ Partial Public Class FormVelveZo
 
 
         BilansoweNow.ShowDialog()
+        BilansoweNow.Dispose()
 
     End Sub
 
@@ -532,6 +538,7 @@ Partial Public Class FormVelveZo
 
         Dim BilansoweDelete As New FormOkresBilansowyUsun(Stan.id_okres_bilansowy, Stan.nazwa_okresu_bilansowego)
         BilansoweDelete.ShowDialog()
+        BilansoweDelete.Dispose()
 
     End Sub
 
@@ -676,6 +683,7 @@ Partial Public Class FormVelveZo
         Dim NowaTran As New FormRozrachunkiTransakcjeDoPrzelewow(Stan.id_okres_bilansowy)
 
         NowaTran.ShowDialog()
+        NowaTran.Dispose()
 
     End Sub
 
@@ -907,6 +915,7 @@ Partial Public Class FormVelveZo
         Dim ChildForm As New FormDekretowanieBazy
 
         ChildForm.ShowDialog()
+        ChildForm.Dispose()
 
     End Sub
 
@@ -925,6 +934,7 @@ Partial Public Class FormVelveZo
 
 
         ChildForm.ShowDialog()
+        ChildForm.Dispose()
 
     End Sub
 
@@ -934,6 +944,7 @@ Partial Public Class FormVelveZo
 
 
         ChildForm.ShowDialog()
+        ChildForm.Dispose()
 
     End Sub
 
@@ -943,6 +954,7 @@ Partial Public Class FormVelveZo
 
 
         ChildForm.ShowDialog()
+        ChildForm.Dispose()
 
     End Sub
 
@@ -952,6 +964,7 @@ Partial Public Class FormVelveZo
 
 
         ChildForm.ShowDialog()
+        ChildForm.Dispose()
 
     End Sub
 
@@ -962,6 +975,7 @@ Partial Public Class FormVelveZo
 
 
         ChildForm.ShowDialog()
+        ChildForm.Dispose()
 
     End Sub
 
@@ -975,6 +989,7 @@ Partial Public Class FormVelveZo
 
 
         ChildForm.ShowDialog()
+        ChildForm.Dispose()
 
     End Sub
 
@@ -984,6 +999,7 @@ Partial Public Class FormVelveZo
 
 
         ChildForm.ShowDialog()
+        ChildForm.Dispose()
 
     End Sub
 
@@ -994,6 +1010,7 @@ Partial Public Class FormVelveZo
 
 
         ChildForm.ShowDialog()
+        ChildForm.Dispose()
 
     End Sub
 
@@ -1003,6 +1020,7 @@ Partial Public Class FormVelveZo
 
 
         ChildForm.ShowDialog()
+        ChildForm.Dispose()
 
     End Sub
 
@@ -1012,6 +1030,7 @@ Partial Public Class FormVelveZo
 
 
         ChildForm.ShowDialog()
+        ChildForm.Dispose()
 
     End Sub
 
@@ -1022,6 +1041,7 @@ Partial Public Class FormVelveZo
 
 
         ChildForm.ShowDialog()
+        ChildForm.Dispose()
 
     End Sub
 
@@ -1039,6 +1059,7 @@ Partial Public Class FormVelveZo
         Dim ChildForm As New FormKonfiguracja(FormKonfiguracja.Opcje.DaneFirmy)
 
         ChildForm.ShowDialog()
+        ChildForm.Dispose()
 
     End Sub
 
@@ -1053,6 +1074,7 @@ Partial Public Class FormVelveZo
         Dim ChildForm As New FormKonfiguracja(FormKonfiguracja.Opcje.DaneKonfiguracyjne)
 
         ChildForm.ShowDialog()
+        ChildForm.Dispose()
 
     End Sub
 
