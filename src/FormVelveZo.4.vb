@@ -25,6 +25,7 @@ Partial Public Class FormVelveZo
         ' This modal dialog gets only the balance period id, not id_okres.
         Dim frm As New FormOkresBilansowyPrzeniesienieBo(Stan.id_okres_bilansowy)
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
     Private Sub RachunkiBankoweToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RachunkiBankoweToolStripMenuItem1.Click
@@ -83,32 +84,38 @@ Partial Public Class FormVelveZo
         ' period ids. They do not depend on the selected period through their constructor.
         Dim frm As New FormDekretowaniePoleceniaKsiegowania(Enums.enumTypTransakcji.Pozycje)
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
     Private Sub KasyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KasyToolStripMenuItem.Click
         Dim frm As New FormDekretowanieMiejsca(Enums.enumTypTransakcji.Pozycje)
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
     Private Sub OperacjeToolStripMenuItem1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OperacjeToolStripMenuItem1.Click
         Dim frm As New FormDekretowanieOperacje(Enums.enumTypTransakcji.Pozycje)
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
     Private Sub WzorceKsiegowanToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WzorceKsiegowanToolStripMenuItem2.Click
         Dim frm As New FormDekretowanieWzorceKsiegowan(Enums.enumTypTransakcji.Pozycje)
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
     Private Sub GrupyUprawnienToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GrupyUprawnienToolStripMenuItem.Click
         ' The permission dialogs are modal and take no period ids.
         Dim frm As New FormUprawnieniaGrupyUprawnien()
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
     Private Sub UzytkownicyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UzytkownicyToolStripMenuItem.Click
         Dim frm As New FormUprawnieniaUzytkownicy()
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
     Private Sub WynikDzialalnosciDETALToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WynikDzialalnosciDETALToolStripMenuItem.Click
@@ -345,6 +352,7 @@ Partial Public Class FormVelveZo
                     Stan.id_okres = id_okres_temp
                     Stan.id_okres_bilansowy = id_okres_bilansowy_temp
                 End If
+                frm.Dispose()
             Catch ex As Exception
                 Stan.id_okres = id_okres_temp
                 Stan.id_okres_bilansowy = id_okres_bilansowy_temp
