@@ -60,8 +60,8 @@ Public Class FormRozrachunkiPrzelewy
 
         Catch ex As Exception
 
-            ' problemy is never reset to False. After any failure, Delete, F7, F8 and F11 stay
-            ' disabled until the form is reopened, while Escape still closes it.
+            ' After a failure Delete, F7, F8 and F11 stay disabled until a later load (a change of
+            ' bank account) succeeds, while Escape still closes the form.
             problemy = True
             Funkcje.Message_NotConnected(ex)
         End Try
@@ -85,6 +85,7 @@ Public Class FormRozrachunkiPrzelewy
     Private Sub Laduj_dane()
 
         Try
+            problemy = False
             ' +++++ Ladowanie danych
 
             Funkcje.Message_Connecting()
