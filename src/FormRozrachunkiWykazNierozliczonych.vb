@@ -83,6 +83,7 @@ Public Class FormRozrachunkiWykazNierozliczonych
 
   Private Sub Laduj_dane()
     Try
+      problemy = False
       Funkcje.Message_Connecting()
 
       ' Permissions are re-read on every load, so F11 also picks up changed rights.
