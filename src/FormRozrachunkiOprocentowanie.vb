@@ -193,10 +193,10 @@ Public Class FormRozrachunkiOprocentowanie
                 Dim opis As String
                 opis = ""
                 'context
-                opis = opis & e.Context.ToString & Chr(130) & vbLf & Chr(130) & vbLf
+                opis = opis & e.Context.ToString & Chr(13) & vbLf & Chr(13) & vbLf
                 'Exception
-                opis = opis & e.Exception.GetType.ToString & Chr(130) & vbLf & Chr(130) & vbLf
-                opis = opis & e.Exception.ToString & Chr(130) & vbLf & Chr(130) & vbLf
+                opis = opis & e.Exception.GetType.ToString & Chr(13) & vbLf & Chr(13) & vbLf
+                opis = opis & e.Exception.ToString & Chr(13) & vbLf & Chr(13) & vbLf
                 MessageBox.Show(opis)
                 e.ThrowException = False
                 e.Cancel = True
