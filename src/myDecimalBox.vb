@@ -93,7 +93,7 @@ Public Class myDecimalBox
     ''' Subscribers run first; any key hides a shown tooltip.
     ''' </summary>
     Private Sub KeyDownHandler(ByVal sender As Object, ByVal e As KeyEventArgs)
-        oToolTip.Hide(Me)
+        oToolTip.Hide(Parent)
         RaiseEvent KeyDown(sender, e)
         If e.Handled = False Then
             If e.KeyCode = Keys.Up Then
@@ -112,12 +112,12 @@ Public Class myDecimalBox
                 Dim ret As Object = ValidateText()
                 If ret Is Nothing Then
                     e.Handled = True
-                    oToolTip.Hide(Me)
+                    oToolTip.Hide(Parent)
                     myValue = 0
                 Else
                     If SprawdzZakres(ret) = False Then
                         e.Handled = True
-                        oToolTip.Hide(Me)
+                        oToolTip.Hide(Parent)
                         myValue = 0
                     End If
                 End If
