@@ -773,7 +773,7 @@ Public Class FormRejestryVatFakturyEdycja
                 ' overwritten. For example, netto 200.00 at 23 gives 46.00. With no matching rate,
                 ' stawka_vat stays 0.
                 If oRow.Cells("vat_column").Value = 0 Then
-                    oRow.Cells("vat_column").Value = Math.Round(oRow.Cells("netto_column").Value * stawka_vat / 100, 2)
+                    oRow.Cells("vat_column").Value = Math.Round(CDec(oRow.Cells("netto_column").Value * stawka_vat / 100), 2, MidpointRounding.AwayFromZero)
                 End If
             End If
 
