@@ -1,4 +1,0 @@
-Partial Class FormDokumentyEdycja
-    Inherits System.Windows.Forms.Form
-
-End Class
