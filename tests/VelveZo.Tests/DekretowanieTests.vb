@@ -234,7 +234,7 @@ Public Class DekretowanieTests
             End Sub)
     End Function
 
-    ' ------------------------------------------------------------------ J33
+    ' ------------------------------------------------------------------ Automatyczne dekretowanie
     <Fact>
     Public Sub DekretFakturSprzedazyPokazujeBrakujaceKontaIZapisujeSieDoDziennika()
         ' A year of its own: the VAT accounts 700/222 of the scheme are missing there.
@@ -265,7 +265,7 @@ Public Class DekretowanieTests
         Assert.NotNull(Wartosc("SELECT id_konto FROM konta WHERE id_okres_bilansowy = @p0 AND konto = '222'", id_ob))
     End Sub
 
-    ' ------------------------------------------------------------------ J34, J34a
+    ' ------------------------------------------------------------------ Automatyczne dekretowanie wyciągów bankowych, Uzupełnij konta
     <Fact>
     Public Sub WyciagBankowyZPlikuMazowiaPoUzupelnieniuKontZapisujeSie()
         Dim id_dziennik = Dziennik("WB45")
@@ -352,7 +352,7 @@ Public Class DekretowanieTests
         Assert.Equal(250D, CDec(Wartosc("SELECT x.kwota FROM dekrety x JOIN konta k ON k.id_konto = x.id_konto WHERE k.konto = '202-4501' AND k.id_okres_bilansowy = @p0 AND x.strona = 1", id_ob)))
     End Sub
 
-    ' ------------------------------------------------------------------ J35
+    ' ------------------------------------------------------------------ Automatyczne dekretowanie przyrostowe
     <Fact>
     Public Sub DekretowaniePrzyrostoweDopisujeNoweIZmieniaZmienioneDokumenty()
         Dim id_dziennik = Dziennik("ZA45")
@@ -393,7 +393,7 @@ Public Class DekretowanieTests
         Assert.Equal(246D + 123D + 61.5D, Suma(id_dziennik))
     End Sub
 
-    ' ------------------------------------------------------------------ J36
+    ' ------------------------------------------------------------------ account attributes from a source database
     <Fact>
     Public Sub ImportAtrybutowPrzenosiAtrybutyKontZPoprzedniegoRoku()
         Dim rok1 = RokBilansowy(2046)
@@ -431,7 +431,7 @@ Public Class DekretowanieTests
         Assert.Equal("b@klient.pl", atrybut("204-4702"))
     End Sub
 
-    ' ------------------------------------------------------------------ J37
+    ' ------------------------------------------------------------------ Szablony księgowań › Bazy danych
     <Fact>
     Public Sub RejestrBazZrodlowychZapisujeSerwerIBaze()
         NaFormularzu(New FormDekretowanieBazy(),
@@ -439,7 +439,7 @@ Public Class DekretowanieTests
         Assert.Equal("127.0.0.1", Wartosc("SELECT serwer FROM bazy WHERE baza = 'zrodlo_place_45'"))
     End Sub
 
-    ' ------------------------------------------------------------------ J38a–e
+    ' ------------------------------------------------------------------ Polecenia księgowania, Miejsca, Operacje, Wzorce księgowań and their lines
     <Fact>
     Public Sub SlownikiMiejscOperacjiWzorcowIPolecenTworzaDekretSzablonu()
         ' Each symbol (the posting order: place and operation) typed twice; the repeat is refused.
@@ -478,7 +478,7 @@ Public Class DekretowanieTests
         Assert.All(linie, Sub(r) Assert.Equal("Zawsze", r.symbol_elementu_warunek))
     End Sub
 
-    ' ------------------------------------------------------------------ J38f
+    ' ------------------------------------------------------------------ a pattern's copy (F12)
     <Fact>
     Public Sub PowielenieWzorcaKopiujeGoZPozycjami()
         Wzorzec(1, "P45", "ZP45", "", {1, "401", "Netto", "Zawsze"}, {2, "KONTRAHENT", "Netto", "Zawsze"})
@@ -499,7 +499,7 @@ Public Class DekretowanieTests
         Assert.Equal(2L, CLng(Wartosc("SELECT count(*) FROM wzorce_ksiegowan_pozycje p JOIN wzorce_ksiegowan w ON w.id_wzorzec_ksiegowania = p.id_wzorzec_ksiegowania WHERE w.symbol_wzorca_ksiegowania = 'WP45(K)'")))
     End Sub
 
-    ' ------------------------------------------------------------------ J38g, J38h
+    ' ------------------------------------------------------------------ a pattern's export (F3) and import (F4)
     <Fact>
     Public Sub WzorzecEksportowanyDoXmlWracaImportemJakoNowyWzorzec()
         Wzorzec(1, "X45", "ZX45", "", {1, "402", "Brutto", "Kwota dodatnia"}, {2, "KONTRAHENT", "Brutto", "Zawsze"})
@@ -521,7 +521,7 @@ Public Class DekretowanieTests
         Assert.Equal(2L, CLng(Wartosc("SELECT count(*) FROM wzorce_ksiegowan_pozycje p JOIN wzorce_ksiegowan w ON w.id_wzorzec_ksiegowania = p.id_wzorzec_ksiegowania JOIN elementy e ON e.id_element = p.id_element_warunek WHERE w.symbol_wzorca_ksiegowania IN ('WX45', 'WX45(I)') AND e.symbol_elementu = 'Kwota dodatnia'")))
     End Sub
 
-    ' ------------------------------------------------------------------ J40, J40a
+    ' ------------------------------------------------------------------ invoice template, control sheet
     <Fact>
     Public Sub SzablonFakturyZakupuZArkuszemKontrolnymZPlikuKsiegujeDokumentIRejestr()
         Dim id_dziennik = Dziennik("FZ45")
@@ -648,7 +648,7 @@ Public Class DekretowanieTests
             End Sub)
     End Sub
 
-    ' ------------------------------------------------------------------ J41
+    ' ------------------------------------------------------------------ cash template KP/KW
     <Fact>
     Public Sub SzablonKasowyKPZaplatyFakturyRozliczaJa()
         Dim id_kasa = Dziennik("KS45")
@@ -800,7 +800,7 @@ Public Class DekretowanieTests
         Assert.Equal(1, Dokumentow(id_dziennik))
     End Sub
 
-    ' ------------------------------------------------------------------ J33: schemes reading another program's database
+    ' ------------------------------------------------------------------ Automatyczne dekretowanie: schemes reading another program's database
     <Fact>
     Public Sub DekretListPlacCzytaBazeProgramuPlaceIZapisujeSieDoDziennika()
         id_ob = RokBilansowy(2048)

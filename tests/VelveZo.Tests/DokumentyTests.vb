@@ -470,7 +470,7 @@ Public Class DokumentyTests
     End Sub
 
     ''' <summary>
-    ''' J11's error path: a year with no year before it gets the procedure's class-15 message.
+    ''' Wczytaj bilans otwarcia's error path: a year with no year before it gets the procedure's class-15 message.
     ''' </summary>
     <Fact>
     Public Sub BilansOtwarciaBezPoprzedniegoRoku()

@@ -144,7 +144,7 @@ Public Class KontaTests
         Return CInt(Wartosc("SELECT count(*) FROM konta WHERE id_okres_bilansowy = @p0 AND konto = @p1", rok, symbol))
     End Function
 
-    ' ---------------------------------------------------------------- J13, J13a
+    ' ---------------------------------------------------------------- Konta księgowe, an account's edit
     <Fact>
     Public Sub PlanKontDodajePoprawiaFiltrujeIKasujeKonta()
         Dim dane() As String = Nothing
@@ -257,7 +257,7 @@ Public Class KontaTests
         Assert.Equal({False, False}, dodawanie)
     End Sub
 
-    ' ---------------------------------------------------------------- J14
+    ' ---------------------------------------------------------------- Konta księgowe syntetyczne
     <Fact>
     Public Sub KontoSyntetyczneZapisujeSieIKasuje()
         Dim rozrachunkowe As Object = Nothing, wynikowe As Object = Nothing
@@ -309,7 +309,7 @@ Public Class KontaTests
         Assert.Null(Wartosc("SELECT konto_syntetyczne FROM konta_syntetyczne WHERE id_okres_bilansowy = @p0 AND konto_syntetyczne = '2T9'", rok))
     End Sub
 
-    ' ---------------------------------------------------------------- J15
+    ' ---------------------------------------------------------------- Rodzaje atrybutów
     <Fact>
     Public Sub RodzajAtrybutuZapisujeSieWRoku()
         NaFormularzu(New FormKontaRodzajeAtrybutow(rok),
@@ -322,7 +322,7 @@ Public Class KontaTests
         Assert.Equal(1, CInt(Wartosc("SELECT count(*) FROM rodzaje_atrybutow WHERE id_okres_bilansowy = @p0 AND rodzaj_atrybutu = 'BRANZA'", rok)))
     End Sub
 
-    ' ---------------------------------------------------------------- J13d
+    ' ---------------------------------------------------------------- an account's attribute values
     <Fact>
     Public Sub AtrybutKontaZWykazuF6()
         Dim id_konto = Konto("206-09", "Z atrybutem")
@@ -355,7 +355,7 @@ Public Class KontaTests
         Assert.Equal("Mazowsze", CStr(Wartosc("SELECT atrybut_konta FROM atrybuty_kont WHERE id_konto = @p0 AND id_rodzaj_atrybutu = @p1", id_konto, rodzaj.id_rodzaj_atrybutu)))
     End Sub
 
-    ' ---------------------------------------------------------------- J17
+    ' ---------------------------------------------------------------- Znaczniki
     <Fact>
     Public Sub ZnacznikiPokazujeBezZmian()
         ' No form enters markers: they come with the database.
@@ -376,7 +376,7 @@ Public Class KontaTests
     End Sub
 
     ''' <summary>
-    ''' J13/J17: a shipped marker chosen in each marker column of Konta księgowe is saved when the
+    ''' A shipped marker chosen in each marker column of Konta księgowe is saved when the
     ''' row is left and shown again in the reopened window.
     ''' </summary>
     <Fact>
@@ -404,7 +404,7 @@ Public Class KontaTests
             End Sub)
     End Sub
 
-    ' ---------------------------------------------------------------- J13c
+    ' ---------------------------------------------------------------- an account's monthly turnovers
     <Fact>
     Public Sub ObrotyKontaIJegoZapisyF5F6()
         Dim id_konto = Konto("207-01", "Obroty")
@@ -441,7 +441,7 @@ Public Class KontaTests
         Assert.Equal({"Transakcje:0/15,40/0", "Korekty BO:500/0"}, zapisy)
     End Sub
 
-    ' ---------------------------------------------------------------- J13b
+    ' ---------------------------------------------------------------- GUS lookup by NIP
     <Fact>
     Public Sub GusUzupelniaDaneKontaPoNipie()
         Dim komunikaty As New List(Of String)
@@ -476,7 +476,7 @@ Public Class KontaTests
         Assert.Equal("5260000000", nazwa("nip"))
     End Sub
 
-    ' ---------------------------------------------------------------- J18-J24
+    ' ---------------------------------------------------------------- ledger prints
     <Fact>
     Public Sub ZestawienieSaldIObrotowZaStyczen()
         Dim f As New FormWydrukZestawienieSaldObrotow(rok, Miesiac(1))

@@ -184,7 +184,7 @@ Public Class NarzedziaTests
     End Sub
 
     ''' <summary>
-    ''' J58/J58b: a user is saved as an ordinary account, gets two groups through F5; the built-in
+    ''' A user is saved as an ordinary account, gets two groups through F5; the built-in
     ''' administrator can be neither edited nor given groups.
     ''' </summary>
     <Fact>
@@ -224,7 +224,7 @@ Public Class NarzedziaTests
     End Sub
 
     ''' <summary>
-    ''' J58a: F3 asks for a login's new password (database/add-login.sh) and sets it: the login then
+    ''' F3 asks for a login's new password (database/add-login.sh) and sets it: the login then
     ''' signs in with the new one, not with the old, and without the users' edit right may not
     ''' change it itself. A user without a login gets the program's error, a Windows account its
     ''' message.
@@ -260,7 +260,7 @@ Public Class NarzedziaTests
     End Sub
 
     ''' <summary>
-    ''' J59/J59a-c: a group's rights per function (F5, the defaults then one switched off), per
+    ''' A group's rights per function (F5, the defaults then one switched off), per
     ''' account (F6) and per journal (F7).
     ''' </summary>
     <Fact>
@@ -296,7 +296,7 @@ Public Class NarzedziaTests
     End Sub
 
     ''' <summary>
-    ''' J59d: F12 copies a group ("<name> - kopia"); the copy's windows show the same rights.
+    ''' F12 copies a group ("<name> - kopia"); the copy's windows show the same rights.
     ''' </summary>
     <Fact>
     Public Sub KopiaGrupyMaTeSamePrawa()
@@ -456,7 +456,7 @@ Public Class NarzedziaTests
     End Sub
 
     ''' <summary>
-    ''' J57/J55: the folder key set in Konfiguracja; the backup writes its file there with progress
+    ''' The folder key set in Konfiguracja; the backup writes its file there with progress
     ''' shown; the file restores into a new database holding the document. With the key empty the
     ''' backup stays disabled.
     ''' </summary>
@@ -512,7 +512,7 @@ Public Class NarzedziaTests
     End Sub
 
     ''' <summary>
-    ''' J56: the company name changed in Dane firmy shows in a print's header.
+    ''' The company name changed in Dane firmy shows in a print's header.
     ''' </summary>
     <Fact>
     Public Sub DaneFirmyWNaglowkuWydruku()
@@ -526,7 +526,7 @@ Public Class NarzedziaTests
     End Sub
 
     ''' <summary>
-    ''' J57: the descriptions show whole as the window opens; a value typed and the window closed at
+    ''' Konfiguracja: the descriptions show whole as the window opens; a value typed and the window closed at
     ''' once, its cell still in edit (no Enter), is asked about and saved.
     ''' </summary>
     <Fact>
@@ -551,7 +551,7 @@ Public Class NarzedziaTests
     End Sub
 
     ''' <summary>
-    ''' J60: a letter's text edited in FormTeksty shows in the letter.
+    ''' A letter's text edited in FormTeksty shows in the letter.
     ''' </summary>
     <Fact>
     Public Sub TekstListuZmienionyWidacWLiscie()

@@ -162,7 +162,7 @@ Public Class SprawozdaniaTests
         Obsluz(Sub() f.Dispose())
     End Sub
 
-    ' ------------------------------------------------------------------ statements (J49a-J49i)
+    ' ------------------------------------------------------------------ statements
 
     <Fact>
     Public Sub RachunekZyskowIStratObuWariantowZDwomaOkresami()
@@ -395,7 +395,7 @@ Public Class SprawozdaniaTests
         End Try
     End Sub
 
-    ' ------------------------------------------------------------------ e-declarations (J52-J54)
+    ' ------------------------------------------------------------------ e-declarations
 
     ''' <summary>Prepares the declaration chosen by its title for January; returns the XML the form keeps.</summary>
     Private Function PrzygotujDeklaracje(ByVal f As FormEDeklaracje, ByVal tytul As String, ByVal id_ob As Integer) As String
