@@ -572,12 +572,12 @@ Public Class BazaDanych
 
     End Function
 
-    Public Function KonwertujXml(ByVal sourxeXml As String) As String
+    Public Function KonwertujXml(ByVal sourceXml As String) As String
         Dim xmldoc = New XmlDocument()
         ' With no resolver, external resources named in the document are not fetched while
         ' loading.
         xmldoc.XmlResolver = Nothing
-        xmldoc.Load(New StringReader(sourxeXml))
+        xmldoc.Load(New StringReader(sourceXml))
         Using mStream = New MemoryStream()
             Dim xmlWriterSet = New XmlWriterSettings()
             ' ISO-8859-1 maps each byte to one character, so GetString returns exactly what the
