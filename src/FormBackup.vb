@@ -21,7 +21,7 @@ Public Class FormBackup
 
     End Sub
 
-    Private Sub FormTeksty_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FormBackup_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
 
             Funkcje.Message_Connecting()
