@@ -13,7 +13,7 @@ Public Class FormWebBrowser
         DocumentText = "<html><head><meta http-equiv=""Content-Language"" content=""pl""><meta http-equiv=""Content-Type"" content=""text/html; charset=windows-1250""></head><body><p><font face=""Arial"">" & par_tekst & "</font></p></body></html>"
     End Sub
 
-    Private Sub FormRaportyReportingServices_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FormWebBrowser_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Strona_startowa()
     End Sub
 
@@ -33,7 +33,7 @@ Public Class FormWebBrowser
         End If
     End Sub
 
-    Private Sub FormRaportyReportingServices_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+    Private Sub FormWebBrowser_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         WebBrowser1.Stop()
     End Sub
 
