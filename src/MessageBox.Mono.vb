@@ -12,8 +12,8 @@ Friend NotInheritable Class MessageBox
                                 Optional ByVal defaultButton As MessageBoxDefaultButton = MessageBoxDefaultButton.Button1) As DialogResult
         Show = System.Windows.Forms.MessageBox.Show(text, caption, buttons, icon, defaultButton)
         For Each okno As Form In Application.OpenForms
-            For Each pole As Form In okno.OwnedForms
-                If Not pole.Visible AndAlso pole.GetType().Name = "MessageBoxForm" Then okno.RemoveOwnedForm(pole)
+            For Each oknoPodrzedne As Form In okno.OwnedForms
+                If Not oknoPodrzedne.Visible AndAlso oknoPodrzedne.GetType().Name = "MessageBoxForm" Then okno.RemoveOwnedForm(oknoPodrzedne)
             Next
         Next
     End Function
