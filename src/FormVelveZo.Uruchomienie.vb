@@ -32,8 +32,8 @@ Partial Public Class FormVelveZo
 
     Private Sub CloseAllToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles CloseAllToolStripMenuItem.Click
         ' Each MDI child gets its own close request. A child that cancels its closing stays open.
-        For Each cofrm As Form In Me.MdiChildren
-            cofrm.Close()
+        For Each ChildForm As Form In Me.MdiChildren
+            ChildForm.Close()
         Next
     End Sub
 
