@@ -109,9 +109,9 @@ Partial Public Class FormVelveZo
                             If oBazaDanych.CzyBazaZawieraOkresBilansowy() = False Then
                                 ' This is shown only when the database has no fiscal year at all.
                                 ' Cancelling it ends start-up.
-                                Dim oftbd As New FormOkresBilansowyNowy
-                                DRes = oftbd.ShowDialog
-                                oftbd.Dispose()
+                                Dim FormaOkresBilansowyNowy As New FormOkresBilansowyNowy
+                                DRes = FormaOkresBilansowyNowy.ShowDialog
+                                FormaOkresBilansowyNowy.Dispose()
 
                                 Anulowano = Not (DRes = Windows.Forms.DialogResult.OK)
                             End If
