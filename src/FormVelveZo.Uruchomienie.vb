@@ -90,10 +90,10 @@ Partial Public Class FormVelveZo
                         WyswietlKomunikat("", 0)
                         Info.Komunikat("", 0)
 
-                        Dim sbWersjaBazy As Integer
-                        Dim sbWymaganaWersjaBazy As Integer
-                        sbWersjaBazy = oBazaDanych.WartoscKluczaTabeliKonfiguracja("wersja_bazy_danych")
-                        sbWymaganaWersjaBazy = oBazaDanych.WartoscKluczaTabeliKonfiguracja("wymagana_wersja_velvezo")
+                        Dim nWersjaBazy As Integer
+                        Dim nWymaganaWersjaBazy As Integer
+                        nWersjaBazy = oBazaDanych.WartoscKluczaTabeliKonfiguracja("wersja_bazy_danych")
+                        nWymaganaWersjaBazy = oBazaDanych.WartoscKluczaTabeliKonfiguracja("wymagana_wersja_velvezo")
 
                         ' Start-up goes ahead only if all three checks pass: the program meets the
                         ' minimum the database asks for, and the database and its procedures meet
