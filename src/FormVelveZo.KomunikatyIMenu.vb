@@ -81,7 +81,7 @@ Partial Public Class FormVelveZo
     ''' </summary>
     Private Sub DokumentyKsiegoweToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DokumentyKsiegoweToolStripMenuItem.Click, ToolStripButton1.Click
 
-        Dim ChildForm As New FormDokumentyWykaz(Stan.id_okres_bilansowy, Stan.id_okres, 1)
+        Dim ChildForm As New FormDokumentyWykaz(Stan.id_okres_bilansowy, Stan.id_okres, Stale.TypDziennika.Dokumenty)
 
         ' MdiParent is set before Show so the window opens inside the main window rather than as a
         ' separate window.
@@ -98,9 +98,9 @@ Partial Public Class FormVelveZo
 
     Private Sub DokumentyKorektBOToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles DokumentyKorektBOToolStripMenuItem.Click
 
-        ' Same list form as the plain documents handler. Only the third argument differs: 2 here,
-        ' 1 there.
-        Dim ChildForm As New FormDokumentyWykaz(Stan.id_okres_bilansowy, Stan.id_okres, 2)
+        ' Same list form as the plain documents handler. Only the third argument differs: KorektyBO
+        ' here, Dokumenty there.
+        Dim ChildForm As New FormDokumentyWykaz(Stan.id_okres_bilansowy, Stan.id_okres, Stale.TypDziennika.KorektyBO)
 
         ChildForm.MdiParent = Me
 
@@ -202,9 +202,9 @@ Partial Public Class FormVelveZo
 
     Private Sub DziennikiDokumentowToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DziennikiDokumentowToolStripMenuItem.Click
 
-        ' The second argument is 1 here and 2 in the corrections handler below; the rest of the
-        ' call is identical.
-        Dim ChildForm As New FormDziennikiWykaz(Stan.id_okres_bilansowy, 1)
+        ' The second argument is Dokumenty here and KorektyBO in the corrections handler below; the
+        ' rest of the call is identical.
+        Dim ChildForm As New FormDziennikiWykaz(Stan.id_okres_bilansowy, Stale.TypDziennika.Dokumenty)
         ChildForm.MdiParent = Me
 
         m_ChildFormNumber += 1
@@ -220,7 +220,7 @@ Partial Public Class FormVelveZo
 
     Private Sub DziennikiKorektBOToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles DziennikiKorektBOToolStripMenuItem.Click
 
-        Dim ChildForm As New FormDziennikiWykaz(Stan.id_okres_bilansowy, 2)
+        Dim ChildForm As New FormDziennikiWykaz(Stan.id_okres_bilansowy, Stale.TypDziennika.KorektyBO)
         ChildForm.MdiParent = Me
 
         m_ChildFormNumber += 1

@@ -276,7 +276,7 @@ Partial Public Class FormVelveZo
     End Sub
 
     Private Sub ZestawienieHistoriiObrotowNaKontachToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ZestawienieHistoriiObrotówNaKontachToolStripMenuItem1.Click
-        Dim frm As New FormWydrukZestawienieHistoriiObrotow(Stan.id_okres_bilansowy, Stan.id_okres, 1)
+        Dim frm As New FormWydrukZestawienieHistoriiObrotow(Stan.id_okres_bilansowy, Stan.id_okres, Stale.TypDziennika.Dokumenty)
         frm.MdiParent = Me
         m_ChildFormNumber += 1
         frm.WindowState = FormWindowState.Normal
