@@ -695,9 +695,10 @@ Partial Public Class FormVelveZo
 
     Private Sub WykazRejestryZakupuToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WykazRejestryZakupuToolStripMenuItem.Click
 
-        ' In the VAT handlers the second form argument is 1 for the purchase (Zakupu) menu item
-        ' and 2 for the sales (Sprzedaży) item. Keep these pairs matched when adding items.
-        Dim ChildForm As New FormRejestryVatWykaz(Stan.id_okres_bilansowy, 1)
+        ' In the VAT handlers the second form argument is Dokumenty_zakupu for the purchase
+        ' (Zakupu) menu item and Dokumenty_sprzedazy for the sales (Sprzedaży) item. Keep these
+        ' pairs matched when adding items.
+        Dim ChildForm As New FormRejestryVatWykaz(Stan.id_okres_bilansowy, Stale.TypRejestru.Dokumenty_zakupu)
         ChildForm.MdiParent = Me
 
         m_ChildFormNumber += 1
@@ -709,7 +710,7 @@ Partial Public Class FormVelveZo
 
     Private Sub WykazRejestrySprzedażyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WykazRejestrySprzedażyToolStripMenuItem.Click
 
-        Dim ChildForm As New FormRejestryVatWykaz(Stan.id_okres_bilansowy, 2)
+        Dim ChildForm As New FormRejestryVatWykaz(Stan.id_okres_bilansowy, Stale.TypRejestru.Dokumenty_sprzedazy)
         ChildForm.MdiParent = Me
 
         m_ChildFormNumber += 1
@@ -727,9 +728,9 @@ Partial Public Class FormVelveZo
 
     Private Sub RejestryVATZakupuToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RejestryVATZakupuToolStripMenuItem.Click, ToolStripButton3.Click
 
-        ' Same pairing as the register lists: 1 with the purchase item and its toolbar button, 2
-        ' with the sales item.
-        Dim ChildForm As New FormRejestryVatFakturyWykaz(Stan.id_okres_bilansowy, Stan.id_okres, 1)
+        ' Same pairing as the register lists: Dokumenty_zakupu with the purchase item and its
+        ' toolbar button, Dokumenty_sprzedazy with the sales item.
+        Dim ChildForm As New FormRejestryVatFakturyWykaz(Stan.id_okres_bilansowy, Stan.id_okres, Stale.TypRejestru.Dokumenty_zakupu)
         ChildForm.MdiParent = Me
 
         m_ChildFormNumber += 1
@@ -741,7 +742,7 @@ Partial Public Class FormVelveZo
 
     Private Sub RejestryVATSprzedażyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RejestryVATSprzedażyToolStripMenuItem.Click, ToolStripButton4.Click
 
-        Dim ChildForm As New FormRejestryVatFakturyWykaz(Stan.id_okres_bilansowy, Stan.id_okres, 2)
+        Dim ChildForm As New FormRejestryVatFakturyWykaz(Stan.id_okres_bilansowy, Stan.id_okres, Stale.TypRejestru.Dokumenty_sprzedazy)
         ChildForm.MdiParent = Me
 
         m_ChildFormNumber += 1
@@ -760,9 +761,9 @@ Partial Public Class FormVelveZo
 
     Private Sub ZestawienieRejestrowVATZakupuToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ZestawienieRejestrowVATZakupuToolStripMenuItem.Click
 
-        ' 1 is passed for the purchase item, and the sales handler below passes 2 to the same
-        ' form.
-        Dim ChildForm As New FormWydrukZestawienieRejestrowVat(Stan.id_okres_bilansowy, Stan.id_okres, 1)
+        ' Dokumenty_zakupu is passed for the purchase item, and the sales handler below passes
+        ' Dokumenty_sprzedazy to the same form.
+        Dim ChildForm As New FormWydrukZestawienieRejestrowVat(Stan.id_okres_bilansowy, Stan.id_okres, Stale.TypRejestru.Dokumenty_zakupu)
         ChildForm.MdiParent = Me
 
         m_ChildFormNumber += 1
@@ -775,7 +776,7 @@ Partial Public Class FormVelveZo
 
     Private Sub ZestawienieRejestrowVATSprzedazyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ZestawienieRejestrowVATSprzedazyToolStripMenuItem.Click
 
-        Dim ChildForm As New FormWydrukZestawienieRejestrowVat(Stan.id_okres_bilansowy, Stan.id_okres, 2)
+        Dim ChildForm As New FormWydrukZestawienieRejestrowVat(Stan.id_okres_bilansowy, Stan.id_okres, Stale.TypRejestru.Dokumenty_sprzedazy)
         ChildForm.MdiParent = Me
 
         m_ChildFormNumber += 1
@@ -794,8 +795,9 @@ Partial Public Class FormVelveZo
 
     Private Sub ZestawienieSumRejestrowVATZakupuToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ZestawienieSumRejestrowVATZakupuToolStripMenuItem.Click
 
-        ' 1 for purchase and 2 for sales, following the same pairing as the other VAT windows.
-        Dim ChildForm As New FormWydrukZestawienieSumRejestrowVat(Stan.id_okres_bilansowy, Stan.id_okres, 1)
+        ' Dokumenty_zakupu for purchase and Dokumenty_sprzedazy for sales, following the same
+        ' pairing as the other VAT windows.
+        Dim ChildForm As New FormWydrukZestawienieSumRejestrowVat(Stan.id_okres_bilansowy, Stan.id_okres, Stale.TypRejestru.Dokumenty_zakupu)
         ChildForm.MdiParent = Me
 
         m_ChildFormNumber += 1
@@ -807,7 +809,7 @@ Partial Public Class FormVelveZo
 
     Private Sub ZestawienieSumRejestrowVATSprzedazyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ZestawienieSumRejestrowVATSprzedazyToolStripMenuItem.Click
 
-        Dim ChildForm As New FormWydrukZestawienieSumRejestrowVat(Stan.id_okres_bilansowy, Stan.id_okres, 2)
+        Dim ChildForm As New FormWydrukZestawienieSumRejestrowVat(Stan.id_okres_bilansowy, Stan.id_okres, Stale.TypRejestru.Dokumenty_sprzedazy)
         ChildForm.MdiParent = Me
 
         m_ChildFormNumber += 1
@@ -1160,9 +1162,9 @@ Partial Public Class FormVelveZo
 
     Private Sub ZestawienieFakturZakupuWgKontrahentówToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ZestawienieFakturZakupuWgKontrahentówToolStripMenuItem.Click
 
-        ' 1 is passed for the purchase-invoice item, and the sales handler below passes 2 to the
-        ' same form.
-        Dim ChildForm As New FormWydrukZestawienieFakturWgKontrahentow(Stan.id_okres_bilansowy, Stan.id_okres, 1)
+        ' Dokumenty_zakupu is passed for the purchase-invoice item, and the sales handler below
+        ' passes Dokumenty_sprzedazy to the same form.
+        Dim ChildForm As New FormWydrukZestawienieFakturWgKontrahentow(Stan.id_okres_bilansowy, Stan.id_okres, Stale.TypRejestru.Dokumenty_zakupu)
 
 
         ChildForm.MdiParent = Me
@@ -1182,7 +1184,7 @@ Partial Public Class FormVelveZo
 
     Private Sub ZestawienieFakturSprzedazyWgKontrahentówToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ZestawienieFakturSprzedazyWgKontrahentówToolStripMenuItem.Click
 
-        Dim ChildForm As New FormWydrukZestawienieFakturWgKontrahentow(Stan.id_okres_bilansowy, Stan.id_okres, 2)
+        Dim ChildForm As New FormWydrukZestawienieFakturWgKontrahentow(Stan.id_okres_bilansowy, Stan.id_okres, Stale.TypRejestru.Dokumenty_sprzedazy)
 
 
         ChildForm.MdiParent = Me
@@ -1202,8 +1204,8 @@ Partial Public Class FormVelveZo
 
     Private Sub ZestawienieFakturZakupuWgDziennikówToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ZestawienieFakturZakupuWgDziennikówToolStripMenuItem.Click
 
-        ' Only the purchase variant, value 1, is opened from this region.
-        Dim ChildForm As New FormWydrukZestawienieFakturWgDziennikow(Stan.id_okres_bilansowy, Stan.id_okres, 1)
+        ' Only the purchase variant, Dokumenty_zakupu, is opened from this region.
+        Dim ChildForm As New FormWydrukZestawienieFakturWgDziennikow(Stan.id_okres_bilansowy, Stan.id_okres, Stale.TypRejestru.Dokumenty_zakupu)
 
 
         ChildForm.MdiParent = Me
