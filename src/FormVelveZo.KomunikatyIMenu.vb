@@ -930,9 +930,9 @@ Partial Public Class FormVelveZo
 
     Private Sub PoleceniaKsiegowaniaToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles PoleceniaKsiegowaniaToolStripMenuItem.Click
 
-        ' These posting forms are reused across several submenus. The integer argument, 1 in this
+        ' These posting forms are reused across several submenus. The place type, Faktury in this
         ' group, is the only difference, and each item of one group passes the same value.
-        Dim ChildForm As New FormDekretowaniePoleceniaKsiegowania(1)
+        Dim ChildForm As New FormDekretowaniePoleceniaKsiegowania(Stale.TypMiejsca.Faktury)
 
 
         ChildForm.ShowDialog()
@@ -942,7 +942,7 @@ Partial Public Class FormVelveZo
 
     Private Sub MiejscaToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles MiejscaToolStripMenuItem.Click
 
-        Dim ChildForm As New FormDekretowanieMiejsca(1)
+        Dim ChildForm As New FormDekretowanieMiejsca(Stale.TypMiejsca.Faktury)
 
 
         ChildForm.ShowDialog()
@@ -952,7 +952,7 @@ Partial Public Class FormVelveZo
 
     Private Sub OperacjeToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles OperacjeToolStripMenuItem.Click
 
-        Dim ChildForm As New FormDekretowanieOperacje(1)
+        Dim ChildForm As New FormDekretowanieOperacje(Stale.TypMiejsca.Faktury)
 
 
         ChildForm.ShowDialog()
@@ -962,7 +962,7 @@ Partial Public Class FormVelveZo
 
     Private Sub WzorceKsiegowanToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles WzorceKsiegowanToolStripMenuItem.Click
 
-        Dim ChildForm As New FormDekretowanieWzorceKsiegowan(1)
+        Dim ChildForm As New FormDekretowanieWzorceKsiegowan(Stale.TypMiejsca.Faktury)
 
 
         ChildForm.ShowDialog()
@@ -972,8 +972,8 @@ Partial Public Class FormVelveZo
 
     Private Sub PoleceniaKsiegowaniaToolStripMenuItem_Place_Click(sender As Object, e As EventArgs) Handles PoleceniaKsiegowaniaToolStripMenuItem1.Click
 
-        ' Same form as the first group, with value 2 for this group.
-        Dim ChildForm As New FormDekretowaniePoleceniaKsiegowania(2)
+        ' Same form as the first group, with Place for this group.
+        Dim ChildForm As New FormDekretowaniePoleceniaKsiegowania(Stale.TypMiejsca.Place)
 
 
         ChildForm.ShowDialog()
@@ -983,11 +983,11 @@ Partial Public Class FormVelveZo
 
     ''' <summary>
     ''' Wired to KartyToolStripMenuItem despite the method name; it opens the Miejsca form with
-    ''' value 2.
+    ''' Place.
     ''' </summary>
     Private Sub WyplatyToolStripMenuItem_Place_Click(sender As Object, e As EventArgs) Handles KartyToolStripMenuItem.Click
 
-        Dim ChildForm As New FormDekretowanieMiejsca(2)
+        Dim ChildForm As New FormDekretowanieMiejsca(Stale.TypMiejsca.Place)
 
 
         ChildForm.ShowDialog()
@@ -997,7 +997,7 @@ Partial Public Class FormVelveZo
 
     Private Sub WzorceKsiegowanToolStripMenuItem_Place_Click(sender As Object, e As EventArgs) Handles WzorceKsiegowanToolStripMenuItem1.Click
 
-        Dim ChildForm As New FormDekretowanieWzorceKsiegowan(2)
+        Dim ChildForm As New FormDekretowanieWzorceKsiegowan(Stale.TypMiejsca.Place)
 
 
         ChildForm.ShowDialog()
@@ -1007,8 +1007,8 @@ Partial Public Class FormVelveZo
 
     Private Sub KsiegiInwentarzoweToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles KsiegiInwentarzoweToolStripMenuItem.Click
 
-        ' Group value 6 is shared by this item and the next two.
-        Dim ChildForm As New FormDekretowanieMiejsca(6)
+        ' Group value Srt is shared by this item and the next two.
+        Dim ChildForm As New FormDekretowanieMiejsca(Stale.TypMiejsca.Srt)
 
 
         ChildForm.ShowDialog()
@@ -1018,7 +1018,7 @@ Partial Public Class FormVelveZo
 
     Private Sub WzorceKsiegowanToolStripMenuItem3_Click(sender As Object, e As EventArgs) Handles WzorceKsiegowanToolStripMenuItem3.Click
 
-        Dim ChildForm As New FormDekretowanieWzorceKsiegowan(6)
+        Dim ChildForm As New FormDekretowanieWzorceKsiegowan(Stale.TypMiejsca.Srt)
 
 
         ChildForm.ShowDialog()
@@ -1028,7 +1028,7 @@ Partial Public Class FormVelveZo
 
     Private Sub PoleceniaKsiegowaniaToolStripMenuItem3_Click(sender As Object, e As EventArgs) Handles PoleceniaKsiegowaniaToolStripMenuItem3.Click
 
-        Dim ChildForm As New FormDekretowaniePoleceniaKsiegowania(6)
+        Dim ChildForm As New FormDekretowaniePoleceniaKsiegowania(Stale.TypMiejsca.Srt)
 
 
         ChildForm.ShowDialog()
@@ -1038,8 +1038,8 @@ Partial Public Class FormVelveZo
 
     Private Sub AlgorytmyDekretowaniaZProgramuADDlaDOSToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AlgorytmyDekretowaniaZProgramuADDlaDOSToolStripMenuItem.Click
 
-        ' This item passes 3, a value used by no other item here.
-        Dim ChildForm As New FormDekretowanieMiejsca(3)
+        ' This item passes DosAd, a value used by no other item here.
+        Dim ChildForm As New FormDekretowanieMiejsca(Stale.TypMiejsca.DosAd)
 
 
         ChildForm.ShowDialog()
