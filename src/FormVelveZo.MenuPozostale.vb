@@ -313,9 +313,7 @@ Partial Public Class FormVelveZo
         ' The wrapper gets this form, the raporty_lokalne folder under the application directory,
         ' and the database connection from Stan.oBazaDanych.
         Dim oSigmaReports As New SigmaReportsWrapper(Me, My.Application.Info.DirectoryPath & "\raporty_lokalne", Stan.oBazaDanych.ConnectionObject())
-        ' CType throws InvalidCastException if oForm is not a Form, before the window is attached
-        ' to this form.
-        Dim frm As Form = CType(oSigmaReports.oForm, Form)
+        Dim frm As Form = oSigmaReports.oForm
         frm.MdiParent = Me
         m_ChildFormNumber += 1
         frm.WindowState = FormWindowState.Normal
