@@ -186,11 +186,11 @@ Module Funkcje
         Dim oUprawnienia As New Uprawnienia
         ' Each position 1-5 is one flag, and only the character "1" grants it. A short string
         ' leaves the missing positions False, so "11001" gives viewing, editing and running only.
-        oUprawnienia.przegladanie = CBool(Mid(uprawnienia, 1, 1) = "1")
-        oUprawnienia.edycja = CBool(Mid(uprawnienia, 2, 1) = "1")
-        oUprawnienia.dodawanie = CBool(Mid(uprawnienia, 3, 1) = "1")
-        oUprawnienia.usuwanie = CBool(Mid(uprawnienia, 4, 1) = "1")
-        oUprawnienia.uruchamianie = CBool(Mid(uprawnienia, 5, 1) = "1")
+        oUprawnienia.przegladanie = (Mid(uprawnienia, 1, 1) = "1")
+        oUprawnienia.edycja = (Mid(uprawnienia, 2, 1) = "1")
+        oUprawnienia.dodawanie = (Mid(uprawnienia, 3, 1) = "1")
+        oUprawnienia.usuwanie = (Mid(uprawnienia, 4, 1) = "1")
+        oUprawnienia.uruchamianie = (Mid(uprawnienia, 5, 1) = "1")
         Return oUprawnienia
     End Function
     Public Sub Pauza(ByVal Milliseconds As Long)
