@@ -193,8 +193,6 @@ Public Class myDecimalBox
     Private Function SprawdzZakres(ByVal value As Decimal) As Boolean
         value = Math.Abs(value)
 
-        Dim sText As String = CStr(value)
-
         ' With 18 and 2, a 17-digit integer part fails.
         If Len(Trim(CStr(Int(value)))) > myMaxLength - myMaxLengthDecimal Then
             Return False
