@@ -152,13 +152,13 @@ Public Class myDataGridView
     End Sub
 
     Private Sub myDataSourceChangedHandler(ByVal sender As Object, ByVal e As System.EventArgs)
-        Dim yBindingSource As BindingSource
+        Dim oBindingSource As BindingSource
         ' DataSource is expected to be a BindingSource. Every handler here casts it to one.
-        yBindingSource = Me.DataSource
+        oBindingSource = Me.DataSource
         If Me.DataSource IsNot Nothing Then
             ' Removing first keeps a single subscription when the same source is assigned again.
-            RemoveHandler yBindingSource.CurrentChanged, AddressOf CurrentChangedHandler
-            AddHandler yBindingSource.CurrentChanged, AddressOf CurrentChangedHandler
+            RemoveHandler oBindingSource.CurrentChanged, AddressOf CurrentChangedHandler
+            AddHandler oBindingSource.CurrentChanged, AddressOf CurrentChangedHandler
         End If
         If myVarBindingNavigator IsNot Nothing Then
             myVarBindingNavigator.BindingNavigator.BindingSource = Me.DataSource
