@@ -443,9 +443,6 @@ PropertyC:
     ''' path and the same Odblokowane filtering.
     ''' </summary>
     Private Sub myNavigatorAction(ByVal sender As Object, ByVal e As System.EventArgs)
-        Dim oToolStripButton As ToolStripButton
-        ' The sender must be a ToolStripButton, or the cast throws.
-        oToolStripButton = CType(sender, ToolStripButton)
         If sender Is myVarBindingNavigator.BindingNavigatorEnt Then
             Dim newe As New KeyEventArgs(Keys.Enter Or Keys.Control)
             KeyDownHandler(Me, newe)
