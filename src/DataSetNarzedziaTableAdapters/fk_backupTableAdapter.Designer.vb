@@ -151,9 +151,9 @@ Namespace DataSetNarzedziaTableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Sub mySetCommandTimeout(ByVal par_Connectiontimeout As Integer)
-            Dim POSi As Integer
-            For POSi = 0 To Me.CommandCollection.Length - 1 Step 1
-                Me.CommandCollection(POSi).CommandTimeout = par_Connectiontimeout
+            Dim i As Integer
+            For i = 0 To Me.CommandCollection.Length - 1 Step 1
+                Me.CommandCollection(i).CommandTimeout = par_Connectiontimeout
             Next
         End Sub
     End Class

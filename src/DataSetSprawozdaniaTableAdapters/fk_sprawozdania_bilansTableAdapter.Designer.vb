@@ -421,9 +421,9 @@ Namespace DataSetSprawozdaniaTableAdapters
         End Function
         
         Public Sub mySetCommandTimeout(ByVal par_Connectiontimeout As Integer)
-            Dim POSi As Integer
-            For POSi = 0 To Me.CommandCollection.Length - 1 Step 1
-                Me.CommandCollection(POSi).CommandTimeout = par_Connectiontimeout
+            Dim i As Integer
+            For i = 0 To Me.CommandCollection.Length - 1 Step 1
+                Me.CommandCollection(i).CommandTimeout = par_Connectiontimeout
             Next
         End Sub
     End Class
