@@ -213,9 +213,9 @@ Namespace DataSetDziennikiTableAdapters
         End Function
         
         Public Sub mySetCommandTimeout(ByVal par_Connectiontimeout As Integer)
-            Dim myI As Integer
-            For myI = 0 To Me.CommandCollection.Length - 1
-                Me.CommandCollection(myI).CommandTimeout = par_Connectiontimeout
+            Dim i As Integer
+            For i = 0 To Me.CommandCollection.Length - 1
+                Me.CommandCollection(i).CommandTimeout = par_Connectiontimeout
             Next
         End Sub
     End Class
@@ -451,9 +451,9 @@ Namespace DataSetDziennikiTableAdapters
         End Function
         
         Public Sub mySetCommandTimeout(ByVal par_Connectiontimeout As Integer)
-            Dim myI As Integer
-            For myI = 0 To Me.CommandCollection.Length - 1
-                Me.CommandCollection(myI).CommandTimeout = par_Connectiontimeout
+            Dim i As Integer
+            For i = 0 To Me.CommandCollection.Length - 1
+                Me.CommandCollection(i).CommandTimeout = par_Connectiontimeout
             Next
         End Sub
     End Class
