@@ -177,10 +177,10 @@ Namespace DataSetRozrachunkiTableAdapters
         End Function
         
         Public Sub mySetCommandTimeout(ByVal par_Connectiontimeout As Integer)
-            Dim iCount As Integer
-            For iCount = 0 To Me.CommandCollection.Length - 1 Step 1
-                _commandCollection(iCount).CommandTimeout = par_Connectiontimeout
-            Next iCount
+            Dim i As Integer
+            For i = 0 To Me.CommandCollection.Length - 1 Step 1
+                _commandCollection(i).CommandTimeout = par_Connectiontimeout
+            Next i
         End Sub
     End Class
     
