@@ -313,10 +313,9 @@ Namespace DataSetSprawozdaniaTableAdapters
             Return dataTable
         End Function
         Public Sub mySetCommandTimeout(ByVal par_Connectiontimeout As Integer)
-            Dim cntr, NumberOfAdapters As Integer
-            NumberOfAdapters = Me.CommandCollection.Length
-            For cntr = 0 To NumberOfAdapters - 1
-                Me.CommandCollection(cntr).CommandTimeout = par_Connectiontimeout
+            Dim i As Integer
+            For i = 0 To Me.CommandCollection.Length - 1
+                Me.CommandCollection(i).CommandTimeout = par_Connectiontimeout
             Next
 
         End Sub
