@@ -680,10 +680,10 @@ Partial Public Class FormVelveZo
 
         ' Although it shares a toolbar button like the MDI lists, this window opens as a modal
         ' dialog, not as a child window.
-        Dim NowaTran As New FormRozrachunkiTransakcjeDoPrzelewow(Stan.id_okres_bilansowy)
+        Dim TransakcjeDoPrzelewow As New FormRozrachunkiTransakcjeDoPrzelewow(Stan.id_okres_bilansowy)
 
-        NowaTran.ShowDialog()
-        NowaTran.Dispose()
+        TransakcjeDoPrzelewow.ShowDialog()
+        TransakcjeDoPrzelewow.Dispose()
 
     End Sub
 
