@@ -29,11 +29,11 @@ Partial Public Class FormDekretowanieSzablon_01
         Me.VatTableAdapter.Connection = Stan.oBazaDanych.ConnectionObject
 
         'odczytanie ustawień formularza
-        Dim ParametryFormualarza As Ustawienie_formularza
+        Dim ParametryFormularza As Ustawienie_formularza
         ' Only the window state is used here. Dates and the last place and operation are read
         ' again in Load.
-        ParametryFormualarza = Stan.oUstawienia.Odczytaj(Me.Name, New Ustawienie_formularza)
-        Me.WindowState = ParametryFormualarza.pFormWindowState
+        ParametryFormularza = Stan.oUstawienia.Odczytaj(Me.Name, New Ustawienie_formularza)
+        Me.WindowState = ParametryFormularza.pFormWindowState
 
         Ustaw_formularz(False)
         oForm_kontrola = New FormDekretowanieSzablon_01_kontrola(Me)
@@ -85,23 +85,23 @@ Partial Public Class FormDekretowanieSzablon_01
             Me.MyComboBoxOkresRejestru.SelectedValue = id_okres_rejestru
 
             'odczytanie ustawień formularza
-            Dim ParametryFormualarza As Ustawienie_formularza
-            ParametryFormualarza = Stan.oUstawienia.Odczytaj(Me.Name, New Ustawienie_formularza)
+            Dim ParametryFormularza As Ustawienie_formularza
+            ParametryFormularza = Stan.oUstawienia.Odczytaj(Me.Name, New Ustawienie_formularza)
 
             'odczytanie daty i ostatnio wybranego miejsca i operacji dekretowania
-            DataDokumentuPicker.Value = ParametryFormualarza.data1
-            DataDostWykPicker.Value = ParametryFormualarza.data2
-            DataWplywuTb.Value = ParametryFormualarza.data3
-            DataWystawieniaDokZakupowegoTb.Value = ParametryFormualarza.data4
-            MyDataTimePickerTermin.Value = ParametryFormualarza.termin
-            If ParametryFormualarza.id_miejsce <> 0 Then
-                Me.MyComboBoxMiejsce.SelectedValue = ParametryFormualarza.id_miejsce
+            DataDokumentuPicker.Value = ParametryFormularza.data1
+            DataDostWykPicker.Value = ParametryFormularza.data2
+            DataWplywuTb.Value = ParametryFormularza.data3
+            DataWystawieniaDokZakupowegoTb.Value = ParametryFormularza.data4
+            MyDataTimePickerTermin.Value = ParametryFormularza.termin
+            If ParametryFormularza.id_miejsce <> 0 Then
+                Me.MyComboBoxMiejsce.SelectedValue = ParametryFormularza.id_miejsce
                 ' Called directly because SelectedIndexChanged fires only when the index actually
                 ' changes. The place must come first, because its handler fills the operation
                 ' list.
                 Me.MyComboBoxMiejsce_SelectedIndexChanged(Me.MyComboBoxMiejsce, New System.EventArgs)
-                If ParametryFormualarza.id_operacja <> 0 Then
-                    Me.MyComboBoxOperacja.SelectedValue = ParametryFormualarza.id_operacja
+                If ParametryFormularza.id_operacja <> 0 Then
+                    Me.MyComboBoxOperacja.SelectedValue = ParametryFormularza.id_operacja
                     ' Loads the template lines for the restored operation and sets Dalej from the
                     ' chart check.
                     Me.MyComboBoxOperacja_SelectedIndexChanged(Me.MyComboBoxOperacja, New System.EventArgs)
