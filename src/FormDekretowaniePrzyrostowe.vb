@@ -8,7 +8,7 @@ Public Class FormDekretowaniePrzyrostowe
     Private id_okres_bilansowy As Integer = 0
     Private id_okres As Integer = 0
     Private data_wykonania_dekretu As Date
-    Private referecje_ok As Boolean = False
+    Private referencje_ok As Boolean = False
     Private nowe_dokumenty As Boolean = False
     Public filtr_od As Date = New Date(1900, 1, 1)
     Public filtr_do As Date = New Date(1900, 1, 1)
@@ -97,7 +97,7 @@ Public Class FormDekretowaniePrzyrostowe
         Dim pom_dziennik_id As Integer
         Dim brakujace_konta_numery_ok As Boolean = False
         Dim brakujace_konto As String = ""
-        referecje_ok = False
+        referencje_ok = False
         nowe_dokumenty = False
         Try
             If uprawnienia.przegladanie Then
@@ -136,12 +136,12 @@ Public Class FormDekretowaniePrzyrostowe
 
 
 
-                    referecje_ok = True
+                    referencje_ok = True
                     For Each itemrow As DataSetDekretowanie.fk_dekretowanie_buforRow In DataSetDekretowaniePolecenieKsiegowania.fk_dekretowanie_bufor.Rows
                         ' Every buffer row must have a non-blank reference. Incremental posting
                         ' matches documents by these references, so a single empty one blocks the
                         ' whole posting.
-                        referecje_ok = referecje_ok And Trim(itemrow.referencje) <> ""
+                        referencje_ok = referencje_ok And Trim(itemrow.referencje) <> ""
                     Next
 
                     'test poprawności numerów kont brakujących
@@ -170,7 +170,7 @@ Public Class FormDekretowaniePrzyrostowe
 
 
                     'jeżeli dziennik jest znaleziony i referencje oraz numery kont syntetycznych są uzupełnione to ...
-                    If pom_dziennik_id <> 0 And referecje_ok And brakujace_konta_numery_ok Then
+                    If pom_dziennik_id <> 0 And referencje_ok And brakujace_konta_numery_ok Then
 
                         'pobranie dokumentów do dodania
                         Fk_dekretowanie_buforTableAdapter.FillBy_wykaz_dekretow_do_dodania(DataSetDekretowanieDekretyDoDodania.fk_dekretowanie_bufor, data_wykonania_dekretu, CInt(myComboBoxMiesiac.SelectedValue), CInt(myComboBoxDziennik.SelectedValue))
@@ -213,7 +213,7 @@ Public Class FormDekretowaniePrzyrostowe
 
                     Else
                         'błędy w dekretowaniu - brak referencji
-                        If Not referecje_ok Then
+                        If Not referencje_ok Then
                             Funkcje.Message_Clear()
                             Funkcje.MessageBox_Ostrzezenie("Algorytm dekretowania nie spełnia kryterium dekretowania przyrostowego." & Chr(13) & Chr(10) & "Brak referencji transacji w dekrecie!")
                         ElseIf pom_dziennik_id = 0 Then
@@ -326,7 +326,7 @@ Public Class FormDekretowaniePrzyrostowe
     Private Sub UstawButtonZapisz()
         ' Surplus documents alone never enable saving. Only new or modified documents set
         ' nowe_dokumenty, because surplus ones are not removed automatically.
-        If myComboBoxDziennik.SelectedValue > 0 And myComboBoxMiesiac.SelectedValue > 0 And referecje_ok And nowe_dokumenty Then
+        If myComboBoxDziennik.SelectedValue > 0 And myComboBoxMiesiac.SelectedValue > 0 And referencje_ok And nowe_dokumenty Then
             myButtonZapisz_dekret.Enabled = True
         End If
     End Sub
