@@ -194,9 +194,9 @@ Partial Public Class FormDekretowanieSzablon_01
         Dim x As myComboBox = CType(sender, myComboBox)
         Dim DekretRow As DataSetDekretowanie.fk_dekretowanie_wzorce_ksiegowania_dekretyRow
         Dim i As Integer
-        ' Despite the name, this is the value given to Dalej.Enabled. It drops to False on the
-        ' first missing account and never returns to True in this pass.
-        Dim Blokada As Boolean = True
+        ' This is the value given to Dalej.Enabled. It drops to False on the first missing account
+        ' and never returns to True in this pass.
+        Dim poprawnosc As Boolean = True
         If (Me.MyComboBoxOperacja.SelectedValue <> 0 And problemy = False) Then
             Try
                 Funkcje.Message_Connecting()
@@ -220,14 +220,14 @@ Partial Public Class FormDekretowanieSzablon_01
                         ' Dalej disabled.
                         If DekretRow.konto_istnieje = 0 And Not (InStr(DekretRow.konto, "KONTRAHENT") > 0 Or InStr(DekretRow.konto, "KOSZTY") > 0 Or InStr(DekretRow.konto, "PRACOWNIK") > 0) Then
                             DataGridViewDekret.Rows(DataGridViewDekret.Rows.Count - 1).Cells(0).ErrorText = "Brak konta w planie kont !"
-                            Blokada = False
+                            poprawnosc = False
                         End If
                     Else
                         DataGridViewDekret.Rows(DataGridViewDekret.Rows.Count - 1).Cells(1).Value = DekretRow.konto
                         ' Same exemption for the credit side.
                         If DekretRow.konto_istnieje = 0 And Not (InStr(DekretRow.konto, "KONTRAHENT") > 0 Or InStr(DekretRow.konto, "KOSZTY") > 0 Or InStr(DekretRow.konto, "PRACOWNIK") > 0) Then
                             DataGridViewDekret.Rows(DataGridViewDekret.Rows.Count - 1).Cells(1).ErrorText = "Brak konta w planie kont !"
-                            Blokada = False
+                            poprawnosc = False
                         End If
                     End If
                     DataGridViewDekret.Rows(DataGridViewDekret.Rows.Count - 1).Cells(2).Value = UCase(DekretRow.kierunek)
@@ -236,7 +236,7 @@ Partial Public Class FormDekretowanieSzablon_01
 
                 Next
                 If Me.DataSetDekretowanie.fk_dekretowanie_wzorce_ksiegowania_dekrety.Rows.Count <> 0 Then
-                    Me.MyButtonDalej.Enabled = Blokada
+                    Me.MyButtonDalej.Enabled = poprawnosc
                 Else
                     Me.MyButtonDalej.Enabled = False
                 End If
