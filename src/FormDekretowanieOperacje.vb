@@ -122,15 +122,15 @@ Public Class FormDekretowanieOperacje
     End Sub
 
     Private Sub GridView_DeleteRowHandler(ByVal sender As Object, ByVal e As DeleteRowEventArgs) Handles GridMyDataGridView.myDeleteRow
-        Dim oLastRow As DataRow = e.oDataRow
+        Dim oDataRow As DataRow = e.oDataRow
         Dim oDataBackup As DataRow = e.oDataRowCopy
 
         Try
             'usunięcie danych z bazy danych
-            Me.OperacjeTableAdapter.Update(oLastRow)
+            Me.OperacjeTableAdapter.Update(oDataRow)
         Catch ex As Exception
             e.Cancel = True
-            oLastRow.RowError = "Nie można skasować pozycji z bazy danych! " & vbNewLine & _
+            oDataRow.RowError = "Nie można skasować pozycji z bazy danych! " & vbNewLine & _
                                 "Prawdopodobne przyczyny:" & vbNewLine & _
                                 "- pozycja wykorzystana została do definicji poleceń księgowań," & vbNewLine & _
                                 "- pozycję poprawiono lub usunięto na innym terminalu," & vbNewLine & _
@@ -139,13 +139,13 @@ Public Class FormDekretowanieOperacje
     End Sub
 
     Private Sub GridView_SaveRowHandler(ByVal sender As Object, ByVal e As SaveRowEventArgs) Handles GridMyDataGridView.mySaveRow
-        Dim oLastRow As DataRow = e.oDataRow
+        Dim oDataRow As DataRow = e.oDataRow
         Try
             'zapisanie danych (insert, update) z bazy danych
-            Me.OperacjeTableAdapter.Update(oLastRow)
+            Me.OperacjeTableAdapter.Update(oDataRow)
         Catch ex As Exception
             e.Cancel = True
-            oLastRow.RowError = "Nie można zapisać pozycji do bazy danych! " & vbNewLine & _
+            oDataRow.RowError = "Nie można zapisać pozycji do bazy danych! " & vbNewLine & _
                                 "Prawdopodobne przyczyny:" & vbNewLine & _
                                 "- powtórzony jest symbol operacji," & vbNewLine & _
                                 "- pozycję poprawiono lub usunięto na innym terminalu." & vbNewLine & _
