@@ -143,9 +143,9 @@ Public Class FormDekretowanieWzorceKsiegowan
                 ' AndAlso keeps myZapisz() from being called when there is no current row or only
                 ' the new-row placeholder. The entry-line window opens only when it returns False.
                 If (Not GridMyDataGridView.CurrentRow Is Nothing) AndAlso (GridMyDataGridView.CurrentRow.IsNewRow = False) AndAlso Not GridMyDataGridView.myZapisz() Then
-                    Dim nForm As New FormDekretowanieWzorceKsiegowanPozycje(CInt(GridMyDataGridView.CurrentRow.Cells("id_wzorzec_ksiegowania_column").Value), typ_miejsca)
-                    nForm.ShowDialog()
-                    nForm.Dispose()
+                    Dim oForm As New FormDekretowanieWzorceKsiegowanPozycje(CInt(GridMyDataGridView.CurrentRow.Cells("id_wzorzec_ksiegowania_column").Value), typ_miejsca)
+                    oForm.ShowDialog()
+                    oForm.Dispose()
                 End If
             ElseIf e.KeyCode = Keys.F12 Then
                 If (Not GridMyDataGridView.CurrentRow Is Nothing) AndAlso (GridMyDataGridView.CurrentRow.IsNewRow = False) AndAlso (Funkcje.MessageBox_Pytanie("Utworzyć kopię wskazanego wzorca księgowania?") = DialogResult.Yes) Then
@@ -293,54 +293,54 @@ Public Class FormDekretowanieWzorceKsiegowan
     Private Sub RowValidatingHandler(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles GridMyDataGridView.RowValidating
         Dim tableView As DataGridView = CType(sender, DataGridView)
         If tableView.IsCurrentRowDirty Then
-            Dim nWiersz As DataGridViewRow = tableView.CurrentRow
-            For Each nKolumna As DataGridViewCell In nWiersz.Cells
-                nKolumna.ErrorText = ""
-                If Not nKolumna.Value Is Nothing Then
-                    Select Case LCase(tableView.Columns(nKolumna.ColumnIndex).DataPropertyName)
+            Dim oDataGridViewRow As DataGridViewRow = tableView.CurrentRow
+            For Each oDataGridViewCell As DataGridViewCell In oDataGridViewRow.Cells
+                oDataGridViewCell.ErrorText = ""
+                If Not oDataGridViewCell.Value Is Nothing Then
+                    Select Case LCase(tableView.Columns(oDataGridViewCell.ColumnIndex).DataPropertyName)
                         Case "id_wzorzec_ksiegowania"
                         Case "typ_miejsca"
                         Case "symbol_wzorca_ksiegowania"
                             ' DBNull becomes an empty string so the string operations below never
                             ' run on DBNull.
-                            If nKolumna.Value Is DBNull.Value Then nKolumna.Value = ""
+                            If oDataGridViewCell.Value Is DBNull.Value Then oDataGridViewCell.Value = ""
                             ' The symbol is stored upper-case, so "kp01" is saved as "KP01" before
                             ' the emptiness and prefix checks.
-                            If nKolumna.Value <> UCase(nKolumna.Value) Then
-                                nKolumna.Value = UCase(nKolumna.Value)
+                            If oDataGridViewCell.Value <> UCase(oDataGridViewCell.Value) Then
+                                oDataGridViewCell.Value = UCase(oDataGridViewCell.Value)
                             End If
-                            If nKolumna.Value.Trim = "" Then
+                            If oDataGridViewCell.Value.Trim = "" Then
                                 e.Cancel = True
-                                nKolumna.ErrorText = "Brak symbolu wzorca księgowania !"
+                                oDataGridViewCell.ErrorText = "Brak symbolu wzorca księgowania !"
                             End If
                             ' For typ_miejsca 5 the symbol must start with KP or KW, checked after
                             ' trimming, so " kp1" passes.
                             If typ_miejsca = 5 Then
-                                If UCase(Mid(nKolumna.Value.Trim, 1, 2)) = "KP" Or UCase(Mid(nKolumna.Value.Trim, 1, 2)) = "KW" Then
+                                If UCase(Mid(oDataGridViewCell.Value.Trim, 1, 2)) = "KP" Or UCase(Mid(oDataGridViewCell.Value.Trim, 1, 2)) = "KW" Then
                                     'jest ok
                                 Else
                                     e.Cancel = True
-                                    nKolumna.ErrorText = "Symbol wzorca księgowania musi rozpoczynać się od 'KP' lub 'KW' !"
+                                    oDataGridViewCell.ErrorText = "Symbol wzorca księgowania musi rozpoczynać się od 'KP' lub 'KW' !"
                                 End If
                             End If
                         Case "nazwa_wzorca_ksiegowania"
-                            If nKolumna.Value Is DBNull.Value Then nKolumna.Value = ""
+                            If oDataGridViewCell.Value Is DBNull.Value Then oDataGridViewCell.Value = ""
                         Case "kierunek"
-                            If nKolumna.Value Is DBNull.Value Then nKolumna.Value = ""
+                            If oDataGridViewCell.Value Is DBNull.Value Then oDataGridViewCell.Value = ""
                             ' Only a bare lower-case w or z is upper-cased here; the check below
                             ' accepts blank, W or Z in any case, so "w" becomes "W", "" passes and
                             ' "x" is rejected.
-                            If nKolumna.Value.Trim = "w" Or nKolumna.Value.Trim = "z" Then
-                                nKolumna.Value = UCase(nKolumna.Value)
+                            If oDataGridViewCell.Value.Trim = "w" Or oDataGridViewCell.Value.Trim = "z" Then
+                                oDataGridViewCell.Value = UCase(oDataGridViewCell.Value)
                             End If
-                            If Not (nKolumna.Value.Trim = "" Or UCase(nKolumna.Value.Trim) = "W" Or UCase(nKolumna.Value.Trim) = "Z") Then
+                            If Not (oDataGridViewCell.Value.Trim = "" Or UCase(oDataGridViewCell.Value.Trim) = "W" Or UCase(oDataGridViewCell.Value.Trim) = "Z") Then
                                 e.Cancel = True
-                                nKolumna.ErrorText = "W - transakcja własna" & vbCrLf & "Z - transakcja obca (zobowiązanie) " & vbCrLf & "Spacja - pozostałe transakcje"
+                                oDataGridViewCell.ErrorText = "W - transakcja własna" & vbCrLf & "Z - transakcja obca (zobowiązanie) " & vbCrLf & "Spacja - pozostałe transakcje"
                             End If
                         Case Else
                             ' Unknown columns are reported in the status area but do not cancel
                             ' the row.
-                            Stan.oMdiForm.WyswietlKomunikat("Nie obsłużone: " & tableView.Columns(nKolumna.ColumnIndex).DataPropertyName)
+                            Stan.oMdiForm.WyswietlKomunikat("Nie obsłużone: " & tableView.Columns(oDataGridViewCell.ColumnIndex).DataPropertyName)
                     End Select
                 End If
             Next
