@@ -146,16 +146,16 @@ Public Class FormKontaAtrybutyKont
     End Sub
 
     Private Sub GridView_DeleteRowHandler(ByVal sender As Object, ByVal e As DeleteRowEventArgs) Handles GridMyDataGridView.myDeleteRow
-        Dim NewRow As DataRow = e.oDataRow
+        Dim oDataRow As DataRow = e.oDataRow
         Dim CopyRow As DataRow = e.oDataRowCopy
 
         Try
             ' Passing a deleted row to Update sends the delete to the database; on failure the
             ' deletion is cancelled and the row keeps an explanatory error.
-            Atrybuty_kontTableAdapter.Update(NewRow)
+            Atrybuty_kontTableAdapter.Update(oDataRow)
         Catch ex As Exception
             e.Cancel = True
-            NewRow.RowError = "Nie można skasować pozycji z bazy danych! " & vbCrLf &
+            oDataRow.RowError = "Nie można skasować pozycji z bazy danych! " & vbCrLf &
                 "Prawdopodobne przyczyny:" & vbCrLf &
                 "- pozycję poprawiono lub usunięto na innym terminalu," & vbCrLf &
                 "- wystąpił problem z dostępem do bazy danych."
@@ -163,14 +163,14 @@ Public Class FormKontaAtrybutyKont
     End Sub
 
     Private Sub GridView_SaveRowHandler(ByVal sender As Object, ByVal e As SaveRowEventArgs) Handles GridMyDataGridView.mySaveRow
-        Dim NewRow As DataRow = e.oDataRow
+        Dim oDataRow As DataRow = e.oDataRow
         Try
             ' Update sends an insert or an update depending on the row state; on failure the save
             ' is cancelled and the reason is attached to the row.
-            Atrybuty_kontTableAdapter.Update(NewRow)
+            Atrybuty_kontTableAdapter.Update(oDataRow)
         Catch ex As Exception
             e.Cancel = True
-            NewRow.RowError = "Nie można zapisać pozycji do bazy danych! " & vbCrLf &
+            oDataRow.RowError = "Nie można zapisać pozycji do bazy danych! " & vbCrLf &
                 "Prawdopodobne przyczyny:" & vbCrLf &
                 "- powtórzony symbol atrybutu," & vbCrLf &
                 "- pozycję poprawiono lub usunięto na innym terminalu," & vbCrLf &
