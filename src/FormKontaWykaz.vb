@@ -445,8 +445,8 @@ Public Class FormKontaWykaz
     End Sub
 
     Private Sub KontaDataGridView_DataError(ByVal sender As Object, ByVal e As DataGridViewDataErrorEventArgs) Handles KontaMyDataGridView.DataError
-        Dim wdg As DataGridView = CType(sender, DataGridView)
-        Select Case LCase(wdg.Columns(e.ColumnIndex).DataPropertyName)
+        Dim dgv As DataGridView = CType(sender, DataGridView)
+        Select Case LCase(dgv.Columns(e.ColumnIndex).DataPropertyName)
             Case "znacznik_bilansowy", "znacznik_rzis"
                 Stan.oMdiForm.WyswietlOstrzezenie("Wprowadzono nieprawidłowy znacznik bilansowy !")
                 e.Cancel = True
