@@ -176,15 +176,15 @@ Public Class FormDekretowanieMiejsca
         End Try
     End Sub
     Private Sub RowValidatingHandler(ByVal sender As Object, ByVal e As DataGridViewCellCancelEventArgs) Handles GridMyDataGridView.RowValidating
-        Dim dataGrid As DataGridView = CType(sender, DataGridView)
+        Dim oDataGridView As DataGridView = CType(sender, DataGridView)
         ' Only changed rows are validated, so moving through unchanged rows leaves their values
         ' alone.
-        If dataGrid.IsCurrentRowDirty Then
-            Dim dataRow As DataGridViewRow = dataGrid.CurrentRow
-            For Each oDataGridViewCell As DataGridViewCell In dataRow.Cells
+        If oDataGridView.IsCurrentRowDirty Then
+            Dim oDataGridViewRow As DataGridViewRow = oDataGridView.CurrentRow
+            For Each oDataGridViewCell As DataGridViewCell In oDataGridViewRow.Cells
                 oDataGridViewCell.ErrorText = ""
                 If oDataGridViewCell.Value IsNot Nothing Then
-                    Select Case LCase(dataGrid.Columns(oDataGridViewCell.ColumnIndex).DataPropertyName)
+                    Select Case LCase(oDataGridView.Columns(oDataGridViewCell.ColumnIndex).DataPropertyName)
                         Case "id_miejsce"
                             'nic nie rób
                         Case "typ_miejsca"
@@ -214,21 +214,21 @@ Public Class FormDekretowanieMiejsca
                             If oDataGridViewCell.Value Is DBNull.Value Then oDataGridViewCell.Value = ""
                         Case Else
                             ' A new bound column shows this message until a Case is added for it.
-                            Stan.oMdiForm.WyswietlKomunikat("Nie obsłużone: " & dataGrid.Columns(oDataGridViewCell.ColumnIndex).DataPropertyName)
+                            Stan.oMdiForm.WyswietlKomunikat("Nie obsłużone: " & oDataGridView.Columns(oDataGridViewCell.ColumnIndex).DataPropertyName)
                     End Select
                 End If
             Next
             If e.Cancel Then
-                dataGrid.CurrentRow.ErrorText = "Wiersz zawiera nieprawidłowe dane"
+                oDataGridView.CurrentRow.ErrorText = "Wiersz zawiera nieprawidłowe dane"
             Else
-                dataGrid.CurrentRow.ErrorText = ""
+                oDataGridView.CurrentRow.ErrorText = ""
             End If
         End If
     End Sub
     Private Sub DziennikiDataGridView_DataError(ByVal sender As Object, ByVal e As DataGridViewDataErrorEventArgs) Handles GridMyDataGridView.DataError
-        Dim dataGrid As DataGridView = CType(sender, DataGridView)
-        Dim oDataGridViewCell As DataGridViewCell = dataGrid.Rows(e.RowIndex).Cells(e.ColumnIndex)
-        Select Case LCase(dataGrid.Columns(e.ColumnIndex).DataPropertyName)
+        Dim oDataGridView As DataGridView = CType(sender, DataGridView)
+        Dim oDataGridViewCell As DataGridViewCell = oDataGridView.Rows(e.RowIndex).Cells(e.ColumnIndex)
+        Select Case LCase(oDataGridView.Columns(e.ColumnIndex).DataPropertyName)
             ' These columns are not edited by the user, so no message is shown.
             Case "id_miejsce", "typ_miejsca"
                 'nie powinno sie zdarzyzc
