@@ -277,7 +277,7 @@ Public Class FormDekretowanieSzablon_02
                     DataGridViewDekret.Rows.RemoveAt(0)
                 Next
 
-                Fk_dekretowanie_wzorce_ksiegowania_dekretyTableAdapter.Fill(Me.DataSetDekretowanie.fk_dekretowanie_wzorce_ksiegowania_dekrety, CInt(id_miejsce), CInt(id_operacja), id_okres_bilansowy)
+                Fk_dekretowanie_wzorce_ksiegowania_dekretyTableAdapter.Fill(Me.DataSetDekretowanie.fk_dekretowanie_wzorce_ksiegowania_dekrety, id_miejsce, id_operacja, id_okres_bilansowy)
 
                 For Each dekretRow In Me.DataSetDekretowanie.fk_dekretowanie_wzorce_ksiegowania_dekrety
 
