@@ -219,7 +219,7 @@ Public Class FormDekretowaniePrzyrostowe
                         ElseIf pom_dziennik_id = 0 Then
                             'błędy w dekretowaniu - brak dziennika
                             Funkcje.Message_Clear()
-                            Funkcje.MessageBox_Komunikat("Brak w wykazie dzienników dziennika " + CStr(pom_dziennik) + "  !")
+                            Funkcje.MessageBox_Komunikat("Brak w wykazie dzienników dziennika " + pom_dziennik + "  !")
 
                         ElseIf Not brakujace_konta_numery_ok Then
                             'błędy w dekretowaniu - brak konto syntetyczne
