@@ -194,9 +194,7 @@ Public Class FormDekretowanieMiejsca
                             ' case, e.g. "mag1" becomes "MAG1". The cell is written only when the
                             ' value differs.
                             If oDataGridViewCell.Value Is DBNull.Value Then oDataGridViewCell.Value = ""
-                            Dim oStara As Object = oDataGridViewCell.Value
-                            Dim oNowa As Object = UCase(oDataGridViewCell.Value)
-                            If oStara <> oNowa Then oDataGridViewCell.Value = UCase(oDataGridViewCell.Value)
+                            If oDataGridViewCell.Value <> UCase(oDataGridViewCell.Value) Then oDataGridViewCell.Value = UCase(oDataGridViewCell.Value)
                             ' A blank or whitespace-only symbol keeps the user on the row.
                             If oDataGridViewCell.Value.Trim = "" Then
                                 e.Cancel = True
