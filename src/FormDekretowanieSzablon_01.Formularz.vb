@@ -191,7 +191,6 @@ Partial Public Class FormDekretowanieSzablon_01
     End Sub
 
     Private Sub MyComboBoxOperacja_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyComboBoxOperacja.SelectedIndexChanged
-        Dim x As myComboBox = CType(sender, myComboBox)
         Dim DekretRow As DataSetDekretowanie.fk_dekretowanie_wzorce_ksiegowania_dekretyRow
         Dim i As Integer
         ' This is the value given to Dalej.Enabled. It drops to False on the first missing account

@@ -305,8 +305,6 @@ Public Class FormDekretowanieSzablon_01_kontrola
                             ' Lines with zero quantity are dropped.
                             If ilosc <> 0 Then
 
-                                Dim currentCtr As DataGridViewRow = Me.GridMyDataGridView.CurrentRow
-
                                 Dim znaleziono As Boolean = False
 
                                 For Each k In Me.DataSetWspolne.fk_wspolne_stawki_vat

@@ -249,8 +249,6 @@ Public Class FormDekretowanieSzablon_02
 
     Private Sub MyComboBoxOperacja_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyComboBoxOperacja.SelectedIndexChanged
 
-        Dim obj As myComboBox = CType(sender, myComboBox)
-
         If MyComboBoxOperacja.SelectedValue <> 0 And Not problemy Then
 
             Try
@@ -258,7 +256,6 @@ Public Class FormDekretowanieSzablon_02
                 Message_Connecting()
 
                 Dim dekretRow As DataSetDekretowanie.fk_dekretowanie_wzorce_ksiegowania_dekretyRow
-                Dim liczba_pozycji As Integer = 0
                 Dim poprawnosc As Boolean = True
 
                 id_operacja = CInt(MyComboBoxOperacja.SelectedValue)
@@ -336,8 +333,6 @@ Public Class FormDekretowanieSzablon_02
     End Sub
 
     Private Sub GridView_KeyDownHandler(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyDataGridViewDekrety.KeyDown
-
-        Dim handled As Boolean = e.Handled
 
     End Sub
 

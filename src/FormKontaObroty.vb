@@ -179,7 +179,6 @@ Public Class FormKontaObroty
                 Dim dataRowView1 As DataRowView = Fk_sumy_kontBindingSource.Current
                 ' With an empty grid Current is Nothing and the key does nothing.
                 If Not dataRowView1 Is Nothing Then
-                    Dim row As DataRow = dataRowView1.Row
                     ' The month comes from the selected row, while the balance period and account
                     ' come from the constructor; F5 passes 1 and F6 passes 2 for the same month.
                     Dim oFormKontaTransakcje As New FormKontaTransakcje(id_okres_bilansowy, dataRowView1("id_okres"), id_konto, 1)
@@ -188,7 +187,6 @@ Public Class FormKontaObroty
             ElseIf e.KeyCode = Keys.F6 Then ' korekty BO
                 Dim dataRowView1 As DataRowView = Fk_sumy_kontBindingSource.Current
                 If Not dataRowView1 Is Nothing Then
-                    Dim row As DataRow = dataRowView1.Row
                     Dim oFormKontaTransakcje As New FormKontaTransakcje(id_okres_bilansowy, dataRowView1("id_okres"), id_konto, 2)
                     oFormKontaTransakcje.ShowDialog()
                 End If
