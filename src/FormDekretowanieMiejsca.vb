@@ -67,25 +67,25 @@ Public Class FormDekretowanieMiejsca
     End Sub
 
     Private Sub Ustaw_formularz()
-        If typ_miejsca = 1 Then 'magazyny/sklepy/dzialy
+        If typ_miejsca = Stale.TypMiejsca.Faktury Then 'magazyny/sklepy/dzialy
             Me.Text = "Miejsca (magazyny, sklepy, działy)"
             nazwa_miejsca_column.HeaderText = "Nazwa"
             numer_magazynu_column.Visible = False
             id_baza_column.Visible = False
-        ElseIf typ_miejsca = 2 Then 'wyplaty
+        ElseIf typ_miejsca = Stale.TypMiejsca.Place Then 'wyplaty
             Me.Text = "Wypłaty"
             numer_magazynu_column.HeaderText = "Numer karty"
-        ElseIf typ_miejsca = 3 Then 'dekrety AD
+        ElseIf typ_miejsca = Stale.TypMiejsca.DosAd Then 'dekrety AD
             Me.Text = "Dekrety z programu AD dla DOS"
             id_baza_column.HeaderText = "Folder programu AD"
             numer_magazynu_column.Visible = False
             infiks_xx_column.Visible = False
-        ElseIf typ_miejsca = 5 Then 'kasa
+        ElseIf typ_miejsca = Stale.TypMiejsca.Kasowe Then 'kasa
             Me.Text = "Kasy"
             numer_magazynu_column.Visible = False
             id_baza_column.Visible = False
             infiks_xx_column.HeaderText = "Konto"
-        ElseIf typ_miejsca = 6 Then 'księgi inwentarzowe
+        ElseIf typ_miejsca = Stale.TypMiejsca.Srt Then 'księgi inwentarzowe
             Me.Text = "Księgi inwentarzowe"
             numer_magazynu_column.Visible = False
         End If

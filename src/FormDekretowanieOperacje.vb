@@ -17,7 +17,7 @@ Public Class FormDekretowanieOperacje
     ''' </summary>
     Private problemy As Boolean = False
 
-    Private typ_miejsca As Integer = 1
+    Private typ_miejsca As Integer = Stale.TypMiejsca.Faktury
 
     ''' <summary>
     ''' Only 1 and 5 get their own title; any other value keeps the default caption but is still
@@ -76,9 +76,9 @@ Public Class FormDekretowanieOperacje
 
     Private Sub Ustaw_formularz()
 
-        If typ_miejsca = 1 Then
+        If typ_miejsca = Stale.TypMiejsca.Faktury Then
             Me.Text = "Operacje (Dokumenty zakupu i sprzedaży)"
-        ElseIf typ_miejsca = 5 Then
+        ElseIf typ_miejsca = Stale.TypMiejsca.Kasowe Then
             Me.Text = "Operacje (Dokumenty kasowe KP,KW)"
         End If
 
@@ -214,7 +214,7 @@ Public Class FormDekretowanieOperacje
                             ' For cash documents the trimmed symbol must start with KP or KW, e.g.
                             ' " KP1" passes and "PK1" fails. For an empty symbol this message
                             ' overwrites "Brak symbolu operacji !".
-                            If typ_miejsca = 5 Then
+                            If typ_miejsca = Stale.TypMiejsca.Kasowe Then
                                 If UCase(Mid(SprawdzanaKolumna.Value.Trim, 1, 2)) = "KP" Or _
                                 UCase(Mid(SprawdzanaKolumna.Value.Trim, 1, 2)) = "KW" Then
                                 Else

@@ -101,17 +101,17 @@ Public Class FormDekretowaniePoleceniaKsiegowania
 
         ' Only types 1, 2, 5 and 6 change the layout. Any other value keeps the designer header
         ' and all visible columns.
-        If typ_miejsca = 1 Then ' Księgowania
+        If typ_miejsca = Stale.TypMiejsca.Faktury Then ' Księgowania
             id_miejsce_column.HeaderText = "Miejsca"
             rejestr_column.Visible = True
-        ElseIf typ_miejsca = 2 Then ' Wypłaty
+        ElseIf typ_miejsca = Stale.TypMiejsca.Place Then ' Wypłaty
             id_miejsce_column.HeaderText = "Wypłaty"
             rejestr_column.Visible = False
-        ElseIf typ_miejsca = 5 Then ' Kasa
+        ElseIf typ_miejsca = Stale.TypMiejsca.Kasowe Then ' Kasa
             id_miejsce_column.HeaderText = "Kasy"
             rejestr_column.Visible = False
             infiks_yy_column.Visible = False
-        ElseIf typ_miejsca = 6 Then
+        ElseIf typ_miejsca = Stale.TypMiejsca.Srt Then
             id_miejsce_column.HeaderText = "Księgi inwentarzowe"
             rejestr_column.Visible = False
         End If

@@ -40,7 +40,7 @@ Partial Public Class FormDekretowanieSzablon_01
     End Sub
 
 
-    Private typ_miejsca As Integer = 1
+    Private typ_miejsca As Integer = Stale.TypMiejsca.Faktury
     Private id_okres_bilansowy As Integer = 0
     Private id_okres As Integer = 0
     Private id_okres_rejestru As Integer = 0

@@ -5,7 +5,7 @@ Imports System.Data
 
 Public Class FormDekretowanieSzablon_02
 
-    Private typ_miejsca As Integer = 5
+    Private typ_miejsca As Integer = Stale.TypMiejsca.Kasowe
 
     Private id_okres_bilansowy As Integer = 0
     Private id_okres As Integer = 0

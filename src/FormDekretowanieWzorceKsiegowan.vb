@@ -84,16 +84,16 @@ Public Class FormDekretowanieWzorceKsiegowan
     ''' Reads uprawnienia, so it must run after Laduj_dane.
     ''' </summary>
     Private Sub Ustaw_formularz()
-        If typ_miejsca = 6 Then
+        If typ_miejsca = Stale.TypMiejsca.Srt Then
             kierunek_column.Visible = False
         End If
 
         ' New grid rows take the form's typ_miejsca, matching the filter used when loading.
         DataSetDekretowanie.wzorce_ksiegowan.typ_miejscaColumn.DefaultValue = typ_miejsca
         ' Type 5 is view-only: no editing, adding or deleting regardless of permissions.
-        GridMyDataGridView.ReadOnly = problemy Or typ_miejsca = 5 Or Not uprawnienia.edycja
-        GridMyDataGridView.AllowUserToAddRows = (Not problemy) And (typ_miejsca <> 5) And uprawnienia.edycja
-        GridMyDataGridView.AllowUserToDeleteRows = (Not problemy) And (typ_miejsca <> 5) And uprawnienia.edycja
+        GridMyDataGridView.ReadOnly = problemy Or typ_miejsca = Stale.TypMiejsca.Kasowe Or Not uprawnienia.edycja
+        GridMyDataGridView.AllowUserToAddRows = (Not problemy) And (typ_miejsca <> Stale.TypMiejsca.Kasowe) And uprawnienia.edycja
+        GridMyDataGridView.AllowUserToDeleteRows = (Not problemy) And (typ_miejsca <> Stale.TypMiejsca.Kasowe) And uprawnienia.edycja
     End Sub
 
 
@@ -103,15 +103,15 @@ Public Class FormDekretowanieWzorceKsiegowan
     ''' </summary>
     Private Sub Ustaw_klawisze(ByVal nStan As KlawiszeBlokada)
         If nStan = KlawiszeBlokada.Odblokowane Then
-            GridBindingNavigator.OdblokowaneDEL = (Not problemy) And (typ_miejsca <> 5) And uprawnienia.edycja
-            GridBindingNavigator.OdblokowaneINS = (Not problemy) And (typ_miejsca <> 5) And uprawnienia.edycja
+            GridBindingNavigator.OdblokowaneDEL = (Not problemy) And (typ_miejsca <> Stale.TypMiejsca.Kasowe) And uprawnienia.edycja
+            GridBindingNavigator.OdblokowaneINS = (Not problemy) And (typ_miejsca <> Stale.TypMiejsca.Kasowe) And uprawnienia.edycja
             GridBindingNavigator.OdblokowaneESC = True
-            GridBindingNavigator.OdblokowaneF3 = (Not problemy) And (typ_miejsca <> 5) And uprawnienia.edycja
-            GridBindingNavigator.OdblokowaneF4 = (Not problemy) And (typ_miejsca <> 5) And uprawnienia.edycja
+            GridBindingNavigator.OdblokowaneF3 = (Not problemy) And (typ_miejsca <> Stale.TypMiejsca.Kasowe) And uprawnienia.edycja
+            GridBindingNavigator.OdblokowaneF4 = (Not problemy) And (typ_miejsca <> Stale.TypMiejsca.Kasowe) And uprawnienia.edycja
             ' Opening entry lines needs only a working connection, so it stays available for type
             ' 5 and without edit rights.
             GridBindingNavigator.OdblokowaneF5 = (Not problemy)
-            GridBindingNavigator.OdblokowaneF12 = (Not problemy) And (typ_miejsca <> 5) And uprawnienia.edycja
+            GridBindingNavigator.OdblokowaneF12 = (Not problemy) And (typ_miejsca <> Stale.TypMiejsca.Kasowe) And uprawnienia.edycja
         Else
             GridBindingNavigator.OdblokowaneDEL = False
             GridBindingNavigator.OdblokowaneINS = False
@@ -121,13 +121,13 @@ Public Class FormDekretowanieWzorceKsiegowan
             GridBindingNavigator.OdblokowaneF5 = False
             GridBindingNavigator.OdblokowaneF12 = False
         End If
-        GridBindingNavigator.WidoczneDEL = (typ_miejsca <> 5)
-        GridBindingNavigator.WidoczneINS = (typ_miejsca <> 5)
+        GridBindingNavigator.WidoczneDEL = (typ_miejsca <> Stale.TypMiejsca.Kasowe)
+        GridBindingNavigator.WidoczneINS = (typ_miejsca <> Stale.TypMiejsca.Kasowe)
         GridBindingNavigator.WidoczneESC = True
-        GridBindingNavigator.WidoczneF3 = (typ_miejsca <> 5)
-        GridBindingNavigator.WidoczneF4 = (typ_miejsca <> 5)
+        GridBindingNavigator.WidoczneF3 = (typ_miejsca <> Stale.TypMiejsca.Kasowe)
+        GridBindingNavigator.WidoczneF4 = (typ_miejsca <> Stale.TypMiejsca.Kasowe)
         GridBindingNavigator.WidoczneF5 = True
-        GridBindingNavigator.WidoczneF12 = (typ_miejsca <> 5)
+        GridBindingNavigator.WidoczneF12 = (typ_miejsca <> Stale.TypMiejsca.Kasowe)
 
         GridBindingNavigator.BindingNavigatorF3.Text = "Eksport (F3)"
         GridBindingNavigator.BindingNavigatorF4.Text = "Import (F4)"
@@ -315,7 +315,7 @@ Public Class FormDekretowanieWzorceKsiegowan
                             End If
                             ' For typ_miejsca 5 the symbol must start with KP or KW, checked after
                             ' trimming, so " kp1" passes.
-                            If typ_miejsca = 5 Then
+                            If typ_miejsca = Stale.TypMiejsca.Kasowe Then
                                 If UCase(Mid(oDataGridViewCell.Value.Trim, 1, 2)) = "KP" Or UCase(Mid(oDataGridViewCell.Value.Trim, 1, 2)) = "KW" Then
                                     'jest ok
                                 Else

@@ -74,13 +74,13 @@ Public Class FormDekretowanieWzorceKsiegowanPozycje
             If uprawnienia.przegladanie Then
                 ' Type 2 uses its own query. Types 1, 5 and 6 use the same Fill, and any other
                 ' value loads no lines.
-                If typ_miejsca = 1 Then
+                If typ_miejsca = Stale.TypMiejsca.Faktury Then
                     Wzorce_ksiegowan_pozycjeTableAdapter.Fill(Me.DataSetDekretowanie.wzorce_ksiegowan_pozycje, id_wzorzec_ksiegowania)
-                ElseIf typ_miejsca = 2 Then
+                ElseIf typ_miejsca = Stale.TypMiejsca.Place Then
                     Wzorce_ksiegowan_pozycjeTableAdapter.FillBy__typ_miejsca__place(Me.DataSetDekretowanie.wzorce_ksiegowan_pozycje, id_wzorzec_ksiegowania)
-                ElseIf typ_miejsca = 5 Then
+                ElseIf typ_miejsca = Stale.TypMiejsca.Kasowe Then
                     Wzorce_ksiegowan_pozycjeTableAdapter.Fill(Me.DataSetDekretowanie.wzorce_ksiegowan_pozycje, id_wzorzec_ksiegowania)
-                ElseIf typ_miejsca = 6 Then
+                ElseIf typ_miejsca = Stale.TypMiejsca.Srt Then
                     Wzorce_ksiegowan_pozycjeTableAdapter.Fill(Me.DataSetDekretowanie.wzorce_ksiegowan_pozycje, id_wzorzec_ksiegowania)
                 End If
             Else
@@ -88,7 +88,7 @@ Public Class FormDekretowanieWzorceKsiegowanPozycje
             End If
             ElementyTableAdapter.FillBy_symbol__nazwa(Me.DataSetDekretowanie.elementy, typ_miejsca, -1)
             Wzorce_ksiegowanTableAdapter.FillBy_id_wzorzec_ksiegowania(Me.DataSetDekretowanie.wzorce_ksiegowan, id_wzorzec_ksiegowania)
-            If typ_miejsca = 2 Then
+            If typ_miejsca = Stale.TypMiejsca.Place Then
                 Try
                     ' Only types 2 and 5 get a default amount field. For types 1 and 6 it stays 0,
                     ' so no amount default is set.
@@ -97,7 +97,7 @@ Public Class FormDekretowanieWzorceKsiegowanPozycje
 
                 End Try
             End If
-            If typ_miejsca = 5 Then
+            If typ_miejsca = Stale.TypMiejsca.Kasowe Then
                 Try
                     id_element_kwota_default = CInt(ElementyTableAdapter.ScalarQuery_wartosc_id_element(typ_miejsca, 1, "Kwota"))
                 Catch ex As Exception
@@ -159,21 +159,21 @@ Public Class FormDekretowanieWzorceKsiegowanPozycje
         If (id_element_kwota_default > 0) Then
             Me.DataSetDekretowanie.wzorce_ksiegowan_pozycje.id_element_kwotaColumn.DefaultValue = id_element_kwota_default
         End If
-        If typ_miejsca = 1 Then
+        If typ_miejsca = Stale.TypMiejsca.Faktury Then
             Me.id_element_tresc_column.HeaderText = "Numer faktury"
             Me.id_element_warunek_column.Visible = True
             Me.zaklad_column.Visible = False
             Me.wydzial_column.Visible = False
             Me.dzial_column.Visible = False
             Me.skladnik_column.Visible = False
-        ElseIf typ_miejsca = 2 Then
+        ElseIf typ_miejsca = Stale.TypMiejsca.Place Then
             Me.id_element_tresc_column.HeaderText = "Treść"
             Me.id_element_warunek_column.Visible = False
             Me.zaklad_column.Visible = True
             Me.wydzial_column.Visible = True
             Me.dzial_column.Visible = True
             Me.skladnik_column.Visible = True
-        ElseIf typ_miejsca = 5 Then
+        ElseIf typ_miejsca = Stale.TypMiejsca.Kasowe Then
             Me.id_element_warunek_column.Visible = False
             Me.id_element_tresc_column.Visible = False
             Me.id_element_uwagi_column.Visible = False
@@ -181,7 +181,7 @@ Public Class FormDekretowanieWzorceKsiegowanPozycje
             Me.wydzial_column.Visible = False
             Me.dzial_column.Visible = False
             Me.skladnik_column.Visible = False
-        ElseIf typ_miejsca = 6 Then
+        ElseIf typ_miejsca = Stale.TypMiejsca.Srt Then
             Me.id_element_tresc_column.HeaderText = "Numer dokumentu"
             Me.id_element_warunek_column.Visible = True
             Me.id_element_warunek_column.HeaderText = "Kod dokumentu"
@@ -229,7 +229,7 @@ Public Class FormDekretowanieWzorceKsiegowanPozycje
         oDataGridView = DirectCast(sender, DataGridView)
         ' With type 5 the first two grid rows cannot be deleted. The check compares grid
         ' positions, not row ids, so it depends on the order the Fill query returns.
-        If typ_miejsca = 5 And (oDataGridView.Rows.Item(0) Is oDataGridView.CurrentRow Or oDataGridView.Rows.Item(1) Is oDataGridView.CurrentRow) Then
+        If typ_miejsca = Stale.TypMiejsca.Kasowe And (oDataGridView.Rows.Item(0) Is oDataGridView.CurrentRow Or oDataGridView.Rows.Item(1) Is oDataGridView.CurrentRow) Then
             Funkcje.MessageBox_Ostrzezenie("Nie można skasować tej pozycji!")
             e.Cancel = True
         Else
@@ -286,7 +286,7 @@ Public Class FormDekretowanieWzorceKsiegowanPozycje
             Dim oDataGridViewRow As DataGridViewRow = oDataGridView.CurrentRow
             ' Same rule as on delete: with type 5 the first two rows reject any edit, and
             ' validation stops before the cell checks.
-            If typ_miejsca = 5 And (oDataGridView.Rows.Item(0) Is oDataGridView.CurrentRow Or oDataGridView.Rows.Item(1) Is oDataGridView.CurrentRow) Then
+            If typ_miejsca = Stale.TypMiejsca.Kasowe And (oDataGridView.Rows.Item(0) Is oDataGridView.CurrentRow Or oDataGridView.Rows.Item(1) Is oDataGridView.CurrentRow) Then
                 e.Cancel = True
                 oDataGridView.CurrentRow.ErrorText = "Nie mozna modyfikować tej pozycji !"
                 Exit Sub
