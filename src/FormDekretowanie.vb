@@ -86,7 +86,7 @@ Public Class FormDekretowanie
                 Funkcje.Message_Connecting("Przygotowanie dekretu. Proszę czekać ...")
 
                 'zaladowanie domyslnej wartości dziennika KD z komunikatem dziennika w buforze
-                Fk_wspolne_dziennikiTableAdapter.FillBy__id_okres_bilansowy__typ_dziennika(DataSetWspolne.fk_wspolne_dzienniki, id_okres_bilansowy, 1)
+                Fk_wspolne_dziennikiTableAdapter.FillBy__id_okres_bilansowy__typ_dziennika(DataSetWspolne.fk_wspolne_dzienniki, id_okres_bilansowy, Stale.TypDziennika.Dokumenty)
                 ' The journal list was just refilled, so any earlier selection is dropped before
                 ' matching.
                 ComboBoxDziennik.SelectedValue = 0

@@ -106,7 +106,7 @@ Public Class FormDekretowaniePrzyrostowe
                 Zeruj_formularz()
                 'załadowanie danych do dekretu
                 Funkcje.Message_Connecting("Przygotowanie dekretu. Proszę czekać ...")
-                Fk_wspolne_dziennikiTableAdapter.FillBy__id_okres_bilansowy__typ_dziennika(DataSetWspolne.fk_wspolne_dzienniki, id_okres_bilansowy, 1)
+                Fk_wspolne_dziennikiTableAdapter.FillBy__id_okres_bilansowy__typ_dziennika(DataSetWspolne.fk_wspolne_dzienniki, id_okres_bilansowy, Stale.TypDziennika.Dokumenty)
                 ' The journal is reset after reloading the list, so a selection from an earlier
                 ' prepare cannot carry over to this posting.
                 myComboBoxDziennik.SelectedValue = 0

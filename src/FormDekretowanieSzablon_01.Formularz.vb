@@ -74,7 +74,7 @@ Partial Public Class FormDekretowanieSzablon_01
             ' Only periods not yet closed are listed, so an id_okres outside that set leaves
             ' nothing selected.
             Me.Fk_wspolne_okresyTableAdapter.FillBy__id_okres_bilansowy__nie_zamkniete(Me.DataSetWspolne.fk_wspolne_okresy, id_okres_bilansowy)
-            Me.Fk_wspolne_dziennikiTableAdapter.FillBy__id_okres_bilansowy__typ_dziennika(Me.DataSetWspolne.fk_wspolne_dzienniki, id_okres_bilansowy, 1)
+            Me.Fk_wspolne_dziennikiTableAdapter.FillBy__id_okres_bilansowy__typ_dziennika(Me.DataSetWspolne.fk_wspolne_dzienniki, id_okres_bilansowy, Stale.TypDziennika.Dokumenty)
             Me.Fk_wspolne_rejestryTableAdapter.FillBy__id_okres_bilansowy__typ_rejestru(Me.DataSetWspolne.fk_wspolne_rejestry, id_okres_bilansowy, -1)
             Me.MiejscaTableAdapter.FillBy_symbol__nazwa__null_id_baza(Me.DataSetDekretowanie.miejsca, typ_miejsca)
 

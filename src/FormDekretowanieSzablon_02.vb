@@ -97,7 +97,7 @@ Public Class FormDekretowanieSzablon_02
             Fk_wspolne_walutyTableAdapter.FillBy__plus_wszystkie(Me.DataSetWspolne.fk_wspolne_waluty)
 
             Fk_wspolne_okresyTableAdapter.FillBy__id_okres_bilansowy__nie_zamkniete(Me.DataSetWspolne.fk_wspolne_okresy, id_okres_bilansowy)
-            Fk_wspolne_dziennikiTableAdapter.FillBy__id_okres_bilansowy__typ_dziennika(Me.DataSetWspolne.fk_wspolne_dzienniki, id_okres_bilansowy, 1)
+            Fk_wspolne_dziennikiTableAdapter.FillBy__id_okres_bilansowy__typ_dziennika(Me.DataSetWspolne.fk_wspolne_dzienniki, id_okres_bilansowy, Stale.TypDziennika.Dokumenty)
 
             MiejscaTableAdapter.FillBy_symbol__nazwa__null_id_baza(Me.DataSetDekretowanie.miejsca, typ_miejsca)
 

@@ -100,7 +100,7 @@ Public Class FormDekretowanieWyciagow
                 ' still re-evaluated.
                 If DataSetWspolne.fk_wspolne_rachunki_bankowe.Rows.Count > 0 Then
                     Message_Connecting("Przygotowanie dekretu. Proszę czekać ...")
-                    Fk_wspolne_dziennikiTableAdapter.FillBy__id_okres_bilansowy__typ_dziennika(DataSetWspolne.fk_wspolne_dzienniki, id_okres_bilansowy, 1)
+                    Fk_wspolne_dziennikiTableAdapter.FillBy__id_okres_bilansowy__typ_dziennika(DataSetWspolne.fk_wspolne_dzienniki, id_okres_bilansowy, Stale.TypDziennika.Dokumenty)
                     MyComboBoxDziennik.SelectedValue = 0
                     ButtonZapisz_dekret.Enabled = False
                     '

@@ -181,13 +181,13 @@ Public Class FormKontaObroty
                 If Not dataRowView1 Is Nothing Then
                     ' The month comes from the selected row, while the balance period and account
                     ' come from the constructor; F5 passes 1 and F6 passes 2 for the same month.
-                    Dim oFormKontaTransakcje As New FormKontaTransakcje(id_okres_bilansowy, dataRowView1("id_okres"), id_konto, 1)
+                    Dim oFormKontaTransakcje As New FormKontaTransakcje(id_okres_bilansowy, dataRowView1("id_okres"), id_konto, Stale.TypDziennika.Dokumenty)
                     oFormKontaTransakcje.ShowDialog()
                 End If
             ElseIf e.KeyCode = Keys.F6 Then ' korekty BO
                 Dim dataRowView1 As DataRowView = Fk_sumy_kontBindingSource.Current
                 If Not dataRowView1 Is Nothing Then
-                    Dim oFormKontaTransakcje As New FormKontaTransakcje(id_okres_bilansowy, dataRowView1("id_okres"), id_konto, 2)
+                    Dim oFormKontaTransakcje As New FormKontaTransakcje(id_okres_bilansowy, dataRowView1("id_okres"), id_konto, Stale.TypDziennika.KorektyBO)
                     oFormKontaTransakcje.ShowDialog()
                 End If
             End If

@@ -83,7 +83,7 @@ Public Class FormKontaTransakcje
             DekretyDataGridView.AllowUserToDeleteRows = False
             ' Only type 1 is titled as transactions; every other value is titled as
             ' opening-balance corrections.
-            If typ_dziennika = 1 Then
+            If typ_dziennika = Stale.TypDziennika.Dokumenty Then
                 Me.Text = "Transakcje"
             Else
                 Me.Text = "Korekty BO"
