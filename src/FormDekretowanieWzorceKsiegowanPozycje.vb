@@ -92,14 +92,14 @@ Public Class FormDekretowanieWzorceKsiegowanPozycje
                 Try
                     ' Only types 2 and 5 get a default amount field. For types 1 and 6 it stays 0,
                     ' so no amount default is set.
-                    id_element_kwota_default = CInt(ElementyTableAdapter.ScalarQuery_wartosc_id_element(typ_miejsca, 1, "Kwota"))
+                    id_element_kwota_default = CInt(ElementyTableAdapter.ScalarQuery_wartosc_id_element(typ_miejsca, Stale.TypElementu.Kwota, "Kwota"))
                 Catch ex As Exception
 
                 End Try
             End If
             If typ_miejsca = Stale.TypMiejsca.Kasowe Then
                 Try
-                    id_element_kwota_default = CInt(ElementyTableAdapter.ScalarQuery_wartosc_id_element(typ_miejsca, 1, "Kwota"))
+                    id_element_kwota_default = CInt(ElementyTableAdapter.ScalarQuery_wartosc_id_element(typ_miejsca, Stale.TypElementu.Kwota, "Kwota"))
                 Catch ex As Exception
 
                 End Try
@@ -107,17 +107,17 @@ Public Class FormDekretowanieWzorceKsiegowanPozycje
             Try
                 ' If the query fails or its result cannot be converted to an integer, the default
                 ' stays 0.
-                id_element_tresc_default = CInt(ElementyTableAdapter.ScalarQuery_domyslna_wartosc(typ_miejsca, 2))
+                id_element_tresc_default = CInt(ElementyTableAdapter.ScalarQuery_domyslna_wartosc(typ_miejsca, Stale.TypElementu.Tresc))
             Catch ex As Exception
 
             End Try
             Try
-                id_element_uwagi_default = CInt(ElementyTableAdapter.ScalarQuery_domyslna_wartosc(typ_miejsca, 3))
+                id_element_uwagi_default = CInt(ElementyTableAdapter.ScalarQuery_domyslna_wartosc(typ_miejsca, Stale.TypElementu.Uwagi))
             Catch ex As Exception
 
             End Try
             Try
-                id_element_warunek_default = CInt(ElementyTableAdapter.ScalarQuery_domyslna_wartosc(typ_miejsca, 4))
+                id_element_warunek_default = CInt(ElementyTableAdapter.ScalarQuery_domyslna_wartosc(typ_miejsca, Stale.TypElementu.Warunek))
             Catch ex As Exception
 
             End Try
