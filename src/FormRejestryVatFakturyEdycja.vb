@@ -449,15 +449,15 @@ Public Class FormRejestryVatFakturyEdycja
             Return
         End If
 
-        Dim vaatDoc = frm.KsefDoc
-        Dim dataDokumentu = vaatDoc.Root.Descendants("DataDokumentu").FirstOrDefault()?.Value
+        Dim ksefDoc = frm.KsefDoc
+        Dim dataDokumentu = ksefDoc.Root.Descendants("DataDokumentu").FirstOrDefault()?.Value
         Me.MyDataTimePickerData1.Value = Date.Parse(dataDokumentu)
-        Dim dataZakupu = vaatDoc.Root.Descendants("DataZakupu").FirstOrDefault()?.Value
+        Dim dataZakupu = ksefDoc.Root.Descendants("DataZakupu").FirstOrDefault()?.Value
         Me.MyDataTimePickerData2.Value = Date.Parse(If(dataZakupu, dataDokumentu))
-        Dim DataWplywu = vaatDoc.Root.Descendants("DataDokumentuDostawy").FirstOrDefault()?.Value
+        Dim DataWplywu = ksefDoc.Root.Descendants("DataDokumentuDostawy").FirstOrDefault()?.Value
         Me.MyDataTimePickerData3.Value = Date.Parse(If(DataWplywu, dataDokumentu))
 
-        If vaatDoc Is Nothing Then
+        If ksefDoc Is Nothing Then
             MessageBox.Show("Brak dokumentu xml")
             Return
         End If
@@ -469,7 +469,7 @@ Public Class FormRejestryVatFakturyEdycja
         GridMyDataGridView.EndEdit()
         oBindingSource.SuspendBinding()
         Dim vatDataSet = DirectCast(oBindingSource.DataSource, DataSetRejestryVAT)
-        Dim podsumowania = vaatDoc.Root.Descendants("PodsumowaniaPDTO")
+        Dim podsumowania = ksefDoc.Root.Descendants("PodsumowaniaPDTO")
         ' This is late-bound: Current is a DataRowView and Row is resolved at run time.
         Dim rowFaktura = Me.FakturyBindingSource.Current.Row
 
@@ -491,18 +491,18 @@ Public Class FormRejestryVatFakturyEdycja
         ' share a description, the first one is used.
         Dim stawkiVatLookup = allStawkiVats.ToLookup(Function(f) f.Opis)
         For Each podsumowanie In podsumowania
-            Dim streObsluga = podsumowanie.Element("StawkaVat").Value
+            Dim symbolStawki = podsumowanie.Element("StawkaVat").Value
             ' Decimal.Parse without a culture argument uses the current culture's number format.
             Dim wartosc = [Decimal].Parse(podsumowanie.Element("Wartosc").Value)
-            Dim stawkaVatValue = [Decimal].Parse(podsumowanie.Element("Vat").Value)
+            Dim kwotaVat = [Decimal].Parse(podsumowanie.Element("Vat").Value)
 
             Dim newVatRow = vatTable.NewvatRow()
-            Dim stawki = stawkiVatLookup(streObsluga)
+            Dim stawki = stawkiVatLookup(symbolStawki)
             Dim idStawkiVat = stawki.FirstOrDefault()?.Id
             ' A rate with no match shows a warning and that summary is skipped. The remaining
             ' summaries are still loaded.
             If Not idStawkiVat.HasValue Then
-                MessageBox.Show("Brak stawki vat '" & streObsluga & "'", "Błąd", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                MessageBox.Show("Brak stawki vat '" & symbolStawki & "'", "Błąd", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Continue For
             End If
             newVatRow.id_stawka_vat = idStawkiVat.Value
@@ -511,8 +511,8 @@ Public Class FormRejestryVatFakturyEdycja
             ' sum of the two parsed values, e.g. 100.00 + 23.00 = 123.00.
             vatTable.AddvatRow(newVatRow)
             newVatRow.netto = wartosc
-            newVatRow.vat = stawkaVatValue
-            newVatRow.brutto = wartosc + stawkaVatValue
+            newVatRow.vat = kwotaVat
+            newVatRow.brutto = wartosc + kwotaVat
         Next
     End Sub
 
