@@ -32,14 +32,14 @@ Partial Public Class FormDokumentyEdycja
     Private Sub GetFromKsef()
         'uzupełnia numer ksef na podstawie nazwy konta
 
-        Dim col_tag As Integer = DekretyMyDataGridView.CurrentCell.ColumnIndex
+        Dim nKolumna As Integer = DekretyMyDataGridView.CurrentCell.ColumnIndex
         Dim nrKsef As String = Nothing
 
         If DekretyMyDataGridView.CurrentCell.ColumnIndex < 0 Then Exit Sub
 
 
         'sprawdzenie czy aktualna cell to cell z kontem wn lub ma
-        Dim oDataGridViewColumn As DataGridViewTextBoxColumn = DekretyMyDataGridView.Columns(col_tag)
+        Dim oDataGridViewColumn As DataGridViewTextBoxColumn = DekretyMyDataGridView.Columns(nKolumna)
         ' Only the Wn and Ma account columns hold an account name from which a NIP can be looked
         ' up.
         If oDataGridViewColumn.Name <> "DataGridViewTextBoxColumn_konto_ma" AndAlso oDataGridViewColumn.Name <> "DataGridViewTextBoxColumn_konto_wn" Then Exit Sub
@@ -127,17 +127,17 @@ Partial Public Class FormDokumentyEdycja
         Dim dataDok As String = (From ele In KsefDoc.Root.Descendants("DataDokumentu")).FirstOrDefault()?.Value
         dok.data_dokumentu = DateTime.Parse(dataDok)
 
-        Dim terminJson As String = (From ele In KsefDoc.Root.Descendants("TerminPlatnosci")).FirstOrDefault()?.Value
+        Dim terminPlatnosci As String = (From ele In KsefDoc.Root.Descendants("TerminPlatnosci")).FirstOrDefault()?.Value
         Dim terminDost As String = (From ele In KsefDoc.Root.Descendants("DataDokumentuDostawy")).FirstOrDefault()?.Value
         Dim terminOper As String = (From ele In KsefDoc.Root.Descendants("DataZakupu")).FirstOrDefault()?.Value
         ' Without TerminPlatnosci, the delivery document date becomes the payment term.
-        If terminJson Is Nothing Then
+        If terminPlatnosci Is Nothing Then
             dok.termin_platnosci = DateTime.Parse(terminDost)
         Else
-            dok.termin_platnosci = DateTime.Parse(terminJson)
+            dok.termin_platnosci = DateTime.Parse(terminPlatnosci)
         End If
 
-        Dim term As String = (From ele In KsefDoc.Root.Descendants("Platnosc")).FirstOrDefault()?.Value
+        Dim sposobZaplaty As String = (From ele In KsefDoc.Root.Descendants("Platnosc")).FirstOrDefault()?.Value
         Dim przelew As DataRowView = Nothing
         Dim przelewId As Integer
         ' The selection ends on the first payment method equal to Platnosc. Every earlier item
@@ -151,7 +151,7 @@ Partial Public Class FormDokumentyEdycja
                 przelew = dvr
                 przelewId = dr.id_sposob_zaplaty
             End If
-            If dr.sposob_zaplaty = term Then
+            If dr.sposob_zaplaty = sposobZaplaty Then
                 Id_sposob_zaplatyComboBox.SelectedItem = dvr
                 dok.id_sposob_zaplaty = dr.id_sposob_zaplaty
                 Exit For
