@@ -47,12 +47,12 @@ Partial Public Class FormDokumentyEdycja
                 ' For columns not listed above, the error details are shown and ThrowException is
                 ' cleared so the grid does not raise the exception.
                 Case Else
-                    Dim n As String
-                    n = ""
-                    n = n & e.Context.ToString & vbCr & vbLf & vbCr & vbLf
-                    n = n & e.Exception.GetType.ToString() & vbCr & vbLf & vbCr & vbLf
-                    n = n & e.Exception.ToString() & vbCr & vbLf & vbCr & vbLf
-                    MessageBox.Show(n)
+                    Dim komunikat As String
+                    komunikat = ""
+                    komunikat = komunikat & e.Context.ToString & vbCr & vbLf & vbCr & vbLf
+                    komunikat = komunikat & e.Exception.GetType.ToString() & vbCr & vbLf & vbCr & vbLf
+                    komunikat = komunikat & e.Exception.ToString() & vbCr & vbLf & vbCr & vbLf
+                    MessageBox.Show(komunikat)
                     e.ThrowException = False
                     e.Cancel = True
             End Select
