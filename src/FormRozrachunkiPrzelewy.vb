@@ -251,18 +251,18 @@ Public Class FormRozrachunkiPrzelewy
 
         ' +++++ Kasownaie danego wiersza
 
-        Dim wiersz_przed_zmiana As System.Data.DataRow = e.oDataRow
-        Dim wiersz_po_zmianie As System.Data.DataRow = e.oDataRowCopy
+        Dim wiersz As System.Data.DataRow = e.oDataRow
+        Dim kopia_wiersza As System.Data.DataRow = e.oDataRowCopy
 
 
         Try
             ' The row is deleted in the database by id_przelew. On failure the grid cancels the
             ' delete and shows the error on the original row.
-            Fk_wykaz_przelewowTableAdapter.fk_skasuj_przelew(CType(wiersz_po_zmianie.Item("id_przelew"), Integer?))
+            Fk_wykaz_przelewowTableAdapter.fk_skasuj_przelew(CType(kopia_wiersza.Item("id_przelew"), Integer?))
 
         Catch ex As Exception
             e.Cancel = True
-            wiersz_przed_zmiana.RowError = "Nie można skasować pozycji z bazy danych! " & vbCrLf
+            wiersz.RowError = "Nie można skasować pozycji z bazy danych! " & vbCrLf
         End Try
 
     End Sub
