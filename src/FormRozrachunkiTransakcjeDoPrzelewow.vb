@@ -301,7 +301,7 @@ Public Class FormRozrachunkiTransakcjeDoPrzelewow
     Private Sub Oblicz()
 
         Dim row As DataGridViewRow
-        Dim suma_zaznaczonych As Integer = 0
+        Dim liczba_zaznaczonych As Integer = 0
 
         suma_przelewow_ogolem = 0
         suma_przelewow_widocznych = 0
@@ -315,7 +315,7 @@ Public Class FormRozrachunkiTransakcjeDoPrzelewow
 
             If row.Cells("checkbox_column").Value IsNot DBNull.Value Then
                 suma_przelewow_zaznaczonych_widocznych += row.Cells("kwota_do_zaplaty_column").Value
-                suma_zaznaczonych += 1
+                liczba_zaznaczonych += 1
                 If row.Cells("konto_bankowe_column").Value = "" _
                     Or row.Cells("kwota_przelewow_column").Value > 0 Then
                     status = False
@@ -332,7 +332,7 @@ Public Class FormRozrachunkiTransakcjeDoPrzelewow
                 suma_przelewow_zaznaczonych_ogolem += dr("kwota_do_zaplaty")
                 ' The count also collects the grid pass, so it is used only for the zero test
                 ' below.
-                suma_zaznaczonych += 1
+                liczba_zaznaczonych += 1
                 If dr("konto_bankowe") = "" _
                     Or dr("kwota_przelewow") > 0 Then
                     status = False
@@ -340,7 +340,7 @@ Public Class FormRozrachunkiTransakcjeDoPrzelewow
             End If
         Next
 
-        If suma_zaznaczonych = 0 Then
+        If liczba_zaznaczonych = 0 Then
             status = False
         End If
 
