@@ -35,11 +35,11 @@ Public Class FormRozrachunkiWykazRozliczonych
             Fk_wspolne_konta_syntetyczneTableAdapter.FillBy__id_okres_bilansowy__with_rozrachunkowe(Me.DataSetWspolne.fk_wspolne_konta_syntetyczne, id_okres_bilansowy)
 
             Try
-                Dim b As DataSetWspolne.fk_wspolne_konta_syntetyczneRow
+                Dim wiersz As DataSetWspolne.fk_wspolne_konta_syntetyczneRow
                 ' Rows(0) throws when the period has no settlement control accounts. The catch
                 ' then stores "0" in the String field, and that value goes to the fill.
-                b = Me.DataSetWspolne.fk_wspolne_konta_syntetyczne.Rows(0)
-                konto_syntetyczne = b.konto_syntetyczne
+                wiersz = Me.DataSetWspolne.fk_wspolne_konta_syntetyczne.Rows(0)
+                konto_syntetyczne = wiersz.konto_syntetyczne
             Catch ex As Exception
                 konto_syntetyczne = 0
             End Try
