@@ -119,29 +119,29 @@ Public Class FormUprawnieniaGrupyUprawnienDoDanych
   End Sub
 
   Private Sub GridView_DeleteRowHandler(ByVal sender As Object, ByVal e As DeleteRowEventArgs) Handles GridMyDataGridView.myDeleteRow
-    Dim nROW As DataRow = e.oDataRow
+    Dim oDataRow As DataRow = e.oDataRow
     Dim nROW_Copy As DataRow = e.oDataRowCopy
 
     Try
       ' The deleted row is written to the database at once; if that fails, the delete is cancelled
       ' and the row keeps an error text.
-      Me.Uprawnienia_do_danychTableAdapter.Update(nROW)
+      Me.Uprawnienia_do_danychTableAdapter.Update(oDataRow)
     Catch ex As Exception
       e.Cancel = True
-      nROW.RowError = "Nie można skasować pozycji z bazy danych! " & vbNewLine & "Prawdopodobne przyczyny:" & vbNewLine & "- pozycję poprawiono lub usunięto na innym terminalu," & vbNewLine & "- wystąpił problem z dostępem do bazy danych."
+      oDataRow.RowError = "Nie można skasować pozycji z bazy danych! " & vbNewLine & "Prawdopodobne przyczyny:" & vbNewLine & "- pozycję poprawiono lub usunięto na innym terminalu," & vbNewLine & "- wystąpił problem z dostępem do bazy danych."
     End Try
   End Sub
 
   Private Sub GridView_SaveRowHandler(ByVal sender As Object, ByVal e As SaveRowEventArgs) Handles GridMyDataGridView.mySaveRow
-    Dim nROW As DataRow = e.oDataRow
+    Dim oDataRow As DataRow = e.oDataRow
 
     Try
       ' Each committed row is saved on its own; if the save fails, the commit is cancelled and the
       ' row keeps an error text.
-      Me.Uprawnienia_do_danychTableAdapter.Update(nROW)
+      Me.Uprawnienia_do_danychTableAdapter.Update(oDataRow)
     Catch ex As Exception
       e.Cancel = True
-      nROW.RowError = "Nie można zapisać pozycji do bazy danych! " & vbNewLine & "Prawdopodobne przyczyny:" & vbNewLine & "- powtórzony jest funkcja," & vbNewLine & "- pozycję poprawiono lub usunięto na innym terminalu." & vbNewLine & "- wystąpił problem z dostępem do bazy danych."
+      oDataRow.RowError = "Nie można zapisać pozycji do bazy danych! " & vbNewLine & "Prawdopodobne przyczyny:" & vbNewLine & "- powtórzony jest funkcja," & vbNewLine & "- pozycję poprawiono lub usunięto na innym terminalu." & vbNewLine & "- wystąpił problem z dostępem do bazy danych."
     End Try
   End Sub
 
