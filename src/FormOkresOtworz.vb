@@ -22,18 +22,18 @@ Public Class FormOkresOtworz
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
 
 
-        Dim bResult As New Integer
+        Dim nWynik As New Integer
         Try
 
 
             Stan.oMdiForm.WyswietlKomunikat("Nawiązywanie połączenia z bazą danych. Proszę czekać ...", 0)
 
-            bResult = Me.OkresyTableAdapter.fk_otworz_okres(Me.id_okres_bilansowy, Me.id_okres).Value
+            nWynik = Me.OkresyTableAdapter.fk_otworz_okres(Me.id_okres_bilansowy, Me.id_okres).Value
 
             Stan.oMdiForm.WyswietlKomunikat("", 0)
 
             ' A result of 0 means the routine did not reopen the month, not that the call failed.
-            If bResult = 0 Then
+            If nWynik = 0 Then
                 MessageBox.Show("Nie można cofnąć zamkniecia miesiąca! ")
             Else
                 MessageBox.Show("Miesiąc " & Me.nazwa_okresu & " został otwarty ! ")
