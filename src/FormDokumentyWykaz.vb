@@ -366,12 +366,12 @@ Public Class FormDokumentyWykaz
     End Sub
 
     Private Sub GridView_DeleteRowHandler(ByVal sender As Object, ByVal e As DeleteRowEventArgs) Handles DokumentyMyDataGridView.myDeleteRow
-        Dim drv As DataRow = e.oDataRow
+        Dim oDataRow As DataRow = e.oDataRow
         Try
-            Me.DokumentyTableAdapter.Update(drv)
+            Me.DokumentyTableAdapter.Update(oDataRow)
         Catch ex As Exception
             e.Cancel = True
-            drv.RowError = "Nie można skasować dokumentu z bazy danych! " & vbCrLf & _
+            oDataRow.RowError = "Nie można skasować dokumentu z bazy danych! " & vbCrLf & _
                            "Prawdopodobne przyczyny:" & vbCrLf & _
                            "- transakcja została rozliczona w rozrachunkach," & vbCrLf & _
                            "- do dokumentu zapisano fakturę w rejestrze VAT," & vbCrLf & _

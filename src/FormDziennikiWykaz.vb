@@ -186,12 +186,12 @@ Public Class FormDziennikiWykaz
     End Sub
 
     Private Sub GridView_DeleteRowHandler(ByVal sender As Object, ByVal e As DeleteRowEventArgs) Handles GridMyDataGridView.myDeleteRow
-        Dim drv As DataRow = e.oDataRow
+        Dim oDataRow As DataRow = e.oDataRow
         Try
-            Me.DziennikiTableAdapter.Update(drv)
+            Me.DziennikiTableAdapter.Update(oDataRow)
         Catch ex As Exception
             e.Cancel = True
-            drv.RowError = "Nie można skasować pozycji z bazy danych! " & vbCrLf & _
+            oDataRow.RowError = "Nie można skasować pozycji z bazy danych! " & vbCrLf & _
                            "Prawdopodobne przyczyny:" & vbCrLf & _
                            "- w dzienniku zapisano dokumenty," & vbCrLf & _
                            "- pozycję poprawiono lub usunięto na innym terminalu," & vbCrLf & _
@@ -200,12 +200,12 @@ Public Class FormDziennikiWykaz
     End Sub
 
     Private Sub GridView_SaveRowHandler(ByVal sender As Object, ByVal e As SaveRowEventArgs) Handles GridMyDataGridView.mySaveRow
-        Dim drv As DataRow = e.oDataRow
+        Dim oDataRow As DataRow = e.oDataRow
         Try
-            Me.DziennikiTableAdapter.Update(drv)
+            Me.DziennikiTableAdapter.Update(oDataRow)
         Catch ex As Exception
             e.Cancel = True
-            drv.RowError = "Nie można zapisać pozycji do bazy danych! " & vbCrLf & _
+            oDataRow.RowError = "Nie można zapisać pozycji do bazy danych! " & vbCrLf & _
                            "Prawdopodobne przyczyny:" & vbCrLf & _
                            "- powtórzony symbol dziennika," & vbCrLf & _
                            "- pozycję poprawiono lub usunięto na innym terminalu," & vbCrLf & _
