@@ -205,10 +205,10 @@ Partial Public Class FormDokumentyEdycja
 
                 'odczytanie danych faktury w formacie xml i skonwertowanie
                 Dim xml As String = oKsef.OFAKTURA.oXmlFaktura.GetXml
-                wynik = Stan.oBazaDanych.KSeF_konwertuj_fakture(xml, CStr(numer))
+                wynik = Stan.oBazaDanych.KSeF_konwertuj_fakture(xml, numer)
                 ' The number is handed back only after the conversion succeeded, so the caller
                 ' never gets a number without XML.
-                nrKsefStr = CStr(numer)
+                nrKsefStr = numer
                 Return wynik
             End If
 
@@ -263,7 +263,7 @@ Partial Public Class FormDokumentyEdycja
             'ustawienie wierszy
             oDataTable = New DataTable
 
-            oDataRow = CType(e.oDataRow, DataRow) 'bieżący edytowany wiersz
+            oDataRow = e.oDataRow 'bieżący edytowany wiersz
 
             Try
                 oDataRow_result = DekretyTableAdapter.UpdateAndGetDataProcedure_zapisz_dekret(oDataRow.Item("id_dekret"), _
@@ -318,8 +318,8 @@ Partial Public Class FormDokumentyEdycja
 
         Try
 
-            oDataRow = CType(e.oDataRow, DataRow) 'bieżący edytowany wiersz
-            oDataRow_copy = CType(e.oDataRowCopy, DataRow) 'kopia wiersza przed edycją
+            oDataRow = e.oDataRow 'bieżący edytowany wiersz
+            oDataRow_copy = e.oDataRowCopy 'kopia wiersza przed edycją
 
             Try
                 ' The ids come from the copy taken before editing, so the postings stored in the

@@ -44,7 +44,7 @@ Partial Public Class FormDokumentyEdycja
                 Else
                     ' A nonzero total counts as unbalanced, but answering Yes still closes the
                     ' form.
-                    If CDec(ObliczSumy()) <> 0 Then
+                    If ObliczSumy() <> 0 Then
                         If MessageBox.Show("Dokument jest niezbilansowany !" & vbNewLine & _
                                            "Zamknąc dokument ?", _
                                            Me.Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) <> Windows.Forms.DialogResult.Yes Then

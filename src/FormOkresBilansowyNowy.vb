@@ -10,7 +10,7 @@ Public Class FormOkresBilansowyNowy
     InitializeComponent()
 
     Funkcje.SQL.Connection = Stan.oBazaDanych.ConnectionObject
-    TryCast(Me.Okresy_bilansoweTableAdapter, DataSetOkresyTableAdapters.okresy_bilansoweTableAdapter).Connection = Stan.oBazaDanych.ConnectionObject
+    Me.Okresy_bilansoweTableAdapter.Connection = Stan.oBazaDanych.ConnectionObject
   End Sub
 
   Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click

@@ -92,13 +92,13 @@ Public Class FormRozrachunkiPrzelewy
 
             ' The period state and permissions are re-read on every load, so F11 and a change of
             ' account pick up changes made elsewhere.
-            zamkniety = CBool(Funkcje.SQL.fk_wspolne_stan_okresu_bilansowego(CInt(id_okres_bilansowy)))
+            zamkniety = CBool(Funkcje.SQL.fk_wspolne_stan_okresu_bilansowego(id_okres_bilansowy))
             uprawnienia = Funkcje.DekodujUprawnienia(CStr(Funkcje.SQL.fk_uprawnienia_do_formularza(Stan.oBazaDanych.UserID, sygnatura)))
 
             If uprawnienia.przegladanie = True Then
                 ' This reads the combo's selected value, so the bank account table must be filled
                 ' before Laduj_dane runs.
-                Fk_wykaz_przelewowTableAdapter.Fill(Me.DataSetRozrachunki.fk_wykaz_przelewow, CInt(id_okres_bilansowy), CInt(MyComboBoxWyborRachunku.SelectedValue))
+                Fk_wykaz_przelewowTableAdapter.Fill(Me.DataSetRozrachunki.fk_wykaz_przelewow, id_okres_bilansowy, CInt(MyComboBoxWyborRachunku.SelectedValue))
             Else
                 Funkcje.MessageBox_Komunikat("Brak uprawnień do przeglądania tabeli.")
             End If

@@ -95,7 +95,7 @@ Public Class FormRozrachunkiWykazNierozliczonych
         Me.Fk_rozrachunki_wykaz_kont_z_obrotamiTableAdapter.Fill__id_okres_bilansowy__konto_syntetyczne( _
               Me.DataSetRozrachunki.fk_rozrachunki_wykaz_kont_z_obrotami, _
               CType(id_okres_bilansowy, System.Nullable(Of Integer)), _
-              CType(konto_syntetyczne, System.String), _
+              konto_syntetyczne, _
               CType(opcja, System.Nullable(Of Integer)))
       Else
         Funkcje.MessageBox_Komunikat("Brak uprawnień do przeglądania tabeli.")
