@@ -404,7 +404,6 @@ Public Class FormRejestryVatFakturyEdycja
 
     Private Sub GridView_DeleteRowHandler(ByVal sender As Object, ByVal e As DeleteRowEventArgs) Handles GridMyDataGridView.myDeleteRow
         Dim oRow As DataRow = e.oDataRow
-        Dim oRowCopy As DataRow = e.oDataRowCopy
         Try
             VatTableAdapter.Update(oRow)
         Catch ex As Exception

@@ -109,7 +109,6 @@ Public Class FormRozrachunkiOprocentowanie
 
     Private Sub GridView_DeleteRowHandler(sender As Object, e As DeleteRowEventArgs) Handles GridMyDataGridView.myDeleteRow
         Dim oDataRow As DataRow = e.oDataRow
-        Dim oDataRowCopy As DataRow = e.oDataRowCopy
         Try
             ' For a row marked deleted, Update sends the delete; on failure the row stays and
             ' shows the reason.

@@ -177,7 +177,6 @@ Public Class FormRozrachunkiRachunkiBankowe
 
     Private Sub GridView_DeleteRowHandler(ByVal sender As Object, ByVal e As DeleteRowEventArgs) Handles GridMyDataGridView.myDeleteRow
         Dim oRow As DataRow = e.oDataRow
-        Dim oRowCopy As DataRow = e.oDataRowCopy
 
         Try
             ' The single row is sent at once, so a delete reaches the database on its own and not

@@ -202,7 +202,6 @@ Public Class FormSprawozdaniaDefinicja
     Private Sub GridView_DeleteRowHandler(ByVal sender As Object, ByVal e As DeleteRowEventArgs) Handles GridMyDataGridView.myDeleteRow
 
         Dim DataRow As DataRow = e.oDataRow
-        Dim DataRowCopy As DataRow = e.oDataRowCopy
 
 
         Try

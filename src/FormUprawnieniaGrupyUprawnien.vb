@@ -201,7 +201,6 @@ Public Class FormUprawnieniaGrupyUprawnien
 #Region "PROCEDURY OBSLUGI DAZE DO ZAPISU"
     Private Sub GridView_AcceptDeleteRowHandler(ByVal sender As Object, ByVal e As VelveZo.DeleteRowEventArgs) Handles GridMyDataGridView.myAcceptDeleteRow
         Dim oDataRow As DataRow = e.oDataRow
-        Dim oDataRowCopy As DataRow = e.oDataRowCopy
         ' grupy uprawnień wbudowane nie mogą być kasowane
         If Not oDataRow.Item("administrator") Then
             If Funkcje.MessageBox_Pytanie("Skasować bieżącą pozycje?") <> Windows.Forms.DialogResult.Yes Then
@@ -214,7 +213,6 @@ Public Class FormUprawnieniaGrupyUprawnien
     End Sub ' GridView_AcceptDeleteRowHandler
     Private Sub GridView_DeleteRowHandler(ByVal sender As Object, ByVal e As VelveZo.DeleteRowEventArgs) Handles GridMyDataGridView.myDeleteRow
         Dim oDataRow As DataRow = e.oDataRow
-        Dim oDataRowCopy As DataRow = e.oDataRowCopy
 
         Try
             ' The row is already marked deleted, so Update sends a DELETE. If it fails, the row is

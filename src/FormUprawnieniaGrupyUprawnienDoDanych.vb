@@ -120,7 +120,6 @@ Public Class FormUprawnieniaGrupyUprawnienDoDanych
 
   Private Sub GridView_DeleteRowHandler(ByVal sender As Object, ByVal e As DeleteRowEventArgs) Handles GridMyDataGridView.myDeleteRow
     Dim oDataRow As DataRow = e.oDataRow
-    Dim nROW_Copy As DataRow = e.oDataRowCopy
 
     Try
       ' The deleted row is written to the database at once; if that fails, the delete is cancelled

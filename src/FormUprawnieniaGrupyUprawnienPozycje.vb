@@ -128,7 +128,6 @@ Public Class FormUprawnieniaGrupyUprawnienPozycje
     Private Sub GridView_DeleteRowHandler(ByVal sender As Object, ByVal e As DeleteRowEventArgs) Handles GridMyDataGridView.myDeleteRow
 
         Dim rowCurrent As DataRow = e.oDataRow
-        Dim rowOriginal As DataRow = e.oDataRowCopy
 
         ' Kasowanie pozycji
         Try

@@ -173,7 +173,6 @@ Public Class FormUprawnieniaUzytkownicy
 
     Private Sub GridView_AcceptDeleteRowHandler(ByVal sender As Object, ByVal e As DeleteRowEventArgs) Handles GridMyDataGridView.myAcceptDeleteRow
         Dim oDataRow = e.oDataRow
-        Dim oDataRowCopy = e.oDataRowCopy
 
         ' An ordinary account is deleted after a plain confirmation.
         If Not oDataRow("administrator") Then
@@ -194,7 +193,6 @@ Public Class FormUprawnieniaUzytkownicy
 
     Private Sub GridView_DeleteRowHandler(ByVal sender As Object, ByVal e As DeleteRowEventArgs) Handles GridMyDataGridView.myDeleteRow
         Dim oDataRow = e.oDataRow
-        Dim oDataRowCopy = e.oDataRowCopy
 
         Try
             Me.UzytkownicyTableAdapter.Update(oDataRow)

@@ -135,7 +135,6 @@ Public Class FormUprawnieniaUzytkownicyPozycje
     ' ======================================================
     Private Sub GridView_DeleteRowHandler(sender As Object, e As DeleteRowEventArgs) Handles GridMyDataGridView.myDeleteRow
         Dim oDataRow As DataRow = e.oDataRow
-        Dim oDataRowCopy As DataRow = e.oDataRowCopy
         Try
             ' Each deletion goes to the database at once; on failure the row stays and its
             ' RowError explains why.
