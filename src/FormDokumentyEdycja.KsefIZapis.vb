@@ -257,12 +257,9 @@ Partial Public Class FormDokumentyEdycja
 
         Try
 
-            Dim oDataTable As DataTable
             Dim oDataRow_result As DataRow
 
             'ustawienie wierszy
-            oDataTable = New DataTable
-
             oDataRow = e.oDataRow 'bieżący edytowany wiersz
 
             Try
@@ -483,8 +480,6 @@ Partial Public Class FormDokumentyEdycja
         Dim oZmienionoNaglowekEventArgs As ZmienionoNaglowekEventArgs
 
         Try
-
-            Dim sumy As String = Me.DokumentMyStringBox.Text
 
             If Me.ValidateChildren() Then
                 ' EndEdit has to run first so that pending bound edits reach the row and change

@@ -19,10 +19,8 @@ Public Class FormOkresBilansowyNowy
     Try
       Stan.oMdiForm.WyswietlKomunikat("Nawiązywanie połączenia z bazą danych. Proszę czekać ...")
       nRok = Val(myMaskedTextBoxRok.Text)
-      Dim fk_utworz_okres_bilansowyRetValue As Integer
       ' A return of 0 is treated as failure to create the period.
-      fk_utworz_okres_bilansowyRetValue = Okresy_bilansoweTableAdapter.fk_utworz_okres_bilansowy(nRok)
-      ret = fk_utworz_okres_bilansowyRetValue
+      ret = Okresy_bilansoweTableAdapter.fk_utworz_okres_bilansowy(nRok)
       Stan.oMdiForm.WyswietlKomunikat()
 
       If ret = 0 Then
