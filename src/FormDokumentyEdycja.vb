@@ -51,9 +51,9 @@ Partial Public Class FormDokumentyEdycja
             oTryb = par_Tryb
             oFormKontaWykaz = par_FormKontaWykaz
             '------------------------------------------------------------------------------
-            If par_typ_dziennika = 1 Then
+            If par_typ_dziennika = Stale.TypDziennika.Dokumenty Then
                 sygnatura = "DOKUMENTY_KSIEGOWE"
-            ElseIf par_typ_dziennika = 2 Then
+            ElseIf par_typ_dziennika = Stale.TypDziennika.KorektyBO Then
                 sygnatura = "DOKUMENTY_BO"
             End If
             '------------------------------------------------------------------------------
@@ -187,9 +187,9 @@ Partial Public Class FormDokumentyEdycja
 
     Private Sub Ustaw_formularz()
         Try
-            If typ_dziennika = 1 Then
+            If typ_dziennika = Stale.TypDziennika.Dokumenty Then
                 Me.Text = "Dokumenty księgowe "
-            ElseIf typ_dziennika = 2 Then
+            ElseIf typ_dziennika = Stale.TypDziennika.KorektyBO Then
                 Me.Text = "Bilans otwarcia / Korekty bilansu otwarcia "
             End If
 
@@ -254,7 +254,7 @@ Partial Public Class FormDokumentyEdycja
                 DekretyMyBindingNavigator.OdblokowaneF12 = (Not par_zamkniety) And (Not par_problemy) And (uprawnienia.edycja)
                 ' F4 depends only on the journal type, so the VAT register opens even in a closed
                 ' period. F6 ignores the edit right, and F5 and F8 are always on.
-                DekretyMyBindingNavigator.OdblokowaneF4 = (typ_dziennika = 1) And Not par_problemy
+                DekretyMyBindingNavigator.OdblokowaneF4 = (typ_dziennika = Stale.TypDziennika.Dokumenty) And Not par_problemy
                 DekretyMyBindingNavigator.OdblokowaneF5 = True
                 DekretyMyBindingNavigator.OdblokowaneF6 = (Not par_zamkniety) And (Not par_problemy)
                 DekretyMyBindingNavigator.OdblokowaneF8 = True

@@ -220,14 +220,14 @@ Public Class FormRejestryVatFakturyEdycja
         'Ukrycie kontrolek:
         Me.MyMaskedTextBoxId_konto.Visible = False ' Konto kontrahenta
 
-        If typ_rejestru = 1 Then
+        If typ_rejestru = Stale.TypRejestru.Dokumenty_zakupu Then
             Me.Text = "Rejestry VAT zakupu"
             Me.LabelData2.Text = "Data dst. :"
             Me.LabelData3.Text = "Data wpływu :"
 
             LabelData3.Visible = True
             MyDataTimePickerData3.Visible = True
-        ElseIf typ_rejestru = 2 Then
+        ElseIf typ_rejestru = Stale.TypRejestru.Dokumenty_sprzedazy Then
             Me.Text = "Rejestry VAT sprzedaży"
             Me.LabelData2.Text = "Data dst. :"
             Me.LabelData3.Text = ""
@@ -627,7 +627,7 @@ Public Class FormRejestryVatFakturyEdycja
 
     Private Sub MyDataTimePickerData2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyDataTimePickerData2.KeyDown
         If e.Handled = True Then
-        ElseIf e.KeyCode = Keys.Enter And typ_rejestru = 2 Then
+        ElseIf e.KeyCode = Keys.Enter And typ_rejestru = Stale.TypRejestru.Dokumenty_sprzedazy Then
             e.Handled = True
             GridMyDataGridView.Select()
         ElseIf e.KeyCode = Keys.Escape Then

@@ -19,7 +19,7 @@ Public Class FormRozrachunkiWykazNierozliczonych
   Private id_okres_bilansowy As Integer = 0
   Private id_okres As Integer = 0
   Private konto_syntetyczne As String = ""
-  Private opcja As Integer = 1
+  Private opcja As Integer = Opcje.Nierozliczone
   Private zamkniety As Boolean = True
   Private problemy As Boolean = False
   Private filtr As String = ""
