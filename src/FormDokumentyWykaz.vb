@@ -231,7 +231,7 @@ Public Class FormDokumentyWykaz
             Next
             If TypeOf c Is ComboBox AndAlso pole IsNot Nothing AndAlso pole.GetValue(c) IsNot Nothing Then
                 Dim lista = CType(c, ComboBox)
-                AddHandler CType(pole.GetValue(c), Control).KeyPress, Sub(o, e) If e.KeyChar = ChrW(13) AndAlso lista.SelectedIndex < 0 Then lista.SelectedIndex = lista.FindStringExact(lista.Text)
+                AddHandler CType(pole.GetValue(c), Control).KeyPress, Sub(o, e) If e.KeyChar = ChrW(Keys.Enter) AndAlso lista.SelectedIndex < 0 Then lista.SelectedIndex = lista.FindStringExact(lista.Text)
             End If
         Next
         ' The journal and number boxes keep the focus when their check refuses them (a wrong journal

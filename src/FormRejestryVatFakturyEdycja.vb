@@ -618,9 +618,9 @@ Public Class FormRejestryVatFakturyEdycja
     End Sub
 
     Private Sub KeyPressHandler(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = Chr(Keys.Enter) Then
             e.Handled = True
-        ElseIf e.KeyChar = Chr(27) Then
+        ElseIf e.KeyChar = Chr(Keys.Escape) Then
             e.Handled = True
         End If
     End Sub
