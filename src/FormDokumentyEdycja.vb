@@ -470,7 +470,7 @@ Partial Public Class FormDokumentyEdycja
                             ' cell. For example, "201-03" above an empty cell types 201-03 and
                             ' then Enter. The +, ^, %, ~, parentheses, brackets and braces in the
                             ' text are enclosed in braces, so SendKeys types them as literal characters.
-                            My.Computer.Keyboard.SendKeys(copy_cell & Chr(13))
+                            My.Computer.Keyboard.SendKeys(copy_cell & vbCr)
                         End If
                     Catch ex As Exception
                     End Try

@@ -266,9 +266,9 @@ Public Class FormDziennikiWykaz
                 e.Cancel = True
             Case Else
                 Dim s As String = ""
-                s = s & e.Context.ToString() & Chr(13) & vbLf & Chr(13) & vbLf
-                s = s & e.Exception.GetType().ToString() & Chr(13) & vbLf & Chr(13) & vbLf
-                s = s & e.Exception.ToString() & Chr(13) & vbLf & Chr(13) & vbLf
+                s = s & e.Context.ToString() & vbCr & vbLf & vbCr & vbLf
+                s = s & e.Exception.GetType().ToString() & vbCr & vbLf & vbCr & vbLf
+                s = s & e.Exception.ToString() & vbCr & vbLf & vbCr & vbLf
 
                 MessageBox.Show(s)
                 e.ThrowException = False

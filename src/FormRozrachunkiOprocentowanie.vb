@@ -192,10 +192,10 @@ Public Class FormRozrachunkiOprocentowanie
                 Dim opis As String
                 opis = ""
                 'context
-                opis = opis & e.Context.ToString & Chr(13) & vbLf & Chr(13) & vbLf
+                opis = opis & e.Context.ToString & vbCr & vbLf & vbCr & vbLf
                 'Exception
-                opis = opis & e.Exception.GetType.ToString & Chr(13) & vbLf & Chr(13) & vbLf
-                opis = opis & e.Exception.ToString & Chr(13) & vbLf & Chr(13) & vbLf
+                opis = opis & e.Exception.GetType.ToString & vbCr & vbLf & vbCr & vbLf
+                opis = opis & e.Exception.ToString & vbCr & vbLf & vbCr & vbLf
                 MessageBox.Show(opis)
                 e.ThrowException = False
                 e.Cancel = True

@@ -385,9 +385,9 @@ Public Class FormRozrachunkiRachunkiBankowe
             Case Else
                 ' wyciągamy informację systemu o błędzie
                 Dim komunikat As String = ""
-                komunikat = komunikat & e.Context.ToString & Chr(13) & vbLf & Chr(13) & vbLf
-                komunikat = komunikat & e.Exception.GetType.ToString & Chr(13) & vbLf & Chr(13) & vbLf
-                komunikat = komunikat & e.Exception.ToString & Chr(13) & vbLf & Chr(13) & vbLf
+                komunikat = komunikat & e.Context.ToString & vbCr & vbLf & vbCr & vbLf
+                komunikat = komunikat & e.Exception.GetType.ToString & vbCr & vbLf & vbCr & vbLf
+                komunikat = komunikat & e.Exception.ToString & vbCr & vbLf & vbCr & vbLf
 
                 System.Windows.Forms.MessageBox.Show(komunikat)
 

@@ -211,7 +211,7 @@ Public Class FormSprawozdaniaDefinicja
 
         Catch ex As Exception
             e.Cancel = True
-            DataRow.RowError = "Nie można skasować pozycji z bazy danych! " + Chr(13) + Chr(10) + "Prawdopodobne przyczyny:" + Chr(13) + Chr(10) + "- pozycję poprawiono lub usunięto na innym terminalu," + Chr(13) + Chr(10) + "- wystąpił problem z dostępem do bazy danych."
+            DataRow.RowError = "Nie można skasować pozycji z bazy danych! " + vbCrLf + "Prawdopodobne przyczyny:" + vbCrLf + "- pozycję poprawiono lub usunięto na innym terminalu," + vbCrLf + "- wystąpił problem z dostępem do bazy danych."
 
         End Try
 
@@ -226,7 +226,7 @@ Public Class FormSprawozdaniaDefinicja
 
         Catch ex As Exception
             e.Cancel = True
-            DataRow.RowError = "Nie można zapisać pozycji do bazy danych! " + Chr(13) + Chr(10) + "Prawdopodobne przyczyny:" + Chr(13) + Chr(10) + "- pozycję poprawiono lub usunięto na innym terminalu." + Chr(13) + Chr(10) + "- wystąpił problem z dostępem do bazy danych."
+            DataRow.RowError = "Nie można zapisać pozycji do bazy danych! " + vbCrLf + "Prawdopodobne przyczyny:" + vbCrLf + "- pozycję poprawiono lub usunięto na innym terminalu." + vbCrLf + "- wystąpił problem z dostępem do bazy danych."
 
         End Try
 
@@ -236,7 +236,7 @@ Public Class FormSprawozdaniaDefinicja
         ' After a failed load the grid was read-only, so closing is never questioned.
         If problemy = False Then
             If GridMyDataGridView.myHasError Then
-                If MessageBox_Pytanie("Tabela zawiera niezapisane pozycje !" + Chr(13) + Chr(10) + "Zamknąc formularz bez zapisu danych?") <> Windows.Forms.DialogResult.Yes Then
+                If MessageBox_Pytanie("Tabela zawiera niezapisane pozycje !" + vbCrLf + "Zamknąc formularz bez zapisu danych?") <> Windows.Forms.DialogResult.Yes Then
                     e.Cancel = True
                 End If
             End If

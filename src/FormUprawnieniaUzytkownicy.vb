@@ -126,7 +126,7 @@ Public Class FormUprawnieniaUzytkownicy
                         ' A name containing a backslash counts as a Windows-integrated account.
                         ' Its password is not changed here.
                         If InStr(GridMyDataGridView.CurrentRow.Cells("uzytkownikColumn").Value, "\") <> 0 Then
-                            Funkcje.MessageBox_Komunikat("Nie można zmienić hasła, ponieważ wybrane konto jest zintegrowane z systemem Windows." & Chr(13) & Chr(10) & "Hasło należy zmienić w systemie Windows.")
+                            Funkcje.MessageBox_Komunikat("Nie można zmienić hasła, ponieważ wybrane konto jest zintegrowane z systemem Windows." & vbCrLf & "Hasło należy zmienić w systemie Windows.")
                         Else
                             ' The new password is asked for with a masked box; sp_password sets it as
                             ' the login's password on the server.
@@ -180,7 +180,7 @@ Public Class FormUprawnieniaUzytkownicy
                 e.Cancel = True
             End If
         ElseIf oDataRow("administrator") And oDataRow("uzytkownik") = "*" Then
-            If Funkcje.MessageBox_Pytanie("Konto przydziela uprawnienia administracyjne wszystkim użytkownikom." & Chr(13) & Chr(10) & "Przed skasowanie tego konta należy przydzielić uprawnienia poszczególnym użytkownikom." & Chr(13) & Chr(10) & "Skasować bieżącą pozycje?") <> Windows.Forms.DialogResult.Yes Then
+            If Funkcje.MessageBox_Pytanie("Konto przydziela uprawnienia administracyjne wszystkim użytkownikom." & vbCrLf & "Przed skasowanie tego konta należy przydzielić uprawnienia poszczególnym użytkownikom." & vbCrLf & "Skasować bieżącą pozycje?") <> Windows.Forms.DialogResult.Yes Then
                 e.Cancel = True
             End If
         Else
@@ -200,7 +200,7 @@ Public Class FormUprawnieniaUzytkownicy
             ' If the delete fails, it is cancelled. The row stays with an error text listing
             ' likely causes.
             e.Cancel = True
-            oDataRow.RowError = "Nie można skasować pozycji z bazy danych! " & Chr(13) & Chr(10) & "Prawdopodobne przyczyny:" & Chr(13) & Chr(10) & "- pozycję poprawiono lub usunięto na innym terminalu," & Chr(13) & Chr(10) & "- wystąpił problem z dostępem do bazy danych."
+            oDataRow.RowError = "Nie można skasować pozycji z bazy danych! " & vbCrLf & "Prawdopodobne przyczyny:" & vbCrLf & "- pozycję poprawiono lub usunięto na innym terminalu," & vbCrLf & "- wystąpił problem z dostępem do bazy danych."
         End Try
     End Sub
 
@@ -226,7 +226,7 @@ Public Class FormUprawnieniaUzytkownicy
             ' If the save fails, for example because of a duplicate name, the save is cancelled.
             ' The error is shown on the row.
             e.Cancel = True
-            oDataRow.RowError = "Nie można zapisać pozycji do bazy danych! " & Chr(13) & Chr(10) & "Prawdopodobne przyczyny:" & Chr(13) & Chr(10) & "- powtórzona jest nazwa użytkownika," & Chr(13) & Chr(10) & "- pozycję poprawiono lub usunięto na innym terminalu." & Chr(13) & Chr(10) & "- wystąpił problem z dostępem do bazy danych."
+            oDataRow.RowError = "Nie można zapisać pozycji do bazy danych! " & vbCrLf & "Prawdopodobne przyczyny:" & vbCrLf & "- powtórzona jest nazwa użytkownika," & vbCrLf & "- pozycję poprawiono lub usunięto na innym terminalu." & vbCrLf & "- wystąpił problem z dostępem do bazy danych."
         End Try
     End Sub
 
@@ -234,7 +234,7 @@ Public Class FormUprawnieniaUzytkownicy
         ' When loading failed, nothing could have been edited, so the form closes without asking.
         If Not problemy Then
             If GridMyDataGridView.myHasError() Then
-                If Funkcje.MessageBox_Pytanie("Tabela zawiera niezapisane pozycje !" & Chr(13) & Chr(10) & "Zamknąc formularz bez zapisu danych?") <> Windows.Forms.DialogResult.Yes Then
+                If Funkcje.MessageBox_Pytanie("Tabela zawiera niezapisane pozycje !" & vbCrLf & "Zamknąc formularz bez zapisu danych?") <> Windows.Forms.DialogResult.Yes Then
                     e.Cancel = True
                 End If
             End If
