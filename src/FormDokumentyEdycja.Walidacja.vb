@@ -234,8 +234,8 @@ Partial Public Class FormDokumentyEdycja
 
                             Else
                                 ' For a known account, its name is shown as confirmation.
-                                Dim o = oBazaDanych.Podaj_nazwe_konta(id_okres_bilansowy, cell.EditedFormattedValue.Trim)
-                                If Not o Is DBNull.Value Then oMdiForm.WyswietlKomunikat(o)
+                                Dim nazwa_konta = oBazaDanych.Podaj_nazwe_konta(id_okres_bilansowy, cell.EditedFormattedValue.Trim)
+                                If Not nazwa_konta Is DBNull.Value Then oMdiForm.WyswietlKomunikat(nazwa_konta)
                             End If
                         End If
 

@@ -409,12 +409,12 @@ Partial Public Class FormDokumentyEdycja
                                 id_dekret_wn = myRow.id_dekret_wn
                                 id_konta_wn = SQL.fk_wspolne_podaj_id_konta_rozrachunkowego(id_okres_bilansowy, myRow.konto_wn)
                                 If id_konta_wn > 0 Then
-                                    Dim x As New FormRozrachunkiTransakcjeNierozliczone(id_okres_bilansowy, _
-                                                                                        id_okres, _
-                                                                                        id_konta_wn, _
-                                                                                        id_dekret_wn)
-                                    x.ShowDialog()
-                                    x.Dispose()
+                                    Dim frm As New FormRozrachunkiTransakcjeNierozliczone(id_okres_bilansowy, _
+                                                                                          id_okres, _
+                                                                                          id_konta_wn, _
+                                                                                          id_dekret_wn)
+                                    frm.ShowDialog()
+                                    frm.Dispose()
                                 End If
                             End If
 
@@ -422,12 +422,12 @@ Partial Public Class FormDokumentyEdycja
                                 id_dekret_ma = myRow.id_dekret_ma
                                 id_konta_ma = SQL.fk_wspolne_podaj_id_konta_rozrachunkowego(id_okres_bilansowy, myRow.konto_ma)
                                 If id_konta_ma > 0 Then
-                                    Dim x As New FormRozrachunkiTransakcjeNierozliczone(id_okres_bilansowy, _
-                                                                                        id_okres, _
-                                                                                        id_konta_ma, _
-                                                                                        id_dekret_ma)
-                                    x.ShowDialog()
-                                    x.Dispose()
+                                    Dim frm As New FormRozrachunkiTransakcjeNierozliczone(id_okres_bilansowy, _
+                                                                                          id_okres, _
+                                                                                          id_konta_ma, _
+                                                                                          id_dekret_ma)
+                                    frm.ShowDialog()
+                                    frm.Dispose()
                                 End If
                             End If
                         Catch ex As Exception
