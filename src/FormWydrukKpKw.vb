@@ -80,9 +80,9 @@ Public Class FormWydrukKpKw
     End Sub
 
     Private Sub ReportViewer1_Drillthrough(sender As Object, e As Microsoft.Reporting.WinForms.DrillthroughEventArgs) Handles ReportViewer1.Drillthrough
-        Dim doswiadczenia As FormTeksty = New FormTeksty(e.ReportPath, e.ReportPath, uprawnienia.edycja)
-        doswiadczenia.ShowDialog()
-        doswiadczenia.Dispose()
+        Dim okno As FormTeksty = New FormTeksty(e.ReportPath, e.ReportPath, uprawnienia.edycja)
+        okno.ShowDialog()
+        okno.Dispose()
         ' Cancelling stops the viewer from opening the drill-through report itself, so only the
         ' text window appears.
         e.Cancel = True
