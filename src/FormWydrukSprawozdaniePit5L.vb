@@ -118,14 +118,14 @@ Public Class FormWydrukSprawozdaniePit5L
     End Sub
     Private Sub ReportViewer1_Drillthrough(sender As Object, e As DrillthroughEventArgs) Handles ReportViewer1.Drillthrough
 
-        Dim frmReportType As New FormSprawozdaniaDefinicja(id_okres_bilansowy, id_okres, CStr(symbol), e.ReportPath, Me.Text, uprawnienia_formularza.edycja, FormSprawozdaniaDefinicja.TypyDanych.Definicje, "")
+        Dim oForm As New FormSprawozdaniaDefinicja(id_okres_bilansowy, id_okres, CStr(symbol), e.ReportPath, Me.Text, uprawnienia_formularza.edycja, FormSprawozdaniaDefinicja.TypyDanych.Definicje, "")
 
         ' The editor raises Oblicz while it is still open modally, so saving a definition
         ' recomputes and redraws this report right away.
-        AddHandler frmReportType.Oblicz, AddressOf ObliczHandler
-        frmReportType.ShowDialog()
-        RemoveHandler frmReportType.Oblicz, AddressOf ObliczHandler
-        frmReportType.Dispose()
+        AddHandler oForm.Oblicz, AddressOf ObliczHandler
+        oForm.ShowDialog()
+        RemoveHandler oForm.Oblicz, AddressOf ObliczHandler
+        oForm.Dispose()
         ' Cancelling stops the viewer from opening the drillthrough report itself; the definition
         ' editor is shown instead and the current report stays in place.
         e.Cancel = True
