@@ -166,13 +166,13 @@ Public Class FormWydrukSprawozdanieWynikiDzialalnosci
                 sComment = "Wprowadź definicje wartości sprzedaży potrzebnej do wyliczenia rotacji"
             End If
 
-            Dim wyniki_dzialalnosci As New FormSprawozdaniaDefinicja(Me.id_okres_bilansowy, Me.id_okres, Me.symbol, e.ReportPath, Me.Text, uprawnienia.edycja, FormSprawozdaniaDefinicja.TypyDanych.Definicje, sComment)
+            Dim oForm As New FormSprawozdaniaDefinicja(Me.id_okres_bilansowy, Me.id_okres, Me.symbol, e.ReportPath, Me.Text, uprawnienia.edycja, FormSprawozdaniaDefinicja.TypyDanych.Definicje, sComment)
             ' The editor's Oblicz event rebuilds this report with the current selections.
-            AddHandler wyniki_dzialalnosci.Oblicz, AddressOf ObliczHandler
+            AddHandler oForm.Oblicz, AddressOf ObliczHandler
 
             'wyswietla sie modalnie na pozycji uzytkownika
-            wyniki_dzialalnosci.ShowDialog()
-            wyniki_dzialalnosci.Dispose()
+            oForm.ShowDialog()
+            oForm.Dispose()
         End If
 
         ' Always cancelled, so the viewer never navigates to a drillthrough report. A cell click
@@ -188,12 +188,12 @@ Public Class FormWydrukSprawozdanieWynikiDzialalnosci
         Dim sComment As String = "Wprowadź wykaz działalności"
 
         ' The editor is keyed by "dzialalnosc_" plus the group code, e.g. "dzialalnosc_HURT".
-        Dim wyniki_dzialalnosci As New FormSprawozdaniaDefinicja(Me.id_okres_bilansowy, Me.id_okres, Me.symbol, "dzialalnosc_" & grupa, Me.Text, uprawnienia.edycja, FormSprawozdaniaDefinicja.TypyDanych.Placowki, sComment)
-        AddHandler wyniki_dzialalnosci.Oblicz, AddressOf ObliczHandler
+        Dim oForm As New FormSprawozdaniaDefinicja(Me.id_okres_bilansowy, Me.id_okres, Me.symbol, "dzialalnosc_" & grupa, Me.Text, uprawnienia.edycja, FormSprawozdaniaDefinicja.TypyDanych.Placowki, sComment)
+        AddHandler oForm.Oblicz, AddressOf ObliczHandler
 
         'wyswietla sie modalnie na pozycji uzytkownika
-        wyniki_dzialalnosci.ShowDialog()
-        wyniki_dzialalnosci.Dispose()
+        oForm.ShowDialog()
+        oForm.Dispose()
         ' Reloads only the activity list so activities added in the dialog appear. Periods,
         ' headers and permissions are kept.
         Laduj_dane(OpcjeLadowaniaDanych.Dzialalnosci)
