@@ -79,18 +79,18 @@ Public Class FormWydrukSprawozdaniePomocnicze2
                 End Try
                 ' The upper bound 5 gives six slots, indices 0 to 5, so adding a parameter needs a
                 ' larger bound.
-                Dim reportpath As ReportParameter() = New ReportParameter(5) {}
-                reportpath(0) = New ReportParameter("id_okres_bilansowy", Trim(id_okres_bilansowy.ToString), False)
+                Dim parametry As ReportParameter() = New ReportParameter(5) {}
+                parametry(0) = New ReportParameter("id_okres_bilansowy", Trim(id_okres_bilansowy.ToString), False)
                 ' An empty month or unit selection makes SelectedValue Nothing, and the outer
                 ' handler reports it.
-                reportpath(1) = New ReportParameter("id_okres", myComboBoxMiesiac.SelectedValue.ToString, False)
-                reportpath(2) = New ReportParameter("placowka", MyComboBoxPlacowka.SelectedValue.ToString, False)
+                parametry(1) = New ReportParameter("id_okres", myComboBoxMiesiac.SelectedValue.ToString, False)
+                parametry(2) = New ReportParameter("placowka", MyComboBoxPlacowka.SelectedValue.ToString, False)
                 ' The header table must hold at least one row; otherwise the outer handler reports
                 ' the error.
-                reportpath(3) = New ReportParameter("naglowek1", Me.DataSetWspolne.fk_wspolne_naglowek_wydrukow.Rows(0).Item("naglowek1").ToString, False)
-                reportpath(4) = New ReportParameter("naglowek2", Me.DataSetWspolne.fk_wspolne_naglowek_wydrukow.Rows(0).Item("naglowek2").ToString, False)
-                reportpath(5) = New ReportParameter("dozwolona_konfiguracja", "1", False)
-                ReportViewer1.LocalReport.SetParameters(reportpath)
+                parametry(3) = New ReportParameter("naglowek1", Me.DataSetWspolne.fk_wspolne_naglowek_wydrukow.Rows(0).Item("naglowek1").ToString, False)
+                parametry(4) = New ReportParameter("naglowek2", Me.DataSetWspolne.fk_wspolne_naglowek_wydrukow.Rows(0).Item("naglowek2").ToString, False)
+                parametry(5) = New ReportParameter("dozwolona_konfiguracja", "1", False)
+                ReportViewer1.LocalReport.SetParameters(parametry)
                 Me.ReportViewer1.RefreshReport()
                 Stan.oMdiForm.WyswietlKomunikat("", 0)
             Else

@@ -75,14 +75,14 @@ Public Class FormWydrukSprawozdanieVat7_2010
 
                 ' Upper bound 2 gives three slots, 0 to 2, and each name must match a parameter
                 ' declared in the embedded report.
-                Dim reportPath As ReportParameter() = New ReportParameter(2) {}
-                reportPath(0) = New ReportParameter("id_okres_bilansowy", Trim(id_okres_bilansowy.ToString), False)
+                Dim parametry As ReportParameter() = New ReportParameter(2) {}
+                parametry(0) = New ReportParameter("id_okres_bilansowy", Trim(id_okres_bilansowy.ToString), False)
                 ' With no month selected, SelectedValue is Nothing and ToString throws, which the
                 ' outer Catch reports.
-                reportPath(1) = New ReportParameter("id_okres", myComboBoxMiesiac.SelectedValue.ToString, False)
-                reportPath(2) = New ReportParameter("dozwolona_konfiguracja", "1", False) 'edycja
+                parametry(1) = New ReportParameter("id_okres", myComboBoxMiesiac.SelectedValue.ToString, False)
+                parametry(2) = New ReportParameter("dozwolona_konfiguracja", "1", False) 'edycja
 
-                ReportViewer1.LocalReport.SetParameters(reportPath)
+                ReportViewer1.LocalReport.SetParameters(parametry)
 
                 ReportViewer1.RefreshReport()
 

@@ -131,25 +131,25 @@ Public Class FormWydrukWezwanDoZaplaty
 
                 ' The upper bound is 13, giving 14 parameters. Each name must match a parameter
                 ' declared in the embedded .rdlc.
-                Dim decParameters(13) As Microsoft.Reporting.WinForms.ReportParameter
-                decParameters(0) = New Microsoft.Reporting.WinForms.ReportParameter("id_okres_bilansowy", Trim(id_okres_bilansowy.ToString), False)
-                decParameters(1) = New ReportParameter("id_okres", myComboBoxMiesiac.SelectedValue.ToString, False)
-                decParameters(2) = New ReportParameter("konto_od", Trim(myMaskedTextBoxKontoOd.Text), False)
-                decParameters(3) = New ReportParameter("konto_do", Trim(myMaskedTextBoxKontoDo.Text), False)
+                Dim parametry(13) As Microsoft.Reporting.WinForms.ReportParameter
+                parametry(0) = New Microsoft.Reporting.WinForms.ReportParameter("id_okres_bilansowy", Trim(id_okres_bilansowy.ToString), False)
+                parametry(1) = New ReportParameter("id_okres", myComboBoxMiesiac.SelectedValue.ToString, False)
+                parametry(2) = New ReportParameter("konto_od", Trim(myMaskedTextBoxKontoOd.Text), False)
+                parametry(3) = New ReportParameter("konto_do", Trim(myMaskedTextBoxKontoDo.Text), False)
                 ' Dates are sent as strings in the current culture's format.
-                decParameters(4) = New ReportParameter("data_od", termin_platnosci_od.ToString, False)
-                decParameters(5) = New ReportParameter("data_do", termin_platnosci_do.ToString, False)
-                decParameters(6) = New ReportParameter("id_konto_syntetyczne", Trim(myComboBoxKontoSyntetyczne.SelectedValue), False)
-                decParameters(7) = New ReportParameter("id_waluta", Trim(MyComboBoxWaluta.SelectedValue.ToString), False)
-                decParameters(8) = New ReportParameter("ignoruj_w", IIf(myCheckBoxIgnorujW.Checked = True, "1", "0").ToString, False)
+                parametry(4) = New ReportParameter("data_od", termin_platnosci_od.ToString, False)
+                parametry(5) = New ReportParameter("data_do", termin_platnosci_do.ToString, False)
+                parametry(6) = New ReportParameter("id_konto_syntetyczne", Trim(myComboBoxKontoSyntetyczne.SelectedValue), False)
+                parametry(7) = New ReportParameter("id_waluta", Trim(MyComboBoxWaluta.SelectedValue.ToString), False)
+                parametry(8) = New ReportParameter("ignoruj_w", IIf(myCheckBoxIgnorujW.Checked = True, "1", "0").ToString, False)
                 ' Row 0 must exist in the header table. If it is empty, the exception goes to the
                 ' Catch below and no report is shown.
-                decParameters(9) = New ReportParameter("naglowek1", Me.DataSetWspolne.fk_wspolne_naglowek_wydrukow.Rows(0).Item("naglowek1").ToString, False)
-                decParameters(10) = New ReportParameter("naglowek2", Me.DataSetWspolne.fk_wspolne_naglowek_wydrukow.Rows(0).Item("naglowek2").ToString, False)
-                decParameters(11) = New ReportParameter("miesiac", Trim(myComboBoxMiesiac.Text), False)
-                decParameters(12) = New ReportParameter("dozwolona_konfiguracja", "1", False)
-                decParameters(13) = New ReportParameter("waluta", Trim(MyComboBoxWaluta.Text), False)
-                ReportViewer1.LocalReport.SetParameters(CType(decParameters, System.Collections.Generic.IEnumerable(Of Microsoft.Reporting.WinForms.ReportParameter)))
+                parametry(9) = New ReportParameter("naglowek1", Me.DataSetWspolne.fk_wspolne_naglowek_wydrukow.Rows(0).Item("naglowek1").ToString, False)
+                parametry(10) = New ReportParameter("naglowek2", Me.DataSetWspolne.fk_wspolne_naglowek_wydrukow.Rows(0).Item("naglowek2").ToString, False)
+                parametry(11) = New ReportParameter("miesiac", Trim(myComboBoxMiesiac.Text), False)
+                parametry(12) = New ReportParameter("dozwolona_konfiguracja", "1", False)
+                parametry(13) = New ReportParameter("waluta", Trim(MyComboBoxWaluta.Text), False)
+                ReportViewer1.LocalReport.SetParameters(CType(parametry, System.Collections.Generic.IEnumerable(Of Microsoft.Reporting.WinForms.ReportParameter)))
 
                 ReportViewer1.RefreshReport()
 
