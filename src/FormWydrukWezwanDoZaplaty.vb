@@ -149,7 +149,7 @@ Public Class FormWydrukWezwanDoZaplaty
                 parametry(11) = New ReportParameter("miesiac", Trim(myComboBoxMiesiac.Text), False)
                 parametry(12) = New ReportParameter("dozwolona_konfiguracja", "1", False)
                 parametry(13) = New ReportParameter("waluta", Trim(MyComboBoxWaluta.Text), False)
-                ReportViewer1.LocalReport.SetParameters(CType(parametry, System.Collections.Generic.IEnumerable(Of Microsoft.Reporting.WinForms.ReportParameter)))
+                ReportViewer1.LocalReport.SetParameters(parametry)
 
                 ReportViewer1.RefreshReport()
 
