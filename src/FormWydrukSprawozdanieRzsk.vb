@@ -116,7 +116,7 @@ Public Class FormWydrukSprawozdanieRzsk
         End Using
         ' Cancelling stops the viewer from opening the drillthrough report itself, so only the
         ' definition form is shown and the current statement stays in view.
-        CType(e, System.ComponentModel.CancelEventArgs).Cancel = True
+        e.Cancel = True
     End Sub
 
     Private Sub ObliczHandler(ByVal sender As Object, ByVal e As EventArgs)

@@ -1,6 +1,5 @@
 Imports ProcentRolniczy
 Imports Microsoft.Reporting.WinForms
-Imports System.ComponentModel
 
 Public Class FormWydrukSprawozdanieRzsp
 
@@ -137,7 +136,7 @@ Public Class FormWydrukSprawozdanieRzsp
         newForm.Dispose()
         ' Cancelling stops the viewer from opening the linked report itself; the definition dialog
         ' is shown in its place.
-        CType(e, CancelEventArgs).Cancel = True
+        e.Cancel = True
 
     End Sub
 

@@ -127,7 +127,7 @@ Public Class FormWydrukSprawozdanieVat7
         oFormSprawozdaniaDefinicja.Dispose()
         ' Cancelling stops the viewer from opening the drillthrough report itself; the clicked
         ' line's report path goes to the definition dialog instead.
-        CType(e, System.ComponentModel.CancelEventArgs).Cancel = True
+        e.Cancel = True
     End Sub
 
     Private Sub ObliczHandler(ByVal sender As Object, ByVal e As EventArgs)

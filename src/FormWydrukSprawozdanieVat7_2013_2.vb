@@ -114,7 +114,7 @@ Public Class FormWydrukSprawozdanieVat7_2013_2
         fFormSprawozdaniaDefinicja.Dispose()
         ' Cancelling stops the viewer from opening the drillthrough report itself; the cell click
         ' only opens the definition form.
-        DirectCast(e, System.ComponentModel.CancelEventArgs).Cancel = True
+        e.Cancel = True
     End Sub
 
     Private Sub ObliczHandler(ByVal sender As System.Object, ByVal e As System.EventArgs)
