@@ -82,21 +82,21 @@ Public Class FormWydrukSprawozdanieRzsp
 
                 ' -1 is the starting value of the second period pair; the same variables go to the
                 ' fill and then to the report as id_okres_bilansowy2 and id_okres2.
-                Dim par_miesiac1 As Integer = -1
-                Dim par_miesiac2 As Integer = -1
+                Dim id_okres_bilansowy2 As Integer = -1
+                Dim id_okres2 As Integer = -1
 
                 Me.ReportViewer1.Clear()
 
                 Stan.oMdiForm.WyswietlKomunikat("Przygotowanie raportu. Proszę czekać ...", 0)
 
-                Me.Fk_sprawozdania_rzspTableAdapter.Fill(Me.DataSetSprawozdania.fk_sprawozdania_rzsp, id_okres_bilansowy, myComboBoxMiesiac.SelectedValue, par_miesiac1, par_miesiac2)
+                Me.Fk_sprawozdania_rzspTableAdapter.Fill(Me.DataSetSprawozdania.fk_sprawozdania_rzsp, id_okres_bilansowy, myComboBoxMiesiac.SelectedValue, id_okres_bilansowy2, id_okres2)
 
                 ' Bounds 0 to 6 give seven slots, and all of them are filled.
                 Dim parameter(6) As ReportParameter
                 parameter(0) = New ReportParameter("id_okres_bilansowy1", Trim(id_okres_bilansowy.ToString), False)
                 parameter(1) = New ReportParameter("id_okres1", myComboBoxMiesiac.SelectedValue.ToString, False)
-                parameter(2) = New ReportParameter("id_okres_bilansowy2", Trim(par_miesiac1.ToString), False)
-                parameter(3) = New ReportParameter("id_okres2", Trim(par_miesiac2.ToString), False)
+                parameter(2) = New ReportParameter("id_okres_bilansowy2", Trim(id_okres_bilansowy2.ToString), False)
+                parameter(3) = New ReportParameter("id_okres2", Trim(id_okres2.ToString), False)
                 ' Rows(0) needs at least one header row; an empty table throws and ends in the
                 ' error message below.
                 parameter(4) = New ReportParameter("naglowek1", DataSetWspolne.fk_wspolne_naglowek_wydrukow.Rows(0).Item("naglowek1").ToString, False)
