@@ -173,9 +173,9 @@ Public Class FormWydrukZestawienieHistoriiObrotow
                     End If
 
                 Else
-                    Dim x = Stan.oBazaDanych.Podaj_nazwe_konta(id_okres_bilansowy, sZawartosc)
-                    If x IsNot DBNull.Value Then
-                        Stan.oMdiForm.WyswietlKomunikat(x)
+                    Dim nazwa_konta = Stan.oBazaDanych.Podaj_nazwe_konta(id_okres_bilansowy, sZawartosc)
+                    If nazwa_konta IsNot DBNull.Value Then
+                        Stan.oMdiForm.WyswietlKomunikat(nazwa_konta)
                     End If
                 End If
 

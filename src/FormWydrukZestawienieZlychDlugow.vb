@@ -129,9 +129,9 @@ Public Class FormWydrukZestawienieZlychDlugow
                     End If
                 Else
                     ' A known account only shows its name; the box text stays as typed.
-                    Dim temp As Object = Stan.oBazaDanych.Podaj_nazwe_konta(id_okres_bilansowy, numer_konta)
-                    If Not temp Is DBNull.Value Then
-                        Stan.oMdiForm.WyswietlKomunikat(temp)
+                    Dim nazwa_konta As Object = Stan.oBazaDanych.Podaj_nazwe_konta(id_okres_bilansowy, numer_konta)
+                    If Not nazwa_konta Is DBNull.Value Then
+                        Stan.oMdiForm.WyswietlKomunikat(nazwa_konta)
                     End If
                 End If
             End If

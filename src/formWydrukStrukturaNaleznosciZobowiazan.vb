@@ -251,10 +251,10 @@ Public Class FormWydrukStrukturaNaleznosciZobowiazan
 
             If TextKonto <> "" Then
                 'Sprawdzanie poprawności wyrażenia
-                Dim numer_konta As Object = Stan.oBazaDanych.Podaj_id_konta(Me.id_okres_bilansowy, TextKonto)
+                Dim id_konta As Object = Stan.oBazaDanych.Podaj_id_konta(Me.id_okres_bilansowy, TextKonto)
                 ' DBNull means the account was not found. The lookup list opens filtered by the
                 ' typed text, and on OK the chosen number replaces it.
-                If numer_konta Is System.DBNull.Value Then
+                If id_konta Is System.DBNull.Value Then
                     'Nie znaleziono konta - przekierowanie
                     oFormKontaWykaz.oTryb = FormKontaWykaz.Tryb.ZWyboremKontaTyloDoOdczytu
                     oFormKontaWykaz.Definuj_Filtr(TextKonto)
