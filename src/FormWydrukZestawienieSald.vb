@@ -117,8 +117,8 @@ Public Class FormWydrukZestawienieSald
 
     Private Sub myMaskedTextBox_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles myMaskedTextBoxKontoOd.KeyDown, myMaskedTextBoxKontoDo.KeyDown
         If e.KeyCode = Keys.Enter Then
-            Dim sKontoDo As MaskedTextBox = sender
-            Dim sKonto As String = sKontoDo.Text.Trim
+            Dim oPoleKonta As MaskedTextBox = sender
+            Dim sKonto As String = oPoleKonta.Text.Trim
             If sKonto <> "" Then
                 ' An unknown account opens the picker, filtered by the typed text. A known account
                 ' only shows its name.
@@ -126,7 +126,7 @@ Public Class FormWydrukZestawienieSald
                     oFormKontaWykaz.oTryb = FormKontaWykaz.Tryb.ZWyboremKontaTyloDoOdczytu
                     oFormKontaWykaz.Definuj_Filtr(sKonto)
                     If oFormKontaWykaz.ShowDialog() = Windows.Forms.DialogResult.OK Then
-                        sKontoDo.Text = oFormKontaWykaz.sWynik
+                        oPoleKonta.Text = oFormKontaWykaz.sWynik
                     Else
                         Stan.oMdiForm.WyswietlKomunikat("Wprowadzono nieprawidłowe konto !")
                     End If
@@ -142,8 +142,8 @@ Public Class FormWydrukZestawienieSald
 
     Private Sub MyTextBoxNip_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyMaskedTextBoxNip.Leave
         'czyszczenie nieprawidlowych danych
-        Dim sNip As MaskedTextBox = sender
-        Funkcje.WyczyscNip(sNip)
+        Dim tbNip As MaskedTextBox = sender
+        Funkcje.WyczyscNip(tbNip)
     End Sub
 
     Private Sub MyMaskedTextBoxNip_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MyMaskedTextBoxNip.KeyPress
