@@ -34,7 +34,7 @@ Public Class FormWydrukZestawienieSald
         Laduj_dane()
         ' This must run after Laduj_dane, because the month and currency combos are bound to the
         ' tables it fills.
-        myComboBoxMiesiac.SelectedValue = CInt(id_okres)
+        myComboBoxMiesiac.SelectedValue = id_okres
         myComboBoxPodsumowanie.Text = "3"
         myComboBoxTyp.Text = "Analityczny"
         MyComboBoxWaluta.SelectedValue = "-1"
