@@ -52,7 +52,7 @@ Public Class FormWydrukSprawozdanieWynikiDzialalnosci
     End Sub
 
     Private Sub FormWydruk_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Laduj_dane(0)
+        Laduj_dane(OpcjeLadowaniaDanych.Wszystkie)
 
         ' Set after Laduj_dane has filled the period list the combo is bound to.
         myComboBoxMiesiac.SelectedValue = id_okres
@@ -75,7 +75,7 @@ Public Class FormWydrukSprawozdanieWynikiDzialalnosci
 
             ' Option 0 also loads permissions, periods, headers and groups. Only the Load handler
             ' passes it.
-            If opcja = 0 Then
+            If opcja = OpcjeLadowaniaDanych.Wszystkie Then
                 uprawnienia = Funkcje.DekodujUprawnienia(Funkcje.SQL.fk_uprawnienia_do_formularza(Stan.oBazaDanych.UserID, sygnatura))
 
                 Fk_wspolne_okresy_bilansoweTableAdapter.FillBy__with_numer_okresu_bilansowego_desc(Me.DataSetWspolne.fk_wspolne_okresy_bilansowe)
