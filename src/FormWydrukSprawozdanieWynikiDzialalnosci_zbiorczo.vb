@@ -69,7 +69,7 @@ Public Class FormWydrukSprawozdanieWynikiDzialalnosci_zbiorczo
     myComboBoxMiesiac.SelectedValue = id_okres
     MyComboBoxTyp.SelectedValue = 2
 
-    If wariant = 0 Then
+    If wariant = Warianty.Obroty Then
 
       If grupa = "DETAL" Then
         Me.Text = "Obroty zbiorczo - detal"
@@ -83,7 +83,7 @@ Public Class FormWydrukSprawozdanieWynikiDzialalnosci_zbiorczo
 
     End If
 
-    If wariant = 1 Then
+    If wariant = Warianty.Wyniki Then
 
       If grupa = "DETAL" Then
         Me.Text = "Wyniki zbiorczo - detal"
@@ -97,7 +97,7 @@ Public Class FormWydrukSprawozdanieWynikiDzialalnosci_zbiorczo
 
     End If
 
-    If wariant = 2 Then
+    If wariant = Warianty.Zapasy Then
 
       If grupa = "DETAL" Then
         Me.Text = "Zapasy zbiorczo - detal"
