@@ -14,7 +14,7 @@ Public Class FormWydrukZestawienieHistoriiObrotow
 
     Dim id_okres_bilansowy As Integer = 0
     Dim id_okres As Integer = 0
-    Dim typ_dziennika As Integer = 1
+    Dim typ_dziennika As Integer = Stale.TypDziennika.Dokumenty
 
     Dim oFormKontaWykaz As FormKontaWykaz
 
