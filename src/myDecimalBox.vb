@@ -153,10 +153,6 @@ Public Class myDecimalBox
         BackColor = ColorLeave
     End Sub
 
-    Private Sub DisposedHandler(ByVal sender As Object, ByVal e As EventArgs)
-        oToolTip.Dispose()
-    End Sub
-
     ''' <summary>
     ''' The event comes from the ValidatingType parse. Setting e.Cancel keeps focus in the box.
     ''' </summary>
@@ -232,8 +228,8 @@ Public Class myDecimalBox
         AddHandler MyBase.Enter, AddressOf EnterHandler
         AddHandler MyBase.Leave, AddressOf LeaveHandler
         AddHandler MyBase.TypeValidationCompleted, AddressOf TypeValidationCompletedHandler
-        AddHandler MyBase.Disposed, AddressOf DisposedHandler
 
         InitializeComponent()
+        components.Add(oToolTip)
     End Sub
 End Class

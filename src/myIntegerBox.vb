@@ -164,12 +164,6 @@ Public Class myIntegerBox
     End Sub
 #End Region
 
-#Region "Disposed event"
-    Private Sub DisposedHandler(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Disposed
-        oToolTip.Dispose()
-    End Sub
-#End Region
-
 #Region "TypeValidationCompleted event"
     Private Sub TypeValidationCompletedHandler(ByVal sender As Object, ByVal e As System.Windows.Forms.TypeValidationEventArgs) Handles MyBase.TypeValidationCompleted
         RaiseEvent TypeValidationCompleted(sender, e)
@@ -219,6 +213,7 @@ Public Class myIntegerBox
 
         'This call is required by the Windows Form Designer.
         InitializeComponent()
+        components.Add(oToolTip)
 
         'Add any initialization after the InitializeComponent() call.
         Me.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
