@@ -48,7 +48,6 @@ Public Class FormTeksty
             Me.Close()
             Message_Clear()
         Catch ex As Exception
-            problemy = True
             Message_NotConnected()
         End Try
     End Sub
@@ -58,8 +57,8 @@ Public Class FormTeksty
     End Sub
 
     Private Sub FormTeksty_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        ' After any load or save failure, closing is never questioned, so edits can be dropped
-        ' without asking.
+        ' After a load failure (Zapisz disabled), closing is never questioned; after a failed
+        ' save the text stays changed, so the question is still asked.
         If Not problemy Then
             If tekst_oryginalny <> TextBoxTekst.Text Then
                 If MessageBox_Pytanie("Tekst został zmieniony !" & vbCrLf & "Zamknąc formularz bez zapisu tekstu?") <> Windows.Forms.DialogResult.Yes Then

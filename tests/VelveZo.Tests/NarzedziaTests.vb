@@ -573,6 +573,24 @@ Public Class NarzedziaTests
     End Sub
 
     ''' <summary>
+    ''' A text whose save fails (another user removed its row meanwhile) still asks on closing
+    ''' before the edit is dropped.
+    ''' </summary>
+    <Fact>
+    Public Sub TekstNiezapisanyPytaPrzyZamknieciu()
+        Wartosc("INSERT INTO obiekty (klucz, wartosc_varchar) VALUES ('nz_tekst', 'Stary tekst')")
+        Dim komunikaty = NaFormularzu(New FormTeksty("nz_tekst", "Tekst", True),
+            Sub(f)
+                Wartosc("DELETE FROM obiekty WHERE klucz = 'nz_tekst'")
+                f.TextBoxTekst.Text = "Nowy tekst"
+                f.TextBoxTekst.DataBindings("Text").WriteValue()
+                f.MyButtonZapisz.PerformClick()
+                f.Close()
+            End Sub)
+        Assert.Equal({"Wystąpił problem z dostępem do bazy danych !", "Tekst został zmieniony !" & vbCrLf & "Zamknąc formularz bez zapisu tekstu?"}, komunikaty)
+    End Sub
+
+    ''' <summary>
     ''' Narzędzia › Dane firmy / Konfiguracja: one key's value typed in, saved on closing.
     ''' </summary>
     Private Sub UstawKlucz(ByVal opcja As FormKonfiguracja.Opcje, ByVal klucz As String, ByVal nowa As String)
