@@ -1,7 +1,8 @@
 ''' <summary>
 ''' Toolbar whose non-navigation buttons are driven by the host screen. The Odblokowane* and
 ''' Widoczne* properties set each button's enabled and visible state, and the Opis* and Image*
-''' properties set its caption and image.
+''' properties set its caption and image. OdblokowaneMOVE = False also disables the four move
+''' buttons.
 ''' </summary>
 Public Class myBindingNavigator
     ''' <summary>
@@ -440,8 +441,9 @@ Public Class myBindingNavigator
     End Property
     '*******************************************************************ograniczenia****************************************
     Private Sub Ustaw()
-        ' This rewrites all seventeen host-controlled buttons from the fields on every call. The
-        ' order in which a screen assigns the properties therefore does not change the result.
+        ' This rewrites all seventeen host-controlled buttons and the four move buttons from the
+        ' fields on every call. The order in which a screen assigns the properties therefore does
+        ' not change the result.
         BindingNavigatorIns.Enabled = bOdblokowaneINS
         BindingNavigatorDel.Enabled = bOdblokowaneDEL
         BindingNavigatorEnt.Enabled = bOdblokowaneENT
@@ -459,6 +461,18 @@ Public Class myBindingNavigator
         BindingNavigatorF11.Enabled = bOdblokowaneF11
         BindingNavigatorF12.Enabled = bOdblokowaneF12
         BindingNavigatorSpace.Enabled = bOdblokowaneSpace
+        ' The inner navigator enables the move buttons by position on every move, so with MOVE off
+        ' they are taken from it; given back, it enables them by position again at once.
+        BindingNavigator.MoveFirstItem = If(bOdblokowaneMOVE, BindingNavigatorMoveFirstItem, Nothing)
+        BindingNavigator.MovePreviousItem = If(bOdblokowaneMOVE, BindingNavigatorMovePreviousItem, Nothing)
+        BindingNavigator.MoveNextItem = If(bOdblokowaneMOVE, BindingNavigatorMoveNextItem, Nothing)
+        BindingNavigator.MoveLastItem = If(bOdblokowaneMOVE, BindingNavigatorMoveLastItem, Nothing)
+        If Not bOdblokowaneMOVE Then
+            BindingNavigatorMoveFirstItem.Enabled = False
+            BindingNavigatorMovePreviousItem.Enabled = False
+            BindingNavigatorMoveNextItem.Enabled = False
+            BindingNavigatorMoveLastItem.Enabled = False
+        End If
 
         ' Visibility is applied separately from Enabled. A hidden button keeps its enabled flag,
         ' so showing it again restores the last enable setting without another call.

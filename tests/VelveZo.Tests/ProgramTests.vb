@@ -41,4 +41,22 @@ Public Class ProgramTests
         ' The ledger prints start in PLN (-1), which their Load sets.
         NaFormularzu(New FormWydrukZestawienieSald(Stan.id_okres_bilansowy, Stan.id_okres), Sub(f) Assert.Equal(-1, CInt(f.MyComboBoxWaluta.SelectedValue)))
     End Sub
+
+    <Fact>
+    Public Sub NawigatorZZablokowanymPrzesuwaniemNieWlaczaPrzyciskowPrzesuwania()
+        Dim zrodlo As New BindingSource With {.DataSource = New List(Of String) From {"a", "b", "c"}}
+        Dim nawigator As New myBindingNavigator
+        nawigator.BindingNavigator.BindingSource = zrodlo
+        nawigator.OdblokowaneMOVE = False
+        zrodlo.Position = 1
+        Dim przyciski = {nawigator.BindingNavigatorMoveFirstItem, nawigator.BindingNavigatorMovePreviousItem, nawigator.BindingNavigatorMoveNextItem, nawigator.BindingNavigatorMoveLastItem}
+        Assert.All(przyciski, Sub(p) Assert.False(p.Enabled))
+        nawigator.BindingNavigatorMoveNextItem.PerformClick()
+        Assert.Equal(1, zrodlo.Position)
+        ' Unblocked again, the buttons follow the position as before.
+        nawigator.OdblokowaneMOVE = True
+        Assert.All(przyciski, Sub(p) Assert.True(p.Enabled))
+        zrodlo.Position = 0
+        Assert.False(nawigator.BindingNavigatorMoveFirstItem.Enabled)
+    End Sub
 End Class
