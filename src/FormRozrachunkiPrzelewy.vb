@@ -125,13 +125,14 @@ Public Class FormRozrachunkiPrzelewy
         End If
 
         KontaMyDataGridView.ReadOnly = True
+        KontaMyDataGridView.AllowUserToDeleteRows = Not zamkniety AndAlso Not problemy AndAlso uprawnienia.usuwanie
     End Sub
     Private Sub Ustaw_klawisze(ByVal nStan As Blokada)
         ' +++++ klawisze
 
         If nStan = Blokada.Odblokowane Then
             ' Insert is never offered on this form; transfers are only listed and deleted here.
-            Me.KontaMyBindingNavigator.OdblokowaneDEL = Not problemy
+            Me.KontaMyBindingNavigator.OdblokowaneDEL = Not zamkniety AndAlso Not problemy AndAlso uprawnienia.usuwanie
             Me.KontaMyBindingNavigator.OdblokowaneINS = False
             Me.KontaMyBindingNavigator.OdblokowaneESC = True
             Me.KontaMyBindingNavigator.OdblokowaneF7 = Not problemy
@@ -230,8 +231,9 @@ Public Class FormRozrachunkiPrzelewy
         ElseIf e.KeyCode = Keys.F8 Then
             Me.MyMaskedTextBoxNazwaKonta.Select()
         ElseIf e.KeyCode = Keys.F11 Then
-            ' A refresh reloads data and permissions, then restores the key states.
+            ' A refresh reloads data and permissions, then restores the form and key states.
             Laduj_dane()
+            Ustaw_formularz()
             Ustaw_klawisze(Blokada.Odblokowane)
         ElseIf e.KeyCode = Keys.Escape Then
             Me.Close()

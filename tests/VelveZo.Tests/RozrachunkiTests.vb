@@ -377,6 +377,44 @@ Public Class RozrachunkiTests
     End Sub
 
     ''' <summary>
+    ''' In a closed year (ARCHIWUM) the transfers are only looked at: Delete leaves them. The year
+    ''' opened again elsewhere, F11 lets Delete remove them.
+    ''' </summary>
+    <Fact>
+    Public Sub PrzelewZamknietegoRokuNieKasujeSie()
+        Dim id_faktura = FakturaZakupu("202-06", "FV/ZAK/6", New Date(Rok, 2, 10))
+        Dim id_rachunek = Rachunek("BANK-Z", "fk_rozrachunki_eksport_przelewow_elixir")
+        Dim przelewy As New DataSetRozrachunkiTableAdapters.przelewyTableAdapter With {.Connection = Stan.oBazaDanych.ConnectionObject()}
+        przelewy.fk_rozrachunki_zapisz_przelew(ob, New Date(Rok, 2, 1, 10, 0, 0), id_rachunek, id_faktura, New Date(Rok, 2, 1), 1000D, Nothing, "FV/ZAK/6")
+        Dim okresy As New DataSetOkresyTableAdapters.okresyTableAdapter With {.Connection = Stan.oBazaDanych.ConnectionObject()}
+        For m As Integer = 1 To 12
+            Assert.Equal(1, okresy.fk_zamknij_okres(ob, Miesiac(m)).Value)
+        Next
+        Try
+            Dim komunikaty = ZMenu(Of FormRozrachunkiPrzelewy)(Function(p) p.WyeksportowanePrzelewyToolStripMenuItem,
+                Sub(f)
+                    f.MyComboBoxWyborRachunku.SelectedValue = id_rachunek
+                    Assert.Equal("ARCHIWUM", f.Naglowek.Napis3.Text)
+                    Assert.Single(f.DataSetRozrachunki.fk_wykaz_przelewow)
+                    Klawisz(f.KontaMyDataGridView, Keys.Delete)
+                    f.KontaMyBindingNavigator.BindingNavigatorDel.PerformClick()
+                    Assert.Equal(1, CInt(Wartosc("SELECT count(*) FROM przelewy WHERE id_dekret = @p0", id_faktura)))
+                    For m As Integer = 12 To 1 Step -1
+                        okresy.fk_otworz_okres(ob, Miesiac(m))
+                    Next
+                    Klawisz(f.KontaMyDataGridView, Keys.F11)
+                    Klawisz(f.KontaMyDataGridView, Keys.Delete)
+                End Sub)
+            Assert.Equal({"Skasować bieżącą pozycje?"}, komunikaty.Where(Function(t) t.StartsWith("Skasować")).ToArray())
+            Assert.Equal(0, CInt(Wartosc("SELECT count(*) FROM przelewy WHERE id_dekret = @p0", id_faktura)))
+        Finally
+            For m As Integer = 12 To 1 Step -1
+                okresy.fk_otworz_okres(ob, Miesiac(m))
+            Next
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' A new row of an editing grid (name, value, name, value...), then the window closed, which
     ''' makes the grid save its unsaved rows. Mono's grid mishandles its own placeholder row when
     ''' rows are added from code, so that row is switched off first.
