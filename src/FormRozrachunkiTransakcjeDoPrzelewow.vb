@@ -202,6 +202,7 @@ Public Class FormRozrachunkiTransakcjeDoPrzelewow
         MyCheckBoxTylkoPrzeterminowane.Checked = False
         MyCheckBoxTylkoZaznaczone.Checked = False
         MyComboBoxSposobZaplaty.SelectedValue = -1
+        MyDataTimePickerDataFaktury.Checked = False
 
     End Sub
 

@@ -311,7 +311,8 @@ Public Class RozrachunkiTests
         End Using
     End Function
 
-    Private Function Eksport(ByVal id_faktura As Integer, ByVal id_rachunek As Integer, ByVal plik As String) As List(Of String)
+    Private Function Eksport(ByVal id_faktura As Integer, ByVal id_rachunek As Integer, ByVal plik As String,
+                             Optional ByVal przed As Action(Of FormRozrachunkiTransakcjeDoPrzelewow) = Nothing) As List(Of String)
         ' The save dialog: cancelled, or the file name typed and Save pressed.
         Dim okno = Sub(dialog As Form)
                        If plik Is Nothing Then
@@ -325,6 +326,7 @@ Public Class RozrachunkiTests
         Return NaFormularzu(New FormRozrachunkiTransakcjeDoPrzelewow(ob),
             Sub(f)
                 Zaznacz(f.RozliczeniaMyDataGridView, Wiersze(f).Single(Function(r) CInt(r.Cells("id_dekret_column").Value) = id_faktura))
+                If przed IsNot Nothing Then przed(f)
                 Assert.True(f.MyButtonRozlicz.Enabled)
                 f.MyComboBoxRachunkiBankowe.SelectedValue = id_rachunek
                 ' The click takes the focus from the grid first.
@@ -346,6 +348,32 @@ Public Class RozrachunkiTests
         Assert.Contains("""61109010140000071219812874""", linia)
         Assert.Contains("""27114020040000300201355387""", linia)
         Assert.Equal(1000D, CDec(Wartosc("SELECT kwota FROM przelewy WHERE id_dekret = @p0", id_faktura)))
+        File.Delete(plik)
+    End Sub
+
+    ''' <summary>
+    ''' Invoices of two dates marked, the invoice-date filter showing one of them: the export shows
+    ''' only the marked ones, with no other filter, and writes both.
+    ''' </summary>
+    <Fact>
+    Public Sub EksportPrzelewowZDwochDatMimoFiltruDaty()
+        Dim id_faktura = FakturaZakupu("202-07", "FV/ZAK/7", New Date(Rok, 2, 10))
+        Konto("202-08", "Dostawca 202-08", "61 1090 1014 0000 0712 1981 2874")
+        Dim id_luty = Dokument(New Date(Rok, 2, 3), New Date(Rok, 2, 17), "130", "202-08", 500D, "FV/ZAK/8")
+        Dim id_rachunek = Rachunek("BANK-E3", "fk_rozrachunki_eksport_przelewow_elixir")
+        Dim plik = Path.Combine(Path.GetTempPath(), "vz_przelewy_" & Guid.NewGuid().ToString("N") & ".txt")
+        Eksport(id_faktura, id_rachunek, plik,
+            Sub(f)
+                Zaznacz(f.RozliczeniaMyDataGridView, Wiersze(f).Single(Function(r) CInt(r.Cells("id_dekret_column").Value) = id_luty))
+                GetType(Control).GetMethod("OnValidating", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.RozliczeniaMyDataGridView, {New ComponentModel.CancelEventArgs()})
+                f.MyDataTimePickerDataFaktury.Checked = True
+                f.MyDataTimePickerDataFaktury.Value = New Date(Rok, 1, 12)
+                Assert.DoesNotContain(Wiersze(f), Function(r) CInt(r.Cells("id_dekret_column").Value) = id_luty)
+            End Sub)
+        Dim linie = File.ReadAllText(plik, Text.Encoding.GetEncoding("windows-1250"))
+        Assert.Contains("FV/ZAK/7", linie)
+        Assert.Contains("FV/ZAK/8", linie)
+        Assert.Equal(500D, CDec(Wartosc("SELECT kwota FROM przelewy WHERE id_dekret = @p0", id_luty)))
         File.Delete(plik)
     End Sub
 
