@@ -364,6 +364,7 @@ PropertyC:
 
     Private Sub myDelete(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim nCell As Integer
+        Dim nRow As Integer
         If Me.AllowUserToDeleteRows Then
             ' While this flag is set, row validation and the save pass in CurrentChangedHandler
             ' are skipped. This stops the removal from validating or saving the row being deleted.
@@ -406,13 +407,21 @@ PropertyC:
 
                     Else
                         myDeletePosition = CType(Me.DataSource, BindingSource).Position
+                        nRow = oDataTable.Rows.IndexOf(rDataRow)
                         CType(Me.DataSource, BindingSource).RemoveCurrent()
                         ' The host is asked to delete only after the row is already removed from
                         ' the binding source. Cancelling here calls RejectChanges to bring the row
-                        ' back, and the saved position puts the cursor on it again.
+                        ' back; an added row left the table outright and lost its values, so it
+                        ' gets the snapshot's values and its old place in the table again. The
+                        ' saved position puts the cursor on it again.
                         RaiseEvent myDeleteRow(Me, FBDELROWEventArgs)
                         If FBDELROWEventArgs.Cancel = True Then
-                            rDataRow.RejectChanges()
+                            If rDataRow.RowState = DataRowState.Detached Then
+                                rDataRow.ItemArray = rDataRowCopy.ItemArray
+                                oDataTable.Rows.InsertAt(rDataRow, nRow)
+                            Else
+                                rDataRow.RejectChanges()
+                            End If
                             CType(Me.DataSource, BindingSource).Position = myDeletePosition
                             If rDataRow.RowError = "" Then
                                 rDataRow.RowError = "Nie można skasować pozycji!"

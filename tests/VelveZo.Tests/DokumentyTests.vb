@@ -512,6 +512,38 @@ Public Class DokumentyTests
     End Sub
 
     ''' <summary>
+    ''' Del on a line whose save was refused (so it was never saved), when the document refuses to
+    ''' delete it, keeps the line in its place with its values and the refusal, and the cursor on it.
+    ''' </summary>
+    <Fact>
+    Public Sub OdrzuconaLiniaNieskasowanaZostajeNaMiejscu()
+        Dim ob = Stan.id_okres_bilansowy
+        Konto(ob, "100-84", True, False)
+        Konto(ob, "401-84", False, False)
+        Dim id_dziennik = Dziennik(ob, "D84")
+        Dim komunikaty = NaFormularzu(NowaEdycja(ob, Stan.id_okres, id_dziennik),
+            Sub(f)
+                Naglowek(f, "PK 84", New Date(2026, 1, 21))
+                Linia(f, "100-84", "401-84", 10D, "pierwsza")
+                Linia(f, "", "", 20D, "pusta")
+                Linia(f, "100-84", "401-84", 30D, "trzecia")
+                f.DekretyBindingSource.Position = 1
+                Klawisz(f.DekretyMyDataGridView, Keys.Delete)
+                Dim t = f.DataSetDokumentyEdycja.dekrety
+                Assert.Equal(3, t.Rows.Count)
+                Dim w = t.Rows(1)
+                Assert.Equal(DataRowState.Added, w.RowState)
+                Assert.Equal("pusta", CStr(w("tresc")))
+                Assert.Equal(20D, CDec(w("kwota")))
+                Assert.StartsWith("Nie można skasować dekretu w bazie danych!", w.RowError)
+                Assert.Same(w, CType(f.DekretyBindingSource.Current, DataRowView).Row)
+                Assert.Equal(1, f.DekretyMyDataGridView.CurrentRow.Index)
+                f.Close()
+            End Sub)
+        Assert.Equal({"Skasować bieżącą pozycje?", "Dokument zawiera błędy !" & vbNewLine & "Zamknąc dokument bez zapisu błędnych pozycji?"}, komunikaty)
+    End Sub
+
+    ''' <summary>
     ''' In a closed month the document opens read-only (ARCHIWUM) and a posting is refused.
     ''' </summary>
     <Fact>
